@@ -1,0 +1,85 @@
+Partial Class frmDrawDouble
+    Inherits System.Windows.Forms.Form
+
+#Region "Windows Form Designer generated code "
+    Friend WithEvents lbl_Name13b As System.Windows.Forms.Label
+    Friend WithEvents flag_13b As System.Windows.Forms.PictureBox
+    Friend WithEvents ln71 As System.Windows.Forms.Label
+    Friend WithEvents h7 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name13a As System.Windows.Forms.Label
+    Friend WithEvents flag_13a As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_No13 As System.Windows.Forms.Label
+    Friend WithEvents ln13 As System.Windows.Forms.Label
+    Friend WithEvents h36 As System.Windows.Forms.Label
+    Friend WithEvents h37 As System.Windows.Forms.Label
+    Friend WithEvents sc74 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name74b As System.Windows.Forms.Label
+    Friend WithEvents flag_74b As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Name74a As System.Windows.Forms.Label
+    Friend WithEvents flag_74a As System.Windows.Forms.PictureBox
+    Friend WithEvents sc73 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name73b As System.Windows.Forms.Label
+    Friend WithEvents flag_73b As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Name73a As System.Windows.Forms.Label
+    Friend WithEvents flag_73a As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Name20b As System.Windows.Forms.Label
+    Friend WithEvents flag_20b As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Name20a As System.Windows.Forms.Label
+    Friend WithEvents flag_20a As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_No20 As System.Windows.Forms.Label
+    Friend WithEvents ln20 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name19b As System.Windows.Forms.Label
+    Friend WithEvents flag_19b As System.Windows.Forms.PictureBox
+    Friend WithEvents ln74 As System.Windows.Forms.Label
+    Friend WithEvents h10 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name19a As System.Windows.Forms.Label
+    Friend WithEvents flag_19a As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_No19 As System.Windows.Forms.Label
+    Friend WithEvents ln19 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name18b As System.Windows.Forms.Label
+    Friend WithEvents flag_18b As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Name18a As System.Windows.Forms.Label
+    Friend WithEvents flag_18a As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_No18 As System.Windows.Forms.Label
+    Friend WithEvents ln18 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name17b As System.Windows.Forms.Label
+    Friend WithEvents flag_17b As System.Windows.Forms.PictureBox
+    Friend WithEvents ln73 As System.Windows.Forms.Label
+    Friend WithEvents h9 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name17a As System.Windows.Forms.Label
+    Friend WithEvents flag_17a As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_No17 As System.Windows.Forms.Label
+    Friend WithEvents ln17 As System.Windows.Forms.Label
+    Friend WithEvents h38 As System.Windows.Forms.Label
+    Friend WithEvents sc76 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name76b As System.Windows.Forms.Label
+    Friend WithEvents flag_76b As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Name76a As System.Windows.Forms.Label
+    Friend WithEvents flag_76a As System.Windows.Forms.PictureBox
+    Friend WithEvents sc75 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name75b As System.Windows.Forms.Label
+    Friend WithEvents flag_75b As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Name75a As System.Windows.Forms.Label
+    Friend WithEvents flag_75a As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Name24b As System.Windows.Forms.Label
+    Friend WithEvents flag_24b As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Name24a As System.Windows.Forms.Label
+    Friend WithEvents flag_24a As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_No24 As System.Windows.Forms.Label
+    Friend WithEvents ln24 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name23b As System.Windows.Forms.Label
+    Friend WithEvents flag_23b As System.Windows.Forms.PictureBox
+    Friend WithEvents ln76 As System.Windows.Forms.Label
+    Friend WithEvents h12 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name23a As System.Windows.Forms.Label
+    Friend WithEvents flag_23a As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_No23 As System.Windows.Forms.Label
+    Friend WithEvents ln23 As System.Windows.Forms.Label
+    Friend WithEvents lbl_Name22b As System.Windows.Forms.Label
+    Friend WithEvents flag_22b As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_Name22a As System.Windows.Forms.Label
+    Friend WithEvents flag_22a As System.Windows.Forms.PictureBox
+    Friend WithEvents lbl_No22 As System.Windows.Forms.Label
+#End Region
+
+End Class

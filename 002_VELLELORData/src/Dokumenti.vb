@@ -1,0 +1,11 @@
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.ReportSource
+Imports CrystalDecisions.Shared
+Imports System
+Imports System.Data.SqlClient
+
+
+Partial Public Class Dokumenti
+
+
+End Class

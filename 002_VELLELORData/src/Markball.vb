@@ -1,0 +1,3 @@
+Public Class Markball
+
+End Class

@@ -1,0 +1,82 @@
+Imports System.ComponentModel
+
+Partial Public Class PopisKontakataReport
+  Inherits CrystalDecisions.CrystalReports.Engine.ReportClass
+  Public Sub New()
+    MyBase.New
+  End Sub
+  Public Overrides Property ResourceName() As String
+    Get
+      Return "PopisKontakataReport.rpt"
+    End Get
+    Set(ByVal value As String)
+      ' Do nothing
+    End Set
+  End Property
+  Public Overrides Property NewGenerator() As Boolean
+    Get
+      Return True
+    End Get
+    Set(ByVal value As Boolean)
+      ' Do nothing
+    End Set
+  End Property
+  Public Overrides Property FullResourceName() As String
+    Get
+      Return "VELLELOR.Data.PopisKontakataReport.rpt"
+    End Get
+    Set(ByVal value As String)
+      ' Do nothing
+    End Set
+  End Property
+
+  <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+  Public ReadOnly Property Section1() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(0)
+    End Get
+  End Property
+  <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+  Public ReadOnly Property Section2() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(1)
+    End Get
+  End Property
+  <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+  Public ReadOnly Property DetailSection5() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(2)
+    End Get
+  End Property
+  <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+  Public ReadOnly Property DetailSection4() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(3)
+    End Get
+  End Property
+  <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+  Public ReadOnly Property DetailSection3() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(4)
+    End Get
+  End Property
+  <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+  Public ReadOnly Property DetailSection2() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(5)
+    End Get
+  End Property
+  <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+  Public ReadOnly Property Section4() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(6)
+    End Get
+  End Property
+  <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)> _
+  Public ReadOnly Property Section5() As CrystalDecisions.CrystalReports.Engine.Section
+    Get
+      Return Me.ReportDefinition.Sections(7)
+    End Get
+  End Property
+
+End Class

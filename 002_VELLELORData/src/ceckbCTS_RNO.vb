@@ -1,0 +1,3 @@
+Public Class ceckbCTS_RNO
+
+End Class

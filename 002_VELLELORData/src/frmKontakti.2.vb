@@ -1,0 +1,4 @@
+Partial Public Class frmKontakti
+    Inherits System.Windows.Forms.Form
+
+End Class

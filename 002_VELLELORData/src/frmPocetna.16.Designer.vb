@@ -1,0 +1,57 @@
+Partial Class frmPocetna
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents fltBiljeskaButton As Kontrole.ButtonFilter
+    Friend WithEvents fltDatumBiljPanel As System.Windows.Forms.Panel
+    Friend WithEvents lblKrajnjiBilj As System.Windows.Forms.Label
+    Friend WithEvents lblDanaBilj As System.Windows.Forms.Label
+    Friend WithEvents lblKrozPeriodBilj As System.Windows.Forms.Label
+    Friend WithEvents lblPocevsiBilj As System.Windows.Forms.Label
+    Friend WithEvents BKPocetniDateTimePickerEx As Kontrole.Date1TimePickerEx
+    Friend WithEvents BKDanaComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents BKKrajnjiDateTimePickerEx As Kontrole.Date1TimePickerEx
+    Friend WithEvents fltDatumBiljButton As Kontrole.ButtonFilter
+    Friend WithEvents fltPostBrojPanel As System.Windows.Forms.Panel
+    Friend WithEvents rbtExactKontPost As System.Windows.Forms.RadioButton
+    Friend WithEvents rbtLikeKontPost As System.Windows.Forms.RadioButton
+    Friend WithEvents FilterPostanskiBrojTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents fltPostBrojButton As Kontrole.ButtonFilter
+    Friend WithEvents fltGradPanel As System.Windows.Forms.Panel
+    Friend WithEvents FilterGradComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents fltGradButton As Kontrole.ButtonFilter
+    Friend WithEvents fltDrzavaPanel As System.Windows.Forms.Panel
+    Friend WithEvents FilterDrzavaComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents fltDrzavaButton As Kontrole.ButtonFilter
+    Friend WithEvents fltPartnerPanel As System.Windows.Forms.Panel
+    Friend WithEvents FilterPartnerComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents fltPartnerButton As Kontrole.ButtonFilter
+    Friend WithEvents fltPratiDjelatnikPanel As System.Windows.Forms.Panel
+    Friend WithEvents FilterDjelatnikComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents fltPratiDjelatnikButton As Kontrole.ButtonFilter
+    Friend WithEvents fltDSKPanel As System.Windows.Forms.Panel
+    Friend WithEvents lblDanaDSK As System.Windows.Forms.Label
+    Friend WithEvents FilterDatumSljedecegKontaktaDateTimePickerEx As Kontrole.Date1TimePickerEx
+    Friend WithEvents lblKrozPeriodDSK As System.Windows.Forms.Label
+    Friend WithEvents DanaSComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents lblPocevsiDSK As System.Windows.Forms.Label
+    Friend WithEvents fltDSKButton As Kontrole.ButtonFilter
+    Friend WithEvents fltDZKPanel As System.Windows.Forms.Panel
+    Friend WithEvents lblDanaDZK As System.Windows.Forms.Label
+    Friend WithEvents lblKrozPeriodDZK As System.Windows.Forms.Label
+    Friend WithEvents lblPocevsiDZK As System.Windows.Forms.Label
+    Friend WithEvents FilterDatumZadnjegKontaktaDateTimePickerEx As Kontrole.Date1TimePickerEx
+    Friend WithEvents DanaZComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents fltDZKButton As Kontrole.ButtonFilter
+    Friend WithEvents fltKategorijaPanel As System.Windows.Forms.Panel
+    Friend WithEvents FilterKategorijaComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents fltKategorijaButton As Kontrole.ButtonFilter
+    Friend WithEvents fltProgramPanel As System.Windows.Forms.Panel
+    Friend WithEvents FilterProgramComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents fltProgramButton As Kontrole.ButtonFilter
+    Friend WithEvents fltNazivProjektaPanel As System.Windows.Forms.Panel
+    Friend WithEvents FilterNazivProjektaComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents fltNazivProjektaButton As Kontrole.ButtonFilter
+    Friend WithEvents fltIDKontaktaPanel As System.Windows.Forms.Panel
+    Friend WithEvents fltIDkontaktaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents fltIDKontaktaButton As Kontrole.ButtonFilter
+End Class

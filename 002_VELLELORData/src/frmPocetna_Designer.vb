@@ -1,0 +1,4 @@
+Partial Class frmPocetna
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,2 @@
+Public Class tblOrganizacijaVrstaTransakcije
+End Class
