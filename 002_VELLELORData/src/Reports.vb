@@ -103,6 +103,7 @@ Public Class Reports
         myCommand.CommandType = CommandType.Text
         Try
             Bcminst.tbkBiljeskeKontakti.Clear()
+            If Bcminst.tbkBiljeskeKontakti.Constraints.Contains("FK_tbkBiljeskeKontakti_tblKontakti") Then Bcminst.tbkBiljeskeKontakti.Constraints.Remove("FK_tbkBiljeskeKontakti_tblKontakti")
             myDataAdapter.Fill(Bcminst.tbkBiljeskeKontakti)
         Catch ex As Exception
 

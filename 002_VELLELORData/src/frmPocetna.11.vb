@@ -25,7 +25,7 @@ Partial Public Class frmPocetna
             ' The query is deferred, so bsKontaktiCurrent.Item(0) is read when the For Each
             ' enumerates it. The binding sources must therefore only be changed after the loop, or
             ' a different contact would be matched.
-            Dim query = From l In context.tblKontaktis Where l.IDkontakta = bsKontaktiCurrent.Item(0) Select l
+            Dim query = From l In context.tblKontaktis Where l.IDkontakta = CLng(bsKontaktiCurrent.Item(0)) Select l
 
             For Each log In query
                 context.tblKontaktis.DeleteOnSubmit(log)
@@ -61,7 +61,7 @@ Partial Public Class frmPocetna
         If MessageBox.Show(My.Resources.Jezik.Brisanje, My.Resources.Jezik.Brisanje2, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
             Dim context As New LinqToSqlDataContext()
             context.Connection.ConnectionString = My.MySettings.Default.Item("VELLELOR_DatabaseConnectionString").ToString
-            Dim query = From l In context.tblOsobeKontaktis Where l.IDpodatka = Me.bsOsobeKontaktiCurrent.Item(0) Select l
+            Dim query = From l In context.tblOsobeKontaktis Where l.IDpodatka = CLng(Me.bsOsobeKontaktiCurrent.Item(0)) Select l
 
             For Each log In query
                 context.tblOsobeKontaktis.DeleteOnSubmit(log)
@@ -293,7 +293,7 @@ Partial Public Class frmPocetna
         If MessageBox.Show(My.Resources.Jezik.Brisanje, My.Resources.Jezik.Brisanje2, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
             Dim context As New LinqToSqlDataContext()
             context.Connection.ConnectionString = My.MySettings.Default.Item("VELLELOR_DatabaseConnectionString").ToString
-            Dim query = From l In context.tbkBiljeskeKontaktis Where l.ID_BiljeskaKontakta = bsBiljeskeCurrent.Item(0) Select l
+            Dim query = From l In context.tbkBiljeskeKontaktis Where l.ID_BiljeskaKontakta = CLng(bsBiljeskeCurrent.Item(0)) Select l
 
             For Each log In query
                 context.tbkBiljeskeKontaktis.DeleteOnSubmit(log)

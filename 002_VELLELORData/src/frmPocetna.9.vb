@@ -141,6 +141,7 @@ Partial Public Class frmPocetna
         SQLCommand.CommandText = biljeskeQuery.ToString
         SQLCommand.CommandType = CommandType.Text
         Me.VELLELOR_DatabaseDataSet.tbkBiljeskeKontakti.Clear()
+        If Me.VELLELOR_DatabaseDataSet.tbkBiljeskeKontakti.Constraints.Contains("FK_tbkBiljeskeKontakti_tblKontakti") Then Me.VELLELOR_DatabaseDataSet.tbkBiljeskeKontakti.Constraints.Remove("FK_tbkBiljeskeKontakti_tblKontakti")
         DataAdapter.Fill(Me.VELLELOR_DatabaseDataSet.tbkBiljeskeKontakti)
         conn.Close()
         navOsobeKontakti_btnAddNew.Enabled = CBool(If(Dodavanje = True And ImaLiPartnerOsobe = True, 1, 0))

@@ -141,7 +141,7 @@ Namespace VELLELOR_DatabaseDataSetTableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Napomena", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Napomena", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[tblPartnerKontaktOsoba] ([ID_Partner], [Titula], [Ime], [Preze"& _ 
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[tblPartnerKontaktOsoba] ([ID_Partner], [Titula], [Ime], [Prezi"& _ 
                 "me], [Polozaj], [Email], [TelBr1], [GSMBr1], [Fax], [Aktivna], [Napomena]) VALUE"& _ 
                 "S (@ID_Partner, @Titula, @Ime, @Prezime, @Polozaj, @Email, @TelBr1, @GSMBr1, @Fa"& _ 
                 "x, @Aktivna, @Napomena);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT ID_PartnerKontaktOsoba"& _ 
