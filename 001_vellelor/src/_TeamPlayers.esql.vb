@@ -309,6 +309,7 @@ Public MustInherit Class _TeamPlayers
 		End Sub
 	
 		Private _entity As BusinessEntity
+		Private _tearOff As TearOffAggregateParameter
     End Class	
 
 #End Region	

@@ -1,0 +1,97 @@
+' Stand-in for Finisar.SQLite.SQLiteConnection: wraps Mono.Data.Sqlite's connection, and hands the
+' transaction that BeginTransaction opened to every command that CreateCommand makes.
+Public Class SQLiteConnection
+    Implements IDbConnection
+
+    Friend ReadOnly Inner As New Mono.Data.Sqlite.SqliteConnection()
+    Friend OpenTransaction As SQLiteTransaction
+
+    Public Sub New(connectionString As String)
+        Me.ConnectionString = connectionString
+    End Sub
+
+    ''' <summary>
+    ''' The Data Source may be written the Windows way (folder\vellelor2.db). When that path does not
+    ''' name a file, the one with forward slashes does, or else the file of that name beside the
+    ''' program, so an existing database is opened rather than an empty one created elsewhere.
+    ''' </summary>
+    Public Property ConnectionString As String Implements IDbConnection.ConnectionString
+        Get
+            Return Inner.ConnectionString
+        End Get
+        Set(value As String)
+            Dim parts = value.Split(";"c)
+            For i = 0 To parts.Length - 1
+                Dim equals = parts(i).IndexOf("="c)
+                If equals > 0 AndAlso String.Equals(parts(i).Substring(0, equals).Trim(), "Data Source", StringComparison.OrdinalIgnoreCase) Then
+                    parts(i) = "Data Source=" & LocateFile(parts(i).Substring(equals + 1).Trim())
+                End If
+            Next
+            Inner.ConnectionString = String.Join(";", parts)
+        End Set
+    End Property
+
+    Private Shared Function LocateFile(fileName As String) As String
+        If File.Exists(fileName) Then Return fileName
+        Dim forward = fileName.Replace("\"c, "/"c)
+        Dim besideProgram = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Path.GetFileName(forward))
+        If Not File.Exists(forward) AndAlso File.Exists(besideProgram) Then Return besideProgram
+        Return forward
+    End Function
+
+    Public Sub Open() Implements IDbConnection.Open
+        Inner.Open()
+    End Sub
+
+    Public Sub Close() Implements IDbConnection.Close
+        OpenTransaction = Nothing
+        Inner.Close()
+    End Sub
+
+    Public Function BeginTransaction() As SQLiteTransaction
+        OpenTransaction = New SQLiteTransaction(Me, Inner.BeginTransaction())
+        Return OpenTransaction
+    End Function
+
+    Public Function CreateCommand() As SQLiteCommand
+        Return New SQLiteCommand() With {.Connection = Me, .Transaction = OpenTransaction}
+    End Function
+
+    Private Function BeginTransactionAt(level As IsolationLevel) As IDbTransaction Implements IDbConnection.BeginTransaction
+        Return BeginTransaction()
+    End Function
+
+    Private Function BeginAnyTransaction() As IDbTransaction Implements IDbConnection.BeginTransaction
+        Return BeginTransaction()
+    End Function
+
+    Private Function CreateAnyCommand() As IDbCommand Implements IDbConnection.CreateCommand
+        Return CreateCommand()
+    End Function
+
+    Public Sub ChangeDatabase(databaseName As String) Implements IDbConnection.ChangeDatabase
+        Inner.ChangeDatabase(databaseName)
+    End Sub
+
+    Public ReadOnly Property ConnectionTimeout As Integer Implements IDbConnection.ConnectionTimeout
+        Get
+            Return Inner.ConnectionTimeout
+        End Get
+    End Property
+
+    Public ReadOnly Property Database As String Implements IDbConnection.Database
+        Get
+            Return Inner.Database
+        End Get
+    End Property
+
+    Public ReadOnly Property State As ConnectionState Implements IDbConnection.State
+        Get
+            Return Inner.State
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Inner.Dispose()
+    End Sub
+End Class
