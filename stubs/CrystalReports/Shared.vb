@@ -1,0 +1,29 @@
+' Stand-in for Crystal Reports' shared types (CrystalDecisions.Shared), which can't be had here:
+' export options and the parameter and request types the code names.
+
+Namespace [Shared]
+
+    Public Enum ExportFormatType
+        ''' <summary>The main table's headings and rows, comma-separated.</summary>
+        CharacterSeparatedValues
+        ''' <summary>The whole report as text: its texts, then the rows of the report and each subreport.</summary>
+        Text
+    End Enum
+
+    ''' <summary>What ReportDocument.Export writes, and where.</summary>
+    Public Class ExportOptions
+        Public Property ExportFormatType As ExportFormatType
+        Public Property DiskFileName As String
+    End Class
+
+    Public Class ParameterField
+    End Class
+
+    Public Class ParameterFields
+        Inherits List(Of ParameterField)
+    End Class
+
+    ''' <summary>The request a cached report is made for.</summary>
+    Public Class RequestContext
+    End Class
+End Namespace
