@@ -3,38 +3,6 @@ Partial Public Class FormPartner
 
 #Region "Declarations"
     Private tooltipovi As New ToolTipovi
-    ''' <summary>
-    ''' Pokazuje iz kojeg buttona je pozvana forma
-    ''' </summary>
-    ''' <remarks>u ovoj formi vise ne treba,posto se koristi vise dataGridova.viesi modovi -->Filtrirano</remarks>
-    Public Enum Kako
-        ''' <summary>
-        ''' Originalni Mod- Standard
-        ''' </summary>
-        ''' <remarks></remarks>
-        AllPartner
-        ''' <summary>
-        ''' AddNew Button- Novi Partner
-        ''' </summary>
-        ''' <remarks></remarks>
-        AddNewPartner
-        ''' <summary>
-        ''' Edit Button- Uređivanje Partnera + Osoba
-        ''' </summary>
-        ''' <remarks></remarks>
-        EditPartner
-        ''' <summary>
-        ''' Add New Kontakt Osoba Button- Nova Kontakt osoba
-        ''' </summary>
-        ''' <remarks>aktivira se iz forme Kontakt osobe</remarks>
-        AddNewOsoba
-        ''' <summary>
-        '''  Edit Kontakt Osoba Button- Uređivanje Partnera + Kontakt osobe
-        ''' </summary>
-        ''' <remarks>aktivira se iz forme Kontakt osobe</remarks>
-        EditOsoba
-    End Enum
-    Private Dialog As erIdentifyCode 'za provjeru OIB-a
 #End Region
 
 #Region "Konstruktor- New"

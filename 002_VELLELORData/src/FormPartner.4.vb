@@ -88,7 +88,7 @@ Partial Public Class FormPartner
                     ' change only if NovaDrzava no longer matches it.
                     NovaDrzava = cbxDrzava.SelectedValue
 
-                    Dim novi As New frmDrzava(frmDrzava.Kako.staticniFill_drzavaINovi, 0, 1, Me.VELLELOR_DatabaseDataSet, CBXDrzavaText, statuss)
+                    Dim novi As New frmDrzava(frmDrzava.Kako.DrzavaAddNew, 0, 1, Me.VELLELOR_DatabaseDataSet, CBXDrzavaText, statuss)
                     novi.ShowDialog()
 
                     If NovaDrzava <> cbxDrzava.SelectedValue Then
@@ -234,7 +234,7 @@ Partial Public Class FormPartner
                         bsGrad.Sort = "NazivGrada"
                         cbxGrad.SelectedIndex = cbxGrad.FindStringExact(CBXGradText)
 
-                        Dim noviGrad As New frmDrzava(frmDrzava.Kako.staticniFill_drzavaIgradINovi, cbxDrzava.SelectedValue, cbxGrad.SelectedValue, Me.VELLELOR_DatabaseDataSet, "", statuss)
+                        Dim noviGrad As New frmDrzava(frmDrzava.Kako.GradEdit, cbxDrzava.SelectedValue, cbxGrad.SelectedValue, Me.VELLELOR_DatabaseDataSet, "", statuss)
                         noviGrad.ShowDialog()
                     End With
                 Else
@@ -374,12 +374,12 @@ Partial Public Class FormPartner
 
 
     Private Sub DržavaGradToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DržavaGradToolStripMenuItem.Click
-        Dim frmpDrzavaiGrad As New frmDrzava(frmDrzava.Kako.noviPrikazListe, 0, 1, Me.VELLELOR_DatabaseDataSet, "", statuss)
+        Dim frmpDrzavaiGrad As New frmDrzava(frmDrzava.Kako.All, 0, 1, Me.VELLELOR_DatabaseDataSet, "", statuss)
         frmpDrzavaiGrad.ShowDialog()
     End Sub
 
     Private Sub DjelatnostiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DjelatnostiToolStripMenuItem.Click
-        Dim frmpDjelatnosti As New frmMaticni(frmMaticni.Kako.noviPrikazListe, 1, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Djelatnost, frmPocetna._ID_Djelatnost, statuss)
+        Dim frmpDjelatnosti As New frmMaticni(frmMaticni.Kako.All, 1, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Djelatnost, frmPocetna._ID_Djelatnost, statuss)
         frmpDjelatnosti.ShowDialog()
     End Sub
 
@@ -555,7 +555,7 @@ Partial Public Class FormPartner
         ' selection. For a city, both the country and city ids are passed.
         If Edit_DodajContextMenuStrip.SourceControl.Equals(cbxDjelatnost) And cbxDjelatnost.SelectedIndex > -1 Then
 
-            _frmMaticni = New frmMaticni(frmMaticni.Kako.CurrentItema_NoviEdit, _
+            _frmMaticni = New frmMaticni(frmMaticni.Kako.Edit, _
                                      cbxDjelatnost.SelectedValue, _
                                      Me.VELLELOR_DatabaseDataSet, _
                                      frmMaticni.Tabl.Djelatnost, _
@@ -566,7 +566,7 @@ Partial Public Class FormPartner
 
         ElseIf Edit_DodajContextMenuStrip.SourceControl.Equals(cbxDrzava) And cbxDrzava.SelectedIndex > -1 Then
 
-            _frmDrzava = New frmDrzava(frmDrzava.Kako.CurrentItema_NoviEdit, _
+            _frmDrzava = New frmDrzava(frmDrzava.Kako.DrzavaEdit, _
                                     cbxDrzava.SelectedValue, 1, _
                                     Me.VELLELOR_DatabaseDataSet, "", _
                                      statuss)
@@ -574,7 +574,7 @@ Partial Public Class FormPartner
 
         ElseIf Edit_DodajContextMenuStrip.SourceControl.Equals(cbxGrad) And cbxGrad.SelectedIndex > -1 Then
 
-            _frmDrzava = New frmDrzava(frmDrzava.Kako.staticniFill_drzavaIgradINovi, _
+            _frmDrzava = New frmDrzava(frmDrzava.Kako.GradEdit, _
                                     cbxDrzava.SelectedValue, cbxGrad.SelectedValue, _
                                     Me.VELLELOR_DatabaseDataSet, "", _
                                      statuss)

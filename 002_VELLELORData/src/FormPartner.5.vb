@@ -34,7 +34,7 @@ Partial Public Class FormPartner
     Private Sub Novi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoviMenu.Click
         If Edit_DodajContextMenuStrip.SourceControl.Equals(cbxDjelatnost) Then
             NovaDjelatnost = cbxDjelatnost.SelectedValue
-            Dim DjelatnostFrm As New frmMaticni(frmMaticni.Kako.AddNewDjelatnost, 1, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Djelatnost, frmPocetna._ID_Djelatnost, Me.statuss)
+            Dim DjelatnostFrm As New frmMaticni(frmMaticni.Kako.AddNew, 1, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Djelatnost, frmPocetna._ID_Djelatnost, Me.statuss)
             DjelatnostFrm.ShowDialog()
             ' Reselects the stored value, which is either the previous selection or whatever the
             ' dialog wrote.

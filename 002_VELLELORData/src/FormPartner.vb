@@ -98,15 +98,6 @@ Partial Public Class FormPartner
 #Region "Deklaracije"
 
     ''' <summary>
-    ''' Members after VelikiEdit count on from the explicit zero: MaliEdit1 = 1 and MaliEdit2 = 2.
-    ''' Inserting a member before MaliEdit2 would shift its number.
-    ''' </summary>
-    Private Enum e_groupPos
-        VelikiEdit = 0
-        MaliEdit1
-        MaliEdit2
-    End Enum
-    ''' <summary>
     ''' Until it is assigned, _grouppos holds VelikiEdit, because an enum field starts at 0.
     ''' </summary>
     Dim _grouppos As e_groupPos

@@ -615,7 +615,7 @@ Public Class frmDjelatnici
 
     End Sub
 
-    Private Sub UserGroupComboBox_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Private Sub UserGroupComboBox_Validating(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles UserGroupComboBox.Validating
         ProvjeraPopunjenosti()
     End Sub
 

@@ -559,7 +559,7 @@ Public Class frmDrzava
         End If
         ' broj is an Integer; 0 becomes False and 1 becomes True.
         navDrzavaDelete.Enabled = broj
-        navDrzavaDelete.ToolTipText = tooltipovi.ToolTipObrisi(bsDrzava.Count, navDrzavaDelete.Enabled)
+        navDrzavaDelete.ToolTipText = tooltipovi.ToolTipBrisanje(bsDrzava.Count, navDrzavaDelete.Enabled)
 
         ' Handle OnOff (enable/disable)  of text box & other controls
         If frmPocetna.Izmjene = True Or JeliNoviIDDrzava = True Then
@@ -667,11 +667,11 @@ Public Class frmDrzava
         navDrzavaDelete.Enabled = Math.Sign(bsGrad.Count) = 0 And frmPocetna.Brisanje = True
         If navDrzavaDelete.Enabled = True Then
 
-            navDrzavaDelete.ToolTipText = tooltipovi.ToolTipObrisi(bsDrzava.Count, navDrzavaDelete.Enabled)
+            navDrzavaDelete.ToolTipText = tooltipovi.ToolTipBrisanje(bsDrzava.Count, navDrzavaDelete.Enabled)
 
         Else
 
-            navDrzavaDelete.ToolTipText = tooltipovi.ToolTipObrisi(bsDrzava.Count, navDrzavaDelete.Enabled)
+            navDrzavaDelete.ToolTipText = tooltipovi.ToolTipBrisanje(bsDrzava.Count, navDrzavaDelete.Enabled)
         End If
     End Sub
     Private Sub GradOnOff()
@@ -690,7 +690,7 @@ Public Class frmDrzava
             pnlGrad.Enabled = CBool(Math.Sign(bsGrad.Count))
             navGrad.Enabled = True
             navGradDelete.Enabled = bsGrad.Count > 0 And (frmPocetna.Brisanje = True Or JeliNoviIDGrad)
-            navGradDelete.ToolTipText = tooltipovi.ToolTipObrisi(bsGrad.Count, navGradDelete.Enabled)
+            navGradDelete.ToolTipText = tooltipovi.ToolTipBrisanje(bsGrad.Count, navGradDelete.Enabled)
             Exit Sub
         End If
 
@@ -701,7 +701,7 @@ Public Class frmDrzava
         ' or when the user lacks delete rights and the city is not in frmPocetna._ID_Grad.
         navGradDelete.Enabled = Not (DB.tblPartners.Count(Function(p) p.ID_Grad = CType(txtID_Grad.Text, Long)) >= 1 OrElse frmPocetna.Brisanje = False AndAlso JeliNoviIDGrad = False)
 
-        navGradDelete.ToolTipText = tooltipovi.ToolTipObrisi(bsGrad.Count, navGradDelete.Enabled)
+        navGradDelete.ToolTipText = tooltipovi.ToolTipBrisanje(bsGrad.Count, navGradDelete.Enabled)
         If frmPocetna.Izmjene = True Or JeliNoviIDGrad = True Then
             txtNazivGrada.ReadOnly = False
             ToolTip.SetToolTip(txtNazivGrada, My.Resources.Jezik.ToolTipNazivGrada)

@@ -353,7 +353,7 @@ Partial Public Class frmKategorije
             Case 2 : ProgramOnOff()
         End Select
 
-        NavigatorDelete.ToolTipText = tooltipovi.DeleteText(bindingSource1.Count, (NavigatorDelete.Enabled))
+        NavigatorDelete.ToolTipText = tooltipovi.ToolTipBrisanje(bindingSource1.Count, (NavigatorDelete.Enabled))
 
         If txtNaziv.Focused Then
             statuss.Items("PorukaStripLabel").Text = ToolTip.GetToolTip(txtNaziv)

@@ -384,11 +384,11 @@ Partial Public Class frmKontakti
         Try
             For o = 0 To Me.bsOsobeKontakti.Count - 1
                 be = sList(o)
-                ' One person can match zero or several partner rows, so ListBox2 holds one entry
-                ' per match, not one per person.
+                ' Each person is one contact-person row, found by its key, so ListBox2 holds one
+                ' name per person.
                 matches = From d In Me.VELLELOR_DatabaseDataSet.tblPartnerKontaktOsoba _
-                                            Where d.OsobaID = be.Row.Item("ID") _
-                                            Select d.PartneriKontaktOsobeRow.puno_ime_tvrtka
+                                            Where d.ID_PartnerKontaktOsoba = CLng(be.Row.Item("ID_PartnerKontaktOsoba")) _
+                                            Select d.PrezimeIme
                 Me.ListBox2.Items.AddRange(matches.ToArray)
 
 

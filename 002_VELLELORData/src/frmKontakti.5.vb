@@ -423,7 +423,7 @@ Partial Public Class frmKontakti
 
     End Sub
 
-    Private Sub navKontakti_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs)
+    Private Sub navKontakti_ItemClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles navKontakti.ItemClicked
         ' The delete button is left out so it doesn't trigger the commit-or-cancel logic.
         If e.ClickedItem.Name = navKontaktiDelete.Name Then
             Exit Sub

@@ -103,7 +103,7 @@ Partial Public Class frmKontakti
         ' note's first column found in frmPocetna._ID_BiljeskaKontakata. AndAlso keeps Current
         ' from being read on an empty list.
         navBiljeskeDelete.Enabled = bsBiljeskeKontakti.Count > 0 AndAlso (frmPocetna.Brisanje Or frmPocetna._ID_BiljeskaKontakata.Contains(bsBiljeskeKontaktiCurrent.Item(0)))
-        navBiljeskeDelete.ToolTipText = tooltipovi.ToolTipBrisi(bsBiljeskeKontakti.Count, navBiljeskeDelete.Enabled)
+        navBiljeskeDelete.ToolTipText = tooltipovi.ToolTipBrisanje(bsBiljeskeKontakti.Count, navBiljeskeDelete.Enabled)
         ' Notes are read-only unless the user has the edit right or the current note is in that
         ' same list. The text box follows the date picker.
         dtpDatumBiljeske.CitajSamo = Not (frmPocetna.Izmjene Or (bsBiljeskeKontakti.Count > 0 AndAlso frmPocetna._ID_BiljeskaKontakata.Contains(bsBiljeskeKontaktiCurrent.Item(0))))
@@ -113,12 +113,12 @@ Partial Public Class frmKontakti
         BiljeskeONOFF()
     End Sub
 
-    Private Sub bsBiljeskeKontakti_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+    Private Sub bsBiljeskeKontakti_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles bsBiljeskeKontakti.ListChanged
         pnlBiljeskePod.Enabled = bsBiljeskeKontakti.Count > 0
 
-        navOsobeKontaktiAddNew.Enabled = frmPocetna.Dodavanje
-        navOsobeKontaktiDelete.Enabled = bsBiljeskeKontakti.Count > 0 AndAlso (frmPocetna.Brisanje Or frmPocetna._ID_BiljeskaKontakata.Contains(bsBiljeskeKontaktiCurrent.Item(0)))
-        navOsobeKontaktiDelete.ToolTipText = tooltipovi.ToolTipBrisi(bsBiljeskeKontakti.Count, navBiljeskeDelete.Enabled)
+        navBiljeskeAddNew.Enabled = frmPocetna.Dodavanje
+        navBiljeskeDelete.Enabled = bsBiljeskeKontakti.Count > 0 AndAlso (frmPocetna.Brisanje Or frmPocetna._ID_BiljeskaKontakata.Contains(bsBiljeskeKontaktiCurrent.Item(0)))
+        navBiljeskeDelete.ToolTipText = tooltipovi.ToolTipBrisanje(bsBiljeskeKontakti.Count, navBiljeskeDelete.Enabled)
 
     End Sub
     Private Sub navBiljeskeAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles navBiljeskeAddNew.Click
@@ -158,17 +158,17 @@ Partial Public Class frmKontakti
         ' then refreshes the person list for that partner.
         If Edit_DodajContextMenuStrip.SourceControl.Equals(cbxPartner) And cbxPartner.SelectedIndex > -1 Then
             Dim selected As Long = cbxPartner.SelectedValue
-            Dim FormEdit As New FormPartner(FormPartner.Kako.EditItem, VELLELOR_DatabaseDataSet, cbxPartner.SelectedValue, 0, statuss)
+            Dim FormEdit As New FormPartner(FormPartner.Kako.EditPartner, VELLELOR_DatabaseDataSet, cbxPartner.SelectedValue, 0, statuss)
             FormEdit.ShowDialog()
             cbxPartner.SelectedValue = selected
             bsOsobeKontakti.ResetBindings(False)
         ElseIf Edit_DodajContextMenuStrip.SourceControl.Equals(cbxKategorija) And cbxKategorija.SelectedIndex > -1 Then
             cbxKategorija.SuspendLayout()
-            Dim FormEdit As New frmMaticni(frmMaticni.Kako.EditItem, cbxKategorija.SelectedValue, VELLELOR_DatabaseDataSet, frmMaticni.Tabl.tblKategorija_kontakti, frmPocetna._IDkategorijaKontakti, statuss)
+            Dim FormEdit As New frmMaticni(frmMaticni.Kako.Edit, cbxKategorija.SelectedValue, VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Kategorije, frmPocetna._IDkategorijaKontakti, statuss)
             FormEdit.ShowDialog()
             cbxKategorija.ResumeLayout()
         ElseIf Edit_DodajContextMenuStrip.SourceControl.Equals(cbxProgram) And cbxProgram.SelectedIndex > -1 Then
-            Dim FormEdit As New frmMaticni(frmMaticni.Kako.EditItem, cbxProgram.SelectedValue, VELLELOR_DatabaseDataSet, frmMaticni.Tabl.tblProgrami, frmPocetna._IDprogram, statuss)
+            Dim FormEdit As New frmMaticni(frmMaticni.Kako.Edit, cbxProgram.SelectedValue, VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Programi, frmPocetna._IDprogram, statuss)
             FormEdit.ShowDialog()
         End If
 
@@ -180,7 +180,7 @@ Partial Public Class frmKontakti
             ' final selection is PartnerListID.
             NovaDjelatnost = cbxPartner.SelectedValue
             frmPocetna.PartnerListID = cbxPartner.SelectedValue
-            Dim FormEdit As New FormPartner(FormPartner.Kako.AddNewItem, VELLELOR_DatabaseDataSet, cbxPartner.SelectedValue, 0, statuss)
+            Dim FormEdit As New FormPartner(FormPartner.Kako.AddNewPartner, VELLELOR_DatabaseDataSet, cbxPartner.SelectedValue, 0, statuss)
             FormEdit.ShowDialog()
             If NovaDjelatnost <> cbxPartner.SelectedValue Then
                 cbxPartner.SelectedValue = NovaDjelatnost
@@ -188,7 +188,7 @@ Partial Public Class frmKontakti
             cbxPartner.SelectedValue = frmPocetna.PartnerListID
         Else : If Edit_DodajContextMenuStrip.SourceControl.Equals(cbxKategorija) Then
                 NovaKategorija = cbxKategorija.SelectedValue
-                Dim FormEdit As New frmMaticni(frmMaticni.Kako.AddNewItem, 0, VELLELOR_DatabaseDataSet, frmMaticni.Tabl.tblKategorija_kontakti, frmPocetna._IDkategorijaKontakti, statuss)
+                Dim FormEdit As New frmMaticni(frmMaticni.Kako.AddNew, 0, VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Kategorije, frmPocetna._IDkategorijaKontakti, statuss)
                 FormEdit.ShowDialog()
                 ' The category is reassigned only when NovaKategorija differs from the current
                 ' selection.
@@ -198,7 +198,7 @@ Partial Public Class frmKontakti
 
             Else : If Edit_DodajContextMenuStrip.SourceControl.Equals(cbxProgram) Then
                     NoviProgram = cbxProgram.SelectedValue
-                    Dim FormEdit As New frmMaticni(frmMaticni.Kako.AddNewItem, 0, VELLELOR_DatabaseDataSet, frmMaticni.Tabl.tblProgrami, frmPocetna._IDprogram, statuss)
+                    Dim FormEdit As New frmMaticni(frmMaticni.Kako.AddNew, 0, VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Programi, frmPocetna._IDprogram, statuss)
                     FormEdit.ShowDialog()
                     ' Unlike the category, the program is always reassigned from NoviProgram.
                     cbxProgram.SelectedValue = NoviProgram

@@ -323,7 +323,7 @@ Public Class frmMaticni
                 ProgramOnOff()
         End Select
 
-        Me.NavigatorDelete.ToolTipText = tooltipovi.toolTipDelete(Me.BindingSource1.Count, Me.NavigatorDelete.Enabled)
+        Me.NavigatorDelete.ToolTipText = tooltipovi.ToolTipBrisanje(Me.BindingSource1.Count, Me.NavigatorDelete.Enabled)
 
         If txtNaziv.Focused Then
             Me.statuss.Items("PorukaStripLabel").Text = ToolTip.GetToolTip(txtNaziv)
@@ -539,6 +539,7 @@ Public Class frmMaticni
                 Next
                 addnewafterclick()
                 ListBox.Enabled = False
+                AddHandler ListBox.GotFocus, AddressOf ListBox_GotFocus
             Case Kako.Edit
                 For i As Int32 = 1 To Me.Navigator.Items.Count - 4
                     Me.Navigator.Items(i).Visible = False
@@ -547,6 +548,7 @@ Public Class frmMaticni
                 ' Edit mode opens on the row whose ID was passed in.
                 BindingSource1.Position = BindingSource1.Find(strIDTabl(BrojTabl), idd)
                 ListBox.Enabled = False
+                AddHandler ListBox.GotFocus, AddressOf ListBox_GotFocus
         End Select
 
 

@@ -75,7 +75,7 @@ Partial Public Class frmPocetna
         If Me.bsKontakti.Count < 1 Then Exit Sub
         Me.Cursor = anycursor.Cursor
 
-        Dim frmTmp As New frmKontakti(frmKontakti.Kako.Promjena, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), 0, 0, 0, 0, m_KontaktiListaDistinct, StatusStrip1)
+        Dim frmTmp As New frmKontakti(frmKontakti.Kako.EditKontakt, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), 0, 0, 0, 0, m_KontaktiListaDistinct, StatusStrip1)
 
         Dim idkont As Long
         ' The id is taken before the modal editor opens so that the same contact can be found
@@ -98,7 +98,7 @@ Partial Public Class frmPocetna
     Private Sub navKontaktiDodaj_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles navKontaktiDodaj.Click
         Me.Cursor = anycursor.Cursor
         ' Add mode passes 0 as the contact id.
-        Dim frmTmp As New frmKontakti(frmKontakti.Kako.Dodavanje, Me.VELLELOR_DatabaseDataSet, 0, 0, 0, 0, 0, m_KontaktiListaDistinct, StatusStrip1)
+        Dim frmTmp As New frmKontakti(frmKontakti.Kako.AddNewKontakt, Me.VELLELOR_DatabaseDataSet, 0, 0, 0, 0, 0, m_KontaktiListaDistinct, StatusStrip1)
         frmTmp.ShowDialog()
 
         CurrentPage = -1
@@ -127,7 +127,7 @@ Partial Public Class frmPocetna
         ' The list position is passed to the editor along with the contact-person id.
         Dim posmaster As Int16 = bsOsobeKontakti.Position
 
-        Dim frmTmp As New frmKontakti(frmKontakti.Kako.PromjenaOK, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), Me.bsOsobeKontaktiCurrent("idpodatka"), 0, posmaster, 0, Nothing, StatusStrip1)
+        Dim frmTmp As New frmKontakti(frmKontakti.Kako.EditOsoba, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), Me.bsOsobeKontaktiCurrent("idpodatka"), 0, posmaster, 0, Nothing, StatusStrip1)
         frmTmp.ShowDialog()
 
         LoadOsobeKontakte()
@@ -136,7 +136,7 @@ Partial Public Class frmPocetna
 
     Private Sub navOsobeKontakti_btnAddNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles navOsobeKontakti_btnAddNew.Click
         Me.Cursor = anycursor.Cursor
-        Dim frmTmp As New frmKontakti(frmKontakti.Kako.DodavanjeOK, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), 0, 0, 0, 0, Nothing, StatusStrip1)
+        Dim frmTmp As New frmKontakti(frmKontakti.Kako.AddNewOsoba, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), 0, 0, 0, 0, Nothing, StatusStrip1)
         frmTmp.ShowDialog()
         LoadOsobeKontakte()
         Me.Cursor = Cursors.Default
@@ -150,7 +150,7 @@ Partial Public Class frmPocetna
         Me.Cursor = anycursor.Cursor
         Dim posmaster As Short
         posmaster = Me.bsBiljeske.Position
-        Dim frmTmp As New frmKontakti(frmKontakti.Kako.PromjenaBK, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), 0, Me.bsBiljeskeCurrent("ID_BiljeskaKontakta"), 0, posmaster, Nothing, StatusStrip1)
+        Dim frmTmp As New frmKontakti(frmKontakti.Kako.EditBiljeska, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), 0, Me.bsBiljeskeCurrent("ID_BiljeskaKontakta"), 0, posmaster, Nothing, StatusStrip1)
         frmTmp.ShowDialog()
         Me.Cursor = Cursors.Default
     End Sub
@@ -158,7 +158,7 @@ Partial Public Class frmPocetna
     Private Sub navBiljeske_btnAddNew_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles navBiljeske_btnAddNew.Click
         'IDkontakta, Idbiljeske, kako, InstanceDataSet
         Me.Cursor = anycursor.Cursor
-        Dim frmTmp As New frmKontakti(frmKontakti.Kako.DodavanjeBK, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), 0, 0, 0, 0, Nothing, StatusStrip1)
+        Dim frmTmp As New frmKontakti(frmKontakti.Kako.AddNewBiljeska, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), 0, 0, 0, 0, Nothing, StatusStrip1)
         frmTmp.ShowDialog()
         Me.Cursor = Cursors.Default
     End Sub
@@ -166,12 +166,12 @@ Partial Public Class frmPocetna
 
 
     Private Sub KategorijeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles navKontaktiKategorije.Click
-        Dim frmMaticniTmp As New frmMaticni(frmMaticni.Kako.Dodavanje, 0, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.KategorijeKontakata, _IDkategorijaKontakti, StatusStrip1)
+        Dim frmMaticniTmp As New frmMaticni(frmMaticni.Kako.All, 0, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Kategorije, _IDkategorijaKontakti, StatusStrip1)
         frmMaticniTmp.ShowDialog()
     End Sub
 
     Private Sub ProgramToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles navKontaktiProgram.Click
-        Dim frmMaticniTmp As New frmMaticni(frmMaticni.Kako.Dodavanje, 0, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Programi, _IDprogram, StatusStrip1)
+        Dim frmMaticniTmp As New frmMaticni(frmMaticni.Kako.All, 0, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Programi, _IDprogram, StatusStrip1)
         frmMaticniTmp.ShowDialog()
 
     End Sub
@@ -244,23 +244,23 @@ Partial Public Class frmPocetna
 
 
     Private Sub DjelatnostiMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DjelatnostiMenuItem.Click
-        Dim frmMaticniTmp As New frmMaticni(frmMaticni.Kako.Dodavanje, 0, VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Djelatnosti, _ID_Djelatnost, StatusStrip1)
+        Dim frmMaticniTmp As New frmMaticni(frmMaticni.Kako.All, 0, VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Djelatnost, _ID_Djelatnost, StatusStrip1)
         frmMaticniTmp.ShowDialog()
 
     End Sub
 
     Private Sub DrzavePartneraMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DrzavePartneraMenuItem.Click
-        Dim frmDrzavaTmp As New frmDrzava(frmDrzava.Kako.Dodavanje, 0, 0, VELLELOR_DatabaseDataSet, "", StatusStrip1)
+        Dim frmDrzavaTmp As New frmDrzava(frmDrzava.Kako.All, 0, 0, VELLELOR_DatabaseDataSet, "", StatusStrip1)
         frmDrzavaTmp.ShowDialog()
     End Sub
 
     Private Sub KategorijeMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles KategorijeMenuItem.Click
-        Dim frmMaticniTmp As New frmMaticni(frmMaticni.Kako.Dodavanje, 0, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.KategorijeKontakata, _IDkategorijaKontakti, StatusStrip1)
+        Dim frmMaticniTmp As New frmMaticni(frmMaticni.Kako.All, 0, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Kategorije, _IDkategorijaKontakti, StatusStrip1)
         frmMaticniTmp.ShowDialog()
     End Sub
 
     Private Sub ProgramiMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ProgramiiMenuItem.Click
-        Dim frmMaticniTmp As New frmMaticni(frmMaticni.Kako.Dodavanje, 0, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Programi, _IDprogram, StatusStrip1)
+        Dim frmMaticniTmp As New frmMaticni(frmMaticni.Kako.All, 0, Me.VELLELOR_DatabaseDataSet, frmMaticni.Tabl.Programi, _IDprogram, StatusStrip1)
         frmMaticniTmp.ShowDialog()
     End Sub
 

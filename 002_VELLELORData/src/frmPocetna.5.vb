@@ -317,7 +317,7 @@ Partial Public Class frmPocetna
     ''' Shrinks the logo to fit the box while keeping its aspect ratio. Smaller images are drawn at
     ''' natural size, never enlarged, always from the top-left corner.
     ''' </summary>
-    Private Sub LogoPictureBox_Paint(ByVal sender As Object, ByVal e As PaintEventArgs)
+    Private Sub LogoPictureBox_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles LogoPictureBox.Paint
         ' Any exception, such as Image being Nothing, ends painting without a message.
         Try
             Dim slika As New Bitmap(LogoPictureBox.Image)

@@ -5,8 +5,8 @@ Imports Kontrole
 Partial Public Class frmPocetna
     Inherits System.Windows.Forms.Form
 
-    Private Sub FilterDatumBiljeskiKontakta_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
-
+    Private Sub FilterDatumBiljeskiKontakta_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles navBiljeskeDatumBiljeskeKontaktaFilter.CheckedChanged
+        fltDatumBiljButton.Checked = navBiljeskeDatumBiljeskeKontaktaFilter.Checked
         KontaktiPozicijaFiltriranja()
 
         ' Picks the first day count so the end date below has a number to read from the list's

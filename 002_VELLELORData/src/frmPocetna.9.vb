@@ -35,7 +35,7 @@ Partial Public Class frmPocetna
     Private Sub navPartnerKontaktOsobeAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles navPartnerKontaktOsobeAddNew.Click
         If bsPartner.Count < 1 Then Exit Sub
         Cursor = anycursor.Cursor
-        Dim noviKontaktOsobe As New FormPartner(FormPartner.Kako.NoviKontaktOsobe, Me.VELLELOR_DatabaseDataSet, CType(bsPartnerCurrent(0), Long), _
+        Dim noviKontaktOsobe As New FormPartner(FormPartner.Kako.AddNewOsoba, Me.VELLELOR_DatabaseDataSet, CType(bsPartnerCurrent(0), Long), _
             0, Me.StatusStrip1)
         Dim idPartner As Long = CType(txtIDPartnera.Text, Long)
         noviKontaktOsobe.ShowDialog()
@@ -53,7 +53,7 @@ Partial Public Class frmPocetna
     Private Sub navPartnerKontaktOsobeEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles navPartnerKontaktOsobeEdit.Click
         If bsPartner.Count < 1 Then Exit Sub
         Cursor = anycursor.Cursor
-        Dim noviKontaktOsobe As New FormPartner(FormPartner.Kako.EditPartnerKontaktOsobe, Me.VELLELOR_DatabaseDataSet, CType(bsPartnerCurrent(0), Long), _
+        Dim noviKontaktOsobe As New FormPartner(FormPartner.Kako.EditOsoba, Me.VELLELOR_DatabaseDataSet, CType(bsPartnerCurrent(0), Long), _
             CType(bsPartnerKontaktOsobaCurrent(0), Long), Me.StatusStrip1)
         Dim idPartner As Long = CType(bsPartnerCurrent(0), Long)
         Dim idPartnerKontaktOsoba As Long = CType(bsPartnerKontaktOsobaCurrent(0), Long)
@@ -299,12 +299,12 @@ Partial Public Class frmPocetna
         m_KontaktiListaDistinct.Sort()
 
     End Sub
-    Private ReadOnly Property BiljeskeCurrent() As DataRowView
+    Private ReadOnly Property bsBiljeskeCurrent() As DataRowView
         Get
             Return CType(bsBiljeske.Current, DataRowView)
         End Get
     End Property
-    Private ReadOnly Property OsobeCurrent() As DataRowView
+    Private ReadOnly Property bsOsobeKontaktiCurrent() As DataRowView
         Get
             Return CType(bsOsobeKontakti.Current, DataRowView)
         End Get
