@@ -8,7 +8,7 @@ Public Class frmStatisticsSingle
     ''' "21-15 18-21 21-19", with player 1's points first in each game.
     ''' </summary>
     Public Sub PassData(ByVal TournamentID As Integer, ByVal MatchID As Integer, ByVal Events As String, ByVal Score As String)
-        Dim oStat As New vellelorBLL.Statistics
+        Dim oStat As New Statistics
 
         lTournamentID = TournamentID
 
@@ -67,7 +67,7 @@ Public Class frmStatisticsSingle
     End Sub
 
     Private Sub GetMSDetails()
-        Dim oView As New vellelorDAL.V_MS
+        Dim oView As New V_MS
 
         With oView
             .ConnectionString = dbConn

@@ -41,8 +41,8 @@ Partial Public Class frmTournamentTeam
             .Where.PointWon.Conjuction = WhereParameter.Conj.And
             .Where.PointWon.Value = 0
             .Where.PointWon.Operator = WhereParameter.Operand.GreaterThan
-            .Query.AddOrderBy(TeamLineUpMetadata.ColumnNames.Events, WhereParameter.Dir.ASC)
-            .Query.AddOrderBy(TeamLineUpMetadata.ColumnNames.ExistID, WhereParameter.Dir.ASC)
+            .Query.AddOrderBy(TeamLineUp.ColumnNames.Events, WhereParameter.Dir.ASC)
+            .Query.AddOrderBy(TeamLineUp.ColumnNames.ExistID, WhereParameter.Dir.ASC)
             .Query.Load("AND")
 
             If .RowCount > 0 Then
@@ -157,7 +157,7 @@ Partial Public Class frmTournamentTeam
             .ConnectionString = dbConn
             .Where.RankDate.Value = RankDate
             .Where.RankDate.Operator = WhereParameter.Operand.Equal
-            .Query.AddOrderBy(V_Rank_MSMetadata.ColumnNames.Point, WhereParameter.Dir.DESC)
+            .Query.AddOrderBy(V_Rank_MS.ColumnNames.Point, WhereParameter.Dir.DESC)
             .Query.Load("AND")
 
             If .RowCount > 0 Then
@@ -195,7 +195,7 @@ Partial Public Class frmTournamentTeam
             .ConnectionString = dbConn
             .Where.RankDate.Value = RankDate
             .Where.RankDate.Operator = WhereParameter.Operand.Equal
-            .Query.AddOrderBy(V_Rank_MDMetadata.ColumnNames.Point, WhereParameter.Dir.DESC)
+            .Query.AddOrderBy(V_Rank_MD.ColumnNames.Point, WhereParameter.Dir.DESC)
             .Query.Load("AND")
 
             If .RowCount > 0 Then
@@ -232,7 +232,7 @@ Partial Public Class frmTournamentTeam
             .ConnectionString = dbConn
             .Where.RankDate.Value = RankDate
             .Where.RankDate.Operator = WhereParameter.Operand.Equal
-            .Query.AddOrderBy(V_Rank_WSMetadata.ColumnNames.Point, WhereParameter.Dir.DESC)
+            .Query.AddOrderBy(V_Rank_WS.ColumnNames.Point, WhereParameter.Dir.DESC)
             .Query.Load("AND")
 
             If .RowCount > 0 Then
@@ -268,7 +268,7 @@ Partial Public Class frmTournamentTeam
             .ConnectionString = dbConn
             .Where.RankDate.Value = RankDate
             .Where.RankDate.Operator = WhereParameter.Operand.Equal
-            .Query.AddOrderBy(V_Rank_WDMetadata.ColumnNames.Point, WhereParameter.Dir.DESC)
+            .Query.AddOrderBy(V_Rank_WD.ColumnNames.Point, WhereParameter.Dir.DESC)
             .Query.Load("AND")
 
             If .RowCount > 0 Then
@@ -304,7 +304,7 @@ Partial Public Class frmTournamentTeam
             .ConnectionString = dbConn
             .Where.RankDate.Value = RankDate
             .Where.RankDate.Operator = WhereParameter.Operand.Equal
-            .Query.AddOrderBy(V_Rank_XDMetadata.ColumnNames.Point, WhereParameter.Dir.DESC)
+            .Query.AddOrderBy(V_Rank_XD.ColumnNames.Point, WhereParameter.Dir.DESC)
             .Query.Load("AND")
 
             If .RowCount > 0 Then
@@ -382,9 +382,9 @@ Partial Public Class frmTournamentTeam
 
             ' The order matters. Rows of one ID are adjacent within an event, highest points
             ' first, so the first ten rows of a group are its best ten.
-            .Query.AddOrderBy(PointsWonMetadata.ColumnNames.Events, WhereParameter.Dir.ASC)
-            .Query.AddOrderBy(PointsWonMetadata.ColumnNames.ID, WhereParameter.Dir.ASC)
-            .Query.AddOrderBy(PointsWonMetadata.ColumnNames.Points, WhereParameter.Dir.DESC)
+            .Query.AddOrderBy(PointsWon.ColumnNames.Events, WhereParameter.Dir.ASC)
+            .Query.AddOrderBy(PointsWon.ColumnNames.ID, WhereParameter.Dir.ASC)
+            .Query.AddOrderBy(PointsWon.ColumnNames.Points, WhereParameter.Dir.DESC)
             .Query.Load("AND")
         End With
 
