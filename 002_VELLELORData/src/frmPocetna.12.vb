@@ -438,19 +438,14 @@ Partial Public Class frmPocetna
         Return If(filter.Length > 0, " WHERE " & filter, "")
     End Function
 
-    ''' <summary>
-    ''' Lists every partner under the current partner filter and loads the first page.
-    ''' </summary>
     Public Sub ListaParntera()
-        CurrentPagePartner = -1
         ListaParnteraFiltrirano(FilterPartner.ToString)
-        navPartner_txtPosition.Text = "1"
-        PozicijaPartnera()
     End Sub
 
     ''' <summary>
     ''' Fills m_PartnerListCopy (names) and m_PartnerListNFCopy (IDs) with the partners that match
-    ''' str (conditions without WHERE), in PartnerSort order, and shows them in bsPartnerList.
+    ''' str (conditions without WHERE), in PartnerSort order, shows them in bsPartnerList and loads the
+    ''' first page.
     ''' </summary>
     Public Sub ListaParnteraFiltrirano(ByVal str As String)
         m_PartnerFilter = str
@@ -474,6 +469,9 @@ Partial Public Class frmPocetna
         Finally
             m_PartnerPozicija = False
         End Try
+        CurrentPagePartner = -1
+        navPartner_txtPosition.Text = "1"
+        PozicijaPartnera()
     End Sub
 
     ''' <summary>
@@ -529,8 +527,6 @@ Partial Public Class frmPocetna
         FilterPartner.Length = 0
         FilterPartner.Append(String.Join(" AND ", uvjeti))
         FiltriranjePartneraReport()
-
-        CurrentPagePartner = -1
         ListaParnteraFiltrirano(FilterPartner.ToString)
         navPartner_txtPosition.Text = CStr(Math.Max(m_PartnerListNFCopy.IndexOf(idPartnera), 0) + 1)
         PozicijaPartnera()
