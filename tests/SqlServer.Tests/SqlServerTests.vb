@@ -1,0 +1,116 @@
+Imports System.Data.Linq
+
+' 002's SQL, as its TableAdapters, raw commands and LINQ to SQL send it, against the stand-in.
+Public Class SqlServerTests
+
+    ' Shaped like 002's generated TableAdapter for tblDrzava: INSERT then the refresh SELECT by
+    ' SCOPE_IDENTITY(), UPDATE with the optimistic-concurrency WHERE then the refresh SELECT.
+    Private Shared Function DrzavaAdapter(c As SqlConnection) As SqlDataAdapter
+        Dim a As New SqlDataAdapter("SELECT ID_Drzava, Drzava, DrzavaSkraceno, PozivniBroj FROM dbo.tblDrzava", c)
+        a.InsertCommand = New SqlCommand("INSERT INTO [dbo].[tblDrzava] ([Drzava], [DrzavaSkraceno], [PozivniBroj]) VALUES (@Drzava, @DrzavaSkraceno, @PozivniBroj);" & vbCrLf &
+            "SELECT ID_Drzava, Drzava, DrzavaSkraceno, PozivniBroj FROM tblDrzava WHERE (ID_Drzava = SCOPE_IDENTITY())", c)
+        a.UpdateCommand = New SqlCommand("UPDATE [dbo].[tblDrzava] SET [Drzava] = @Drzava, [DrzavaSkraceno] = @DrzavaSkraceno, [PozivniBroj] = @PozivniBroj " &
+            "WHERE (([ID_Drzava] = @Original_ID_Drzava) AND ([Drzava] = @Original_Drzava) AND ([DrzavaSkraceno] = @Original_DrzavaSkraceno) AND " &
+            "((@IsNull_PozivniBroj = 1 AND [PozivniBroj] IS NULL) OR ([PozivniBroj] = @Original_PozivniBroj)));" & vbCrLf &
+            "SELECT ID_Drzava, Drzava, DrzavaSkraceno, PozivniBroj FROM tblDrzava WHERE (ID_Drzava = @ID_Drzava)", c)
+        For Each cmd In {a.InsertCommand, a.UpdateCommand}
+            cmd.Parameters.Add("@Drzava", SqlDbType.NVarChar, 0, "Drzava")
+            cmd.Parameters.Add("@DrzavaSkraceno", SqlDbType.NVarChar, 0, "DrzavaSkraceno")
+            cmd.Parameters.Add("@PozivniBroj", SqlDbType.NVarChar, 0, "PozivniBroj")
+        Next
+        With a.UpdateCommand.Parameters
+            .Add("@Original_ID_Drzava", SqlDbType.BigInt, 0, "ID_Drzava").SourceVersion = DataRowVersion.Original
+            .Add("@Original_Drzava", SqlDbType.NVarChar, 0, "Drzava").SourceVersion = DataRowVersion.Original
+            .Add("@Original_DrzavaSkraceno", SqlDbType.NVarChar, 0, "DrzavaSkraceno").SourceVersion = DataRowVersion.Original
+            .Add(New SqlParameter("@IsNull_PozivniBroj", SqlDbType.Int, 0, ParameterDirection.Input, 0, 0, "PozivniBroj", DataRowVersion.Original, True, Nothing, "", "", ""))
+            .Add("@Original_PozivniBroj", SqlDbType.NVarChar, 0, "PozivniBroj").SourceVersion = DataRowVersion.Original
+            .Add("@ID_Drzava", SqlDbType.BigInt, 8, "ID_Drzava")
+        End With
+        Return a
+    End Function
+
+    <Fact>
+    Public Sub AdapterInsertReadsBackTheNewIdentity()
+        Using c As New SqlConnection(StandIn.ConnectionString())
+            Dim t As New DataTable
+            DrzavaAdapter(c).Fill(t)
+            t.Rows.Add(Nothing, "Slovenija", "SI", Nothing)
+            t.Rows.Add(Nothing, "Austrija", "AT", "43")
+            Dim added As DataRow() = t.Select("", "", DataViewRowState.Added)
+            DrzavaAdapter(c).Update(t)
+            Dim first As Long = CLng(added(0)("ID_Drzava"))
+            Assert.True(first > 0)
+            Assert.Equal(first + 1, added(1)("ID_Drzava"))
+            Assert.Equal("Austrija", StandIn.Exec("SELECT Drzava FROM dbo.tblDrzava WHERE ID_Drzava = @p0", first + 1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub UpdateOfARowChangedMeanwhileRaisesConcurrencyException()
+        Using c As New SqlConnection(StandIn.ConnectionString())
+            Dim mine As New DataTable, theirs As New DataTable
+            Dim id As Long = CLng(StandIn.Exec("INSERT INTO dbo.tblDrzava (Drzava, DrzavaSkraceno) VALUES (N'Italija', N'IT'); SELECT SCOPE_IDENTITY()"))
+            DrzavaAdapter(c).Fill(mine)
+            DrzavaAdapter(c).Fill(theirs)
+            Dim row As DataRow = mine.Select("ID_Drzava = " & id)(0)
+            row("PozivniBroj") = "39"
+            Assert.Equal(1, DrzavaAdapter(c).Update(mine))
+            theirs.Select("ID_Drzava = " & id)(0)("Drzava") = "Italia"
+            Assert.Throws(Of DBConcurrencyException)(Sub() DrzavaAdapter(c).Update(theirs))
+            Assert.Equal("Italija", StandIn.Exec("SELECT Drzava FROM tblDrzava WHERE ID_Drzava = @p0", id))
+        End Using
+    End Sub
+
+    <Table(Name:="dbo.tblKontakti")>
+    Public Class Kontakt
+        <Column(IsPrimaryKey:=True, IsDbGenerated:=True, DbType:="BigInt NOT NULL IDENTITY")> Public IDkontakta As Long
+        <Column(DbType:="NVarChar(50)")> Public NazivProjekta As String
+        <Column(DbType:="BigInt NOT NULL")> Public PartnerID As Long
+        <Column(DbType:="DateTime")> Public DatumZadnjegKontakta As DateTime?
+        <Column(DbType:="DateTime")> Public DatumSljedecegKontakta As DateTime?
+    End Class
+
+    <Fact>
+    Public Sub LinqCountsAndDeletesAContactWithItsNotes()
+        Dim id As Long = StandIn.NewContact("Linq d.o.o.", New DateTime(2024, 5, 7, 10, 30, 0, 123))
+        StandIn.Exec("INSERT INTO dbo.tbkBiljeskeKontakti (ID_kontakta, Datum, BiljeskaKontakta) VALUES (@p0, @p1, N'Ponuda')", id, DateTime.Now)
+        Dim partner As String = StandIn.Exec("SELECT PartnerID FROM dbo.tblKontakti WHERE IDkontakta = @p0", id).ToString()
+
+        ' As frmPocetna.8.vb counts a partner's contacts and frmPocetna.11.vb deletes one.
+        Dim db As New DataContext(StandIn.ConnectionString())
+        Assert.Equal(1, (From k In db.GetTable(Of Kontakt)() Where k.PartnerID = CDbl(partner)).Count())
+        Dim contact As Kontakt = (From k In db.GetTable(Of Kontakt)() Where k.IDkontakta = id).Single()
+        Assert.Equal(123, contact.DatumZadnjegKontakta.Value.Millisecond)
+        db.GetTable(Of Kontakt)().DeleteOnSubmit(contact)
+        db.SubmitChanges()
+
+        Assert.Equal(0, StandIn.Exec("SELECT COUNT(*) FROM viewKontakti WHERE IDkontakta = @p0", id))
+        Assert.Equal(0, StandIn.Exec("SELECT COUNT(*) FROM tbkBiljeskeKontakti WHERE ID_kontakta = @p0", id))
+    End Sub
+
+    <Fact>
+    Public Sub ErrorsReachTheClientAsSqlException()
+        Dim ex As SqlException = Assert.Throws(Of SqlException)(Sub() StandIn.Exec("INSERT INTO dbo.tblGrad (ID_Drzava, NazivGrada) VALUES (@p0, N'Nigdje')", -1L))
+        Assert.Equal(547, ex.Number)
+        Assert.Equal(208, Assert.Throws(Of SqlException)(Sub() StandIn.Exec("SELECT * FROM dbo.tblNema")).Number)
+    End Sub
+
+    <Fact>
+    Public Sub ScriptsRunThroughSmoGiveViewsThatAnswer002sQueries()
+        Assert.NotNull(StandIn.SmoServer().Databases("VELLELOR_Database"))
+        Assert.Null(StandIn.SmoServer().Databases("Nema"))
+        Dim id As Long = StandIn.NewContact("Views d.o.o.", New DateTime(2024, 5, 1))
+        Dim partner As Object = StandIn.Exec("SELECT PartnerID FROM viewKontakti WHERE IDkontakta = @p0", id)
+        StandIn.Exec("INSERT INTO dbo.tblPartnerKontaktOsoba (ID_Partner, Prezime) VALUES (@p0, N'Horvat')", partner)
+
+        ' frmPocetna.4.vb (R1), frmPocetna.9.vb (R5) and clsSecurity.vb (R10), as 002 writes them.
+        Assert.Equal(1, StandIn.Exec("SELECT COUNT(*) FROM viewKontakti WHERE IDkontakta = @p0 AND DatumZadnjegKontakta < CONVERT(DATETIME,'2024-5-7 00:00:00',102)", id))
+        Dim page As New DataTable
+        Call New SqlDataAdapter("SELECT top 100 * FROM viewAdresarPartnera1 WHERE ID_Partner = " & partner.ToString() & " ORDER BY NazivFirme, ID_Partner, Drzava, NazivGrada, NazivDjelatnosti, Obrt DESC, Kupac DESC, Dobavljac DESC", StandIn.ConnectionString()).Fill(page)
+        Assert.Equal("Views d.o.o.", page.Rows.Cast(Of DataRow)().Single()("NazivFirme"))
+        Assert.Equal("Ana Anić", StandIn.Exec("SELECT dbo.tblAppUsers.Ime + N' ' + dbo.tblAppUsers.Prezime AS ImePrezime FROM tblAppUsers INNER JOIN tblUserGroups ON tblAppUsers.ID_UserGroup = tblUserGroups.ID_UserGroup WHERE (dbo.tblAppUsers.username = @p0)", "ANA"))
+        Assert.Equal(True, StandIn.Exec("SELECT Aktivna FROM viewKontaktOsobaPartner WHERE ID_Partner = @p0", partner))
+        Assert.Equal("Horvat", StandIn.Exec("SELECT Prezime FROM viewImenikKontaktOsoba WHERE ID_Partner = @p0", partner))
+    End Sub
+
+End Class
