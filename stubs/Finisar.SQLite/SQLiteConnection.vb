@@ -11,9 +11,10 @@ Public Class SQLiteConnection
     End Sub
 
     ''' <summary>
-    ''' The Data Source may be written the Windows way (folder\vellelor2.db). When that path does not
-    ''' name a file, the one with forward slashes does, or else the file of that name beside the
-    ''' program, so an existing database is opened rather than an empty one created elsewhere.
+    ''' The Data Source may be written the Windows way (folder\vellelor2.db): SQLite gets it with
+    ''' forward slashes (MONO_IOMAP does not reach SQLite), or, when that names no file, the file of
+    ''' that name beside the program, so an existing database is opened rather than an empty one
+    ''' created elsewhere.
     ''' </summary>
     Public Property ConnectionString As String Implements IDbConnection.ConnectionString
         Get
@@ -32,7 +33,6 @@ Public Class SQLiteConnection
     End Property
 
     Private Shared Function LocateFile(fileName As String) As String
-        If File.Exists(fileName) Then Return fileName
         Dim forward = fileName.Replace("\"c, "/"c)
         Dim besideProgram = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Path.GetFileName(forward))
         If Not File.Exists(forward) AndAlso File.Exists(besideProgram) Then Return besideProgram

@@ -27,9 +27,13 @@ Public Class DataLayerTests
 
     <Fact>
     Public Sub ProgramConnectionStringOpensTheDatabaseBesideTheProgram()
-        Dim levels As New Levels With {.ConnectionString = dbConn}
-        levels.LoadAll()
-        Assert.Equal(7, levels.RowCount)
+        ' dbConn as it reads here, and as it reads when the program starts from its own folder
+        Dim fromProgramFolder = "Data Source=" & AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & dbConn.Substring(dbConn.IndexOf("\vellelor2.db"))
+        For Each conn In {dbConn, fromProgramFolder}
+            Dim levels As New Levels With {.ConnectionString = conn}
+            levels.LoadAll()
+            Assert.Equal(7, levels.RowCount)
+        Next
     End Sub
 
     <Fact>
