@@ -1,6 +1,7 @@
 -- The database of vellelor: its tables, the views its entity classes read, and the rows a new
 -- game starts from. The build runs this file into vellelor2.db beside vellelor.exe.
--- Dates are yyyyMMdd text; flags are 0 or -1.
+-- Dates are yyyyMMdd text; flags are 0 or -1. The line-up rows that the team draw inserts leave out
+-- PointWon and Performance, which the games read before they set them: those start at 0.
 
 CREATE TABLE Countries (CountryID INTEGER PRIMARY KEY, CountryName TEXT, CountryCode TEXT, Region TEXT);
 CREATE TABLE Levels (ID INTEGER PRIMARY KEY, Level INTEGER, Name TEXT);
@@ -20,7 +21,7 @@ CREATE TABLE Ranking (RankID INTEGER PRIMARY KEY, RankDate TEXT, Events TEXT, ID
 CREATE TABLE PointsWon (WonID INTEGER PRIMARY KEY, TournamentID INTEGER, CompletedDate TEXT, Events TEXT, ID INTEGER, Points INTEGER, Round TEXT);
 CREATE TABLE Teams (TeamID INTEGER PRIMARY KEY, TournamentID INTEGER, CountryID INTEGER, Zone TEXT, Seed INTEGER, GroupName TEXT, MatchPlay INTEGER, MatchWin INTEGER, MatchLost INTEGER, GameWin INTEGER, GameLost INTEGER, PointWin INTEGER, PointLost INTEGER, Score INTEGER, Control TEXT);
 CREATE TABLE TeamPlayers (TournamentID INTEGER, CountryID INTEGER, PlayerID INTEGER, PlayinSingle INTEGER, PlayInDouble INTEGER);
-CREATE TABLE TeamLineUp (LineUpID INTEGER PRIMARY KEY, TournamentID INTEGER, CountryID INTEGER, ExistID INTEGER, Events TEXT, PlayerID1 INTEGER, PlayerID2 INTEGER, Ranking INTEGER, Speed INTEGER, Stamina INTEGER, Serve INTEGER, Warmup INTEGER, Consistence INTEGER, NetShot INTEGER, Defensive INTEGER, Performance INTEGER, AVGSkills INTEGER, PointWon INTEGER, TeamRanking INTEGER, Round TEXT);
+CREATE TABLE TeamLineUp (LineUpID INTEGER PRIMARY KEY, TournamentID INTEGER, CountryID INTEGER, ExistID INTEGER, Events TEXT, PlayerID1 INTEGER, PlayerID2 INTEGER, Ranking INTEGER, Speed INTEGER, Stamina INTEGER, Serve INTEGER, Warmup INTEGER, Consistence INTEGER, NetShot INTEGER, Defensive INTEGER, Performance INTEGER DEFAULT 0, AVGSkills INTEGER, PointWon INTEGER DEFAULT 0, TeamRanking INTEGER, Round TEXT);
 CREATE TABLE TeamMatches (MatchID INTEGER PRIMARY KEY, TournamentID INTEGER, GroupName TEXT, Stage TEXT, MatchNo INTEGER, CountryID1 INTEGER, CountryID2 INTEGER, CountryID1Score INTEGER, CountryID2Score INTEGER, WinCountryID INTEGER, PlayType TEXT);
 CREATE TABLE TeamMatchDetails (GameID INTEGER PRIMARY KEY, TournamentID INTEGER, MatchID INTEGER, GameNo INTEGER, PlayEvents TEXT, LineUpID1 INTEGER, LineUpID2 INTEGER, Score1 TEXT, Score2 TEXT, Score3 TEXT, WinnerID INTEGER, PlayType TEXT, MatchNo INTEGER);
 
