@@ -317,8 +317,8 @@ Public Class clsConfig
             str &= 32 & vbCrLf
             str &= 18 & vbCrLf
             str &= "123xx" & vbCrLf
-            str &= "Data Source=ddd\SQLEXPRESS;Initial Catalog=VELLELOR_Database;Integrated Security=True;Asynchronous Processing=True" & vbCrLf
-            str &= "Data Source=ddd\SQLEXPRESS;Initial Catalog=VELLELOR_Database;Integrated Security=True;Asynchronous Processing=True" & vbCrLf
+            str &= "Data Source=ddd\SQLEXPRESS;Initial Catalog=VELLELOR_Database;Integrated Security=True" & vbCrLf
+            str &= "Data Source=ddd\SQLEXPRESS;Initial Catalog=VELLELOR_Database;Integrated Security=True" & vbCrLf
             str &= 0 & vbCrLf
             str &= "English" & vbCrLf
             Dim ssa As String = Ksoriraj(str)

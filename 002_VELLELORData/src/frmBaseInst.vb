@@ -281,8 +281,6 @@ Public NotInheritable Class frmBaseInst
             ConString("Password") = TextBox4.Text
         End If
 
-        ' Needed on .NET 4.5 for the asynchronous Begin/End command methods on this connection.
-        ConString("Asynchronous Processing") = True
         Try
             NoviConString = ConString.ConnectionString
             PromjeniConnString()

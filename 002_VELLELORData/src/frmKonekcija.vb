@@ -292,7 +292,6 @@ Public Class frmKonekcija
                 sb("User ID") = TextBox1.Text
                 sb("Password") = TextBox2.Text
             End If
-            sb("Asynchronous Processing") = True
             connekc.ConnectionString = sb.ConnectionString
         End Try
         Dim strLocal As String = cbxLocalName.Text
@@ -325,7 +324,6 @@ Public Class frmKonekcija
                 sb("User ID") = TextBox3.Text
                 sb("Password") = TextBox4.Text
             End If
-            sb("Asynchronous Processing") = True
             connekc.ConnectionString = sb.ConnectionString
             Dim strServer As String = cbxServerName.Text
             If chkServer.Checked AndAlso Not strServer.Contains("\SQLEXPRESS") Then
@@ -365,7 +363,6 @@ Public Class frmKonekcija
                 sb("User ID") = TextBox1.Text
                 sb("Password") = TextBox2.Text
             End If
-            sb("Asynchronous Processing") = True
             connekc.ConnectionString = sb.ConnectionString
         End Try
         Dim strLocal As String = cbxLocalName.Text
@@ -401,7 +398,6 @@ Public Class frmKonekcija
             sb("User ID") = TextBox3.Text
             sb("Password") = TextBox4.Text
         End If
-        sb("Asynchronous Processing") = True
         connekc.ConnectionString = sb.ConnectionString
         Dim strServer As String = cbxServerName.Text
         If chkServer.Checked AndAlso Not strServer.Contains("\SQLEXPRESS") Then
