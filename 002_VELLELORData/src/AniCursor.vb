@@ -124,6 +124,11 @@ Public Class AniCursor
       ' Frees the previous handle and Cursor first, so reloading an instance doesn't keep the old
       ' cursor.
       clearCursor()
+      ' user32 is Windows only; elsewhere the system's wait cursor stands in for the animation.
+      If Environment.OSVersion.Platform <> PlatformID.Win32NT Then
+         m_cursor = Cursors.WaitCursor
+         Return
+      End If
       hCur = LoadImage(Marshal.GetHINSTANCE(Me.GetType().Module), fileName, IMAGE_CURSOR, 0, 0, LR_LOADFROMFILE)
       ' If loading fails, the handle stays zero and frames are neither counted nor wrapped in a
       ' Cursor.

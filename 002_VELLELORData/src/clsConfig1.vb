@@ -40,7 +40,8 @@ Partial Public Class clsConfig
         Dim regClient As RegistryKey
         regClient = Registry.CurrentUser.OpenSubKey("Software", True)
         regClient = regClient.CreateSubKey(RegistryName)
-        regClient = Registry.CurrentUser.OpenSubKey("Software" & "\\" & RegistryName)
+        ' One backslash: Windows reads "\\" as one, Mono's registry opens another copy of the key.
+        regClient = Registry.CurrentUser.OpenSubKey("Software\" & RegistryName)
         podmjena = regClient.GetValue("Cda", "").ToString
         brpokretanjareg = clsConfig.DeCodeString(regClient.GetValue("Cpp", "").ToString.Remove(0, 2))
         brdanareg = clsConfig.DeCodeString(regClient.GetValue("Cdd", "").ToString.Remove(0, 2))

@@ -444,7 +444,9 @@ Public Class frmKonekcija
         regKeyBaza = regKeyBaza.CreateSubKey(RegistryIme)
 
         'otvaranje registry folder
-        regKeyBaza = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("Software\\" & RegistryIme & "\\" & RegistryPodIme)
+        ' Single backslashes and none at the end: Windows reads the others as these, Mono's registry
+        ' would open another copy of the key, without the values written since.
+        regKeyBaza = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(("Software\" & RegistryIme & "\" & RegistryPodIme).TrimEnd("\"c))
 
         Dim s As String
         'citanje iz registryja sa imenom regKeyName, ukoliko ne postoji vraca nulka.
