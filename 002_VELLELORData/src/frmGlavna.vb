@@ -97,9 +97,9 @@ Public Class frmGlavna
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim s As New clsSecurity
-        ' frmInstAdmin and frmDjelatnici keep user names in lower case.
+        ' frmInstAdmin and frmDjelatnici keep the user name, and hash the password, in lower case.
         s.UserName = txtKorisnickoIme.Text.ToLower.Trim(" "c)
-        s.UserPass = txtZaporka.Text
+        s.UserPass = txtZaporka.Text.ToLower
         Try
             If s.Autoriziran Then
                 Prijava(s)
