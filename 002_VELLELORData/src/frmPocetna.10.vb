@@ -264,7 +264,7 @@ Partial Public Class frmPocetna
         frmMaticniTmp.ShowDialog()
     End Sub
 
-    Private Sub KontaktiReport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles navKontaktiReportPopisKontakata.Click
+    Private Sub KontaktiReport_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles navKontaktiReportPopisKontakata.Click, PopisKontakataToolStripMenuItem.Click
         Me.Cursor = anycursor.Cursor
         Dim frmRepPopis As New Reports(Me.VELLELOR_DatabaseDataSet, PageSizeKontakti, Pages, FilterExpr.ToString, KontaktSort)
         ' In a single-line If, every statement after Else that is joined by ':' belongs to the
@@ -298,7 +298,7 @@ Partial Public Class frmPocetna
         Me.Cursor = Cursors.Default
     End Sub
 
-    Public Sub AdresarPartneraMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AdresarPartneraToolStripMenuItem.Click
+    Public Sub AdresarPartneraMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AdresarPartneraToolStripMenuItem.Click, AdresarPartneraMenuItem.Click
         Me.Cursor = anycursor.Cursor
 
         Dim filtertmp As String = ""
@@ -334,7 +334,7 @@ Partial Public Class frmPocetna
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub ImenikKontaktOsobaToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImenikKontaktOsobaToolStripMenuItem.Click
+    Private Sub ImenikKontaktOsobaToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImenikKontaktOsobaToolStripMenuItem.Click, ImenikKontaktosobaMenuItem1.Click
         Me.Cursor = anycursor.Cursor
         Dim filtertmp As String = ""
         If FilterPartner.Length > 0 Then
@@ -390,7 +390,7 @@ Partial Public Class frmPocetna
 
     End Sub
 
-    Public Sub KontaktiZaPeriodMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles navKontaktiReportKontaktizaPeriod.Click
+    Public Sub KontaktiZaPeriodMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles navKontaktiReportKontaktizaPeriod.Click, KontaktiZaPeriodMenuItem.Click
         Me.Cursor = anycursor.Cursor
         Dim frmRepPopis As New Reports(Me.VELLELOR_DatabaseDataSet, PageSizeKontakti, Pages, FilterExpr.ToString, KontaktSort)
         frmRepPopis.DatumOD = FilterDatumSljedecegKontaktaDateTimePickerEx.Datum
@@ -414,7 +414,7 @@ Partial Public Class frmPocetna
 
     End Sub
 
-    Public Sub NeobavljeniKontaktiMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles navKontaktiRReportNeobavljeniKontakti.Click
+    Public Sub NeobavljeniKontaktiMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles navKontaktiRReportNeobavljeniKontakti.Click, NeobavljeniKontaktiToolStripMenuItem.Click
         Me.Cursor = anycursor.Cursor
         Dim frmRepPopis As New Reports(Me.VELLELOR_DatabaseDataSet, PageSizeKontakti, Pages, FilterExpr.ToString, KontaktSort)
         frmRepPopis.filterRepstr = FilterReportString.ToString

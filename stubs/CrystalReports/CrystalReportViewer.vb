@@ -76,12 +76,12 @@ Namespace Windows.Forms
                 If c IsNot _grid Then c.Dispose()
             Next
             Dim y As Integer = 4
-            Place(NewText(_report.Texts()), y)
+            Place(NewText(_report.Texts(_page)), y)
             Fill(_grid, _report, pageRows)
             Place(_grid, y)
             For Each subreport As ReportDocument In _report.Subreports
                 Dim grid As DataGridView = NewGrid()
-                Place(NewText(subreport.Texts()), y)
+                Place(NewText(subreport.Texts(_page)), y)
                 Fill(grid, subreport, subreport.Rows(pageRows))
                 Place(grid, y)
             Next

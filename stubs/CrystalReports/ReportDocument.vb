@@ -30,8 +30,9 @@
 ' rowsPerPage=: rows of the main table on one page (default 25).
 ' link= (subreports only): "own column=main column"; the viewer then shows only the subreport rows of
 '   the main rows on the page. A subreport reads its table from the main report's data source.
-' Texts are shown only for sections whose SectionFormat.EnableSuppress is False. A formula whose text
-' is one quoted string ("...") shows that string; any other formula shows its text as it is.
+' Texts are shown only for sections whose SectionFormat.EnableSuppress is False. A formula that joins
+' with + quoted strings ("..."), chr(n), totext(CurrentDate) and totext(PageNumber + n) shows its value;
+' any other formula shows its text as it is.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 Imports System.IO
@@ -160,8 +161,8 @@ Namespace CrystalReports.Engine
             Return result
         End Function
 
-        ''' <summary>The texts of the shown sections: text objects (not headings) and placed formulas.</summary>
-        Friend Function Texts() As List(Of String)
+        ''' <summary>The texts of the shown sections on a page: text objects (not headings) and placed formulas.</summary>
+        Friend Function Texts(Optional ByVal page As Integer = 1) As List(Of String)
             Dim result As New List(Of String)
             For Each sec As Section In _definition.Sections
                 If sec.SectionFormat.EnableSuppress Then Continue For
@@ -170,7 +171,7 @@ Namespace CrystalReports.Engine
                     Dim f As FieldObject = TryCast(obj, FieldObject)
                     If t IsNot Nothing AndAlso t.Column Is Nothing AndAlso t.Text <> "" Then result.Add(t.Text)
                     If f IsNot Nothing AndAlso f.Formula IsNot Nothing AndAlso _dataDefinition.FormulaFields.Contains(f.Formula) Then
-                        Dim shown As String = _dataDefinition.FormulaFields(f.Formula).ShownText
+                        Dim shown As String = _dataDefinition.FormulaFields(f.Formula).ShownText(page)
                         If shown <> "" Then result.Add(shown)
                     End If
                 Next

@@ -1,6 +1,7 @@
 ' Stand-in for Crystal Reports' engine (CrystalDecisions.CrystalReports.Engine): the parts of a
 ' report definition that the code looks up by name: sections, report objects, formula fields.
 ' They are read from the plain definition format described at the top of ReportDocument.vb.
+Imports System.Text.RegularExpressions
 
 Namespace CrystalReports.Engine
 
@@ -123,19 +124,61 @@ Namespace CrystalReports.Engine
 
     Public Class FormulaFieldDefinition
         Public Property Name As String
-        ''' <summary>The formula, in Crystal's syntax; it is not evaluated.</summary>
+        ''' <summary>The formula, in Crystal's syntax; only the simple forms that ShownText knows are evaluated.</summary>
         Public Property Text As String
 
-        ''' <summary>The text shown: one quoted string shows as that string, any other formula as it is.</summary>
-        Friend ReadOnly Property ShownText As String
-            Get
-                Dim t As String = If(Text, "").Trim()
-                If t.Length >= 2 AndAlso t.StartsWith("""") AndAlso t.EndsWith("""") AndAlso
-                   Not t.Substring(1, t.Length - 2).Replace("""""", "").Contains("""") Then
-                    Return t.Substring(1, t.Length - 2).Replace("""""", """")
+        ''' <summary>The text shown: a formula that joins with + quoted strings, chr(n) or chrw(n), totext(CurrentDate) and
+        ''' totext(PageNumber + n) shows their value, on the given page; any other formula shows as it is.</summary>
+        Friend Function ShownText(Optional ByVal page As Integer = 1) As String
+            Dim t As String = If(Text, "").Trim()
+            Dim shown As New System.Text.StringBuilder
+            For Each term As String In Terms(t, "+"c)
+                Dim value As String = Evaluate(term.Trim(), page)
+                If value Is Nothing Then Return t
+                shown.Append(value)
+            Next
+            Return shown.ToString()
+        End Function
+
+        ''' <summary>The parts of text between the separators that stand outside quotes and parentheses.</summary>
+        Private Shared Function Terms(ByVal text As String, ByVal separator As Char) As List(Of String)
+            Dim result As New List(Of String)
+            Dim quoted As Boolean, depth As Integer, start As Integer
+            For i As Integer = 0 To text.Length - 1
+                Select Case text(i)
+                    Case """"c : quoted = Not quoted
+                    Case "("c : If Not quoted Then depth += 1
+                    Case ")"c : If Not quoted Then depth -= 1
+                    Case separator
+                        If Not quoted AndAlso depth = 0 Then result.Add(text.Substring(start, i - start)) : start = i + 1
+                End Select
+            Next
+            result.Add(text.Substring(start))
+            Return result
+        End Function
+
+        ''' <summary>The value of one term, or Nothing when it is none of the forms ShownText knows.</summary>
+        Private Shared Function Evaluate(ByVal term As String, ByVal page As Integer) As String
+            Dim m As Match = Regex.Match(term, "^""((?:[^""]|"""")*)""$")
+            If m.Success Then Return m.Groups(1).Value.Replace("""""", """")
+            m = Regex.Match(term, "^chrw?\(\s*(\d+)\s*\)$", RegexOptions.IgnoreCase)
+            ' Crystal breaks the line at chr(13).
+            If m.Success Then Return If(m.Groups(1).Value = "13", Environment.NewLine, ChrW(CInt(m.Groups(1).Value)).ToString())
+            m = Regex.Match(term, "^totext\((.*?)(,\s*\d+)?\)$", RegexOptions.IgnoreCase)
+            If Not m.Success Then Return Nothing
+            Dim inner As String = m.Groups(1).Value.Trim().TrimStart("("c).TrimEnd(")"c)
+            If inner.Equals("CurrentDate", StringComparison.OrdinalIgnoreCase) Then Return Date.Today.ToShortDateString()
+            Dim sum, n As Integer
+            For Each part As String In Terms(inner, "+"c).Select(Function(p) p.Trim())
+                If part.Equals("PageNumber", StringComparison.OrdinalIgnoreCase) Then
+                    sum += page
+                ElseIf Integer.TryParse(part, n) Then
+                    sum += n
+                Else
+                    Return Nothing
                 End If
-                Return t
-            End Get
-        End Property
+            Next
+            Return sum.ToString()
+        End Function
     End Class
 End Namespace
