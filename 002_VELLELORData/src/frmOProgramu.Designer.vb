@@ -70,7 +70,6 @@ Partial Class frmOProgramu
         '
         'ServiceController1
         '
-        Me.ServiceController1.ServiceName = "MSSQL$SQLEXPRESS"
         '
         'BackgroundWorker2
         '
@@ -78,8 +77,6 @@ Partial Class frmOProgramu
         '
         'ServiceController2
         '
-        Me.ServiceController2.MachineName = "dbserver.example"
-        Me.ServiceController2.ServiceName = "MSSQLSERVER"
         '
         'TblAppUsersTableAdapter1
         '
