@@ -7,6 +7,10 @@ Imports Xunit
 ' 002's TableAdapters and its LINQ to SQL context against the SQL Server stand-in.
 Public Class DataAccessTests
 
+    Public Sub New()
+        Global.VELLELOR.Data.My.MySettings.Default.Item("VELLELOR_DatabaseConnectionString") = StandIn.ConnectionString()
+    End Sub
+
     ' One table of the chain: its adapter, how its new row is made (from rows saved before it),
     ' and the column an update changes.
     Private Class Korak
