@@ -43,7 +43,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=VELLELOR_Database;User ID=sa;Password=")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=(local);Initial Catalog=VELLELOR_Database;Integrated Security=True")>  _
         Public ReadOnly Property VELLELOR_DatabaseConnectionString() As String
             Get
                 Return CType(Me("VELLELOR_DatabaseConnectionString"),String)
