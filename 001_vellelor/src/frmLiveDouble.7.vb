@@ -3,17 +3,10 @@ Imports MyGeneration.dOOdads
 Partial Public Class frmLiveDouble
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' ran must be created before PlayingPoint runs, since every draw comes from it.
-    ''' </summary>
-    Dim lTournamentID As Integer,
-        lEvents As String,
-        lMatchID As Integer,
-        ran As Random
+    Dim lTournamentID As Integer
 
     'Get info of 2 players
-    Dim lID1 As Integer, lID2 As Integer,
-    LineUpID1 As Integer, LineUpID2 As Integer
+    Dim lID1 As Integer
 
     'Set skill of 2 player's
 

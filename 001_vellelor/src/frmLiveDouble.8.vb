@@ -31,7 +31,7 @@ Partial Public Class frmLiveDouble
         myType = "MD"
         ' The window runs from 366 days before the tournament start up to the start date, with
         ' both ends included.
-        mDate = DateAdd(DateInterval.Day, -366, DisplayDate(CurrentTournament.StartDate))
+        mDate = DateAdd(DateInterval.Day, -366, CDate(DisplayDate(CurrentTournament.StartDate)))
         mDate = Format(CDate(mDate), "dd-MMM-yyyy")
         mDate = SQLiteDate(mDate)
 

@@ -436,12 +436,12 @@ Partial Public Class frmLiveSingle
 
         wType = "MS"
         ' 1 year = 365 days
-        Dim intervalParam As Int32 = DateInterval.Day
+        Dim intervalParam As DateInterval = DateInterval.Day
         ' The extra -1 puts the lower bound 366 days before StartDate. With both bounds inclusive,
         ' the window covers 367 days.
         Dim numberParam As Double = -365 - 1
         Dim tDate As String
-        tDate = DateAdd(intervalParam, numberParam, DisplayDate(CurrentTournament.StartDate))
+        tDate = DateAdd(intervalParam, numberParam, CDate(DisplayDate(CurrentTournament.StartDate)))
         tDate = Format(CDate(tDate), "dd-MMM-yyyy")
         tDate = SQLiteDate(tDate)
 

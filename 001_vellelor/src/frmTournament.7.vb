@@ -656,7 +656,7 @@ Partial Public Class frmTournament
 
         ' Six days after the start, one day per round. The value passes through a String twice, so
         ' both the Date-to-String and String-to-Date conversions depend on the current culture.
-        CompletedDate = DateAdd(DateInterval.Day, 6, modLib.DisplayDate(Tournament.StartDate))
+        CompletedDate = DateAdd(DateInterval.Day, 6, CDate(modLib.DisplayDate(Tournament.StartDate)))
         CompletedDate = Format(CType(CompletedDate, Date), "dd-MMM-yyyy")
         CompletedDate = modLib.SQLiteDate(CompletedDate)
 

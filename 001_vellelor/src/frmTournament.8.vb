@@ -117,7 +117,7 @@ Partial Public Class frmTournament
         pw = New PointsWon
 
         'get the assign point
-        CompletedDate = DateAdd(DateInterval.Day, 6, DisplayDate(Tournament.StartDate))
+        CompletedDate = DateAdd(DateInterval.Day, 6, CDate(DisplayDate(Tournament.StartDate)))
         CompletedDate = Format(CDate(CompletedDate), "dd-MMM-yyyy")
         CompletedDate = SQLiteDate(CompletedDate)
 
@@ -297,11 +297,11 @@ Partial Public Class frmTournament
         Dim where As WhereParameter
 
         'get the completed date
-        eDate = DateAdd(DateInterval.Day, -360, DisplayDate(Tournament.StartDate))
+        eDate = DateAdd(DateInterval.Day, -360, CDate(DisplayDate(Tournament.StartDate)))
         eDate = Format(CDate(eDate), "dd-MMM-yyyy")
         eDate = SQLiteDate(eDate)
 
-        cRankDate = DateAdd(DateInterval.Day, 6, DisplayDate(Tournament.StartDate))
+        cRankDate = DateAdd(DateInterval.Day, 6, CDate(DisplayDate(Tournament.StartDate)))
         cRankDate = Format(CDate(cRankDate), "dd-MMM-yyyy")
         cRankDate = SQLiteDate(cRankDate)
 

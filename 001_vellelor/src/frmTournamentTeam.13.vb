@@ -29,7 +29,7 @@ Partial Public Class frmTournamentTeam
         Dim strSQL As String
 
         With ts
-            .ConnectionString = dbConn
+            .ConnectionString = modGlobalConstants.dbConn
             .Where.TournamentID.Value = lTournamentID
             .Where.TournamentID.Operator = WhereParameter.Operand.Equal
             .Where.Events.Conjuction = WhereParameter.Conj.And
@@ -48,7 +48,7 @@ Partial Public Class frmTournamentTeam
             If .RowCount > 0 Then
                 .Rewind()
 
-                DBconn = New SQLiteConnection(dbConn)
+                DBconn = New SQLiteConnection(modGlobalConstants.dbConn)
                 DBcomm = New SQLiteCommand
 
                 DBconn.Open()
@@ -56,7 +56,7 @@ Partial Public Class frmTournamentTeam
                 While .EOF = False
                     tw = New WD
                     With tw
-                        .ConnectionString = dbConn
+                        .ConnectionString = modGlobalConstants.dbConn
                         .AddNew()
 
                         ' 999999 marks the pair as unranked. UpdateCurrentRanking resets every row
@@ -403,7 +403,7 @@ Partial Public Class frmTournamentTeam
 
             idx = 1
             TotalRec = pw.RowCount
-            DBconn = New SQLiteConnection(dbConn)
+            DBconn = New SQLiteConnection(modGlobalConstants.dbConn)
             DBcomm = New SQLiteCommand
 
             DBconn.Open()
@@ -486,7 +486,7 @@ Partial Public Class frmTournamentTeam
     End Sub
 
     'Worker
-    Private Sub Worler_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs)
+    Private Sub Worler_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Worker.DoWork
         ' Runs on a background thread, so no controls are touched here. Progress goes through
         ' ReportProgress, which needs this flag set first.
         Worker.WorkerReportsProgress = True
@@ -501,7 +501,7 @@ Partial Public Class frmTournamentTeam
         UpdatePointsWon()
         UpdateRankingTable()
     End Sub
-    Private Sub Worker_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs)
+    Private Sub Worker_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles Worker.ProgressChanged
         ' Raised on the thread that started the worker, so the label can be updated directly.
         frm.lbl_Description.Text = "Calculate ranking points " & e.ProgressPercentage & "%"
     End Sub
@@ -509,7 +509,7 @@ Partial Public Class frmTournamentTeam
     ''' Runs once the ranking work ends, on the starting thread. It re-enables the main form, closes
     ''' the progress form, then records the result.
     ''' </summary>
-    Private Sub Worler_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs)
+    Private Sub Worler_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted
 
         'Completed
         frmMain.Enabled = True
@@ -532,7 +532,7 @@ Partial Public Class frmTournamentTeam
         Dim DBconn As SQLiteConnection
         Dim strSQL As String
 
-        DBconn = New SQLiteConnection(dbConn)
+        DBconn = New SQLiteConnection(modGlobalConstants.dbConn)
         DBcomm = New SQLiteCommand
 
         DBconn.Open()

@@ -17,6 +17,35 @@ Partial Public Class frmTournamentTeam
         InitializeComponent()
     End Sub
 
+    ''' <summary>
+    ''' Entry point for the form, as frmTournament.Passdata: stores the ID, loads that tournament,
+    ''' then fills every tab from it and opens on the matches tab.
+    ''' </summary>
+    Public Sub Passdata(ByVal TournamentID As Integer)
+        lTournamentID = TournamentID
+        With Tournament
+            .ConnectionString = dbConn
+            .Where.TournamentID.Value = lTournamentID
+            .Where.TournamentID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.Equal
+            .Query.Load("AND")
+        End With
+
+        Load_OrginazationTab()
+        Load_SeedTab()
+        Load_GroupStageTab()
+        Load_KonckOutStageTab()
+        Load_MatchesTab(GetInCompleteRound())
+        If Tournament.Status = "Completed" Then
+            Load_WinnerTab()
+        Else
+            lst_Winner.Visible = False
+            Pic_Cup.Visible = False
+        End If
+
+        TabControl_TournamentTeam.SelectedTabIndex = 4
+        Playing = False
+    End Sub
+
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try

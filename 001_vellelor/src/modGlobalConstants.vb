@@ -6,13 +6,13 @@ Module modGlobalConstants
     Public Const CRLF As String = vbLf & vbCr
 
     'Main Path
-    Public IMGPATH As String = Application.StartupPath + "\images\"
+    Public IMGPATH As String = Application.StartupPath + "/images/"
     ''' <summary>
-    ''' Both flag folders end in a backslash, like IMGPATH, so callers append only the file name.
+    ''' Both flag folders end in a slash (which Image.FromFile needs under Mono), like IMGPATH, so callers append only the file name.
     ''' </summary>
-    Public FLAGSPATH As String = Application.StartupPath + "\images\flag_small\"
-    Public FLAGBPATH As String = Application.StartupPath + "\images\flag_big\"
-    Public PLAYERPATH As String = Application.StartupPath + "\players\"
+    Public FLAGSPATH As String = Application.StartupPath + "/images/flag_small/"
+    Public FLAGBPATH As String = Application.StartupPath + "/images/flag_big/"
+    Public PLAYERPATH As String = Application.StartupPath + "/players/"
 
     'Configuration
     Public UpdateRankingPoint As Boolean
