@@ -305,7 +305,7 @@ Partial Public Class FormPartner
 #Region "Save"
     Private Sub Save(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click, ToolStripButton1.Click
         Try
-            Me.Validate()
+            Me.ValidateChildren()
             ' A surname is required only when at least one contact exists. A partner without
             ' contacts saves without one.
             If txtPrezime.Text.Trim(" "c).Length < 1 AndAlso bsPartnerKontaktOsoba.Count > 0 Then

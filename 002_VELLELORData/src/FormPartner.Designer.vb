@@ -650,7 +650,6 @@ Partial Class FormPartner
         '
         Me.bsDrzava.DataMember = "tblDrzava"
         Me.bsDrzava.DataSource = Me.VELLELOR_DatabaseDataSet
-        Me.bsDrzava.Sort = "Drzava"
         '
         'cbxGrad
         '
@@ -671,9 +670,7 @@ Partial Class FormPartner
         '
         'bsGrad
         '
-        Me.bsGrad.DataMember = "FK_tblGrad_tblDrzava"
         Me.bsGrad.DataSource = Me.bsDrzava
-        Me.bsGrad.Sort = "NazivGrada"
         '
         'txtUlicaKbr
         '
@@ -776,7 +773,6 @@ Partial Class FormPartner
         '
         'FKtblPartnerKontaktOsobatblPartnerBindingSource
         '
-        Me.FKtblPartnerKontaktOsobatblPartnerBindingSource.DataMember = "FK_tblPartnerKontaktOsoba_tblPartner"
         Me.FKtblPartnerKontaktOsobatblPartnerBindingSource.DataSource = Me.bsPartner
         '
         'adpPartnerKontaktOsoba
@@ -919,7 +915,6 @@ Partial Class FormPartner
         '
         Me.bsDjelatnost.DataMember = "tblDjelatnost"
         Me.bsDjelatnost.DataSource = Me.VELLELOR_DatabaseDataSet
-        Me.bsDjelatnost.Sort = "NazivDjelatnosti"
         '
         'adpDjelatnost
         '
@@ -1332,6 +1327,12 @@ Partial Class FormPartner
         Me.pnlPartner.ResumeLayout(False)
         Me.pnlPartner.PerformLayout()
         CType(Me.ErrorProviderPartner, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource resolves lists only after EndInit: a sort, or a relation of another
+        ' binding source, given before it throws or is dropped.
+        Me.bsDrzava.Sort = "Drzava"
+        Me.bsDjelatnost.Sort = "NazivDjelatnosti"
+        Me.bsGrad.DataMember = "FK_tblGrad_tblDrzava"
+        Me.FKtblPartnerKontaktOsobatblPartnerBindingSource.DataMember = "FK_tblPartnerKontaktOsoba_tblPartner"
         Me.Panel1.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)

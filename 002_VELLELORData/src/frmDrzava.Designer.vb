@@ -173,7 +173,6 @@ Partial Class frmDrzava
         '
         Me.bsDrzava.DataMember = "tblDrzava"
         Me.bsDrzava.DataSource = Me.VELLELOR_DatabaseDataSet
-        Me.bsDrzava.Sort = "Drzava"
         '
         'adpDrzava
         '
@@ -338,11 +337,9 @@ Partial Class frmDrzava
         'bsGrad
         '
         Me.bsGrad.DataSource = Me.BindingSource1
-        Me.bsGrad.Sort = "NazivGrada"
         '
         'BindingSource1
         '
-        Me.BindingSource1.DataMember = "FK_tblGrad_tblDrzava"
         Me.BindingSource1.DataSource = Me.bsDrzava
         '
         'adpGrad
@@ -663,6 +660,10 @@ Partial Class frmDrzava
         Me.ToolStrip1.ResumeLayout(False)
         Me.ToolStrip1.PerformLayout()
         CType(Me.ErrorProviderDrzava, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource resolves lists only after EndInit: a sort, or a relation of another
+        ' binding source, given before it throws or is dropped.
+        Me.bsDrzava.Sort = "Drzava"
+        Me.BindingSource1.DataMember = "FK_tblGrad_tblDrzava"
         Me.ResumeLayout(False)
 
     End Sub

@@ -234,7 +234,7 @@ Public Class frmDrzava
         Dim pohrani As Boolean = False
         Dim PrekidajPohranu As Boolean = False
         ' Validate text boxes
-        Validate()
+        ValidateChildren()
         ' Saving is blocked by an error mark on the country name, the abbreviation or the city
         ' name.
         If ErrorProviderDrzava.GetError(txtDrzava).Length < 1 Then
@@ -297,7 +297,7 @@ Public Class frmDrzava
 
     Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
 
-        Validate()
+        ValidateChildren()
         If ErrorProviderDrzava.GetError(txtDrzava).Length < 1 Then
             If ErrorProviderDrzava.GetError(txtDrzavaSkraceno).Length < 1 Then
                 If ErrorProviderDrzava.GetError(txtNazivGrada).Length > 0 Then
@@ -501,7 +501,7 @@ Public Class frmDrzava
         DrzavaCancleEdit()
     End Sub
     Private Sub DrzavaCancleEdit()
-        Validate()
+        ValidateChildren()
         ' An incomplete or duplicate country edit is cancelled on navigation rather than
         ' committed, and its error marks and duplicate flags are cleared with it.
         If txtDrzavaSkraceno.TextLength < 1 Or txtDrzava.TextLength < 1 Or DrzavaDuplikat = True Or DrzavaSkracenoDuplikat = True Then
@@ -734,7 +734,7 @@ Public Class frmDrzava
         GradCancleEdit()
     End Sub
     Private Sub GradCancleEdit()
-        Validate()
+        ValidateChildren()
         ' A city left without a name is dropped on navigation; otherwise it is committed.
         If txtNazivGrada.TextLength < 1 Then
             bsGrad.CancelEdit()

@@ -11,7 +11,7 @@ Partial Public Class frmKontakti
         'provjera biljeske..popunjenost
 
         Try
-            Me.Validate()
+            Me.ValidateChildren()
 
             ' A pending contact-person row is committed only when a person is chosen and not
             ' already linked. Otherwise the error is shown and nothing is written to the database.
@@ -48,8 +48,9 @@ Partial Public Class frmKontakti
             If bsKontaktiCurrent.Item("ProgramID").ToString.Length < 1 Then ErrorProvider.SetError(cbxProgram, My.Resources.Jezik.TipProgram)
 
             ' Any non-empty error on a pnlKontakti child blocks the save, including marks left by
-            ' the Validating handlers.
-            For Each c As Control In pnlKontakti.Controls
+            ' the Validating handlers. The children are copied first: Mono's ErrorProvider adds an
+            ' icon control to the panel for each control it is asked about.
+            For Each c As Control In pnlKontakti.Controls.OfType(Of Control)().ToList()
                 If ErrorProvider.GetError(c) <> "" Then
                     Return
                 End If
@@ -428,7 +429,7 @@ Partial Public Class frmKontakti
         If e.ClickedItem.Name = navKontaktiDelete.Name Then
             Exit Sub
         Else
-            Me.Validate()
+            Me.ValidateChildren()
             KontaktiCancleEdit()
 
         End If

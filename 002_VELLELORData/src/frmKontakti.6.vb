@@ -218,7 +218,7 @@ Partial Public Class frmKontakti
     ''' </summary>
     Private Sub navKontaktiCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         Dim changes As Boolean = False
-        Me.Validate()
+        Me.ValidateChildren()
         Try
 
 

@@ -383,7 +383,6 @@ Partial Class frmKontakti
         '
         Me.bsPartner.DataMember = "viewKontaktPartnerList"
         Me.bsPartner.DataSource = Me.VELLELOR_DatabaseDataSet
-        Me.bsPartner.Sort = "NazivFirme"
         '
         'lblPratiDjelatnik
         '
@@ -415,7 +414,6 @@ Partial Class frmKontakti
         '
         Me.bsPratiDjelatnik.DataMember = "tblAppUsers"
         Me.bsPratiDjelatnik.DataSource = Me.VELLELOR_DatabaseDataSet
-        Me.bsPratiDjelatnik.Sort = "Prezime"
         '
         'lblKategorija
         '
@@ -448,7 +446,6 @@ Partial Class frmKontakti
         '
         Me.bsKategorija.DataMember = "tblKategorijaKontakti"
         Me.bsKategorija.DataSource = Me.VELLELOR_DatabaseDataSet
-        Me.bsKategorija.Sort = "KategorijaNaziv"
         '
         'lblProgram
         '
@@ -481,7 +478,6 @@ Partial Class frmKontakti
         '
         Me.bsProgram.DataMember = "tblProgrami"
         Me.bsProgram.DataSource = Me.VELLELOR_DatabaseDataSet
-        Me.bsProgram.Sort = "ProgramNaziv"
         '
         'lblDatumZadnjegKontakta
         '
@@ -559,7 +555,6 @@ Partial Class frmKontakti
         '
         'bsOsobeKontakti
         '
-        Me.bsOsobeKontakti.DataMember = "FK_tblOsobeKontakti_tblKontakti"
         Me.bsOsobeKontakti.DataSource = Me.bsKontakti
         '
         'adpOsobeKontakti
@@ -637,7 +632,6 @@ Partial Class frmKontakti
         '
         'bsBiljeskeKontakti
         '
-        Me.bsBiljeskeKontakti.DataMember = "FK_tbkBiljeskeKontakti_tblKontakti"
         Me.bsBiljeskeKontakti.DataSource = Me.bsKontakti
         '
         'adpBiljeskeKontakti
@@ -1217,6 +1211,14 @@ Partial Class frmKontakti
         Me.ToolStrip1.PerformLayout()
         Me.Panel1.ResumeLayout(False)
         CType(Me.ErrorProvider, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource resolves lists only after EndInit: a sort, or a relation of another
+        ' binding source, given before it throws or is dropped.
+        Me.bsPartner.Sort = "NazivFirme"
+        Me.bsPratiDjelatnik.Sort = "Prezime"
+        Me.bsKategorija.Sort = "KategorijaNaziv"
+        Me.bsProgram.Sort = "ProgramNaziv"
+        Me.bsOsobeKontakti.DataMember = "FK_tblOsobeKontakti_tblKontakti"
+        Me.bsBiljeskeKontakti.DataMember = "FK_tbkBiljeskeKontakti_tblKontakti"
         Me.ResumeLayout(False)
 
     End Sub

@@ -24,13 +24,10 @@ Partial Public Class frmPocetna
     End Sub
 
     ''' <summary>
-    ''' Closing the main window ends the program unless the user is logging out.
+    ''' Closing the main window is no logout, so the login form ends the program when it closes.
     ''' </summary>
     Private Sub frmPocetna_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        If Odjava OrElse zatvori OrElse e.CloseReason = CloseReason.ApplicationExitCall Then Exit Sub
-        zatvori = True
-        frmGlavna.m_odjava = False
-        Application.Exit()
+        If Not Odjava Then frmGlavna.m_odjava = False
     End Sub
 
 #End Region
@@ -373,7 +370,12 @@ Partial Public Class frmPocetna
         End Try
     End Sub
 
+    ''' <summary>
+    ''' A new position loads its page; a changed list matters here only when it is empty, since
+    ''' otherwise the position change follows.
+    ''' </summary>
     Private Sub bsKontaktiNavigator_CurrentItemChanged(ByVal sender As Object, ByVal e As EventArgs) Handles bsKontaktiNavigator.CurrentItemChanged, bsKontaktiNavigator.ListChanged
+        If TypeOf e Is System.ComponentModel.ListChangedEventArgs AndAlso bsKontaktiNavigator.Count > 0 Then Exit Sub
         PozicijaKontakta()
     End Sub
 
@@ -501,7 +503,7 @@ Partial Public Class frmPocetna
     End Sub
 
     Private Sub bsPartnerList_CurrentItemChanged(ByVal sender As Object, ByVal e As EventArgs) Handles bsPartnerList.CurrentItemChanged, bsPartnerList.ListChanged
-        If m_PartnerPozicija Then Exit Sub
+        If m_PartnerPozicija OrElse (TypeOf e Is System.ComponentModel.ListChangedEventArgs AndAlso bsPartnerList.Count > 0) Then Exit Sub
         navPartner_txtPosition.Text = CStr(bsPartnerList.Position + 1)
         PozicijaPartnera()
     End Sub

@@ -97,15 +97,12 @@ Partial Class frmPocetna
         '
         'fGradPBindingSource
         '
-        Me.fGradPBindingSource.DataMember = "FK_tblGrad_tblDrzava"
         Me.fGradPBindingSource.DataSource = Me.fDrzavaPBindingSource
-        Me.fGradPBindingSource.Sort = "NazivGrada"
         '
         'fDrzavaPBindingSource
         '
         Me.fDrzavaPBindingSource.DataMember = "tblDrzava"
         Me.fDrzavaPBindingSource.DataSource = Me.VELLELOR_DatabaseDataSet
-        Me.fDrzavaPBindingSource.Sort = "Drzava"
         '
         'fDjelatnostiBindingSource
         '
@@ -114,21 +111,17 @@ Partial Class frmPocetna
         '
         'fGradBindingSource
         '
-        Me.fGradBindingSource.DataMember = "FK_tblGrad_tblDrzava"
         Me.fGradBindingSource.DataSource = Me.fDrzavaBindingSource
-        Me.fGradBindingSource.Sort = "NazivGrada"
         '
         'fDrzavaBindingSource
         '
         Me.fDrzavaBindingSource.DataMember = "tblDrzava"
         Me.fDrzavaBindingSource.DataSource = Me.VELLELOR_DatabaseDataSet
-        Me.fDrzavaBindingSource.Sort = "Drzava"
         '
         'fDjelatnikKBindingSource
         '
         Me.fDjelatnikKBindingSource.DataMember = "tblAppUsers"
         Me.fDjelatnikKBindingSource.DataSource = Me.VELLELOR_DatabaseDataSet
-        Me.fDjelatnikKBindingSource.Sort = "Prezime"
         '
         'fKategorijeKBindingSource
         '
@@ -139,7 +132,6 @@ Partial Class frmPocetna
         '
         Me.fProgramiKBindingSource.DataMember = "tblProgrami"
         Me.fProgramiKBindingSource.DataSource = Me.VELLELOR_DatabaseDataSet
-        Me.fProgramiKBindingSource.Sort = "ProgramNaziv"
         '
         'bsKontakti
         '

@@ -618,7 +618,6 @@ Partial Class frmPocetna
         '
         'bsBiljeske
         '
-        Me.bsBiljeske.DataMember = "tbkBiljeskeKontakti_viewKontakti"
         Me.bsBiljeske.DataSource = Me.bsKontakti
         '
         'navBiljeske_lblCount

@@ -166,7 +166,6 @@ Partial Class frmPocetna
         '
         'bsOsobeKontakti
         '
-        Me.bsOsobeKontakti.DataMember = "vievOsobeKontaktiKontakti_viewKontakti"
         Me.bsOsobeKontakti.DataSource = Me.bsKontakti
         '
         'navOsobeKontakti

@@ -421,7 +421,6 @@ Partial Class frmPocetna
         '
         'bsPartnerKontaktOsoba
         '
-        Me.bsPartnerKontaktOsoba.DataMember = "viewAdresarPartnera1_viewKontaktOsobaPartner"
         Me.bsPartnerKontaktOsoba.DataSource = Me.bsPartner
         '
         'navPartnerKontaktOsobeCount

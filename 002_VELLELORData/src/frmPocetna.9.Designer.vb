@@ -223,6 +223,17 @@ Partial Class frmPocetna
         CType(Me.ListaKontakataBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BindingSource4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ViewKontaktitblOsobeKontaktiBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        ' Mono's BindingSource resolves lists only after EndInit: a sort, or a relation of another
+        ' binding source, given before it throws or is dropped.
+        Me.fGradPBindingSource.DataMember = "FK_tblGrad_tblDrzava"
+        Me.fDrzavaPBindingSource.Sort = "Drzava"
+        Me.fGradBindingSource.DataMember = "FK_tblGrad_tblDrzava"
+        Me.fDrzavaBindingSource.Sort = "Drzava"
+        Me.fDjelatnikKBindingSource.Sort = "Prezime"
+        Me.fProgramiKBindingSource.Sort = "ProgramNaziv"
+        Me.bsBiljeske.DataMember = "tbkBiljeskeKontakti_viewKontakti"
+        Me.bsOsobeKontakti.DataMember = "vievOsobeKontaktiKontakti_viewKontakti"
+        Me.bsPartnerKontaktOsoba.DataMember = "viewAdresarPartnera1_viewKontaktOsobaPartner"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
