@@ -53,8 +53,7 @@ Public Class DotNetBarManager
 
     Private Sub ParentLoad(ByVal sender As Object, ByVal e As EventArgs)
         If Bars.Count = 0 AndAlso DefinitionName <> "" Then
-            Dim folder As String = Path.GetDirectoryName(m_ParentForm.GetType().Assembly.Location)
-            LoadDefinition(XDocument.Load(Path.Combine(folder, DefinitionName)))
+            LoadDefinition(XDocument.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, DefinitionName)))
         End If
     End Sub
 

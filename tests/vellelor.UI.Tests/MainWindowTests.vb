@@ -1,0 +1,63 @@
+Imports DevComponents.DotNetBar
+Imports vellelor
+Imports Microsoft.VisualBasic.ApplicationServices
+Imports System.Reflection
+
+' The main window as the program starts it (My.MyApplication.OnCreateMainForm), on the shipped database.
+Public Class MainWindowTests
+
+    ' Makes and shows the main window; My.Forms keeps one default frmMain for each thread.
+    Private Shared Function Start() As frmMain
+        Dim app = vellelor.My.MyProject.Application
+        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+        GetType(WindowsFormsApplicationBase).GetMethod("OnCreateMainForm", flags).Invoke(app, Nothing)
+        Dim main = CType(GetType(WindowsFormsApplicationBase).GetProperty("MainForm", flags).GetValue(app), frmMain)
+        ' frmMain_Load ends the process while another program of the same name runs: here another
+        ' test host of the same run. Waits until this one is alone.
+        AddHandler main.HandleCreated, Sub(s, e)
+                                           Dim name = Path.GetFileNameWithoutExtension(Process.GetCurrentProcess.MainModule.ModuleName)
+                                           Dim until = Date.Now.AddMinutes(10)
+                                           Do While Process.GetProcessesByName(name).Length > 1 AndAlso Date.Now < until
+                                               Threading.Thread.Sleep(100)
+                                           Loop
+                                       End Sub
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    Private Shared Function MenuItems(items As ItemCollection) As IEnumerable(Of BaseItem)
+        Return items.SelectMany(Function(i) {i}.Concat(MenuItems(i.SubItems)))
+    End Function
+
+    <Fact>
+    Public Sub StartShowsTheDefaultMainWindowWithEveryMenuItemThePaneAndTheStatusBar()
+        Using main = Start()
+            Assert.Same(vellelor.My.MyProject.Forms.frmMain, main)
+            Dim bars = main.DotNetBarManager1.Bars
+            Dim names = MenuItems(bars(0).Items).Select(Function(i) i.Name).ToList()
+            For Each handled In {"mnu_AddPlayer", "mnu_AddMS", "mnu_AddMD", "mnu_AddWS", "mnu_AddWD", "mnu_AddXD", "mnu_SetupTournament",
+                                 "mnu_AddTournamentEvents", "mnu_RankingSystem", "mnu_StartPlay", "mnu_Website", "mnu_Donate",
+                                 "mnu_Overview", "mnu_Feedback", "mnu_About", "mnu_exit"}
+                Assert.Contains(handled, names)
+            Next
+            Assert.IsType(Of frmMenuPanel)(bars(2).Controls(0))
+            Assert.True(bars(2).Controls(0).Visible)
+            Assert.Same(main.barLeftDockSite, bars(2).Parent)
+            Assert.NotNull(bars.Item("BarStatus").Items.Item("Status"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MenuClickOpensItsViewInOneTab()
+        Using main = Start()
+            Dim strip = main.DotNetBarManager1.Bars(0).Controls.OfType(Of MenuStrip)().Single()
+            Dim item = strip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripItem)()).Single(Function(i) i.Name = "mnu_RankingSystem")
+            item.PerformClick()
+            item.PerformClick()
+            Assert.Single(main.MdiChildren.OfType(Of frmRankingSystem)())
+            Assert.Single(main.TabStripMain.Tabs, Function(t) t.Text = "Ranking System")
+            Assert.Equal("Ranking System", main.TabStripMain.SelectedTab.Text)
+        End Using
+    End Sub
+End Class
