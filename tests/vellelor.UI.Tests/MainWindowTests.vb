@@ -20,6 +20,7 @@ Public Class MainWindowTests
                                            Do While Process.GetProcessesByName(name).Length > 1 AndAlso Date.Now < until
                                                Threading.Thread.Sleep(100)
                                            Loop
+                                           If Process.GetProcessesByName(name).Length > 1 Then Throw New TimeoutException("another " & name & " still runs")
                                        End Sub
         main.Show()
         Application.DoEvents()
