@@ -1,4 +1,3 @@
-Imports vellelor.bcmwee
 Imports System.Data.OleDb
 Partial Public Class frmTournamentTeam
     Inherits System.Windows.Forms.Form

@@ -1,5 +1,3 @@
-Imports VELLELOR.Data.ControlExtender
-Imports VELLELOR.Data.Funkcije
 Imports System.ComponentModel
 
 

@@ -1,5 +1,4 @@
 Imports System.Data.SqlClient
-Imports VELLELOR.BaznePodatkak
 Imports Kontrole
 
 Partial Public Class frmPocetna
