@@ -23,6 +23,10 @@ Partial Public Class FormPartner
         bsDjelatnost.DataSource = VELLELOR_DatabaseDataSet
         bsDrzava.DataSource = VELLELOR_DatabaseDataSet
         bsPartner.DataSource = VELLELOR_DatabaseDataSet
+        ' The relations are given once their parent is the caller's dataset: Mono drops a relation
+        ' given before its parent's list is made, and fails when the parent changes under it.
+        bsGrad.DataMember = "FK_tblGrad_tblDrzava"
+        FKtblPartnerKontaktOsobatblPartnerBindingSource.DataMember = "FK_tblPartnerKontaktOsoba_tblPartner"
 
         '----------DODAJ AUTOCOMPLETE NA Titula i Polozaj------------------------------
         Dim db As New LinqToSqlDataContext
@@ -305,7 +309,7 @@ Partial Public Class FormPartner
 #Region "Save"
     Private Sub Save(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSave.Click, ToolStripButton1.Click
         Try
-            Me.ValidateChildren()
+            Potvrdi(Me)
             ' A surname is required only when at least one contact exists. A partner without
             ' contacts saves without one.
             If txtPrezime.Text.Trim(" "c).Length < 1 AndAlso bsPartnerKontaktOsoba.Count > 0 Then
@@ -316,8 +320,9 @@ Partial Public Class FormPartner
             ' written.
             bsPartnerKontaktOsoba.EndEdit()
             ' Only direct children of pnlPartner are checked here. The surname error is handled by
-            ' the check above.
-            For Each v As Control In pnlPartner.Controls
+            ' the check above. The children are copied first: Mono's ErrorProvider adds an icon
+            ' control to the panel for each control it is asked about.
+            For Each v As Control In pnlPartner.Controls.OfType(Of Control)().ToList()
 
                 If ErrorProviderPartner.GetError(v) <> "" Then
 

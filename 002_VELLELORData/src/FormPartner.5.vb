@@ -65,7 +65,7 @@ Partial Public Class FormPartner
     Private Sub CancelEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click, ToolStripButton2.Click
         Dim indikatorPromjene As Boolean = False
         ' Commits the focused control's pending value into its binding before changes are checked.
-        Me.ValidateChildren() 'defacto endEdit la binding je source
+        Potvrdi(Me) 'defacto endEdit la binding je source
         Try
             ' Pushes the current row edit into the table so GetChanges can see it.
             Me.bsPartner.EndEdit() 'confirmiramo da ni jedna kolona nije u edit modu niti u CurrentEditing modu

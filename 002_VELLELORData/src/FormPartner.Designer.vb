@@ -1327,12 +1327,9 @@ Partial Class FormPartner
         Me.pnlPartner.ResumeLayout(False)
         Me.pnlPartner.PerformLayout()
         CType(Me.ErrorProviderPartner, System.ComponentModel.ISupportInitialize).EndInit()
-        ' Mono's BindingSource resolves lists only after EndInit: a sort, or a relation of another
-        ' binding source, given before it throws or is dropped.
+        ' Mono's BindingSource makes its list only at EndInit, and a sort given before that throws.
         Me.bsDrzava.Sort = "Drzava"
         Me.bsDjelatnost.Sort = "NazivDjelatnosti"
-        Me.bsGrad.DataMember = "FK_tblGrad_tblDrzava"
-        Me.FKtblPartnerKontaktOsobatblPartnerBindingSource.DataMember = "FK_tblPartnerKontaktOsoba_tblPartner"
         Me.Panel1.ResumeLayout(False)
         Me.Panel2.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)

@@ -200,7 +200,7 @@ Public Class frmClient
 
     Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NavigatorSave.Click
         ' Validate pushes pending edits from the bound controls into the table before the update.
-        Me.ValidateChildren()
+        Potvrdi(Me)
         Try
             ' Rows marked deleted by RemoveCurrent reach the database only through this call.
             Me.TblLicTableAdapter1.Update(Me.VELLELOR_DatabaseDataSet.tblLic)
@@ -223,7 +223,7 @@ Public Class frmClient
 
     Private Sub NavigatorCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NavigatorCancel.Click
         Dim validi As Boolean = False
-        Me.ValidateChildren()
+        Potvrdi(Me)
         Try
             validi = True
 

@@ -566,7 +566,7 @@ Public Class frmDjelatnici
     End Function
 
     Private Sub KorisniciCancleEdit()
-        Me.ValidateChildren()
+        Potvrdi(Me)
         Dim odgo As Integer
         If ImeTextBox.TextLength > 0 And PrezimeTextBox.TextLength > 0 And UsernameTextBox.TextLength > 0 And _pass And ComboBox1.Text.Length > 0 And UserGroupComboBox.Text.Length > 0 Then
         Else
@@ -669,7 +669,7 @@ Public Class frmDjelatnici
     Private Sub navKorisniciSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         If _cancel = True Then
             Try
-                Me.ValidateChildren()
+                Potvrdi(Me)
                 If ImeTextBox.TextLength > 0 And PrezimeTextBox.TextLength > 0 And UsernameTextBox.TextLength > 0 And PasswordTextBox.TextLength > 0 And ComboBox1.Text.Length > 0 And UserGroupComboBox.Text.Length > 0 Then
                     Dim ctl As Control
                     For Each ctl In gbxIme.Controls

@@ -660,10 +660,8 @@ Partial Class frmDrzava
         Me.ToolStrip1.ResumeLayout(False)
         Me.ToolStrip1.PerformLayout()
         CType(Me.ErrorProviderDrzava, System.ComponentModel.ISupportInitialize).EndInit()
-        ' Mono's BindingSource resolves lists only after EndInit: a sort, or a relation of another
-        ' binding source, given before it throws or is dropped.
+        ' Mono's BindingSource makes its list only at EndInit, and a sort given before that throws.
         Me.bsDrzava.Sort = "Drzava"
-        Me.BindingSource1.DataMember = "FK_tblGrad_tblDrzava"
         Me.ResumeLayout(False)
 
     End Sub

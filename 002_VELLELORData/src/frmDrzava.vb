@@ -91,6 +91,9 @@ Public Class frmDrzava
         Koji = Kak
         ' Add any initialization after the InitializeComponent() call.
         bsDrzava.DataSource = VELLELOR_DatabaseDataSet
+        ' The relation is given once its parent is the caller's dataset: Mono drops a relation given
+        ' before its parent's list is made, and fails when the parent changes under it.
+        BindingSource1.DataMember = "FK_tblGrad_tblDrzava"
 
         ' Populate AutoComplete lists with Country names
         Dim qDrzave = From dr In VELLELOR_DatabaseDataSet.tblDrzava Select dr.Drzava
@@ -234,7 +237,7 @@ Public Class frmDrzava
         Dim pohrani As Boolean = False
         Dim PrekidajPohranu As Boolean = False
         ' Validate text boxes
-        ValidateChildren()
+        Potvrdi(Me)
         ' Saving is blocked by an error mark on the country name, the abbreviation or the city
         ' name.
         If ErrorProviderDrzava.GetError(txtDrzava).Length < 1 Then
@@ -297,7 +300,7 @@ Public Class frmDrzava
 
     Private Sub Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
 
-        ValidateChildren()
+        Potvrdi(Me)
         If ErrorProviderDrzava.GetError(txtDrzava).Length < 1 Then
             If ErrorProviderDrzava.GetError(txtDrzavaSkraceno).Length < 1 Then
                 If ErrorProviderDrzava.GetError(txtNazivGrada).Length > 0 Then
@@ -501,7 +504,7 @@ Public Class frmDrzava
         DrzavaCancleEdit()
     End Sub
     Private Sub DrzavaCancleEdit()
-        ValidateChildren()
+        Potvrdi(Me)
         ' An incomplete or duplicate country edit is cancelled on navigation rather than
         ' committed, and its error marks and duplicate flags are cleared with it.
         If txtDrzavaSkraceno.TextLength < 1 Or txtDrzava.TextLength < 1 Or DrzavaDuplikat = True Or DrzavaSkracenoDuplikat = True Then
@@ -734,7 +737,7 @@ Public Class frmDrzava
         GradCancleEdit()
     End Sub
     Private Sub GradCancleEdit()
-        ValidateChildren()
+        Potvrdi(Me)
         ' A city left without a name is dropped on navigation; otherwise it is committed.
         If txtNazivGrada.TextLength < 1 Then
             bsGrad.CancelEdit()

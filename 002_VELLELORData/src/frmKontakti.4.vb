@@ -90,6 +90,10 @@ Partial Public Class frmKontakti
         ' Add any initialization after the InitializeComponent() call.
         Me.VELLELOR_DatabaseDataSet = c
         Me.bsKontakti.DataSource = Me.VELLELOR_DatabaseDataSet
+        ' The relations are given once their parent is the caller's dataset: Mono drops a relation
+        ' given before its parent's list is made, and fails when the parent changes under it.
+        Me.bsOsobeKontakti.DataMember = "FK_tblOsobeKontakti_tblKontakti"
+        Me.bsBiljeskeKontakti.DataMember = "FK_tbkBiljeskeKontakti_tblKontakti"
         Me.statuss = status
         ToolTipoviStatusStrip22()
         Me.bsPartner.DataSource = Me.VELLELOR_DatabaseDataSet

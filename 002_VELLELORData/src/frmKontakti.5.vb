@@ -11,7 +11,7 @@ Partial Public Class frmKontakti
         'provjera biljeske..popunjenost
 
         Try
-            Me.ValidateChildren()
+            Potvrdi(Me)
 
             ' A pending contact-person row is committed only when a person is chosen and not
             ' already linked. Otherwise the error is shown and nothing is written to the database.
@@ -429,7 +429,7 @@ Partial Public Class frmKontakti
         If e.ClickedItem.Name = navKontaktiDelete.Name Then
             Exit Sub
         Else
-            Me.ValidateChildren()
+            Potvrdi(Me)
             KontaktiCancleEdit()
 
         End If

@@ -4,6 +4,8 @@ Partial Public Class frmKontakti
     '========================RJEŠAVANJE OSOBA
 
     Private Sub bsOsobeKontakti_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles bsOsobeKontakti.ListChanged
+        ' Mono reports a new list's columns before it has a current row; the reset follows.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.PropertyDescriptorChanged Then Exit Sub
         OsobeONOFF()
     End Sub
 
@@ -114,6 +116,7 @@ Partial Public Class frmKontakti
     End Sub
 
     Private Sub bsBiljeskeKontakti_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles bsBiljeskeKontakti.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.PropertyDescriptorChanged Then Exit Sub
         pnlBiljeskePod.Enabled = bsBiljeskeKontakti.Count > 0
 
         navBiljeskeAddNew.Enabled = frmPocetna.Dodavanje
@@ -218,7 +221,7 @@ Partial Public Class frmKontakti
     ''' </summary>
     Private Sub navKontaktiCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton3.Click
         Dim changes As Boolean = False
-        Me.ValidateChildren()
+        Potvrdi(Me)
         Try
 
 

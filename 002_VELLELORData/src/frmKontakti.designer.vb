@@ -1211,14 +1211,11 @@ Partial Class frmKontakti
         Me.ToolStrip1.PerformLayout()
         Me.Panel1.ResumeLayout(False)
         CType(Me.ErrorProvider, System.ComponentModel.ISupportInitialize).EndInit()
-        ' Mono's BindingSource resolves lists only after EndInit: a sort, or a relation of another
-        ' binding source, given before it throws or is dropped.
+        ' Mono's BindingSource makes its list only at EndInit, and a sort given before that throws.
         Me.bsPartner.Sort = "NazivFirme"
         Me.bsPratiDjelatnik.Sort = "Prezime"
         Me.bsKategorija.Sort = "KategorijaNaziv"
         Me.bsProgram.Sort = "ProgramNaziv"
-        Me.bsOsobeKontakti.DataMember = "FK_tblOsobeKontakti_tblKontakti"
-        Me.bsBiljeskeKontakti.DataMember = "FK_tbkBiljeskeKontakti_tblKontakti"
         Me.ResumeLayout(False)
 
     End Sub

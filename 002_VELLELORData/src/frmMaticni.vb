@@ -166,7 +166,7 @@ Public Class frmMaticni
 
         ' Validate runs txtNaziv_Validating, which sets Duplikat. A duplicate name stops the save
         ' and leaves the form open.
-        Me.ValidateChildren()
+        Potvrdi(Me)
 
         Me.BindingSource1.EndEdit()
         If Duplikat = True Then Exit Sub
@@ -413,7 +413,7 @@ Public Class frmMaticni
 
     Private Sub KategorijeCancleEdit()
 
-        Me.ValidateChildren()
+        Potvrdi(Me)
 
         ' An empty or duplicate name cancels the edit; anything else is committed.
         If txtNaziv.TextLength < 1 Or Duplikat Then
@@ -436,7 +436,7 @@ Public Class frmMaticni
 
         Dim neocekivana_greska As Boolean = False
 
-        Me.ValidateChildren()
+        Potvrdi(Me)
 
         Try
             BindingSource_EndEdit()

@@ -264,7 +264,7 @@ Public Class frmOsnovno
         End If
         ' Validate pushes pending text box edits into the row, and EndEdit commits it. Both must
         ' run before Update, or the last typed value is not saved.
-        Me.ValidateChildren()
+        Potvrdi(Me)
         Me.VELLELOROsnovnoBindingSource.EndEdit()
         Me.VELLELOROsnovnoTableAdapter.Update(Me.VELLELOR_DatabaseDataSet.tblVELLELOROsnovno)
 

@@ -13,13 +13,15 @@ Partial Public Class frmPocetna
         If IsDBNull(dgvKontakti.Item("dgvDSK", e.RowIndex).Value) = True Or IsNothing(dgvKontakti.Item("dgvDSK", e.RowIndex).Value) = True Then
             ' With no next-contact date the cell is cleared and gets the row's inherited colour
             ' back, so a colour left by an earlier date does not remain.
-            dgvKontakti.Item("dvgDanaDo", e.RowIndex).Value = ""
+            If Not Equals(c.Value, "") Then c.Value = ""
             c.Style.BackColor = dgvKontakti.Rows(e.RowIndex).InheritedStyle.BackColor
 
         Else
             ' Whole days from today, with the time of day dropped, to the next contact. Today the
             ' 10th and a contact on the 13th give 3; on the 8th they give -2.
-            dgvKontakti.Item("dvgDanaDo", e.RowIndex).Value = DateDiff(DateInterval.Day, Now.Date, CDate(dgvKontakti.Item("dgvDSK", e.RowIndex).Value))
+            Dim dana As Long = DateDiff(DateInterval.Day, Now.Date, CDate(dgvKontakti.Item("dgvDSK", e.RowIndex).Value))
+            ' Mono repaints the row on every value set, so an unchanged value is not set again.
+            If Not Equals(c.Value, dana) Then c.Value = dana
             Select Case dgvKontakti.Item("dvgDanaDo", e.RowIndex).Value
                 ' Contact due today.
                 Case 0

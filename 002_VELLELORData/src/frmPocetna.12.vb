@@ -52,16 +52,26 @@ Partial Public Class frmPocetna
 
     Private ReadOnly Property bsKontaktiCurrent As DataRowView
         Get
-            Return DirectCast(bsKontakti.Current, DataRowView)
+            Return Tekuci(bsKontakti)
         End Get
     End Property
+
+    ''' <summary>
+    ''' The current row, or Nothing while there is none (Mono's Current throws while a list is being
+    ''' reset and its position is still -1).
+    ''' </summary>
+    Private Shared Function Tekuci(ByVal bs As BindingSource) As DataRowView
+        If bs.Position < 0 OrElse bs.Position >= bs.Count Then Return Nothing
+        Return DirectCast(bs.Current, DataRowView)
+    End Function
 
     ''' <summary>
     ''' True when the current row was added in this session (its ID is in the given list), which
     ''' lets the user change or delete it without the general right.
     ''' </summary>
     Private Shared Function JeLiNovi(ByVal bs As BindingSource, ByVal lista As ArrayList) As Boolean
-        Return bs.Count > 0 AndAlso lista.Contains(DirectCast(bs.Current, DataRowView).Item(0))
+        Dim red As DataRowView = Tekuci(bs)
+        Return red IsNot Nothing AndAlso lista.Contains(red.Item(0))
     End Function
 
     Public ReadOnly Property JeLiNoviIDKONTAKT As Boolean
@@ -113,7 +123,8 @@ Partial Public Class frmPocetna
     End Sub
 
     Private Sub bsPartnerKontaktOsoba_CurrentItemChanged(ByVal sender As Object, ByVal e As EventArgs) Handles bsPartnerKontaktOsoba.CurrentItemChanged, bsPartnerKontaktOsoba.ListChanged
-        Dim ima As Boolean = bsPartnerKontaktOsoba.Count > 0
+        Dim red As DataRowView = Tekuci(bsPartnerKontaktOsoba)
+        Dim ima As Boolean = red IsNot Nothing
         Dim novi As Boolean = JeLiNovi(bsPartnerKontaktOsoba, _ID_PartnerKontaktOsoba)
         navPartnerKontaktOsobeEdit.Enabled = ima AndAlso (Izmjene Or novi)
         navPartnerKontaktOsobeEdit.ToolTipText = ToolTipovi.ToolTipEdit(navPartnerKontaktOsobeEdit.Enabled)
@@ -121,7 +132,7 @@ Partial Public Class frmPocetna
         navPartnerKontaktOsobeDelete.ToolTipText = ToolTipovi(bsPartnerKontaktOsoba.Count, navPartnerKontaktOsobeDelete.Enabled)
         navPartnerKontaktOsobeAddNew.Enabled = Dodavanje AndAlso bsPartner.Count > 0
         navPartnerKontaktOsobeAddNew.ToolTipText = ToolTipovi.ToolTipDodaj(navPartnerKontaktOsobeAddNew.Enabled)
-        Dim neaktivna As Boolean = ima AndAlso Not CBool(DirectCast(bsPartnerKontaktOsoba.Current, DataRowView)("Aktivna"))
+        Dim neaktivna As Boolean = ima AndAlso Not CBool(red("Aktivna"))
         BorderGroup1.BorderColor = If(neaktivna, Color.Red, gbxKupDob.BorderColor)
         BorderGroup1.Flash = neaktivna
         BorderGroup1.Text = If(neaktivna, My.Resources.Jezik.KontakOsobaNeaktivna, My.Resources.Jezik.KontaktOsoba2)

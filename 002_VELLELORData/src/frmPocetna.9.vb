@@ -322,7 +322,7 @@ Partial Public Class frmPocetna
 
     Private Sub dgvKontakti_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvKontakti.RowEnter
         If e.RowIndex = -1 Then Exit Sub
-        bsKontaktiNavigator.Position = Fix(bsKontaktiNavigator.Position / 100) * 100 + e.RowIndex
+        bsKontaktiNavigator.Position = Fix(bsKontaktiNavigator.Position / PageSizeKontakti) * PageSizeKontakti + e.RowIndex
     End Sub
 
     Private Sub dgvKontakti_DataError(sender As Object, e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dgvKontakti.DataError
