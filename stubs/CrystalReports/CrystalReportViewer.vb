@@ -75,7 +75,8 @@ Namespace Windows.Forms
                 Controls.Remove(c)
                 If c IsNot _grid Then c.Dispose()
             Next
-            Dim y As Integer = 4
+            ' Crystal's viewer leaves a margin above the page; a toolbar docked over the viewer covers it.
+            Dim y As Integer = 30
             Place(NewText(_report.Texts(_page)), y)
             Fill(_grid, _report, pageRows)
             Place(_grid, y)
@@ -96,13 +97,17 @@ Namespace Windows.Forms
             If c.Visible Then y += c.Height + 6
         End Sub
 
-        Private Shared Sub Fill(ByVal grid As DataGridView, ByVal report As ReportDocument, ByVal rows As List(Of DataRow))
+        Private Sub Fill(ByVal grid As DataGridView, ByVal report As ReportDocument, ByVal rows As List(Of DataRow))
+            grid.DefaultCellStyle.Font = Font
+            grid.ColumnHeadersDefaultCellStyle.Font = Font
+            grid.RowTemplate.Height = Font.Height + 6
             grid.Rows.Clear()
             grid.Columns.Clear()
             Dim cols = report.Columns()
             For Each c In cols
                 grid.Columns.Add(c.Key, c.Value)
             Next
+            grid.ColumnHeadersHeight = Font.Height + 8
             grid.Visible = cols.Count > 0
             If cols.Count = 0 Then Return
             For Each r As DataRow In rows
@@ -200,6 +205,7 @@ Namespace Windows.Forms
         Public Sub Zoom(ByVal zoomLevel As Integer)
             Dim factor As Single = If(zoomLevel <= 2, 1.0F, zoomLevel / 100.0F)
             _view.Font = New Font(_baseFont.FontFamily, _baseFont.Size * factor)
+            _view.ShowPage(_view.CurrentPage)
         End Sub
 
         ''' <summary>Asks for a file and writes the report to it (CSV or text, by the chosen type).</summary>
