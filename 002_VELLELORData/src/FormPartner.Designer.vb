@@ -694,7 +694,7 @@ Partial Class FormPartner
         '
         'chkDobavljac
         '
-        Me.chkDobavljac.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.bsPartner, "Dobavljac", True))
+        Me.chkDobavljac.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.bsPartner, "Dobavljac", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.chkDobavljac.Location = New System.Drawing.Point(169, 78)
         Me.chkDobavljac.Name = "chkDobavljac"
         Me.chkDobavljac.Size = New System.Drawing.Size(108, 24)
@@ -703,7 +703,7 @@ Partial Class FormPartner
         '
         'chkKupac
         '
-        Me.chkKupac.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.bsPartner, "Kupac", True))
+        Me.chkKupac.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.bsPartner, "Kupac", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.chkKupac.Location = New System.Drawing.Point(169, 100)
         Me.chkKupac.Name = "chkKupac"
         Me.chkKupac.Size = New System.Drawing.Size(108, 24)
@@ -712,7 +712,7 @@ Partial Class FormPartner
         '
         'chkObrt
         '
-        Me.chkObrt.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.bsPartner, "Obrt", True))
+        Me.chkObrt.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.bsPartner, "Obrt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.chkObrt.Location = New System.Drawing.Point(169, 57)
         Me.chkObrt.Name = "chkObrt"
         Me.chkObrt.Size = New System.Drawing.Size(108, 24)
@@ -866,7 +866,7 @@ Partial Class FormPartner
         '
         'chkAktivna
         '
-        Me.chkAktivna.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.bsPartnerKontaktOsoba, "Aktivna", True))
+        Me.chkAktivna.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.bsPartnerKontaktOsoba, "Aktivna", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.chkAktivna.Location = New System.Drawing.Point(90, 16)
         Me.chkAktivna.Name = "chkAktivna"
         Me.chkAktivna.Size = New System.Drawing.Size(104, 24)

@@ -333,7 +333,7 @@ Partial Class frmDjelatnici
         '
         'AktivanCheckBox
         '
-        Me.AktivanCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.bsAppUsers, "Aktivan", True))
+        Me.AktivanCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.bsAppUsers, "Aktivan", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.AktivanCheckBox.Location = New System.Drawing.Point(105, 21)
         Me.AktivanCheckBox.Name = "AktivanCheckBox"
         Me.AktivanCheckBox.Size = New System.Drawing.Size(77, 24)

@@ -313,7 +313,7 @@ Partial Class frmOsnovno
         '
         'ObrtCheckBox
         '
-        Me.ObrtCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.VELLELOROsnovnoBindingSource, "Obrt", True))
+        Me.ObrtCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.VELLELOROsnovnoBindingSource, "Obrt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.ObrtCheckBox.Location = New System.Drawing.Point(170, 201)
         Me.ObrtCheckBox.Name = "ObrtCheckBox"
         Me.ObrtCheckBox.Size = New System.Drawing.Size(84, 24)

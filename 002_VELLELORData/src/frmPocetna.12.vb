@@ -286,7 +286,7 @@ Partial Public Class frmPocetna
     End Sub
 
     Private Sub UvjetKontakta(ByVal uvjet As String, ByVal naziv As String, ByVal vrijednost As String)
-        FilterExpr.Append(" AND " & uvjet)
+        FilterExpr.Append(" AND " & uvjet & " ")
         OpisFiltera(naziv, vrijednost)
     End Sub
 
@@ -334,7 +334,7 @@ Partial Public Class frmPocetna
             FilterBiljeskeReport.Append("BiljeskaKontakta " & If(rbtExactBilj.Checked, "= " & SqlTekst(FilterBiljeskaTextBox.Text), "LIKE " & SqlTekst("%" & FilterBiljeskaTextBox.Text & "%")))
             OpisFiltera(My.Resources.Jezik.Biljeska, FilterBiljeskaTextBox.Text)
         End If
-        If FilterBiljeskeReport.Length > 0 Then FilterExpr.Append(" AND IDkontakta IN (SELECT ID_kontakta FROM tbkBiljeskeKontakti WHERE " & FilterBiljeskeReport.ToString & ")")
+        If FilterBiljeskeReport.Length > 0 Then FilterExpr.Append(" AND IDkontakta IN (SELECT ID_kontakta FROM tbkBiljeskeKontakti WHERE " & FilterBiljeskeReport.ToString & ") ")
         If fltNeupisaniKButton.Checked Then UvjetKontakta("DatumSljedecegKontakta IS NULL", My.Resources.Jezik.BezSlijedecegKontakta, My.Resources.Jezik.TrueString)
         If fltNeobavljeniKButton.Checked Then UvjetKontakta("DatumSljedecegKontakta < " & SqlDatum(Now.Date), My.Resources.Jezik.NeobavljeniKontakti, My.Resources.Jezik.TrueString)
 

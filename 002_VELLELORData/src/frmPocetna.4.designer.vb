@@ -193,7 +193,7 @@ Partial Public Class frmPocetna
         'FilterObrtCheckBox
         '
         Me.FilterObrtCheckBox.BackColor = System.Drawing.Color.Transparent
-        Me.FilterObrtCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.bsPartner, "Obrt", True))
+        Me.FilterObrtCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.bsPartner, "Obrt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.FilterObrtCheckBox.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.FilterObrtCheckBox.Location = New System.Drawing.Point(8, 2)
         Me.FilterObrtCheckBox.Name = "FilterObrtCheckBox"

@@ -443,7 +443,7 @@ Partial Class frmPocetna
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.txtKupac.BackColor = System.Drawing.Color.FromArgb(CType(CType(232, Byte), Integer), CType(CType(232, Byte), Integer), CType(CType(232, Byte), Integer))
         Me.txtKupac.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.txtKupac.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", Me.bsPartner, "Kupac", True))
+        Me.txtKupac.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", Me.bsPartner, "Kupac", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.txtKupac.Location = New System.Drawing.Point(9, 34)
         Me.txtKupac.MaxLength = 50
         Me.txtKupac.Name = "txtKupac"
@@ -459,7 +459,7 @@ Partial Class frmPocetna
         Me.gbxVlasnikObrta.Controls.Add(Me.txtVlasnikObrta)
         Me.gbxVlasnikObrta.Curvature = 3
         Me.gbxVlasnikObrta.CurveMode = Kontrole.CornerCurveMode.Constant
-        Me.gbxVlasnikObrta.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", Me.bsPartner, "Obrt", True))
+        Me.gbxVlasnikObrta.DataBindings.Add(New System.Windows.Forms.Binding("Enabled", Me.bsPartner, "Obrt", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.gbxVlasnikObrta.Dock = System.Windows.Forms.DockStyle.Top
         Me.gbxVlasnikObrta.Flash = False
         Me.gbxVlasnikObrta.ForeColor = System.Drawing.Color.Navy
