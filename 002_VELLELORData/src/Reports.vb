@@ -737,6 +737,8 @@ Public Class Reports
     End Function
 
     Private Sub Reports_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-        frmPocetna.Cursor = Cursors.Default
+        ' The splash and the installer preload a hidden report before the main window exists; the
+        ' default instance would build the main window there, before the login and the database.
+        If My.Forms.m_frmPocetna IsNot Nothing Then frmPocetna.Cursor = Cursors.Default
     End Sub
 End Class

@@ -41,6 +41,7 @@ Partial Class frmGlavna
         Me.BorderGroup1.Name = "BorderGroup1"
         Me.BorderGroup1.Size = New System.Drawing.Size(276, 104)
         Me.BorderGroup1.TabIndex = 0
+        Me.BorderGroup1.Text = "Prijava"
         '
         'lblKorisnickoIme
         '

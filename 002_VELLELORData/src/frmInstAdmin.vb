@@ -364,6 +364,9 @@ Partial Public Class frmInstAdmin
         If PotvrdaPassTextBox.Text <> "" And PasswordTextBox.Text.ToString.ToLower = PotvrdaPassTextBox.Text.ToString.ToLower Then
 
             PasswordTextBox.Text = oEncrypt.EncryptMD5(oEncrypt.EncryptSHA(Trim(PasswordTextBox.Text.ToString.ToLower)))
+            ' Into the row as well: when this box is the one left at Save, Potvrdi has written the
+            ' boxes before it leaves this one.
+            CurrentDjelatnik.Item("password") = PasswordTextBox.Text
             PotvrdaPassTextBox.Text = Nothing
             ComboBox1.Focus()
             ProvjeraPopunjenosti()
@@ -423,18 +426,20 @@ Partial Public Class frmInstAdmin
     Private Sub navKorisniciSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         If _cancel Then
             Try
-                Me.Validate()
+                Potvrdi(Me)
 
                 If ImeTextBox.TextLength > 0 And PrezimeTextBox.TextLength > 0 And _
                    UsernameTextBox.TextLength > 0 And PasswordTextBox.TextLength > 0 And _
                    ComboBox1.Text.Length > 0 And UserGroupComboBox.Text.Length > 0 Then
 
-                    For Each ctl As Control In gbxIme.Controls
+                    ' A copy of each list: Mono's ErrorProvider adds its icon to the group the first time
+                    ' GetError asks about a field, which would never let the loop end.
+                    For Each ctl As Control In gbxIme.Controls.Cast(Of Control).ToList()
                         If ErrorProvider.GetError(ctl) <> "" Then
                             Exit Sub
                         End If
                     Next ctl
-                    For Each ctl As Control In gbxPass.Controls
+                    For Each ctl As Control In gbxPass.Controls.Cast(Of Control).ToList()
                         If ErrorProvider.GetError(ctl) <> "" Then
                             Exit Sub
                         End If

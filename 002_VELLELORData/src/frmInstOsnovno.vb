@@ -250,7 +250,7 @@ Public Class frmInstOsnovno
     ''' </summary>
     Private Sub Save_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
-            Me.Validate()
+            Potvrdi(Me)
             VELLELOROsnovnoBindingSource.EndEdit()
 
             If IsNothing(LogotipFirmePictureBox.Image) Then
@@ -268,7 +268,7 @@ Public Class frmInstOsnovno
                 Me.VELLELOR_DatabaseDataSet.Tables("tblVELLELOROsnovno").Rows(0)("LogotipFirme") = arrImage
             End If
 
-            Me.Validate()
+            Potvrdi(Me)
             Me.VELLELOROsnovnoBindingSource.EndEdit()
             Me.VELLELOROsnovnoTableAdapter.Update(Me.VELLELOR_DatabaseDataSet.tblVELLELOROsnovno)
 

@@ -84,6 +84,7 @@ Partial Class frmPodesavanja
         Me.BorderGroup1.Name = "BorderGroup1"
         Me.BorderGroup1.Size = New System.Drawing.Size(246, 128)
         Me.BorderGroup1.TabIndex = 0
+        Me.BorderGroup1.Text = "Boje"
         '
         'lblPozadina
         '
