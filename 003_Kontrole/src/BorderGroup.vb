@@ -165,7 +165,7 @@ Partial Public Class BorderGroup
     <Browsable(True)> Public Overrides Property Text() As String
 
         Get
-            Return _text
+            Return If(_text, "")
         End Get
         Set(ByVal Value As String)
             _text = Value

@@ -381,6 +381,10 @@ Public Class List
         End Set
     End Property
 
+    ''' <summary>
+    ''' TopLeft and GarniIVrhAmpasSamoList are names the CRM designers use; DrawArc rounds every
+    ''' corner for them, as for None.
+    ''' </summary>
     Enum e_groupPos
         None
         Left
@@ -388,6 +392,8 @@ Public Class List
         Right
         Top
         Bottom
+        TopLeft
+        GarniIVrhAmpasSamoList
     End Enum
 
 End Class

@@ -158,7 +158,7 @@ Public Property BorderWidth() As Int32
     <Browsable(True)> _
     Public Overrides Property Text() As String
         Get
-            Return _text
+            Return If(_text, "")
         End Get
         Set(ByVal Value As String)
             _text = Value

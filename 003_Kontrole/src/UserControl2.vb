@@ -157,13 +157,13 @@ Public Class UserControl2
                 ' one month back, so neighbouring calendars show consecutive months.
                 Select Case UC.BrojMjeseci
                     Case 0
-                        If UC.Datum.Date = Nothing Then
+                        If UC.Datum.Date <> Nothing Then
                             UC.Datum = UC.Datum
                         Else
                             UC.Datum = Now
                         End If
                     Case 1
-                        If UC.Datum.Date = Nothing Then
+                        If UC.Datum.Date <> Nothing Then
                             UC.Datum = UC.Datum
                         Else
                             UC.Datum = Now
@@ -179,11 +179,7 @@ Public Class UserControl2
                 End Select
                 UC.TableLayoutPanel1.Controls.Item(0).Text = "1"
 
-                ' The first of the month is built as text with the day before the month, the same
-                ' order Label_Click uses. The result therefore rests on how that string converts
-                ' to a Date.
-                strin = "#1/" & UC.Datum.Month & "/" & UC.Datum.Year & "#"
-                PrviDanMj1 = CType(strin, Date)
+                PrviDanMj1 = New Date(UC.Datum.Year, UC.Datum.Month, 1)
                 ' Weekday with vbMonday gives 1 for Monday through 7 for Sunday. The Mod 7 and the
                 ' zero check below turn Sunday into 0 and back into 7, so PrviDanMj ends equal to
                 ' PrviDm.
@@ -391,7 +387,7 @@ Public Class UserControl2
                     ctrl.KojiMj = ctrl.BrojMjeseci
                     ' The label text is the day number, so this builds day/month/year from the
                     ' calendar's month and year.
-                    Me.SelectDatum = CType("#" & lbl.Text & "/" & ctrl.Datum.Month & "/" & ctrl.Datum.Year & "#", Date)
+                    Me.SelectDatum = New Date(ctrl.Datum.Year, ctrl.Datum.Month, CInt(lbl.Text))
 
 
                     If Not IsNothing(DataSourcee) Then

@@ -497,7 +497,7 @@ G:
 
         ' The date is rebuilt from day 1 and the month and year of the shifted date. The weekday
         ' lookup below then refers to the first day of that month.
-        datum = "#1/" & datum.Month & "/" & datum.Year & "#"
+        datum = New Date(datum.Year, datum.Month, 1)
 
         ' With Monday as the first day, Weekday returns 1 (Monday) to 7 (Sunday). Minus 1 this
         ' gives 0 to 6, the number of leading cells in the first row.
@@ -584,7 +584,7 @@ G:
 
     Private Sub Numgodina_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' The new year keeps the current month and resets the day to 1.
-        Datumm = "#1/" & _datum.Month & "/" & Numgodina.Value & "#"
+        Datumm = New Date(CInt(Numgodina.Value), _datum.Month, 1)
     End Sub
 
 

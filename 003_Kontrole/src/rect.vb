@@ -101,7 +101,6 @@ Public Class rect
 
         e.Graphics.DrawLine(Pens.Transparent, 4, 12, Label1.Width + 2, 12)
         e.Graphics.DrawLine(Pens.Transparent, 4, 13, Label1.Width + 2, 13)
-        e.Graphics.Dispose()
         MyBase.OnPaint(e)
     End Sub
 

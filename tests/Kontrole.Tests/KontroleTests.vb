@@ -1,0 +1,92 @@
+Imports System.Data
+Imports Kontrole
+Imports Xunit
+
+Public Class KontroleTests
+
+    <Fact>
+    Public Sub ButtonFilterRaisesCheckedChangeWhenCheckedChanges()
+        Dim b As New ButtonFilter With {.CheckButton = True}
+        Dim promjene As Integer = 0
+        AddHandler b.CheckedChange, Sub(s, e) promjene += 1
+        b.PerformClick()
+        Assert.True(b.Checked)
+        b.Checked = True
+        b.Checked = False
+        Assert.Equal(2, promjene)
+    End Sub
+
+    <Fact>
+    Public Sub DatePickerRaisesDatumChangedAndGivesEmptyTextForNoDate()
+        Dim d As New Date1TimePickerEx()
+        Dim promjene As Integer = 0
+        AddHandler d.DatumChanged, Sub(s, e) promjene += 1
+        d.Value = "29.7.2010."
+        d.Datum = New Date(2010, 7, 29)
+        Assert.Equal(New Date(2010, 7, 29), d.Datum)
+        Assert.True(IsDate(d.Value))
+        d.Value = ""
+        Assert.Equal("", d.Value)
+        Assert.Equal(Nothing, d.Datum)
+        Assert.Equal(2, promjene)
+    End Sub
+
+    <Fact>
+    Public Sub DatePickerReadsAndWritesTheBoundRow()
+        Dim t As New DataTable()
+        t.Columns.Add("Datum", GetType(Date))
+        t.Rows.Add(New Date(2009, 9, 24))
+        t.Rows.Add(DBNull.Value)
+        Dim bs As New BindingSource(t, Nothing)
+        Dim d As New Date1TimePickerEx With {.DataMember = "Datum", .DataSourcee = bs}
+        Assert.Equal(New Date(2009, 9, 24), d.Datum)
+        bs.Position = 1
+        Assert.Equal("", d.Value)
+        d.Datum = New Date(2011, 1, 2)
+        Assert.Equal(New Date(2011, 1, 2), t.Rows(1)("Datum"))
+    End Sub
+
+    <Fact>
+    Public Sub EveryControlIsCreatedAndShown()
+        Dim greske As New Collections.Generic.List(Of Exception)
+        Dim h As New Threading.ThreadExceptionEventHandler(Sub(s, e) greske.Add(e.Exception))
+        AddHandler Application.ThreadException, h
+        Dim tab As New TabExt With {.DrawMode = TabDrawMode.OwnerDrawFixed}
+        tab.TabPages.Add("A")
+        Dim kontrole As Control() = {New BorderGroup(), New LabelButtom(), New List(), New PorukaProzor(), New popuppok(), New rect(),
+            New SplitContainernvi(), New SplitConteinerNovi(), New UserControl1(), New UserControl2(), New Userbutt(),
+            New ButtonFilter(), New PanelDrugi(), tab, New ComboBoxExt(), New Helper.CustomPanel(), New Date1TimePickerEx()}
+        For Each k As Control In kontrole
+            Using f As New Form()
+                f.Controls.Add(k)
+                f.Show()
+                f.Refresh()
+                Application.DoEvents()
+            End Using
+        Next
+        RemoveHandler Application.ThreadException, h
+        Assert.Empty(greske)
+    End Sub
+
+    <Fact>
+    Public Sub DatePickerTakesTheDayClickedInItsCalendar()
+        Dim d As New Date1TimePickerEx With {.Datum = New Date(2010, 7, 29)}
+        Using f As New Form()
+            f.Controls.Add(d)
+            f.Show()
+            Dim gumb = CType(GetType(Date1TimePickerEx).GetField("_btnKalendar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d), Button)
+            gumb.PerformClick()
+            Application.DoEvents()
+            Dim kalendar = CType(GetType(Date1TimePickerEx).GetField("kalendar", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(d), UserControl2)
+            Dim svi As New Collections.Generic.List(Of Control)({kalendar})
+            For i As Integer = 0 To Integer.MaxValue
+                If i = svi.Count Then Exit For
+                svi.AddRange(svi(i).Controls.Cast(Of Control)())
+            Next
+            Dim dan As Control = svi.First(Function(l) TypeOf l Is Label AndAlso l.Text = "15" AndAlso l.ForeColor = Color.Black)
+            GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dan, {EventArgs.Empty})
+        End Using
+        Assert.Equal(New Date(2010, 7, 15), d.Datum)
+    End Sub
+
+End Class
