@@ -142,7 +142,8 @@ Partial Class frmPocetna
         'LogoPictureBox
         '
         Me.LogoPictureBox.BackColor = System.Drawing.Color.Transparent
-        Me.LogoPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.VELLELOROsnovnoBindingSource, "LogotipFirme", True))
+        ' A blank image stands for a missing logo: Mono's binding cannot turn DBNull into an Image.
+        Me.LogoPictureBox.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.VELLELOROsnovnoBindingSource, "LogotipFirme", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, New System.Drawing.Bitmap(1, 1)))
         Me.LogoPictureBox.Location = New System.Drawing.Point(3, 3)
         Me.LogoPictureBox.Name = "LogoPictureBox"
         Me.LogoPictureBox.Size = New System.Drawing.Size(87, 56)
