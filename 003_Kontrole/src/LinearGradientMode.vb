@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Gradient direction of LabelButtom and Userbutt. The values match
-''' System.Drawing.Drawing2D.LinearGradientMode, to which LabelButtom casts them; None stands for
-''' the default, Vertical.
+''' System.Drawing.Drawing2D.LinearGradientMode, to which both cast them; None stands for the
+''' default, Vertical.
 ''' </summary>
 Public Enum LinearGradientMode
     Horizontal = 0

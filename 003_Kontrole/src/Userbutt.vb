@@ -461,7 +461,7 @@ Public Class Userbutt
             'replace "NONE" gradientmode with the default which is vertical
             myLinearGradientBrush1 = New Drawing2D.LinearGradientBrush(newRect, _BackColourPressTop, _BackColourPressTopMiddle, Drawing2D.LinearGradientMode.Vertical)
         Else
-            myLinearGradientBrush1 = New Drawing2D.LinearGradientBrush(newRect, _BackColourPressTop, _BackColourPressTopMiddle, _GradientMode)
+            myLinearGradientBrush1 = New Drawing2D.LinearGradientBrush(newRect, _BackColourPressTop, _BackColourPressTopMiddle, CType(_GradientMode, Drawing2D.LinearGradientMode))
         End If
 
         ' With zero height, this second increment gives the lower brush a rectangle two pixels
@@ -480,7 +480,7 @@ Public Class Userbutt
             'replace "NONE" gradientmode with the default which is vertical
             myLinearGradientBrush2 = New Drawing2D.LinearGradientBrush(newRect, _BackColourPressBottomTop, _BackColourPressBottom, Drawing2D.LinearGradientMode.Vertical)
         Else
-            myLinearGradientBrush2 = New Drawing2D.LinearGradientBrush(newRect, _BackColourPressBottomTop, _BackColourPressBottom, _GradientMode)
+            myLinearGradientBrush2 = New Drawing2D.LinearGradientBrush(newRect, _BackColourPressBottomTop, _BackColourPressBottom, CType(_GradientMode, Drawing2D.LinearGradientMode))
         End If
 
         g.FillPath(myLinearGradientBrush1, myPath)
@@ -554,7 +554,7 @@ Public Class Userbutt
             'replace "NONE" gradientmode with the default which is vertical
             myLinearGradientBrush1 = New Drawing2D.LinearGradientBrush(newRect, _BackColourOverTop, _BackColourOverTopMiddle, Drawing2D.LinearGradientMode.Vertical)
         Else
-            myLinearGradientBrush1 = New Drawing2D.LinearGradientBrush(newRect, _BackColourOverTop, _BackColourOverTopMiddle, _GradientMode)
+            myLinearGradientBrush1 = New Drawing2D.LinearGradientBrush(newRect, _BackColourOverTop, _BackColourOverTopMiddle, CType(_GradientMode, Drawing2D.LinearGradientMode))
         End If
 
         If Me.ClientRectangle.Height = 0 Then
@@ -568,7 +568,7 @@ Public Class Userbutt
             'replace "NONE" gradientmode with the default which is vertical
             myLinearGradientBrush2 = New Drawing2D.LinearGradientBrush(newRect, _BackColourOverBottomTop, _BackColourOverBottom, Drawing2D.LinearGradientMode.Vertical)
         Else
-            myLinearGradientBrush2 = New Drawing2D.LinearGradientBrush(newRect, _BackColourOverBottomTop, _BackColourOverBottom, _GradientMode)
+            myLinearGradientBrush2 = New Drawing2D.LinearGradientBrush(newRect, _BackColourOverBottomTop, _BackColourOverBottom, CType(_GradientMode, Drawing2D.LinearGradientMode))
         End If
 
 
@@ -630,7 +630,7 @@ Public Class Userbutt
             'replace "NONE" gradientmode with the default which is vertical
             myLinearGradientBrush1 = New Drawing2D.LinearGradientBrush(newRect, _BackColourNormalTop, _BackColourNormalTopMiddle, Drawing2D.LinearGradientMode.Vertical)
         Else
-            myLinearGradientBrush1 = New Drawing2D.LinearGradientBrush(newRect, _BackColourNormalTop, _BackColourNormalTopMiddle, _GradientMode)
+            myLinearGradientBrush1 = New Drawing2D.LinearGradientBrush(newRect, _BackColourNormalTop, _BackColourNormalTopMiddle, CType(_GradientMode, Drawing2D.LinearGradientMode))
         End If
 
         If Me.ClientRectangle.Height = 0 Then
@@ -644,7 +644,7 @@ Public Class Userbutt
             'replace "NONE" gradientmode with the default which is vertical
             myLinearGradientBrush2 = New Drawing2D.LinearGradientBrush(newRect, _BackColourNormalBottomTop, _BackColourNormalBottom, Drawing2D.LinearGradientMode.Vertical)
         Else
-            myLinearGradientBrush2 = New Drawing2D.LinearGradientBrush(newRect, _BackColourNormalBottomTop, _BackColourNormalBottom, _GradientMode)
+            myLinearGradientBrush2 = New Drawing2D.LinearGradientBrush(newRect, _BackColourNormalBottomTop, _BackColourNormalBottom, CType(_GradientMode, Drawing2D.LinearGradientMode))
         End If
 
         g.FillPath(myLinearGradientBrush1, myPath)
