@@ -66,8 +66,8 @@ Module modPopup
         Dim frmAdd As New frmAddEditTournament
         frmAdd.PassData(Mode, TournamentID)
         frmAdd.ShowDialog()
-        ' Returns the form's continue flag converted to Integer, not a tournament ID.
-        AddEditTournament = CInt(frmAdd.lContinue)
+        ' Returns the saved tournament's ID (an added one even when it is not current), else 0.
+        AddEditTournament = IIf(frmAdd.lContinue OrElse Mode = "Add", frmAdd.lTournamentID, 0)
         frmAdd.Dispose()
     End Function
 
