@@ -98,10 +98,12 @@ Partial Public Class frmLiveDouble
             .Query.CloseParenthesis()
             .Query.AddConjunction(WhereParameter.Conj.Or)
             .Query.OpenParenthesis()
-            .Where.TearOff.ID1.Value = lID2
-            .Where.TearOff.ID1.Operator = WhereParameter.Operand.Equal
-            .Where.TearOff.ID2.Value = lID1
-            .Where.TearOff.ID2.Operator = WhereParameter.Operand.Equal
+            Dim reverseID1 As WhereParameter = .Where.TearOff.ID1
+            reverseID1.Value = lID2
+            reverseID1.Operator = WhereParameter.Operand.Equal
+            Dim reverseID2 As WhereParameter = .Where.TearOff.ID2
+            reverseID2.Value = lID1
+            reverseID2.Operator = WhereParameter.Operand.Equal
             .Query.CloseParenthesis()
             ' Ascending StartDate makes the number in column 0 count meetings from the oldest to
             ' the newest.
@@ -225,10 +227,12 @@ Partial Public Class frmLiveDouble
             .Query.CloseParenthesis()
             .Query.AddConjunction(WhereParameter.Conj.Or)
             .Query.OpenParenthesis()
-            .Where.TearOff.ID1.Value = lID2
-            .Where.TearOff.ID1.Operator = WhereParameter.Operand.Equal
-            .Where.TearOff.ID2.Value = lID1
-            .Where.TearOff.ID2.Operator = WhereParameter.Operand.Equal
+            Dim reverseID1 As WhereParameter = .Where.TearOff.ID1
+            reverseID1.Value = lID2
+            reverseID1.Operator = WhereParameter.Operand.Equal
+            Dim reverseID2 As WhereParameter = .Where.TearOff.ID2
+            reverseID2.Value = lID1
+            reverseID2.Operator = WhereParameter.Operand.Equal
             .Query.CloseParenthesis()
             .Query.AddOrderBy("StartDate", WhereParameter.Dir.ASC)
             .Query.Load("AND")

@@ -1069,7 +1069,7 @@ Public Class frmSelectPlayers
     ''' Runs on a background thread while the progress window is shown.
     ''' </summary>
     Private Sub Worker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Worker.DoWork
-        Pause(1)
+        Threading.Thread.Sleep(1000)
         GatheringAllOtherPlayers()
     End Sub
 

@@ -301,7 +301,7 @@ Public Class frmSelectedPlayers
     ''' </summary>
     Private Sub Worker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Worker.DoWork
 
-        Pause(2)
+        Threading.Thread.Sleep(2000)
 
     End Sub
     ''' <summary>

@@ -107,7 +107,23 @@ Public Class frmStatisticsSingle
         End With
     End Sub
     Private Sub GetWSDetails()
-
+        ShowWSPlayer(lID1, Pic_Player1, Pic_Country1, lbl_PlayerName1, lbl_Country1, lbl_CurrentRanking1)
+        ShowWSPlayer(lID2, Pic_Player2, Pic_Country2, lbl_PlayerName2, lbl_Country2, lbl_CurrentRanking2)
+    End Sub
+    Private Sub ShowWSPlayer(ByVal WSID As Integer, ByVal Photo As PictureBox, ByVal Flag As PictureBox, ByVal PlayerName As Label, ByVal Country As Label, ByVal Ranking As Label)
+        With New V_WS
+            .ConnectionString = dbConn
+            .Where.WSID.Value = WSID
+            .Where.WSID.Operator = dOOdads.WhereParameter.Operand.Equal
+            .Query.Load("AND")
+            If .RowCount > 0 Then
+                Photo.Image = GetPlayerPhoto(.PlayerName)
+                Flag.Image = GetBigFlagIcon(Trim(.CountryName))
+                PlayerName.Text = .PlayerName
+                Country.Text = .CountryName
+                Ranking.Text = "Current Ranking : " & GetWSRanking(WSID)
+            End If
+        End With
     End Sub
     Private Sub ShowScore(ByVal Score As String)
         Dim Scores() As Integer

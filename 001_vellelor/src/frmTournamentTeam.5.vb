@@ -367,8 +367,8 @@ Partial Public Class frmTournamentTeam
 
     ''' <summary>
     ''' Checks match numbers 4, 8, 12, 16, 20, 22 and 23 in that order and returns the label of the
-    ''' first one that has a winning country. Example: no winner on match 4 but one on match 8 gives
-    ''' "Group2"; a winner on match 4 gives "Group1" without running the later checks.
+    ''' first one that has no winning country yet. Example: a winner on match 4 but none on match 8
+    ''' gives "Group2"; no winner on match 4 gives "Group1" without running the later checks.
     ''' </summary>
     Private Function GetInCompleteRound() As String
         Dim Matches As New TeamMatches
@@ -382,7 +382,7 @@ Partial Public Class frmTournamentTeam
             .Where.MatchNo.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
             .Where.MatchNo.Value = 4
             .Where.WinCountryID.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
-            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNotNull
+            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNull
             .Query.Load("AND")
             If .RowCount > 0 Then
                 GetInCompleteRound = "Group1"
@@ -399,7 +399,7 @@ Partial Public Class frmTournamentTeam
             .Where.MatchNo.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
             .Where.MatchNo.Value = 8
             .Where.WinCountryID.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
-            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNotNull
+            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNull
             .Query.Load("AND")
             If .RowCount > 0 Then
                 GetInCompleteRound = "Group2"
@@ -414,7 +414,7 @@ Partial Public Class frmTournamentTeam
             .Where.MatchNo.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
             .Where.MatchNo.Value = 12
             .Where.WinCountryID.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
-            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNotNull
+            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNull
             .Query.Load("AND")
             If .RowCount > 0 Then
                 GetInCompleteRound = "Group3"
@@ -430,7 +430,7 @@ Partial Public Class frmTournamentTeam
             .Where.MatchNo.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
             .Where.MatchNo.Value = 16
             .Where.WinCountryID.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
-            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNotNull
+            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNull
             .Query.Load("AND")
             If .RowCount > 0 Then
                 GetInCompleteRound = "PlayOffs"
@@ -446,7 +446,7 @@ Partial Public Class frmTournamentTeam
             .Where.MatchNo.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
             .Where.MatchNo.Value = 20
             .Where.WinCountryID.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
-            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNotNull
+            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNull
             .Query.Load("AND")
             If .RowCount > 0 Then
                 GetInCompleteRound = "Quarter"
@@ -461,7 +461,7 @@ Partial Public Class frmTournamentTeam
             .Where.MatchNo.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
             .Where.MatchNo.Value = 22
             .Where.WinCountryID.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
-            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNotNull
+            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNull
             .Query.Load("AND")
             If .RowCount > 0 Then
                 GetInCompleteRound = "Semi"
@@ -477,7 +477,7 @@ Partial Public Class frmTournamentTeam
             .Where.MatchNo.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
             .Where.MatchNo.Value = 23
             .Where.WinCountryID.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.AND
-            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNotNull
+            .Where.WinCountryID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.IsNull
             .Query.Load("AND")
             If .RowCount > 0 Then
                 GetInCompleteRound = "Final"

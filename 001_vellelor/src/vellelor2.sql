@@ -22,7 +22,7 @@ CREATE TABLE PointsWon (WonID INTEGER PRIMARY KEY, TournamentID INTEGER, Complet
 CREATE TABLE Teams (TeamID INTEGER PRIMARY KEY, TournamentID INTEGER, CountryID INTEGER, Zone TEXT, Seed INTEGER, GroupName TEXT, MatchPlay INTEGER, MatchWin INTEGER, MatchLost INTEGER, GameWin INTEGER, GameLost INTEGER, PointWin INTEGER, PointLost INTEGER, Score INTEGER, Control TEXT);
 CREATE TABLE TeamPlayers (TournamentID INTEGER, CountryID INTEGER, PlayerID INTEGER, PlayinSingle INTEGER, PlayInDouble INTEGER);
 CREATE TABLE TeamLineUp (LineUpID INTEGER PRIMARY KEY, TournamentID INTEGER, CountryID INTEGER, ExistID INTEGER, Events TEXT, PlayerID1 INTEGER, PlayerID2 INTEGER, Ranking INTEGER, Speed INTEGER, Stamina INTEGER, Serve INTEGER, Warmup INTEGER, Consistence INTEGER, NetShot INTEGER, Defensive INTEGER, Performance INTEGER DEFAULT 0, AVGSkills INTEGER, PointWon INTEGER DEFAULT 0, TeamRanking INTEGER, Round TEXT);
-CREATE TABLE TeamMatches (MatchID INTEGER PRIMARY KEY, TournamentID INTEGER, GroupName TEXT, Stage TEXT, MatchNo INTEGER, CountryID1 INTEGER, CountryID2 INTEGER, CountryID1Score INTEGER, CountryID2Score INTEGER, WinCountryID INTEGER, PlayType TEXT);
+CREATE TABLE TeamMatches (MatchID INTEGER PRIMARY KEY, TournamentID INTEGER, GroupName TEXT, Stage TEXT, MatchNo INTEGER, CountryID1 INTEGER, CountryID2 INTEGER, CountryID1Score INTEGER, CountryID2Score INTEGER, WinCountryID INTEGER, PlayType TEXT DEFAULT 'Auto');
 CREATE TABLE TeamMatchDetails (GameID INTEGER PRIMARY KEY, TournamentID INTEGER, MatchID INTEGER, GameNo INTEGER, PlayEvents TEXT, LineUpID1 INTEGER, LineUpID2 INTEGER, Score1 TEXT, Score2 TEXT, Score3 TEXT, WinnerID INTEGER, PlayType TEXT, MatchNo INTEGER);
 
 -- Players and their entries

@@ -121,6 +121,8 @@ Public Class DynamicQuery
         Select Case parameter.Operator
             Case WhereParameter.Operand.IsNotNull
                 Return column & "IS NOT NULL"
+            Case WhereParameter.Operand.IsNull
+                Return column & "IS NULL"
             Case WhereParameter.Operand.In
                 Dim names As New List(Of String)
                 For Each listed In CStr(parameter.Value).Split(","c)

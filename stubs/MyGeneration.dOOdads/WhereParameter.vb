@@ -15,6 +15,7 @@ Public Class WhereParameter
         LessThanOrEqual
         [Like]
         IsNotNull
+        IsNull
         [In]
     End Enum
 
