@@ -53,21 +53,33 @@ Public Class frmMain
             Case "mnu_StartPlay"
                 InitialStartPlayStatus()
             Case "mnu_Website"
-                System.Diagnostics.Process.Start("http://www.shuttle-manager.example")
+                OpenLink("http://www.shuttle-manager.example")
             Case "mnu_Donate"
-                System.Diagnostics.Process.Start("http://www.shuttle-manager.example")
+                OpenLink("http://www.shuttle-manager.example")
             Case "mnu_Overview"
                 ' The help page is looked up in the application folder, not the working
                 ' directory.
-                System.Diagnostics.Process.Start(Application.StartupPath & "\Overview\overview.htm")
+                OpenLink(Path.Combine(Application.StartupPath, "Overview", "overview.htm"))
             Case "mnu_Feedback"
-                System.Diagnostics.Process.Start("mailto:feedback@shuttle-manager.example?subject=Badminton Chanpionship Manager - Feedback")
+                OpenLink("mailto:feedback@shuttle-manager.example?subject=Badminton Chanpionship Manager - Feedback")
             Case "mnu_About"
                 About()
             Case "mnu_exit"
                 Me.Close()
         End Select
 
+    End Sub
+
+    ''' <summary>
+    ''' Opens a page, mail link or file with the desktop's own program. Off Windows Process.Start
+    ''' cannot open them, so they are handed to xdg-open.
+    ''' </summary>
+    Private Sub OpenLink(ByVal target As String)
+        If Environment.OSVersion.Platform = PlatformID.Win32NT Then
+            System.Diagnostics.Process.Start(target)
+        Else
+            System.Diagnostics.Process.Start("xdg-open", """" & target & """")
+        End If
     End Sub
 
     ''' <summary>
