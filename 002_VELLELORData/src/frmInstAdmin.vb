@@ -224,6 +224,9 @@ Partial Public Class frmInstAdmin
         drv = bsAppUsers.Current
         drv("Aktivan") = True
         UserGroupComboBox.SelectedIndex = 0
+        ' The box is then disabled and never left: Mono's EndEdit (ProvjeraPopunjenosti) does not read
+        ' it as .NET's does, so the row takes the group here.
+        drv("ID_UserGroup") = UserGroupComboBox.SelectedValue
         UserGroupComboBox.Enabled = False
         ComboBox1.SelectedIndex = 1
     End Sub

@@ -67,6 +67,7 @@ Public Class PrvaInstalacija
                 a.PasswordTextBox.Focus() : a.PasswordTextBox.Text = "tajna1"
                 a.PotvrdaPassTextBox.Focus() : a.PotvrdaPassTextBox.Text = "tajna1"
                 a.ComboBox1.Focus()
+                a.GSMTextBox.Focus()
                 a.BeginInvoke(New Action(AddressOf a.ToolStripButton2.PerformClick))
             ElseIf f.GetType().Name.Contains("MessageBox") Then
                 f.Close()
