@@ -243,9 +243,9 @@ Public Class frmHostBids
     Private Sub frmHostBids_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim oCountry
-        ' Levels 91 and 92 list countries from the team views. Any other level lists all
-        ' countries.
-        Select Case CurrentTournament.Level
+        ' Levels 91 and 92 list countries from the team views. Any other level, or no current
+        ' tournament yet (bidding from a new edition's dialog), lists all countries.
+        Select Case If(CurrentTournament.RowCount > 0, CurrentTournament.Level, 0)
             Case 91
                 oCountry = New V_Country_TeamMen
             Case 92
