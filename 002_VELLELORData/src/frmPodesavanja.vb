@@ -13,7 +13,9 @@ Public Class frmPodesavanja
 
     Private Sub frmPodesavanja_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ToolStripManager.Renderer = New MyRender
+        Me.Text = My.Resources.Jezik.Podesavanje
         bnLabel.Text = My.Resources.Jezik.Podesavanje
+        BorderGroup1.Text = My.Resources.Jezik.Boje
         btnSnimi.ToolTipText = My.Resources.Jezik.ToolTipSnimi
         btnZatvori.ToolTipText = My.Resources.Jezik.ToolTipZatvori
         lblPozadina.Text = My.Resources.Jezik.BojaPozadina

@@ -118,6 +118,12 @@ Namespace My.Resources
             End Get
         End Property
 
+        Friend Shared ReadOnly Property Boje() As String
+            Get
+                Return ResourceManager.GetString("Boje", resourceCulture)
+            End Get
+        End Property
+
         Friend Shared ReadOnly Property Brisanje() As String
             Get
                 Return ResourceManager.GetString("Brisanje", resourceCulture)
