@@ -380,7 +380,7 @@ Public Class frmMenuPanel
                                 frmMain.LoadfrmTournament(CType(CurrentTournament.TournamentID, Integer), CurrentTournament.TournamentName & " " & CurrentTournament.StartDate.Substring(0, 4))
 
                             Case "Schedule"
-                                SetupTournamentEventsWizard()
+                                If CurrentTournament.Level > 90 Then SetupTournamentTeamEventsWizard() Else SetupTournamentEventsWizard()
                         End Select
                     End If
                 End If

@@ -559,9 +559,9 @@ Partial Public Class frmTournamentTeam
 
     'DGV event
     Private Sub lst_Match_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles lst_Match.CellDoubleClick
-        ' Column 9 opens match statistics, using values from cells 1 and 8 of the clicked row.
+        ' Column 9 opens match statistics, with the match of cell 1, the game code of cell 2 and the score of cell 8.
         If e.ColumnIndex = 9 Then
-            Call MatchStatistics(lTournamentID, lst_Match.Rows(e.RowIndex).Cells(1).Tag, lst_Match.Rows(e.RowIndex).Cells(1).Value, lst_Match.Rows(e.RowIndex).Cells(8).Value)
+            Call MatchStatistics(lTournamentID, lst_Match.Rows(e.RowIndex).Cells(1).Tag, lst_Match.Rows(e.RowIndex).Cells(2).Value, lst_Match.Rows(e.RowIndex).Cells(8).Value)
         End If
     End Sub
     Private Sub lst_Match_CellMouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles lst_Match.CellMouseMove

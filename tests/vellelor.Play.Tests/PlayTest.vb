@@ -1,0 +1,79 @@
+Imports vellelor
+Imports Finisar.SQLite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Each test plays on its own copy of the shipped database, with the flags and photos beside the
+' tests. A timer answers the modal windows that a job opens, as a user would: message boxes with
+' OK or Yes, every other window with the test's Answer.
+Public MustInherit Class PlayTest
+    Implements IDisposable
+
+    Private ReadOnly _file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".db")
+    Private ReadOnly _saved As String() = {dbConn, FLAGSPATH, FLAGBPATH, PLAYERPATH}
+    Private ReadOnly _timer As New Timer With {.Interval = 50}
+    Private ReadOnly _answered As New HashSet(Of Form)
+    Protected ReadOnly Messages As New List(Of String)
+    Protected Answer As Action(Of Form) = Sub(f) Throw New InvalidOperationException("unexpected window " & f.Text)
+
+    Protected Sub New()
+        Dim base = AppDomain.CurrentDomain.BaseDirectory
+        File.Copy(Path.Combine(base, "vellelor2.db"), _file)
+        dbConn = "Data Source=" & _file & ";New=False;Compress=True;Synchronous=Off;Version=3"
+        FLAGSPATH = Path.Combine(base, "images", "flag_small") & "/"
+        FLAGBPATH = Path.Combine(base, "images", "flag_big") & "/"
+        PLAYERPATH = Path.Combine(base, "players") & "/"
+        AddHandler _timer.Tick, AddressOf Tick
+        _timer.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Dispose()
+        dbConn = _saved(0) : FLAGSPATH = _saved(1) : FLAGBPATH = _saved(2) : PLAYERPATH = _saved(3)
+        File.Delete(_file)
+    End Sub
+
+    ' Answered after the tick returns: an answer may open the next window and wait on it.
+    Private Sub Tick(sender As Object, e As EventArgs)
+        Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Modal AndAlso Not _answered.Contains(x))
+        If f Is Nothing Then Return
+        _answered.Add(f)
+        If f.GetType().Name = "MessageBoxForm" Then
+            Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
+            f.BeginInvoke(Sub() f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK" OrElse b.Text.Replace("&", "") = "Yes").PerformClick())
+        Else
+            f.BeginInvoke(Sub() Answer(f))
+        End If
+    End Sub
+
+    Protected Function Scalar(sql As String) As Object
+        Using cn As New SQLiteConnection(dbConn)
+            cn.Open()
+            With cn.CreateCommand()
+                .CommandText = sql
+                Return .ExecuteScalar()
+            End With
+        End Using
+    End Function
+
+    ' Raises a control's event as a user's click or press does (OnClick, OnMouseDown, ...).
+    Protected Shared Sub Raise(target As Control, method As String, args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
+    End Sub
+
+    Protected Shared Sub Click(target As Control)
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Protected Shared Sub SelectItem(combo As ComboBox, name As String)
+        combo.SelectedIndex = Enumerable.Range(0, combo.Items.Count).First(Function(i) combo.Items(i).Name = name)
+    End Sub
+
+    Protected Shared Sub WaitFor(condition As Func(Of Boolean))
+        Dim until = Date.Now.AddMinutes(2)
+        Do Until condition() OrElse Date.Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+End Class

@@ -1,0 +1,170 @@
+Imports vellelor
+
+' Jobs 7 to 9: start play with its wizards, play a tournament day by day, the live screens.
+Public Class PlayTests
+    Inherits PlayTest
+
+    ' The individual wizard for men's singles only: the edition, then Next on entries, list and seeds.
+    Private Shared Sub Individual(f As Form)
+        If TypeOf f Is frmAddEditTournament Then
+            With CType(f, frmAddEditTournament)
+                SelectItem(.cbo_TournamentOrg, "World Championships")
+                .txt_StartDate.Text = "07-Jan-2008"
+                .chk_MS.Checked = True
+                SelectItem(.cbo_HostCountry, "China")
+                .txt_HostCity.Text = "Beijing"
+                Click(.but_Save)
+            End With
+        Else
+            Click(CType(f.GetType().GetProperty("but_Next", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Control))
+        End If
+    End Sub
+
+    ' The team wizard: the edition, no team of the user's, each zone's slots filled in list order.
+    Private Shared Sub Team(f As Form)
+        Select Case True
+            Case TypeOf f Is frmAddEditTournament
+                With CType(f, frmAddEditTournament)
+                    SelectItem(.cbo_TournamentOrg, "Thomas Cup")
+                    .txt_StartDate.Text = "03-Mar-2008"
+                    SelectItem(.cbo_HostCountry, "China")
+                    .txt_HostCity.Text = "Beijing"
+                    Click(.but_Save)
+                End With
+            Case TypeOf f Is frmSelectTeams
+                Dim grid = CType(f, frmSelectTeams).lst_Country
+                For Each row As DataGridViewRow In grid.Rows
+                    Dim zone = CStr(row.Cells(2).Value)
+                    Dim filled = CInt(GetType(frmSelectTeams).GetField("Total" & zone, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                    If filled < CInt(GetType(frmSelectTeams).GetField(zone, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)) Then
+                        row.Cells(3).Value = True
+                        Raise(grid, "OnCellContentClick", New DataGridViewCellEventArgs(3, row.Index))
+                    End If
+                Next
+                Click(CType(f, frmSelectTeams).but_Next)
+            Case Else
+                Click(CType(f.GetType().GetProperty("but_Next", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Control))
+        End Select
+    End Sub
+
+    <Fact>
+    Public Sub StartPlayRunsTheWizardAndPlayingEveryDayCompletesTheTournamentWithItsPoints()
+        Answer = AddressOf Individual
+        Using main = Start()
+            Dim strip = main.DotNetBarManager1.Bars(0).Controls.OfType(Of MenuStrip)().Single()
+            strip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripItem)()).Single(Function(i) i.Name = "mnu_StartPlay").PerformClick()
+            Dim t = main.MdiChildren.OfType(Of frmTournament)().Single()
+            Assert.Equal("InProgress", Scalar("SELECT Status FROM Tournaments"))
+            ' The top seed faces the first bye and goes through to round 2.
+            Dim seed1 = Scalar("SELECT ID FROM Seeds WHERE SeedNo = 1")
+            Assert.Equal(seed1, Scalar("SELECT WinID FROM Matches WHERE GameNo = 1"))
+            Assert.Equal(seed1, Scalar("SELECT ID1 FROM Matches WHERE GameNo = 33"))
+            For Each day In {t.lbl_Day1, t.lbl_Day2, t.lbl_Day3, t.lbl_Day4, t.lbl_Day5, t.lbl_Day6}
+                Click(day)
+                Assert.True(t.but_Play.Enabled, day.Name)
+                Click(t.but_Play)
+                ' Game 2's winner has its score and takes the second place of game 33.
+                Assert.NotEqual("", Scalar("SELECT Score1 FROM Matches WHERE GameNo = 2"))
+                Assert.Equal(Scalar("SELECT WinID FROM Matches WHERE GameNo = 2"), Scalar("SELECT ID2 FROM Matches WHERE GameNo = 33"))
+            Next
+            WaitFor(Function() main.Enabled)
+            Assert.True(main.Enabled)
+            Assert.Equal("Completed", Scalar("SELECT Status FROM Tournaments"))
+            Assert.Equal(Scalar("SELECT WinID FROM Matches WHERE GameNo = 63"), Scalar("SELECT MSWin FROM Tournaments"))
+            Assert.Equal(56L, Scalar("SELECT COUNT(*) FROM PointsWon WHERE Events = 'MS'"))
+            Assert.Equal(7500L, Scalar("SELECT Points FROM PointsWon WHERE Round = 'Winner'"))
+            Assert.Equal(56L, Scalar("SELECT COUNT(*) FROM Ranking WHERE Events = 'MS'"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ThomasCupFromTheCalendarRunsTheTeamWizardAndItsLastDayCompletesItAndEnablesTheMainWindow()
+        Answer = AddressOf Team
+        Using main = Start()
+            Dim panel = CType(main.DotNetBarManager1.Bars(2).Controls(0), frmMenuPanel)
+            panel.panelMenu.SelectItem(panel.butCalendars)
+            panel.butCalendars.RaiseClick()
+            Application.DoEvents()
+            Dim node = panel.TreeViewCalendars.Nodes.Find("0", True).Single().Bounds
+            Raise(panel.TreeViewCalendars, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, node.X + 2, node.Y + node.Height \ 2, 0))
+            Dim t = main.MdiChildren.OfType(Of frmTournamentTeam)().Single()
+            For Each day In {t.lbl_Day1, t.lbl_Day2, t.lbl_Day3, t.lbl_Day4, t.lbl_Day5, t.lbl_Day6, t.lbl_Day7}
+                Click(day)
+                Assert.True(t.but_Play.Enabled, day.Name)
+                Click(t.but_Play)
+            Next
+            WaitFor(Function() main.Enabled)
+            Assert.True(main.Enabled)
+            Assert.Empty(Application.OpenForms.OfType(Of frmInProgress)())
+            Assert.Equal("Completed", Scalar("SELECT Status FROM Tournaments"))
+            Assert.Equal(Scalar("SELECT WinCountryID FROM TeamMatches WHERE Stage = 'Final'"), Scalar("SELECT MSWin FROM Tournaments"))
+            Assert.NotEqual(0L, Scalar("SELECT COUNT(*) FROM PointsWon WHERE Events = 'MS'"))
+            Assert.NotEqual(0L, Scalar("SELECT COUNT(*) FROM Ranking WHERE Events = 'MD'"))
+            ' The statistics icon of a game asks for that game's statistics; an auto game keeps none.
+            Raise(t.lst_Match, "OnCellDoubleClick", New DataGridViewCellEventArgs(9, 1))
+            Assert.Equal("Statistics not avialable", Messages.Last())
+        End Using
+    End Sub
+End Class
+
+' Job 9 and the rules play rests on: the live screen's head-to-head, match statistics, the seeded draw.
+Public Class LiveAndDrawTests
+    Inherits PlayTest
+
+    ' Pairs 1 and 2 met twice in 2007, once on each side of the draw, and meet again in 2008.
+    Private Sub Meetings()
+        Scalar("INSERT INTO Tournaments (TournamentID, OrgID, StartDate, MDEvents, WSEvents, HostCountry, HostCity, Status) VALUES
+ (1, 3, '20070105', -1, -1, 'China', 'Beijing', 'Completed'), (2, 5, '20080105', -1, -1, 'China', 'Beijing', 'InProgress');
+INSERT INTO Matches (MatchID, TournamentID, Events, GameNo, Round, ID1, ID2, Score1, Score2, Score3, WinID, PlayType) VALUES
+ (1, 1, 'MD', 62, 'Semi', 2, 1, '21-19', '19-21', '21-17', 2, 'Auto'), (2, 1, 'MD', 63, 'Final', 1, 2, '21-15', '21-18', '', 1, 'Auto'),
+ (3, 2, 'MD', 2, '1', 1, 2, NULL, NULL, NULL, NULL, 'Live'), (4, 1, 'WS', 63, 'Final', 1, 2, '21-15', '18-21', '21-19', 1, 'Live');
+INSERT INTO Statistics (TournamentID, MatchID, Events, ID1, Smash1, Net1, Clear1, Other1, Unforced1, Service1, ID2, Smash2, Net2, Clear2, Other2, Unforced2, Service2)
+ VALUES (1, 4, 'WS', 1, 9, 8, 7, 6, 5, 4, 2, 3, 2, 1, 0, 1, 2)")
+    End Sub
+
+    <Fact>
+    Public Sub LiveDoublesShowsBothPairsAndTheirEarlierMeetingsEitherWayRound()
+        Meetings()
+        Using live As New frmLiveDouble
+            live.Passdata(2, "MD", 3)
+            Assert.Equal({"CHN Men 1", "CHN Men 2", "CHN Men 3", "CHN Men 4"}, {live.lbl_PlayerName1a.Text, live.lbl_PlayerName1b.Text, live.lbl_PlayerName2a.Text, live.lbl_PlayerName2b.Text})
+            Assert.Equal(2, live.lst_MatchResults.Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WomensSinglesStatisticsNameBothPlayersBesideTheirCounts()
+        Meetings()
+        Using stats As New frmStatisticsSingle
+            stats.PassData(1, 4, "WS", "21-15 18-21 21-19")
+            Assert.Equal({"CHN Women 1", "CHN Women 2"}, {stats.lbl_PlayerName1.Text, stats.lbl_PlayerName2.Text})
+            Assert.Equal({"9", "3", "19"}, {stats.lbl_SmashWin1.Text, stats.lbl_SmashWin2.Text, stats.lbl_game2c.Text})
+        End Using
+    End Sub
+
+    ' Seeds 1 and 2 head the two halves; seed 3 shares seed 1's country and so goes to the other half.
+    ' Each of the eight seeds faces a bye, and every other entrant fills one of the other slots.
+    <Fact>
+    Public Sub SeedsFaceTheByesCompatriotSeedsSplitAndEveryEntrantGetsOneSlot()
+        Dim seeds(8, 2) As Integer
+        Dim entrants(56), countries(56) As Integer
+        For i = 1 To 56
+            entrants(i) = i
+            countries(i) = If(i <= 8, If(i = 3, 1, i), 9 + i Mod 12)
+            If i <= 8 Then seeds(i, 1) = i : seeds(i, 2) = countries(i)
+        Next
+        Using draw As New frmSeeds
+            Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+            GetType(frmSeeds).GetMethod("InitialMatchSlot", flags).Invoke(draw, Nothing)
+            GetType(frmSeeds).GetMethod("AllocateSeedPlayers", flags).Invoke(draw, {seeds, MatchTableMS})
+            GetType(frmSeeds).GetMethod("AllocateAllOtherPlayers", flags).Invoke(draw, {entrants, countries, MatchTableMS, seeds})
+        End Using
+        Assert.Equal({1, 2, 3, 4}, {MatchTableMS(1, 1), MatchTableMS(64, 1), MatchTableMS(48, 1), MatchTableMS(17, 1)})
+        For Each bye In {2, 10, 18, 26, 39, 47, 55, 63}
+            Assert.Equal(-1, MatchTableMS(bye, 1))
+            Assert.InRange(MatchTableMS(If(bye Mod 2 = 0, bye - 1, bye + 1), 1), 1, 8)
+        Next
+        Dim placed = Enumerable.Range(1, 64).Select(Function(s) MatchTableMS(s, 1)).Where(Function(id) id > 0).OrderBy(Function(id) id)
+        Assert.Equal(Enumerable.Range(1, 56), placed)
+    End Sub
+End Class
