@@ -270,6 +270,7 @@ OKPlan:
         End If
 
         ' no OK plan? To Bad :)
+        d = 0
         ReDim Preserve DoublePick(d)
         ' Last resort, also reached directly by K and by any unknown plan letter. It keeps
         ' DoubleAvailable(0) and adds the first later pair that shares no player and has a higher

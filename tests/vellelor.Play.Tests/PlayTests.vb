@@ -98,6 +98,8 @@ Public Class PlayTests
             Assert.Empty(Application.OpenForms.OfType(Of frmInProgress)())
             Assert.Equal("Completed", Scalar("SELECT Status FROM Tournaments"))
             Assert.Equal(Scalar("SELECT WinCountryID FROM TeamMatches WHERE Stage = 'Final'"), Scalar("SELECT MSWin FROM Tournaments"))
+            ' Every game played had both sides' line-ups.
+            Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM TeamMatchDetails WHERE Score1 IS NOT NULL AND (LineUpID1 = 0 OR LineUpID2 = 0)"))
             Assert.NotEqual(0L, Scalar("SELECT COUNT(*) FROM PointsWon WHERE Events = 'MS'"))
             Assert.NotEqual(0L, Scalar("SELECT COUNT(*) FROM Ranking WHERE Events = 'MD'"))
             ' The statistics icon of a game asks for that game's statistics; an auto game keeps none.
