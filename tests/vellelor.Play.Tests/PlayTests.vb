@@ -119,7 +119,8 @@ Public Class LiveAndDrawTests
  (1, 3, '20070105', -1, -1, 'China', 'Beijing', 'Completed'), (2, 5, '20080105', -1, -1, 'China', 'Beijing', 'InProgress');
 INSERT INTO Matches (MatchID, TournamentID, Events, GameNo, Round, ID1, ID2, Score1, Score2, Score3, WinID, PlayType) VALUES
  (1, 1, 'MD', 62, 'Semi', 2, 1, '21-19', '19-21', '21-17', 2, 'Auto'), (2, 1, 'MD', 63, 'Final', 1, 2, '21-15', '21-18', '', 1, 'Auto'),
- (3, 2, 'MD', 2, '1', 1, 2, NULL, NULL, NULL, NULL, 'Live'), (4, 1, 'WS', 63, 'Final', 1, 2, '21-15', '18-21', '21-19', 1, 'Live');
+ (3, 2, 'MD', 2, '1', 1, 2, NULL, NULL, NULL, NULL, 'Live'), (4, 1, 'WS', 63, 'Final', 1, 2, '21-15', '18-21', '21-19', 1, 'Live'),
+ (5, 2, 'MS', 3, '1', 1, 2, NULL, NULL, NULL, NULL, 'Live');
 INSERT INTO Statistics (TournamentID, MatchID, Events, ID1, Smash1, Net1, Clear1, Other1, Unforced1, Service1, ID2, Smash2, Net2, Clear2, Other2, Unforced2, Service2)
  VALUES (1, 4, 'WS', 1, 9, 8, 7, 6, 5, 4, 2, 3, 2, 1, 0, 1, 2)")
     End Sub
@@ -132,6 +133,23 @@ INSERT INTO Statistics (TournamentID, MatchID, Events, ID1, Smash1, Net1, Clear1
             Assert.Equal({"CHN Men 1", "CHN Men 2", "CHN Men 3", "CHN Men 4"}, {live.lbl_PlayerName1a.Text, live.lbl_PlayerName1b.Text, live.lbl_PlayerName2a.Text, live.lbl_PlayerName2b.Text})
             Assert.Equal(2, live.lst_MatchResults.Rows.Count)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub LiveSinglesBetweenTwoOfTheUsersEntriesAsksWhichOneToPlay()
+        Meetings()
+        Scalar("UPDATE MS SET Control = 'User' WHERE MSID IN (1, 2)")
+        vellelor.modLib.LoadUserControl("MS")
+        Answer = Sub(f) Click(CType(f, frmSelectControl).but_Pick2)
+        Try
+            Using live As New frmLiveSingle
+                live.Passdata(2, "MS", 5)
+                Assert.Equal("CHN Men 2 (CHN)", live.lbl_PickName.Text)
+                Assert.True(live.TabItem_GamePlan.Visible)
+            End Using
+        Finally
+            Array.Clear(UserMS, 0, UserMS.Length)
+        End Try
     End Sub
 
     <Fact>
