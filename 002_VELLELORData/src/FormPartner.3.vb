@@ -10,6 +10,7 @@ Partial Public Class FormPartner
 
         ' This call is required by the designer.
         InitializeComponent()
+        Pripremi(Me, components)
 
         ' Add any initialization after the InitializeComponent() call.
         statuss = status

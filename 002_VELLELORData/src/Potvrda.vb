@@ -1,14 +1,19 @@
 ''' <summary>
-''' What Form.Validate does on .NET, which Mono leaves empty ("not yet implemented"): every bound
-''' control's value is written to its data source, as .NET's EndEdit does before it commits a row,
-''' and the active control is validated by leaving it.
+''' What the forms' data binding and dialogs need under Mono to behave as on .NET.
 ''' </summary>
 Friend Module Potvrda
 
+    ''' <summary>
+    ''' What Form.Validate does on .NET, which Mono leaves empty ("not yet implemented"): the active
+    ''' control is validated by leaving it, and every bound control's value is written to its data
+    ''' source, as .NET's EndEdit does before it commits a row (before the validation too, since a
+    ''' validating handler may itself end the edit).
+    ''' </summary>
     Friend Sub Potvrdi(ByVal forma As ContainerControl)
         ZapisiVeze(forma)
         Dim aktivna As Control = forma.ActiveControl
         If aktivna IsNot Nothing Then forma.SelectNextControl(aktivna, True, True, True, True)
+        ZapisiVeze(forma)
     End Sub
 
     Private Sub ZapisiVeze(ByVal kontrola As Control)
@@ -22,6 +27,34 @@ Friend Module Potvrda
             Next
             ZapisiVeze(c)
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Readies a dialog for Mono. The row that AddNew adds becomes the current one, as with .NET's
+    ''' BindingSource (Mono's leaves the position where it was, so what is typed next goes into
+    ''' another row). A dialog shown with ShowDialog is disposed once its caller is done with it:
+    ''' left to the garbage collector, Mono's controls dispose on the finalizer thread and end the
+    ''' program.
+    ''' </summary>
+    Friend Sub Pripremi(ByVal forma As Form, ByVal komponente As System.ComponentModel.IContainer)
+        If komponente IsNot Nothing Then
+            For Each bs As BindingSource In komponente.Components.OfType(Of BindingSource)()
+                AddHandler bs.ListChanged, AddressOf NoviRed
+            Next
+        End If
+        AddHandler forma.FormClosed, AddressOf Zatvorena
+    End Sub
+
+    Private Sub Zatvorena(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+        Dim forma As Form = DirectCast(sender, Form)
+        If forma.Modal Then forma.BeginInvoke(New MethodInvoker(AddressOf forma.Dispose))
+    End Sub
+
+    Private Sub NoviRed(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)
+        Dim bs As BindingSource = DirectCast(sender, BindingSource)
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded OrElse e.NewIndex < 0 OrElse e.NewIndex >= bs.Count Then Return
+        Dim red As DataRowView = TryCast(bs(e.NewIndex), DataRowView)
+        If red IsNot Nothing AndAlso red.IsNew AndAlso bs.Position <> e.NewIndex Then bs.Position = e.NewIndex
     End Sub
 
 End Module

@@ -43,6 +43,7 @@ Public Class frmClient
     Public Sub New(Optional ByRef status As StatusStrip = Nothing)
         ' The Me.InitializeComponent call is required for Windows Forms designer support.
         Me.InitializeComponent()
+        Pripremi(Me, components)
         ' The handler reads statuss when the event fires, so attaching it before the strip is
         ' assigned still works. When no strip was passed, the handler returns at once.
         ToolTipoviStatusStrip22()

@@ -71,6 +71,7 @@ Public Class frmDjelatnici
         ' z designeru. Všechny proměnné, které jsou dané jako public jsou pak
         ' dostupné z kteréhokoliv modulu jako vlastnosti formuláře.
         InitializeComponent()
+        Pripremi(Me, components)
         ' zde přiřadím formuláři vnitřní status bar z předávaného argumentu
         ' a tím pádem i všechny jeho položky - tlačítka, label-y atd.
         Me.statuss = statusbarr
@@ -298,9 +299,13 @@ Public Class frmDjelatnici
 
         Dim dtaSet As New System.Data.DataSet
 
-        adpAppUsers.Fill(VELLELOR_DatabaseDataSet.tblAppUsers)
+        ' The groups come first: Mono cannot show a user's group before the group list holds it.
         adpUserGroups.Fill(VELLELOR_DatabaseDataSet.tblUserGroups)
+        adpAppUsers.Fill(VELLELOR_DatabaseDataSet.tblAppUsers)
         ComboBox1.DataSource = My.Settings.Jezik
+        ' The list holds plain names, which SelectedItem and Text carry; Mono cannot set a
+        ' SelectedValue on such a list.
+        ComboBox1.DataBindings("SelectedValue").ControlUpdateMode = ControlUpdateMode.Never
         VELLELOR_DatabaseDataSet.tblAppUsers.AcceptChanges()
 
         Dim dataRd As System.Data.DataRowView = bsAppUsers.Current
@@ -312,9 +317,9 @@ Public Class frmDjelatnici
             navKorisniciDelete.Visible = False
             bsAppUsers.Filter = "ID_Djelatnik = " & frmPocetna.m_UserID
         Else
-            If frmPocetna.Instance.VELLELOR_DatabaseDataSet.tblKontakti.Count > 0 Then
+            If My.Forms.frmPocetna.VELLELOR_DatabaseDataSet.tblKontakti.Count > 0 Then
                 Dim objDistinct As New DataSetDistinct(dtaSet)
-                Dim dtaTable As DataTable = objDistinct.SelectDistinct("KontaktiDjelatnik", frmPocetna.Instance.VELLELOR_DatabaseDataSet.tblKontakti, "PratiDjelatnikID")
+                Dim dtaTable As DataTable = objDistinct.SelectDistinct("KontaktiDjelatnik", My.Forms.frmPocetna.VELLELOR_DatabaseDataSet.tblKontakti, "PratiDjelatnikID")
                 bsKontakti.DataSource = dtaSet
                 bsKontakti.DataMember = "KontaktiDjelatnik"
             Else
@@ -359,7 +364,7 @@ Public Class frmDjelatnici
     End Sub
 
     Sub ToolTipoviStatusStrip()
-        Dim myParent As frmPocetna = frmPocetna.Instance
+        Dim myParent As frmPocetna = My.Forms.frmPocetna
         Dim ctl As Control
         For Each ctl In Me.Controls
             If ctl.GetType.Equals(GetType(TextBox)) Or
@@ -383,11 +388,12 @@ Public Class frmDjelatnici
         ImeTextBox.Focus()
         _pass = True
         Dim ctl As Control
-        For Each ctl In Me.gbxIme.Controls
+        ' Copies: Mono's ErrorProvider adds an icon control beside each control it is given.
+        For Each ctl In Me.gbxIme.Controls.OfType(Of Control)().ToList()
             ErrorProvider.SetError(ctl, "")
         Next
         Dim ctll As Control
-        For Each ctll In gbxPass.Controls
+        For Each ctll In gbxPass.Controls.OfType(Of Control)().ToList()
             ErrorProvider.SetError(ctll, "")
         Next
     End Sub
@@ -672,13 +678,14 @@ Public Class frmDjelatnici
                 Potvrdi(Me)
                 If ImeTextBox.TextLength > 0 And PrezimeTextBox.TextLength > 0 And UsernameTextBox.TextLength > 0 And PasswordTextBox.TextLength > 0 And ComboBox1.Text.Length > 0 And UserGroupComboBox.Text.Length > 0 Then
                     Dim ctl As Control
-                    For Each ctl In gbxIme.Controls
+                    ' Copies: Mono's ErrorProvider adds an icon control beside each control it is asked about.
+                    For Each ctl In gbxIme.Controls.OfType(Of Control)().ToList()
                         If ErrorProvider.GetError(ctl) <> "" Then
                             Exit Sub
                         End If
                     Next
                     Dim ctlPass As Control
-                    For Each ctlPass In gbxPass.Controls
+                    For Each ctlPass In gbxPass.Controls.OfType(Of Control)().ToList()
                         If ErrorProvider.GetError(ctlPass) <> "" Then
                             Exit Sub
                         End If

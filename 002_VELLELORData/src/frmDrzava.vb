@@ -78,6 +78,7 @@ Public Class frmDrzava
 
         ' This call is required by the designer.
         InitializeComponent()
+        Pripremi(Me, components)
         statuss = status
         ' Runs right after InitializeComponent so the panels exist. Tool tip text is read at focus
         ' time, so setting the tips later still works.
@@ -411,7 +412,7 @@ Public Class frmDrzava
                 txtDrzava.Text = trimmedString
                 ' Comparison is case-insensitive, and the current row is excluded by ID, so a
                 ' record never counts as its own duplicate.
-                Dim qrObrisani = From drza In VELLELOR_DatabaseDataSet.tblDrzava _
+                Dim qrObrisani As IEnumerable(Of String) = From drza In VELLELOR_DatabaseDataSet.tblDrzava _
                 Where drza.Drzava.ToLower = trimmedString.ToLower _
                 And (drza.ID_Drzava <> txtID_Drzava.Text) Select drza.Drzava
 
@@ -454,7 +455,7 @@ Public Class frmDrzava
                 navGrad.Enabled = False
             Else
                 txtDrzavaSkraceno.Text = trimmedString
-                Dim qrObrisani = From drza In VELLELOR_DatabaseDataSet.tblDrzava _
+                Dim qrObrisani As IEnumerable(Of String) = From drza In VELLELOR_DatabaseDataSet.tblDrzava _
                               Where drza.DrzavaSkraceno.ToLower = trimmedString.ToLower _
                               And (drza.ID_Drzava <> txtID_Drzava.Text) Select drza.DrzavaSkraceno
 

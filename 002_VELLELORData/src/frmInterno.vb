@@ -87,6 +87,7 @@ Public Class frmInterno
     End Sub
 
     Private Sub frmInterno_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Pripremi(Me, components)
         Me.TblAppUsersTableAdapter.FillImenik(Me.VELLELOR_DatabaseDataSet.tblAppUsers)
         BorderGroup1.Text = My.Resources.Jezik.Djelatnik
         BorderGroup2.Text = My.Resources.Jezik.email

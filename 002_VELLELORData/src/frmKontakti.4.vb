@@ -87,6 +87,7 @@ Partial Public Class frmKontakti
 
         ' This call is required by the designer.
         InitializeComponent()
+        Pripremi(Me, components)
         ' Add any initialization after the InitializeComponent() call.
         Me.VELLELOR_DatabaseDataSet = c
         Me.bsKontakti.DataSource = Me.VELLELOR_DatabaseDataSet

@@ -8,6 +8,7 @@ Public Class frmKorisnickaPodesavanja
 
         ' This call is required by the Windows Form Designer.
         InitializeComponent()
+        Pripremi(Me, components)
 
         ' Add any initialization after the InitializeComponent() call.
         Me.statuss = status

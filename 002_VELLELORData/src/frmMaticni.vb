@@ -588,6 +588,7 @@ Public Class frmMaticni
     Sub New(ByVal Kak As Kako, ByVal idKategorije As Long, ByVal c As DataSet, ByVal tabl As Tabl, ByRef arrlist As ArrayList, Optional ByRef status As StatusStrip = Nothing)
 
         InitializeComponent()
+        Pripremi(Me, components)
         ToolTipoviStatusStrip22()
         statuss = status
         idd = idKategorije
@@ -609,10 +610,11 @@ Public Class frmMaticni
         CType(BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
         bs = New BindingSource(DataSource:=Me.VELLELOR_DatabaseDataSet, dataMember:=strTableName(tabl))
 
-        ' Selecting in the list moves BindingSource1 through the bound ID.
-        Me.ListBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", BindingSource1, strIDTabl(tabl), True))
         Me.ListBox.DisplayMember = strSort(tabl)
         Me.ListBox.ValueMember = strIDTabl(tabl)
+        ' Selecting in the list moves BindingSource1 through the bound ID. The binding comes after
+        ' ValueMember: Mono cannot set a SelectedValue without one.
+        Me.ListBox.DataBindings.Add(New System.Windows.Forms.Binding("SelectedValue", BindingSource1, strIDTabl(tabl), True))
 
         Me.txtNaziv.DataBindings.Add(New System.Windows.Forms.Binding("Text", BindingSource1, strSort(tabl), True))
         Me.txtID.DataBindings.Add(New System.Windows.Forms.Binding("Text", BindingSource1, strIDTabl(tabl), True))

@@ -15,6 +15,7 @@ Public Class frmOsnovno
     ''' </summary>
     Sub New(ByRef status As StatusStrip)
         InitializeComponent()
+        Pripremi(Me, components)
         statuss = status
         ToolTipoviStatusStrip22()
     End Sub
