@@ -1,0 +1,550 @@
+Imports VELLELOR.Data
+
+' 002's main window (frmPocetna) and the dialogs it opens, as frmGlavna shows it after login, on
+' data in the SQL Server stand-in. Each test gets a new main window.
+Public Class MainWindowTests
+    Implements IDisposable
+
+    Private Shared ReadOnly id As New Dictionary(Of String, Long)
+    Private Shared ReadOnly podaci As New Lazy(Of Boolean)(AddressOf Unesi)
+    Private ReadOnly pocetna As frmPocetna
+
+    Private Shared Function Exec(sql As String, ParamArray values() As Object) As Long
+        Using c As New SqlConnection(StandIn.ConnectionString()), cmd As New SqlCommand(sql & "; SELECT SCOPE_IDENTITY()", c)
+            c.Open()
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return CLng(cmd.ExecuteScalar())
+        End Using
+    End Function
+
+    Private Shared Function Broj(sql As String, ParamArray values() As Object) As Integer
+        Using c As New SqlConnection(StandIn.ConnectionString()), cmd As New SqlCommand(sql, c)
+            c.Open()
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return CInt(cmd.ExecuteScalar())
+        End Using
+    End Function
+
+    ' Partners Alfa (Croatia, Zagreb, customer) and Beta (Slovenia, Ljubljana, supplier), each with a
+    ' contact person; employees Ana and Marko; Ana's contacts Prvi (overdue), Drugi (in two days),
+    ' Marko's Treci (no next date).
+    Private Shared Function Unesi() As Boolean
+        Global.VELLELOR.Data.My.MySettings.Default.Item("VELLELOR_DatabaseConnectionString") = StandIn.ConnectionString()
+        Exec("INSERT INTO tblVELLELOROsnovno (KratkiNazivFirme) VALUES (N'Moja firma')")
+        Dim djelatnost As Long = Exec("INSERT INTO tblDjelatnost (NazivDjelatnosti) VALUES (N'Trgovina')")
+        For Each p In {"Alfa:HR:Zagreb:Iva:Ivić:1:0", "Beta:SI:Ljubljana:Jan:Novak:0:1"}
+            Dim v As String() = p.Split(":"c)
+            id(v(1)) = Exec("INSERT INTO tblDrzava (Drzava, DrzavaSkraceno) VALUES (@p0, @p0)", v(1))
+            id(v(2)) = Exec("INSERT INTO tblGrad (ID_Drzava, NazivGrada) VALUES (@p0, @p1)", id(v(1)), v(2))
+            id(v(0)) = Exec("INSERT INTO tblPartner (NazivFirme, ID_Drzava, ID_Grad, ID_Djelatnost, Kupac, Dobavljac, Obrt, PostanskiBroj) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0, N'10000')",
+                            v(0), id(v(1)), id(v(2)), djelatnost, v(5) = "1", v(6) = "1")
+            id(v(3)) = Exec("INSERT INTO tblPartnerKontaktOsoba (ID_Partner, Ime, Prezime, Aktivna) VALUES (@p0, @p1, @p2, 1)", id(v(0)), v(3), v(4))
+        Next
+        ' The three groups the installer makes.
+        Dim grupa As Long = Exec("INSERT INTO tblUserGroups (UserGroup, Administracija, Pregled, Izmjena, Dodavanje, Brisanje, Izvjestaji) VALUES (N'Administrator', 1, 1, 1, 1, 1, 1)")
+        Exec("INSERT INTO tblUserGroups (UserGroup, Administracija, Pregled, Izmjena, Dodavanje, Brisanje, Izvjestaji) VALUES (N'User', 0, 1, 1, 1, 1, 1)")
+        Exec("INSERT INTO tblUserGroups (UserGroup, Administracija, Pregled, Izmjena, Dodavanje, Brisanje, Izvjestaji) VALUES (N'Supervizor', 0, 1, 1, 1, 1, 1)")
+        For Each ime In {"Ana", "Marko"}
+            id(ime) = Exec("INSERT INTO tblAppUsers (Ime, Prezime, username, password, Aktivan, Jezik, ID_UserGroup) VALUES (@p0, N'Horvat', @p0, N'x', 1, N'English', @p1)", ime, grupa)
+        Next
+        id("Trgovina") = djelatnost
+        id("Ponuda") = Exec("INSERT INTO tblKategorijaKontakti (KategorijaNaziv) VALUES (N'Ponuda')")
+        id("CRM") = Exec("INSERT INTO tblProgrami (ProgramNaziv) VALUES (N'CRM')")
+        For Each k In {"Prvi:Alfa:Ana:-3", "Drugi:Beta:Ana:2", "Treci:Alfa:Marko:"}
+            Dim v As String() = k.Split(":"c)
+            id(v(0)) = Exec("INSERT INTO tblKontakti (NazivProjekta, PartnerID, PratiDjelatnikID, KategorijaID, ProgramID, DatumSljedecegKontakta) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
+                            v(0), id(v(1)), id(v(2)), id("Ponuda"), id("CRM"), If(v(3) = "", CObj(DBNull.Value), Date.Today.AddDays(CInt(v(3)))))
+        Next
+        Return True
+    End Function
+
+    ' The main window as frmGlavna opens it for Ana with every right.
+    Public Sub New()
+        Dim unused As Boolean = podaci.Value
+        Dim postavke = Global.VELLELOR.Data.My.MySettings.Default
+        postavke.UserID = id("Ana")
+        postavke.fltDjelatnik = False
+        postavke.fltDSK = False
+        postavke.fltNeobavljeno = False
+        postavke.fltNeplanirano = False
+        postavke.fltBrojDana = 7
+        frmPocetna.Administracija = True
+        frmPocetna.Dodavanje = True
+        frmPocetna.Izmjene = True
+        frmPocetna.Brisanje = True
+        frmPocetna.Izvjestaji = True
+        frmPocetna.anycursor = New AniCursor()
+        pocetna = Global.VELLELOR.Data.My.MyProject.Forms.frmPocetna
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        frmPocetna.KontaktSort = " ORDER BY DatumSljedecegKontakta, IDkontakta"
+        frmPocetna.PartnerSort = " ORDER BY NazivFirme, ID_Partner, Drzava, NazivGrada, NazivDjelatnosti, Obrt DESC, Kupac DESC, Dobavljac DESC"
+        Global.VELLELOR.Data.My.MyProject.Forms.frmPocetna = Nothing
+    End Sub
+
+    ' Runs klik; when the dialog of type T it opens is up, fills it and closes it.
+    Private Shared Sub Dijalog(Of T As Form)(klik As Action, popuni As Action(Of T))
+        Dim gotovo As Boolean = False, ostao As Boolean = False
+        Dim radi As EventHandler =
+            Sub(s, e)
+                Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+                If f Is Nothing OrElse gotovo OrElse Not f.Visible Then Return
+                gotovo = True
+                popuni(f)
+                If f.Visible Then ostao = True : f.Close()
+            End Sub
+        AddHandler Application.Idle, radi
+        Try
+            klik()
+            ' A form shown without ShowDialog is filled at once, or waited for.
+            radi(Nothing, EventArgs.Empty)
+            For i = 1 To 100
+                If gotovo Then Exit For
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Next
+        Finally
+            RemoveHandler Application.Idle, radi
+        End Try
+        Assert.True(gotovo, GetType(T).Name)
+        Assert.False(ostao, GetType(T).Name & " stayed open")
+    End Sub
+
+    Private Shared Sub Dijalog(Of T As Form)(item As ToolStripItem, popuni As Action(Of T))
+        Dijalog(Of T)(AddressOf item.PerformClick, popuni)
+    End Sub
+
+    ' Runs klik and answers Yes (the first button) to the question it asks.
+    Private Shared Sub Da(klik As Action)
+        Assert.NotNull(Poruka(klik))
+    End Sub
+
+    ' Runs klik and answers the message it shows with the first button; returns its text
+    ' (Nothing when none was shown).
+    Private Shared Function Poruka(klik As Action) As String
+        Dim tekst As String = Nothing
+        Dim gotovo As Boolean = False
+        Dim radi As EventHandler =
+            Sub(s, e)
+                Dim f As Form = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name.Contains("MessageBox"))
+                If f Is Nothing OrElse gotovo Then Return
+                gotovo = True
+                tekst = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                f.Controls.OfType(Of Button)().First().PerformClick()
+            End Sub
+        AddHandler Application.Idle, radi
+        Try
+            klik()
+        Finally
+            RemoveHandler Application.Idle, radi
+        End Try
+        Return tekst
+    End Function
+
+    ' Types or picks a value as a user does: the control gets the focus first, so the one left
+    ' before it is validated.
+    Private Shared Sub Polje(c As Control, v As Object)
+        c.Focus()
+        If TypeOf c Is ComboBox AndAlso Not TypeOf v Is String Then CType(c, ComboBox).SelectedValue = v Else c.Text = CStr(v)
+    End Sub
+
+    Private Function Projekti() As String()
+        Return pocetna.VELLELOR_DatabaseDataSet.viewKontakti.Select(Function(r) r.NazivProjekta).ToArray()
+    End Function
+
+    Private Function Partneri() As String()
+        Return pocetna.m_PartnerListCopy.Cast(Of String)().ToArray()
+    End Function
+
+    Private Function Izraz(polje As String) As String
+        Return GetType(frmPocetna).GetField(polje, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(pocetna).ToString()
+    End Function
+
+    Private Sub Kontakt(naziv As String)
+        pocetna.bsKontaktiNavigator.Position = pocetna.m_KontaktiListCopyNP.IndexOf(naziv)
+    End Sub
+
+    <Fact>
+    Public Sub ContactListPagesColoursAndCounts()
+        Assert.Equal({"Treci", "Prvi", "Drugi"}, Projekti())
+        Assert.Equal({"1/3", "1/3", "1/2"}, {pocetna.lblSKSviNeob.Text, pocetna.lblSKSviNepl.Text, pocetna.lblSKDjelNeob.Text})
+        pocetna.Show()
+        For i = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Next
+        Assert.Equal(Drawing.Color.LightPink, pocetna.dgvKontakti.Item("dvgDanaDo", 1).Style.BackColor)
+        Assert.Equal(-3, CInt(pocetna.dgvKontakti.Item("dvgDanaDo", 1).Value))
+        pocetna.PageSizeKontakti = 2
+        pocetna.FiltrirajButtonn.PerformClick()
+        Assert.Equal({"Treci", "Prvi"}, Projekti())
+        pocetna.navKontakti_btnMoveLast.PerformClick()
+        Assert.Equal({"Drugi"}, Projekti())
+        Assert.Equal("Drugi", pocetna.txtNazivProjekta.Text)
+        pocetna.navKontakti_btnMovePrevious.PerformClick()
+        Assert.Equal({"Treci", "Prvi"}, Projekti())
+        Assert.Equal("Prvi", pocetna.txtNazivProjekta.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ContactIsAddedEditedAndDeleted()
+        frmPocetna._Partner1 = id("Beta")
+        frmPocetna._Kategorija = id("Ponuda")
+        frmPocetna._Program = id("CRM")
+        frmPocetna._Djelatnik = id("Ana")
+        Dijalog(Of frmKontakti)(pocetna.navKontaktiDodaj,
+            Sub(f)
+                Polje(f.cbxNazivProjekta, "Novi")
+                f.ToolStripButton2.PerformClick()
+            End Sub)
+        Assert.Equal("Novi", pocetna.txtNazivProjekta.Text)
+        Dijalog(Of frmKontakti)(pocetna.navKontaktiEdit,
+            Sub(f)
+                Polje(f.cbxNazivProjekta, "Promijenjeni")
+                f.ToolStripButton2.PerformClick()
+            End Sub)
+        Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblKontakti WHERE NazivProjekta = N'Promijenjeni'"))
+        Assert.Equal("Promijenjeni", pocetna.txtNazivProjekta.Text)
+        Da(AddressOf pocetna.navKontaktiDelete.PerformClick)
+        Assert.Equal(0, Broj("SELECT COUNT(*) FROM tblKontakti WHERE NazivProjekta = N'Promijenjeni'"))
+        Assert.DoesNotContain("Promijenjeni", Projekti())
+    End Sub
+
+    <Fact>
+    Public Sub ContactPersonAndNoteAreAddedAndDeleted()
+        Kontakt("Treci")
+        Dijalog(Of frmKontakti)(pocetna.navOsobeKontakti_btnAddNew,
+            Sub(f)
+                Polje(f.cbxPartnerKontaktOsoba, id("Iva"))
+                Polje(f.txtNapomena, "nazvati")
+                f.ToolStripButton2.PerformClick()
+            End Sub)
+        Assert.Equal("Ivić Iva", pocetna.lbxOsobeKontakti.Text)
+        Dijalog(Of frmKontakti)(pocetna.navBiljeske_btnAddNew,
+            Sub(f)
+                f.dtpDatumBiljeske.Datum = Date.Today
+                Polje(f.txtBiljeskaKontakta, "Poslana ponuda")
+                f.ToolStripButton2.PerformClick()
+            End Sub)
+        Assert.Equal("Poslana ponuda", pocetna.txtBiljeskaKontakta.Text)
+        Assert.False(pocetna.navKontaktiDelete.Enabled)
+        Da(AddressOf pocetna.navBiljeskeDelete.PerformClick)
+        Da(AddressOf pocetna.navOsobeKontaktiDelete.PerformClick)
+        Assert.Equal(0, Broj("SELECT COUNT(*) FROM tbkBiljeskeKontakti") + Broj("SELECT COUNT(*) FROM tblOsobeKontakti"))
+        Assert.True(pocetna.navKontaktiDelete.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub ContactFiltersSelectAndClear()
+        pocetna.fltPratiDjelatnikButton.Checked = True
+        pocetna.FilterDjelatnikComboBox.SelectedValue = id("Ana")
+        pocetna.fltNeobavljeniKButton.Checked = True
+        pocetna.FiltrirajButtonn.PerformClick()
+        Assert.Equal({"Prvi"}, Projekti())
+        pocetna.UgasiSveFiltereButton.PerformClick()
+        Assert.Equal({"Treci", "Prvi", "Drugi"}, Projekti())
+    End Sub
+
+    <Fact>
+    Public Sub ContactSearchFindsByProjectAndId()
+        pocetna.navKontakti_txtTrazilica.Text = "rug"
+        pocetna.navKontakti_btnSearch.PerformButtonClick()
+        Assert.Equal("Drugi", pocetna.txtNazivProjekta.Text)
+        pocetna.IToolStripMenuItem.PerformClick()
+        pocetna.navKontakti_txtTrazilica.Text = CStr(id("Prvi"))
+        pocetna.navKontakti_btnSearch.PerformButtonClick()
+        Assert.Equal("Prvi", pocetna.txtNazivProjekta.Text)
+    End Sub
+
+    ' Moves the column labelled naziv to the top of the sort popup the button opens.
+    Private Shared Sub Sortiraj(gumb As ToolStripItem, naziv As String)
+        Dijalog(Of Popup)(gumb,
+            Sub(p)
+                Dim s As Sort = p.Controls.OfType(Of Sort)().Single()
+                s.ListBox1.SelectedIndex = s.ListBox1.Items.IndexOf(naziv)
+                s.btnFirst.PerformClick()
+                p.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SortingReordersContactsAndPartners()
+        Sortiraj(pocetna.navKontaktiSort, Global.VELLELOR.Data.My.Resources.Jezik.NazivProjekta)
+        Assert.Equal({"Drugi", "Prvi", "Treci"}, Projekti())
+        Sortiraj(pocetna.navPartnerSort, Global.VELLELOR.Data.My.Resources.Jezik.Dobavljac)
+        Assert.Equal({"Beta", "Alfa"}, Partneri())
+    End Sub
+
+    <Fact>
+    Public Sub PartnerListPagesAndSearches()
+        Assert.Equal({"Alfa", "Beta"}, Partneri())
+        pocetna.PageSizePartner = 1
+        pocetna.ListaParntera()
+        Assert.Equal("Alfa", pocetna.txtNazivFirme.Text)
+        pocetna.navPartner_btnMoveNext.PerformClick()
+        Assert.Equal("Beta", pocetna.txtNazivFirme.Text)
+        Assert.Equal(1, pocetna.VELLELOR_DatabaseDataSet.viewAdresarPartnera1.Count)
+        pocetna.navPartner_txtTrazilica.Text = "alf"
+        pocetna.navPartner_btnSearch.PerformButtonClick()
+        Assert.Equal("Alfa", pocetna.txtNazivFirme.Text)
+        pocetna.navPartner_PrezimeKonteins.PerformClick()
+        pocetna.navPartner_txtTrazilica.Text = "ova"
+        pocetna.navPartner_btnSearch.PerformButtonClick()
+        Assert.Equal("Beta", pocetna.txtNazivFirme.Text)
+    End Sub
+
+    <Fact>
+    Public Sub PartnerAndItsContactPersonAreAddedEditedAndDeleted()
+        Dijalog(Of FormPartner)(pocetna.navPartnerAddNew,
+            Sub(f)
+                Polje(f.txtNazivFirme, "Gama")
+                Polje(f.cbxDjelatnost, id("Trgovina"))
+                Polje(f.cbxDrzava, id("HR"))
+                Polje(f.cbxGrad, id("Zagreb"))
+                f.btnSave.PerformClick()
+            End Sub)
+        Assert.Equal("Gama", pocetna.txtNazivFirme.Text)
+        Dijalog(Of FormPartner)(pocetna.navPartnerKontaktOsobeAddNew,
+            Sub(f)
+                Polje(f.txtIme, "Ana")
+                Polje(f.txtPrezime, "Anić")
+                f.btnSave.PerformClick()
+            End Sub)
+        Assert.Equal("Anić Ana", pocetna.lbxPartnerKontaktOsoba.Text)
+        Dijalog(Of FormPartner)(pocetna.navPartnerEdit,
+            Sub(f)
+                Polje(f.txtNazivFirme, "Gama 2")
+                f.btnSave.PerformClick()
+            End Sub)
+        Assert.Equal("Gama 2", pocetna.txtNazivFirme.Text)
+        Da(AddressOf pocetna.navPartnerKontaktOsobeDelete.PerformClick)
+        Da(AddressOf pocetna.navPartnerDelete.PerformClick)
+        Assert.Equal({"Alfa", "Beta"}, Partneri())
+        Assert.Equal(0, Broj("SELECT COUNT(*) FROM tblPartnerKontaktOsoba WHERE Prezime = N'Anić'"))
+    End Sub
+
+    <Fact>
+    Public Sub PartnerFiltersSelectAndClear()
+        pocetna.TabControl.SelectedTab = pocetna.PartneriTabPage
+        pocetna.btnFilterDrzava.Checked = True
+        pocetna.FilterDrzavaPComboBox.SelectedValue = id("SI")
+        pocetna.FiltrirajButtonn.PerformClick()
+        Assert.Equal({"Beta"}, Partneri())
+        pocetna.btnFilterDrzava.Checked = False
+        pocetna.btnFilterKupac.Checked = True
+        pocetna.FilterKupacCheckBox.Checked = True
+        pocetna.FiltrirajButtonn.PerformClick()
+        Assert.Equal({"Alfa"}, Partneri())
+        pocetna.UgasiSveFiltereButton.PerformClick()
+        Assert.Equal({"Alfa", "Beta"}, Partneri())
+    End Sub
+
+    <Fact>
+    Public Sub RefreshReadsWhatOthersSaved()
+        Dim novi As Long = Exec("INSERT INTO tblKontakti (NazivProjekta, PartnerID, PratiDjelatnikID, KategorijaID, ProgramID) VALUES (N'Cetvrti', @p0, @p1, @p2, @p3)", id("Alfa"), id("Marko"), id("Ponuda"), id("CRM"))
+        Try
+            pocetna.ToolStripButton1.PerformClick()
+            Assert.Contains("Cetvrti", Projekti())
+            Assert.Equal("2/4", pocetna.lblSKSviNepl.Text)
+        Finally
+            Exec("DELETE FROM tblKontakti WHERE IDkontakta = @p0", novi)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ListEditorsAddACategoryAndACountryWithACity()
+        Dijalog(Of frmMaticni)(pocetna.KategorijeMenuItem,
+            Sub(f)
+                f.NavigatorAddNew.PerformClick()
+                Polje(f.txtNaziv, "Upit")
+                f.NavigatorSave.PerformClick()
+            End Sub)
+        Assert.Equal({"Ponuda", "Upit"}, pocetna.VELLELOR_DatabaseDataSet.tblKategorijaKontakti.Select(Function(r) r.KategorijaNaziv).ToArray())
+        Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblKategorijaKontakti WHERE KategorijaNaziv = N'Upit'"))
+        Dijalog(Of frmDrzava)(pocetna.DrzavePartneraMenuItem,
+            Sub(f)
+                f.navDrzavaAddNew.PerformClick()
+                Polje(f.txtDrzava, "Austrija")
+                Polje(f.txtDrzavaSkraceno, "AT")
+                f.navGradAddNew.PerformClick()
+                Polje(f.txtNazivGrada, "Beč")
+                f.ToolStripButton2.PerformClick()
+            End Sub)
+        Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblGrad g INNER JOIN tblDrzava d ON g.ID_Drzava = d.ID_Drzava WHERE d.Drzava = N'Austrija' AND g.NazivGrada = N'Beč'"))
+    End Sub
+
+    <Fact>
+    Public Sub UserAdministrationAddsAUserWithAHashedPassword()
+        frmPocetna.m_IDUserGroup = "1"
+        Dijalog(Of frmDjelatnici)(pocetna.AdministracijaKorisnikaMenuItem,
+            Sub(f)
+                f.navKorisniciAddNew.PerformClick()
+                Polje(f.ImeTextBox, "Iva")
+                Polje(f.PrezimeTextBox, "Kovač")
+                Polje(f.UsernameTextBox, "ikovac")
+                Polje(f.PasswordTextBox, "tajna1")
+                Polje(f.PotvrdaPassTextBox, "tajna1")
+                f.ComboBox1.SelectedItem = "English"
+                f.ToolStripButton2.PerformClick()
+                Poruka(AddressOf f.Close)
+            End Sub)
+        Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblAppUsers WHERE username = N'ikovac' AND password <> N'tajna1'"))
+    End Sub
+
+    <Fact>
+    Public Sub UserSettingsKeepTheDefaultFilters()
+        Dim postavke = Global.VELLELOR.Data.My.MySettings.Default
+        Dim bilo As Boolean = postavke.fltNeobavljeno
+        Try
+            Dijalog(Of frmKorisnickaPodesavanja)(pocetna.KorisnickaPostavkeMenuItem,
+                Sub(f)
+                    f.chkNeobavljeni.Checked = True
+                    f.ToolStripButton1.PerformClick()
+                    f.ToolStripButton2.PerformClick()
+                End Sub)
+            Assert.True(postavke.fltNeobavljeno)
+        Finally
+            postavke.fltNeobavljeno = bilo
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CompanyDataKeepsNameAndLogo()
+        Dim logo As New IO.MemoryStream()
+        Call New Drawing.Bitmap(8, 4).Save(logo, Drawing.Imaging.ImageFormat.Png)
+        Dijalog(Of frmOsnovno)(pocetna.OsnovniPodaciOTvrtciMenuItem,
+            Sub(f)
+                Polje(f.KratkiNazivFirmeTextBox, "Moja firma d.o.o.")
+                Polje(f.PuniNazivFirmeTextBox, "Moja firma, društvo s ograničenom odgovornošću")
+                f.LogotipFirmePictureBox.Image = Drawing.Image.FromStream(logo)
+                f.ToolStripButton1.PerformClick()
+                f.ToolStripButton2.PerformClick()
+            End Sub)
+        Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblVELLELOROsnovno WHERE KratkiNazivFirme = N'Moja firma d.o.o.' AND LogotipFirme IS NOT NULL"))
+    End Sub
+
+    <Fact>
+    Public Sub EmployeeDirectoryListsTheEmployees()
+        Dijalog(Of frmInterno)(pocetna.InternoOsobljeMenuItem,
+            Sub(f)
+                Assert.Contains(f.VELLELOR_DatabaseDataSet.tblAppUsers, Function(r) r.Ime = "Marko")
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LicenceSeatIsDeleted()
+        Exec("INSERT INTO tblLic (Naziv, Identitet) VALUES (N'Server', N'S-1')")
+        Exec("INSERT INTO tblLic (Naziv, Identitet) VALUES (N'PC2', N'P-2')")
+        Dijalog(Of frmClient)(pocetna.ClientKodToolStripMenuItem,
+            Sub(f)
+                f.BindingSource.MoveLast()
+                Da(AddressOf f.NavigatorDelete.PerformClick)
+                f.NavigatorSave.PerformClick()
+            End Sub)
+        Assert.Equal(0, Broj("SELECT COUNT(*) FROM tblLic WHERE Naziv = N'PC2'"))
+    End Sub
+
+    <Fact>
+    Public Sub AboutShowsTheVersion()
+        frmPocetna.OprgVerzija = "7.1"
+        Dijalog(Of frmOProgramu)(pocetna.OProgramuMenuItem,
+            Sub(f)
+                Assert.Equal("7.1", f.Label4.Text)
+                f.btnOK.PerformClick()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ConnectionFormTestsTheServer()
+        Dijalog(Of frmKonekcija)(pocetna.KonekcijaNaServerMenuItem,
+            Sub(f)
+                f.cbxServerName.Text = StandIn.Address
+                f.RadioButton2.Checked = True
+                f.TextBox3.Text = "sa"
+                f.TextBox4.Text = "test"
+                Assert.Equal("OK", Poruka(AddressOf f.btnTestServer.PerformClick))
+                f.Close()
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ContactAndPartnerFiltersBuildTheirConditions()
+        pocetna.fltProgramButton.Checked = True
+        pocetna.fltDSKButton.Checked = True
+        pocetna.FilterDatumSljedecegKontaktaDateTimePickerEx.Datum = Date.Today
+        pocetna.DanaSComboBox.Text = "2"
+        pocetna.fltPostBrojButton.Checked = True
+        pocetna.FilterPostanskiBrojTextBox.Text = "10"
+        pocetna.fltBiljeskaButton.Checked = True
+        pocetna.rbtLikeBilj.Checked = True
+        pocetna.FilterBiljeskaTextBox.Text = "pon"
+        pocetna.FiltrirajButtonn.PerformClick()
+        Dim d As Func(Of Integer, String) = Function(n) "CONVERT(DATETIME,'" & Date.Today.AddDays(n).ToString("yyyy-M-d") & " 00:00:00',102)"
+        Assert.Equal(" WHERE IDkontakta IS NOT NULL  AND ProgramID = " & id("CRM") & "  AND DatumSljedecegKontakta >= " & d(0) & " AND DatumSljedecegKontakta < " & d(3) &
+                     "  AND ID_Drzava = " & id("HR") & "  AND PostanskiBroj LIKE N'10%'  AND IDkontakta IN (SELECT ID_kontakta FROM tbkBiljeskeKontakti WHERE BiljeskaKontakta LIKE N'%pon%') ", Izraz("FilterExpr"))
+        Assert.Equal(4, pocetna.frs)
+        pocetna.TabControl.SelectedTab = pocetna.PartneriTabPage
+        pocetna.btnFilterPostBroj.Checked = True
+        pocetna.FilterPostanskiBrojPTextBox.Text = "100"
+        pocetna.rbtExactPartPost.Checked = True
+        pocetna.btnFilterKupac.Checked = True
+        pocetna.FiltrirajButtonn.PerformClick()
+        Assert.Equal("ID_Drzava = " & id("HR") & " AND PostanskiBroj = N'100' AND Kupac = 0", Izraz("FilterPartner"))
+        Assert.Empty(Partneri())
+    End Sub
+
+    <Fact>
+    Public Sub PagesFollowThePositionAndAnEmptyListClearsThePage()
+        pocetna.PageSizeKontakti = 1
+        pocetna.FiltrirajButtonn.PerformClick()
+        pocetna.bsKontaktiNavigator.Position = 2
+        Assert.Equal({3, 0}, {pocetna.CurrentPage, pocetna.bsKontakti.Position})
+        Assert.Equal({"Drugi"}, Projekti())
+        pocetna.fltIDKontaktaButton.Checked = True
+        pocetna.fltIDkontaktaTextBox.Text = "0"
+        pocetna.FiltrirajButtonn.PerformClick()
+        Assert.Equal(0, pocetna.CurrentPage)
+        Assert.Empty(Projekti())
+        pocetna.PageSizePartner = 1
+        pocetna.ListaParntera()
+        pocetna.navPartner_txtPosition.Text = "2"
+        pocetna.PozicijaPartnera()
+        Assert.Equal({2, 0}, {pocetna.CurrentPagePartner, pocetna.bsPartner.Position})
+        Assert.Equal("Beta", pocetna.txtNazivFirme.Text)
+    End Sub
+
+    <Fact>
+    Public Sub StatisticsCountAllAndTheEmployeesContacts()
+        Assert.Equal({3, 1, 1, 1, 0}, {pocetna.Svi, pocetna.SviNeobavljeni, pocetna.SviNeupisani, pocetna.Sviuperiodu(Date.Today, 2), pocetna.Sviuperiodu(Date.Today, 1)})
+        Assert.Equal({2, 1, 0, 1}, {pocetna.Djelatnik(id("Ana")), pocetna.DjelatnikNeobavljeni(id("Ana")), pocetna.DjelatnikNeupisani(id("Ana")), pocetna.Djelatnikuperiodu(id("Ana"), Date.Today, 2)})
+        Assert.Equal(1, pocetna.DjelatnikNeupisani(id("Marko")))
+        Assert.Equal({"Ana Horvat"}, CType(pocetna.ComboBox1.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("Djelatnik")).ToArray())
+        Assert.Equal({"Marko Horvat"}, CType(pocetna.ComboBox2.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("Djelatnik")).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub RightsEnableTheCommands()
+        frmPocetna.Administracija = False
+        frmPocetna.Dodavanje = False
+        frmPocetna.Izmjene = False
+        frmPocetna.Brisanje = False
+        pocetna.Show()
+        Assert.Equal({False, False, False, False, False}, {pocetna.navKontaktiDodaj.Enabled, pocetna.navKontaktiEdit.Enabled, pocetna.navKontaktiDelete.Enabled, pocetna.navPartnerAddNew.Enabled, pocetna.AdministracijaKorisnikaMenuItem.Enabled})
+        frmPocetna._IDkontakta.Add(id("Drugi"))
+        Try
+            Kontakt("Drugi")
+            Assert.True(pocetna.navKontaktiEdit.Enabled)
+            Assert.True(pocetna.navKontaktiDelete.Enabled)
+        Finally
+            frmPocetna._IDkontakta.Clear()
+        End Try
+        Kontakt("Prvi")
+        Assert.False(pocetna.navKontaktiEdit.Enabled)
+    End Sub
+End Class
