@@ -18,6 +18,7 @@ Public Class frmStatisticsDouble
             .Where.MatchID.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.And
             .Where.MatchID.Value = MatchID
             .Where.MatchID.Operator = MyGeneration.dOOdads.WhereParameter.Operand.Equal
+            .Where.Events.Value = Events
             .Query.Load("AND")
 
             ' The statistics row holds the two pair IDs, ID1 and ID2. Those IDs key the event view

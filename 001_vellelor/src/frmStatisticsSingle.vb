@@ -21,6 +21,7 @@ Public Class frmStatisticsSingle
             .Where.MatchID.Conjuction = dOOdads.WhereParameter.Conj.AND
             .Where.MatchID.Value = MatchID
             .Where.MatchID.Operator = dOOdads.WhereParameter.Operand.Equal
+            .Where.Events.Value = Events
 
             .Query.Load("AND")
 

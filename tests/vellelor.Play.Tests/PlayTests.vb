@@ -122,7 +122,7 @@ INSERT INTO Matches (MatchID, TournamentID, Events, GameNo, Round, ID1, ID2, Sco
  (3, 2, 'MD', 2, '1', 1, 2, NULL, NULL, NULL, NULL, 'Live'), (4, 1, 'WS', 63, 'Final', 1, 2, '21-15', '18-21', '21-19', 1, 'Live'),
  (5, 2, 'MS', 3, '1', 1, 2, NULL, NULL, NULL, NULL, 'Live');
 INSERT INTO Statistics (TournamentID, MatchID, Events, ID1, Smash1, Net1, Clear1, Other1, Unforced1, Service1, ID2, Smash2, Net2, Clear2, Other2, Unforced2, Service2)
- VALUES (1, 4, 'WS', 1, 9, 8, 7, 6, 5, 4, 2, 3, 2, 1, 0, 1, 2)")
+ VALUES (1, 4, 'WS', 1, 9, 8, 7, 6, 5, 4, 2, 3, 2, 1, 0, 1, 2), (2, 7, 'S1', 1, 1, 1, 1, 1, 1, 1, 2, 1, 1, 1, 1, 1, 1), (2, 7, 'S2', 3, 5, 1, 1, 1, 1, 1, 4, 6, 1, 1, 1, 1, 1)")
     End Sub
 
     <Fact>
@@ -153,12 +153,17 @@ INSERT INTO Statistics (TournamentID, MatchID, Events, ID1, Smash1, Net1, Clear1
     End Sub
 
     <Fact>
-    Public Sub WomensSinglesStatisticsNameBothPlayersBesideTheirCounts()
+    Public Sub SinglesStatisticsNameBothWomenAndShowTheCountsOfTheGameAskedFor()
         Meetings()
         Using stats As New frmStatisticsSingle
             stats.PassData(1, 4, "WS", "21-15 18-21 21-19")
             Assert.Equal({"CHN Women 1", "CHN Women 2"}, {stats.lbl_PlayerName1.Text, stats.lbl_PlayerName2.Text})
             Assert.Equal({"9", "3", "19"}, {stats.lbl_SmashWin1.Text, stats.lbl_SmashWin2.Text, stats.lbl_game2c.Text})
+        End Using
+        ' A team tie keeps one row for each live game; the second singles shows its own counts.
+        Using stats As New frmStatisticsSingle
+            stats.PassData(2, 7, "S2", "21-15 21-18")
+            Assert.Equal({"5", "6"}, {stats.lbl_SmashWin1.Text, stats.lbl_SmashWin2.Text})
         End Using
     End Sub
 
