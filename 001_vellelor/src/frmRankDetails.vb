@@ -47,8 +47,10 @@ Public Class frmRankDetails
 
             ' TearOff adds a second condition on the same column, so the window is inclusive at
             ' both ends.
-            .Where.TearOff.CompletedDate.Value = iEndDate
-            .Where.TearOff.CompletedDate.Operator = MyGeneration.dOOdads.WhereParameter.Operand.LessThanOrEqual
+            ' Each read of TearOff adds a new condition, so it is read once for both settings.
+            Dim upTo = .Where.TearOff.CompletedDate
+            upTo.Value = iEndDate
+            upTo.Operator = MyGeneration.dOOdads.WhereParameter.Operand.LessThanOrEqual
 
             .Where.ID.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.And
             .Where.ID.Value = ID
@@ -86,8 +88,9 @@ Public Class frmRankDetails
             .Where.CompletedDate.Value = RunningDate
             .Where.CompletedDate.Operator = MyGeneration.dOOdads.WhereParameter.Operand.GreaterThanOrEqual
 
-            .Where.TearOff.CompletedDate.Value = iEndDate
-            .Where.TearOff.CompletedDate.Operator = MyGeneration.dOOdads.WhereParameter.Operand.LessThanOrEqual
+            Dim upTo = .Where.TearOff.CompletedDate
+            upTo.Value = iEndDate
+            upTo.Operator = MyGeneration.dOOdads.WhereParameter.Operand.LessThanOrEqual
 
             .Where.ID.Conjuction = MyGeneration.dOOdads.WhereParameter.Conj.And
             .Where.ID.Value = ID
