@@ -32,7 +32,7 @@ Friend Module Potvrda
     ''' <summary>
     ''' Readies a dialog for Mono. The row that AddNew adds becomes the current one, as with .NET's
     ''' BindingSource (Mono's leaves the position where it was, so what is typed next goes into
-    ''' another row). A dialog shown with ShowDialog is disposed once its caller is done with it:
+    ''' another row; a list's first row does not reach the bound controls). A dialog shown with ShowDialog is disposed once its caller is done with it:
     ''' left to the garbage collector, Mono's controls dispose on the finalizer thread and end the
     ''' program.
     ''' </summary>
@@ -40,6 +40,8 @@ Friend Module Potvrda
         If komponente IsNot Nothing Then
             For Each bs As BindingSource In komponente.Components.OfType(Of BindingSource)()
                 AddHandler bs.ListChanged, AddressOf NoviRed
+                Dim izvor As BindingSource = bs
+                AddHandler bs.PositionChanged, Sub(o, e) PrviRed(forma, izvor)
             Next
         End If
         AddHandler forma.FormClosed, AddressOf Zatvorena
@@ -48,6 +50,22 @@ Friend Module Potvrda
     Private Sub Zatvorena(ByVal sender As Object, ByVal e As FormClosedEventArgs)
         Dim forma As Form = DirectCast(sender, Form)
         If forma.Modal Then forma.BeginInvoke(New MethodInvoker(AddressOf forma.Dispose))
+    End Sub
+
+    ' A list's first row, added by AddNew, does not reach Mono's bound controls.
+    Private Sub PrviRed(ByVal kontrola As Control, ByVal bs As BindingSource)
+        Dim red As DataRowView = TryCast(If(bs.Count = 1 AndAlso bs.Position = 0, bs.Current, Nothing), DataRowView)
+        If red Is Nothing OrElse Not red.IsNew Then Return
+        For Each c As Control In kontrola.Controls
+            For Each veza As Binding In c.DataBindings
+                ' A list box whose list has not caught up yet is left to do so.
+                Try
+                    If veza.DataSource Is bs Then veza.ReadValue()
+                Catch ex As Exception
+                End Try
+            Next
+            PrviRed(c, bs)
+        Next
     End Sub
 
     Private Sub NoviRed(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)

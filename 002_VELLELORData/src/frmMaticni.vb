@@ -594,7 +594,8 @@ Public Class frmMaticni
         idd = idKategorije
         ' The caller's dataset replaces the designer one, so edits here are visible to the caller.
         Me.VELLELOR_DatabaseDataSet = c
-        ' BeginInit and EndInit let DataSource, DataMember and Sort take effect together.
+        ' BeginInit and EndInit let DataSource and DataMember take effect together; the sort comes
+        ' after them, as Mono checks it against the list it has then.
         CType(BindingSource1, System.ComponentModel.ISupportInitialize).BeginInit()
         BindingSource1.DataSource = Me.VELLELOR_DatabaseDataSet
         Me.arraList = arrlist
@@ -606,8 +607,8 @@ Public Class frmMaticni
 
 
         BindingSource1.DataMember = strTableName(tabl)
-        BindingSource1.Sort = strSort(tabl)
         CType(BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        BindingSource1.Sort = strSort(tabl)
         bs = New BindingSource(DataSource:=Me.VELLELOR_DatabaseDataSet, dataMember:=strTableName(tabl))
 
         Me.ListBox.DisplayMember = strSort(tabl)

@@ -148,6 +148,13 @@ Public Class MainWindowTests
 
     ' Types or picks a value as a user does: the control gets the focus first, so the one left
     ' before it is validated.
+    ' A click on a tool strip button, which raises its strip's ItemClicked first (PerformClick
+    ' does not under Mono).
+    Private Shared Sub Pritisni(item As ToolStripItem)
+        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item.Owner, {New ToolStripItemClickedEventArgs(item)})
+        item.PerformClick()
+    End Sub
+
     Private Shared Sub Polje(c As Control, v As Object)
         c.Focus()
         If TypeOf c Is ComboBox AndAlso Not TypeOf v Is String Then CType(c, ComboBox).SelectedValue = v Else c.Text = CStr(v)
@@ -354,6 +361,21 @@ Public Class MainWindowTests
         Finally
             Exec("DELETE FROM tblKontakti WHERE IDkontakta = @p0", novi)
         End Try
+    End Sub
+
+    ' A first run's lists are empty: the first entry gets its ID and is kept when the navigator
+    ' moves on (unsaved here, so the database stays as it is).
+    <Fact>
+    Public Sub ListEditorTakesTheFirstEntryOfAnEmptyList()
+        Dim ds As New VELLELOR_DatabaseDataSet()
+        Using f As New frmMaticni(frmMaticni.Kako.All, 0, ds, frmMaticni.Tabl.Programi, New ArrayList, pocetna.StatusStrip1)
+            f.Show()
+            f.NavigatorAddNew.PerformClick()
+            Assert.Equal(CStr(ds.tblProgrami.IDprogramColumn.AutoIncrementSeed), f.txtID.Text)
+            Polje(f.txtNaziv, "ERP")
+            Pritisni(f.NavigatorMoveFirst)
+            Assert.Equal({"ERP"}, ds.tblProgrami.Select(Function(r) r.ProgramNaziv).ToArray())
+        End Using
     End Sub
 
     <Fact>
