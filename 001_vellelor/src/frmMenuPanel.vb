@@ -354,7 +354,6 @@ Public Class frmMenuPanel
 
         CurrentNode = TreeViewCalendars.GetNodeAt(e.X, e.Y)
 
-        TreeViewCalendars.SelectedNode = Nothing
 
         If CurrentNode Is Nothing Then Exit Sub
 
@@ -407,7 +406,6 @@ Public Class frmMenuPanel
 
         CurrentNode = TreeViewRanking.GetNodeAt(e.X, e.Y)
 
-        TreeViewRanking.SelectedNode = Nothing
 
         If CurrentNode Is Nothing Then Exit Sub
 
@@ -432,7 +430,6 @@ Public Class frmMenuPanel
 
         CurrentNode = TreeViewTournaments.GetNodeAt(e.X, e.Y)
 
-        TreeViewTournaments.SelectedNode = Nothing
 
         If CurrentNode Is Nothing Then Exit Sub
 
@@ -452,6 +449,13 @@ Public Class frmMenuPanel
 
         End Select
 
-        TreeViewTournaments.SelectedNode = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' The three MouseDown trees clear their selection once the button is up: cleared while it is
+    ''' down, Mono's TreeView reads the emptied highlight as the mouse moves and ends the program.
+    ''' </summary>
+    Private Sub Trees_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TreeViewCalendars.MouseUp, TreeViewRanking.MouseUp, TreeViewTournaments.MouseUp
+        sender.SelectedNode = Nothing
     End Sub
 End Class

@@ -75,11 +75,24 @@ UPDATE MS SET Performance = MSID WHERE MSID < 3; UPDATE MD SET Performance = MDI
         button.RaiseClick()
     End Sub
 
-    ' Clicks the tree node of that name, as the pane's trees take a mouse press.
+    ' Clicks the tree node of that name as a hand does: pressed, moved a little and released, the
+    ' release coming while whatever the press opened is up.
     Protected Shared Sub ClickNode(tree As TreeView, name As String)
         Application.DoEvents()
         Dim b = tree.Nodes.Find(name, True).First().Bounds
+        Dim failure As Exception = Nothing
+        tree.Focus()
+        tree.BeginInvoke(Sub()
+                             Try
+                                 Drive.Raise(tree, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, b.X + 12, b.Y + b.Height, 0))
+                                 Drive.Raise(tree, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, b.X + 12, b.Y + b.Height, 0))
+                             Catch ex As Exception
+                                 failure = ex
+                             End Try
+                         End Sub)
         Drive.Raise(tree, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, b.X + 2, b.Y + b.Height \ 2, 0))
+        Application.DoEvents()
+        If failure IsNot Nothing Then Throw failure
     End Sub
 
     ' Double-clicks a grid cell.
