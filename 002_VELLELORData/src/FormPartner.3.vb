@@ -410,7 +410,7 @@ Partial Public Class FormPartner
                 Return False
             End If
             '----------DODAJ AUTOCOMPLETE NA NazivFirme------------------------------
-            bsPartner.EndEdit()
+            Zavrsi(Me, bsPartner)
             ' The name is added each time the check passes, so the autocomplete list can collect
             ' repeats of the same value.
             txtNazivFirme.AutoCompleteCustomSource.Add(txtNazivFirme.Text)

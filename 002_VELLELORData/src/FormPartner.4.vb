@@ -484,7 +484,7 @@ Partial Public Class FormPartner
             Else
                 txtPrezime.Text = txtPrezimeText
                 ' The row is committed only once a non-empty surname is present.
-                bsPartnerKontaktOsoba.EndEdit()
+                Zavrsi(Me, bsPartnerKontaktOsoba)
                 ErrorProviderPartner.SetError(txtPrezime, "")
                 GasiPaliNavOsobe(True)
             End If

@@ -16,25 +16,57 @@ Friend Module Potvrda
         ZapisiVeze(forma)
     End Sub
 
-    Private Sub ZapisiVeze(ByVal kontrola As Control)
-        For Each c As Control In kontrola.Controls
-            For Each veza As Binding In c.DataBindings
-                ' A value that does not parse stays unwritten, as on .NET.
-                Try
-                    veza.WriteValue()
-                Catch ex As Exception
-                End Try
-            Next
-            ZapisiVeze(c)
+    ''' <summary>
+    ''' BindingSource.EndEdit as .NET's: the values of the controls bound to it are written first
+    ''' (Mono's only ends the edit, so a validating handler that ends it commits the row without
+    ''' the value just typed).
+    ''' </summary>
+    Friend Sub Zavrsi(ByVal forma As Control, ByVal bs As BindingSource)
+        ' Only into a row being edited (after a move, Mono's controls still show the last row), and
+        ' not again from the events of the commit itself (that breaks Mono's index of the table).
+        Dim red As DataRowView = TryCast(bs.Current, DataRowView)
+        If zavrsava OrElse red Is Nothing OrElse Not (red.IsEdit OrElse red.IsNew) Then bs.EndEdit() : Return
+        zavrsava = True
+        Try
+            ZapisiVeze(forma, bs)
+            bs.EndEdit()
+        Finally
+            zavrsava = False
+        End Try
+    End Sub
+
+    Private zavrsava As Boolean
+
+    Private Sub ZapisiVeze(ByVal forma As Control, Optional ByVal bs As BindingSource = Nothing)
+        For Each veza As Binding In Veze(forma)
+            ' A list of the rows themselves only picks the row (its ID written would move the key).
+            Dim lista As ListControl = TryCast(veza.Control, ListControl)
+            If (bs IsNot Nothing AndAlso veza.DataSource IsNot bs) OrElse (lista IsNot Nothing AndAlso lista.DataSource Is veza.DataSource) Then Continue For
+            ' A value that does not parse stays unwritten, as on .NET.
+            Try
+                veza.WriteValue()
+            Catch ex As Exception
+            End Try
         Next
     End Sub
+
+    Private Iterator Function Veze(ByVal kontrola As Control) As IEnumerable(Of Binding)
+        For Each c As Control In kontrola.Controls
+            For Each veza As Binding In c.DataBindings
+                Yield veza
+            Next
+            For Each veza As Binding In Veze(c)
+                Yield veza
+            Next
+        Next
+    End Function
 
     ''' <summary>
     ''' Readies a dialog for Mono. The row that AddNew adds becomes the current one, as with .NET's
     ''' BindingSource (Mono's leaves the position where it was, so what is typed next goes into
-    ''' another row; a list's first row does not reach the bound controls). A dialog shown with ShowDialog is disposed once its caller is done with it:
-    ''' left to the garbage collector, Mono's controls dispose on the finalizer thread and end the
-    ''' program.
+    ''' another row), and a list's first row reaches the bound controls (Mono's do not hear of it).
+    ''' A dialog shown with ShowDialog is disposed once its caller is done with it: left to the
+    ''' garbage collector, Mono's controls dispose on the finalizer thread and end the program.
     ''' </summary>
     Friend Sub Pripremi(ByVal forma As Form, ByVal komponente As System.ComponentModel.IContainer)
         If komponente IsNot Nothing Then
@@ -45,6 +77,20 @@ Friend Module Potvrda
             Next
         End If
         AddHandler forma.FormClosed, AddressOf Zatvorena
+        AddHandler forma.Load, Sub(o, e) Popisi(forma)
+    End Sub
+
+    ' A list box or combo bound to a row's value shows that value once its list is filled (Mono's
+    ' show the list's first item when the list came after the binding).
+    Private Sub Popisi(ByVal forma As Control)
+        For Each veza As Binding In Veze(forma)
+            Dim lista As ListControl = TryCast(veza.Control, ListControl)
+            If lista Is Nothing OrElse lista.DataSource Is Nothing OrElse lista.DataSource Is veza.DataSource Then Continue For
+            Try
+                veza.ReadValue()
+            Catch ex As Exception
+            End Try
+        Next
     End Sub
 
     Private Sub Zatvorena(ByVal sender As Object, ByVal e As FormClosedEventArgs)
@@ -52,19 +98,15 @@ Friend Module Potvrda
         If forma.Modal Then forma.BeginInvoke(New MethodInvoker(AddressOf forma.Dispose))
     End Sub
 
-    ' A list's first row, added by AddNew, does not reach Mono's bound controls.
-    Private Sub PrviRed(ByVal kontrola As Control, ByVal bs As BindingSource)
+    Private Sub PrviRed(ByVal forma As Control, ByVal bs As BindingSource)
         Dim red As DataRowView = TryCast(If(bs.Count = 1 AndAlso bs.Position = 0, bs.Current, Nothing), DataRowView)
         If red Is Nothing OrElse Not red.IsNew Then Return
-        For Each c As Control In kontrola.Controls
-            For Each veza As Binding In c.DataBindings
-                ' A list box whose list has not caught up yet is left to do so.
-                Try
-                    If veza.DataSource Is bs Then veza.ReadValue()
-                Catch ex As Exception
-                End Try
-            Next
-            PrviRed(c, bs)
+        For Each veza As Binding In Veze(forma)
+            ' A list box whose list has not caught up yet is left to do so.
+            Try
+                If veza.DataSource Is bs Then veza.ReadValue()
+            Catch ex As Exception
+            End Try
         Next
     End Sub
 

@@ -539,7 +539,7 @@ Public Class frmDjelatnici
         End If
 
         If ImeTextBox.TextLength > 0 And PrezimeTextBox.TextLength > 0 And UsernameTextBox.TextLength > 0 And _pass And ComboBox1.Text.Length > 0 And UserGroupComboBox.Text.Length > 0 Then
-            bsAppUsers.EndEdit()
+            Zavrsi(Me, bsAppUsers)
             KorisnikONOFF(1)
         Else
             KorisnikONOFF(0)

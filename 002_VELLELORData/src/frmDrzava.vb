@@ -522,7 +522,7 @@ Public Class frmDrzava
     ''' </summary>
     Private Sub bsDrzava_EndEdit()
         Dim ID_Drzava As String = txtID_Drzava.Text
-        bsDrzava.EndEdit()
+        Zavrsi(Me, bsDrzava)
         bsDrzava.Position = bsDrzava.Find("ID_Drzava", ID_Drzava)
     End Sub
     Private Sub navDrzavaAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles navDrzavaAddNew.Click
@@ -755,7 +755,7 @@ Public Class frmDrzava
     Private Sub bsGrad_EndEdit()
         Dim ID_Grad As String = txtID_Grad.Text
 
-        bsGrad.EndEdit()
+        Zavrsi(Me, bsGrad)
         ' Closes the BeginUpdate opened in navGradAddNew_Click and txtNazivGrada_Validating, so
         ' the list repaints with the committed row.
         lbxGrad.EndUpdate()

@@ -157,7 +157,7 @@ Partial Public Class frmKontakti
 
             ' Only a complete row is committed. A new project name is kept in strNazivProjekta for
             ' bsKontakti_CurrentChanged to add to the shared list.
-            bsKontakti.EndEdit()
+            Zavrsi(Me, bsKontakti)
             If frmPocetna.m_KontaktiListaDistinct.IndexOf(cbxNazivProjekta.Text) < 0 Then
                 strNazivProjekta = cbxNazivProjekta.Text
             End If
@@ -518,7 +518,7 @@ Partial Public Class frmKontakti
         ' enabled only if notes exist.
         If cbxPartnerKontaktOsoba.SelectedValue IsNot Nothing Then
             txtNapomena.Text = result
-            bsOsobeKontakti.EndEdit()
+            Zavrsi(Me, bsOsobeKontakti)
             pnlBiljeskePod.Enabled = If(bsBiljeskeKontakti.Count > 0, True, False)
             pnlKontakti.Enabled = True
         End If
@@ -530,7 +530,7 @@ Partial Public Class frmKontakti
         If bsOsobeKontakti.Count < 1 Then Exit Sub
         If cbxPartnerKontaktOsoba.SelectedValue IsNot Nothing And OsobaDuplikat() = False Then
 
-            bsOsobeKontakti.EndEdit()
+            Zavrsi(Me, bsOsobeKontakti)
             pnlBiljeskePod.Enabled = If(bsBiljeskeKontakti.Count > 0, True, False)
             pnlKontakti.Enabled = True
 

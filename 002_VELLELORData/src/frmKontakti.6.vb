@@ -46,7 +46,7 @@ Partial Public Class frmKontakti
         Dim BiljeskaKontatka As String = tmp.Trim(New Char() {" "c})
         If BiljeskaKontatka.Length > 0 And BiljeskeProvjeraPopunjenosti Then
             txtBiljeskaKontakta.Text = BiljeskaKontatka
-            bsBiljeskeKontakti.EndEdit()
+            Zavrsi(Me, bsBiljeskeKontakti)
             GasiPaliBiljeske(True)
         Else
             GasiPaliBiljeske(False)
@@ -59,7 +59,7 @@ Partial Public Class frmKontakti
         ' there are no notes.
         If bsBiljeskeKontakti.Count > 0 And BiljeskeProvjeraPopunjenosti Then
 
-            bsBiljeskeKontakti.EndEdit()
+            Zavrsi(Me, bsBiljeskeKontakti)
             ErrorProvider.SetError(dtpDatumBiljeske, "")
 
             ErrorProvider.SetError(txtBiljeskaKontakta, "")

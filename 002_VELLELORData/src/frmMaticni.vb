@@ -300,7 +300,7 @@ Public Class frmMaticni
         Dim ID As String = txtID.Text
 
 
-        BindingSource1.EndEdit()
+        Zavrsi(Me, BindingSource1)
 
 
         BindingSource1.Position = BindingSource1.Find(strIDTabl(BrojTabl), ID)

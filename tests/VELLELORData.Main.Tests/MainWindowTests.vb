@@ -148,13 +148,6 @@ Public Class MainWindowTests
 
     ' Types or picks a value as a user does: the control gets the focus first, so the one left
     ' before it is validated.
-    ' A click on a tool strip button, which raises its strip's ItemClicked first (PerformClick
-    ' does not under Mono).
-    Private Shared Sub Pritisni(item As ToolStripItem)
-        GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(item.Owner, {New ToolStripItemClickedEventArgs(item)})
-        item.PerformClick()
-    End Sub
-
     Private Shared Sub Polje(c As Control, v As Object)
         c.Focus()
         If TypeOf c Is ComboBox AndAlso Not TypeOf v Is String Then CType(c, ComboBox).SelectedValue = v Else c.Text = CStr(v)
@@ -232,6 +225,8 @@ Public Class MainWindowTests
                 f.ToolStripButton2.PerformClick()
             End Sub)
         Assert.Equal("Ivić Iva", pocetna.lbxOsobeKontakti.Text)
+        ' The contact keeps its employee (its combo shows the contact's one, not the list's first).
+        Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblKontakti WHERE NazivProjekta = N'Treci' AND PratiDjelatnikID = @p0", id("Marko")))
         Dijalog(Of frmKontakti)(pocetna.navBiljeske_btnAddNew,
             Sub(f)
                 f.dtpDatumBiljeske.Datum = Date.Today
@@ -363,8 +358,8 @@ Public Class MainWindowTests
         End Try
     End Sub
 
-    ' A first run's lists are empty: the first entry gets its ID and is kept when the navigator
-    ' moves on (unsaved here, so the database stays as it is).
+    ' A first run's lists are empty: the first entry gets its ID and is kept when its name is left
+    ' (unsaved here, so the database stays as it is).
     <Fact>
     Public Sub ListEditorTakesTheFirstEntryOfAnEmptyList()
         Dim ds As New VELLELOR_DatabaseDataSet()
@@ -373,7 +368,7 @@ Public Class MainWindowTests
             f.NavigatorAddNew.PerformClick()
             Assert.Equal(CStr(ds.tblProgrami.IDprogramColumn.AutoIncrementSeed), f.txtID.Text)
             Polje(f.txtNaziv, "ERP")
-            Pritisni(f.NavigatorMoveFirst)
+            f.SelectNextControl(f.txtNaziv, True, True, True, True)
             Assert.Equal({"ERP"}, ds.tblProgrami.Select(Function(r) r.ProgramNaziv).ToArray())
         End Using
     End Sub
@@ -552,6 +547,8 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub RightsEnableTheCommands()
+        ' Contacts this session added or changed (shared by the tests before) stay editable.
+        frmPocetna._IDkontakta.Clear()
         frmPocetna.Administracija = False
         frmPocetna.Dodavanje = False
         frmPocetna.Izmjene = False
