@@ -78,6 +78,24 @@ Friend Module Potvrda
         End If
         AddHandler forma.FormClosed, AddressOf Zatvorena
         AddHandler forma.Load, Sub(o, e) Popisi(forma)
+        If forma.AutoSize Then Velicina(forma)
+    End Sub
+
+    ' A form that sizes itself to its docked panels (AutoSize) Mono makes a few pixels wide (it
+    ' takes the panels for none wide). It is sized as on .NET instead: as wide as its panels were
+    ' made, as high as the visible ones together.
+    Private Sub Velicina(ByVal forma As Form)
+        Dim mjere As Dictionary(Of Control, Size) = forma.Controls.Cast(Of Control)().ToDictionary(Function(c) c, Function(c) c.Size)
+        forma.AutoSize = False
+        Dim prilagodi As EventHandler =
+            Sub(o, e)
+                Dim vidljive = mjere.Where(Function(m) m.Key.Visible).ToList()
+                If Not forma.Visible OrElse vidljive.Count = 0 Then Return
+                Dim velicina As Size = New Size(vidljive.Max(Function(m) m.Value.Width), vidljive.Sum(Function(m) If(m.Key.Dock = DockStyle.Fill, m.Value.Height, m.Key.Height))) + forma.Padding.Size
+                If forma.ClientSize <> velicina Then forma.ClientSize = velicina
+            End Sub
+        AddHandler forma.Shown, prilagodi
+        AddHandler forma.Layout, Sub(o, e) prilagodi(o, e)
     End Sub
 
     ' A list box or combo bound to a row's value shows that value once its list is filled (Mono's

@@ -199,6 +199,8 @@ Public Class MainWindowTests
         frmPocetna._Djelatnik = id("Ana")
         Dijalog(Of frmKontakti)(pocetna.navKontaktiDodaj,
             Sub(f)
+                ' As wide and high as its panels (the form sizes itself to them).
+                Assert.Equal(New Drawing.Size(f.Panel1.Width, f.Panel1.Height + f.pnlKontakti.Height + f.pnlOsobe.Height + f.pnlBiljeske.Height) + f.Padding.Size, f.ClientSize)
                 Polje(f.cbxNazivProjekta, "Novi")
                 f.ToolStripButton2.PerformClick()
             End Sub)
@@ -385,6 +387,7 @@ Public Class MainWindowTests
         Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblKategorijaKontakti WHERE KategorijaNaziv = N'Upit'"))
         Dijalog(Of frmDrzava)(pocetna.DrzavePartneraMenuItem,
             Sub(f)
+                Assert.InRange(f.Width, 406, 1000)
                 f.navDrzavaAddNew.PerformClick()
                 Polje(f.txtDrzava, "Austrija")
                 Polje(f.txtDrzavaSkraceno, "AT")
