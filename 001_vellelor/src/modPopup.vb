@@ -96,8 +96,9 @@ Module modPopup
         frmSelectPlayers.Text = Tournament & " - Select Players"
         frmSelectPlayers.ShowDialog()
         If frmSelectPlayers.lCoutinueWizard = False Then Exit Sub
-        ' Default My.Forms instances are reused across calls rather than created fresh like the
-        ' two dialogs above.
+        ' The default My.Forms instances of an earlier run are dropped, so each run gets fresh ones
+        ' like the two dialogs above.
+        My.Forms.frmSelectedPlayers = Nothing : My.Forms.frmSeeds = Nothing
         My.Forms.frmSelectedPlayers.Text = Tournament & " - Players List"
         My.Forms.frmSelectedPlayers.ShowDialog()
         If My.Forms.frmSelectedPlayers.lCoutinueWizard = False Then Exit Sub
@@ -132,6 +133,7 @@ Module modPopup
         frmSelectTeam.Text = Tournament & " - Select Other Qualify Team"
         frmSelectTeam.ShowDialog()
         If frmSelectTeam.lCoutinueWizard = False Then Exit Sub
+        My.Forms.frmSeedsTeam = Nothing
         My.Forms.frmSeedsTeam.Text = Tournament & " - Seeds And Groups"
         My.Forms.frmSeedsTeam.ShowDialog()
         If My.Forms.frmSeedsTeam.lCoutinueWizard = False Then Exit Sub

@@ -33,11 +33,13 @@ Public MustInherit Class PlayTest
         File.Delete(_file)
     End Sub
 
-    ' Answered after the tick returns: an answer may open the next window and wait on it.
+    ' Answered after the tick returns: an answer may open the next window and wait on it. A window
+    ' shown again is answered again.
     Private Sub Tick(sender As Object, e As EventArgs)
         Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.Modal AndAlso Not _answered.Contains(x))
         If f Is Nothing Then Return
         _answered.Add(f)
+        AddHandler f.VisibleChanged, Sub() If Not f.Visible Then _answered.Remove(f)
         If f.GetType().Name = "MessageBoxForm" Then
             Messages.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
             f.BeginInvoke(Sub() f.Controls.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "OK" OrElse b.Text.Replace("&", "") = "Yes").PerformClick())

@@ -20,13 +20,17 @@ Public Class PlayTests
         End If
     End Sub
 
-    ' The team wizard: the edition, no team of the user's, each zone's slots filled in list order.
-    Private Shared Sub Team(f As Form)
+    ' The team wizard: the edition, no team of the user's, each zone's slots filled in list order;
+    ' for the Uber Cup the seeding window is kept and closed.
+    Private Uber As Boolean
+    Private ReadOnly Seeding As New List(Of Form)
+
+    Private Sub Team(f As Form)
         Select Case True
             Case TypeOf f Is frmAddEditTournament
                 With CType(f, frmAddEditTournament)
-                    SelectItem(.cbo_TournamentOrg, "Thomas Cup")
-                    .txt_StartDate.Text = "03-Mar-2008"
+                    SelectItem(.cbo_TournamentOrg, If(Uber, "Uber Cup", "Thomas Cup"))
+                    .txt_StartDate.Text = If(Uber, "07-Apr-2008", "03-Mar-2008")
                     SelectItem(.cbo_HostCountry, "China")
                     .txt_HostCity.Text = "Beijing"
                     Click(.but_Save)
@@ -42,17 +46,25 @@ Public Class PlayTests
                     End If
                 Next
                 Click(CType(f, frmSelectTeams).but_Next)
+            Case TypeOf f Is frmSeedsTeam AndAlso Uber
+                Seeding.Add(f)
+                Click(CType(f, frmSeedsTeam).but_Close)
             Case Else
+                Seeding.Add(f)
                 Click(CType(f.GetType().GetProperty("but_Next", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Control))
         End Select
+    End Sub
+
+    Private Shared Sub StartPlay(main As frmMain)
+        Dim strip = main.DotNetBarManager1.Bars(0).Controls.OfType(Of MenuStrip)().Single()
+        strip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripItem)()).Single(Function(i) i.Name = "mnu_StartPlay").PerformClick()
     End Sub
 
     <Fact>
     Public Sub StartPlayRunsTheWizardAndPlayingEveryDayCompletesTheTournamentWithItsPoints()
         Answer = AddressOf Individual
         Using main = Start()
-            Dim strip = main.DotNetBarManager1.Bars(0).Controls.OfType(Of MenuStrip)().Single()
-            strip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripItem)()).Single(Function(i) i.Name = "mnu_StartPlay").PerformClick()
+            StartPlay(main)
             Dim t = main.MdiChildren.OfType(Of frmTournament)().Single()
             Assert.Equal("InProgress", Scalar("SELECT Status FROM Tournaments"))
             ' The top seed faces the first bye and goes through to round 2.
@@ -105,6 +117,14 @@ Public Class PlayTests
             ' The statistics icon of a game asks for that game's statistics; an auto game keeps none.
             Raise(t.lst_Match, "OnCellDoubleClick", New DataGridViewCellEventArgs(9, 1))
             Assert.Equal("Statistics not avialable", Messages.Last())
+            ' A second team wizard seeds in a window of its own; closed, it leaves the edition unplayed.
+            Uber = True
+            StartPlay(main)
+            Assert.Single(main.MdiChildren.OfType(Of frmTournamentTeam)())
+            Assert.Equal("Schedule", Scalar("SELECT Status FROM Tournaments WHERE OrgID = 2"))
+            Dim seeds = Seeding.OfType(Of frmSeedsTeam)().ToList()
+            Assert.Equal(2, seeds.Count)
+            Assert.NotSame(seeds(0), seeds(1))
         End Using
     End Sub
 End Class
