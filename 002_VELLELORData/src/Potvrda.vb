@@ -64,7 +64,8 @@ Friend Module Potvrda
     ''' <summary>
     ''' Readies a dialog for Mono. The row that AddNew adds becomes the current one, as with .NET's
     ''' BindingSource (Mono's leaves the position where it was, so what is typed next goes into
-    ''' another row), and a list's first row reaches the bound controls (Mono's do not hear of it).
+    ''' another row), and a list's first row reaches the bound controls and the CurrentChanged
+    ''' handlers (Mono tells neither).
     ''' A dialog shown with ShowDialog is disposed once its caller is done with it: left to the
     ''' garbage collector, Mono's controls dispose on the finalizer thread and end the program.
     ''' </summary>
@@ -126,6 +127,7 @@ Friend Module Potvrda
             Catch ex As Exception
             End Try
         Next
+        GetType(BindingSource).GetMethod("OnCurrentChanged", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bs, {EventArgs.Empty})
     End Sub
 
     Private Sub NoviRed(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs)

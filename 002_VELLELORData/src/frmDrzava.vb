@@ -802,6 +802,9 @@ Public Class frmDrzava
         Else
             bsGrad.AddNew()
         End If
+        ' The city panel is off while the country has no city, so it is turned on for the first.
+        pnlGrad.Enabled = True
+        txtNazivGrada.Focus()
 
 
         pnlDrzava.Enabled = False

@@ -391,7 +391,10 @@ Public Class MainWindowTests
                 f.navDrzavaAddNew.PerformClick()
                 Polje(f.txtDrzava, "Austrija")
                 Polje(f.txtDrzavaSkraceno, "AT")
+                Polje(f.txtPozivniBroj, "43")
                 f.navGradAddNew.PerformClick()
+                ' The country's first city can be typed in.
+                Assert.True(f.pnlGrad.Enabled)
                 Polje(f.txtNazivGrada, "Beč")
                 f.ToolStripButton2.PerformClick()
             End Sub)
