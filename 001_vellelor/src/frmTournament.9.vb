@@ -5,7 +5,7 @@ Partial Public Class frmTournament
 
     ''' <summary>
     ''' Checks rounds in the fixed order 1, 2, 3, Quarter, Semi, Final and returns the first round
-    ''' that has at least one match with a WinID set. Returns "1" when no round has a decided match.
+    ''' that still has a match without a WinID. Returns "1" when every round is decided.
     ''' </summary>
     Private Function GetInCompleteRound() As String
         Dim r As New Matches
@@ -25,7 +25,7 @@ Partial Public Class frmTournament
             .Where.Round.Operator = WhereParameter.Operand.Equal
 
             .Where.WinID.Conjuction = WhereParameter.Conj.And
-            .Where.WinID.Operator = WhereParameter.Operand.IsNotNull
+            .Where.WinID.Operator = WhereParameter.Operand.IsNull
             .Query.Load("AND")
 
             If .RowCount > 0 Then
@@ -42,7 +42,7 @@ Partial Public Class frmTournament
                     .Where.Round.Operator = WhereParameter.Operand.Equal
 
                     .Where.WinID.Conjuction = WhereParameter.Conj.And
-                    .Where.WinID.Operator = WhereParameter.Operand.IsNotNull
+                    .Where.WinID.Operator = WhereParameter.Operand.IsNull
                     .Query.Load("AND")
                 End With
                 If .RowCount > 0 Then
@@ -59,7 +59,7 @@ Partial Public Class frmTournament
                         .Where.Round.Operator = WhereParameter.Operand.Equal
 
                         .Where.WinID.Conjuction = WhereParameter.Conj.And
-                        .Where.WinID.Operator = WhereParameter.Operand.IsNotNull
+                        .Where.WinID.Operator = WhereParameter.Operand.IsNull
                         .Query.Load("AND")
                     End With
                     If .RowCount > 0 Then
@@ -76,7 +76,7 @@ Partial Public Class frmTournament
                             .Where.Round.Operator = WhereParameter.Operand.Equal
 
                             .Where.WinID.Conjuction = WhereParameter.Conj.And
-                            .Where.WinID.Operator = WhereParameter.Operand.IsNotNull
+                            .Where.WinID.Operator = WhereParameter.Operand.IsNull
                             .Query.Load("AND")
                         End With
                         If .RowCount > 0 Then
@@ -93,7 +93,7 @@ Partial Public Class frmTournament
                                 .Where.Round.Operator = WhereParameter.Operand.Equal
 
                                 .Where.WinID.Conjuction = WhereParameter.Conj.And
-                                .Where.WinID.Operator = WhereParameter.Operand.IsNotNull
+                                .Where.WinID.Operator = WhereParameter.Operand.IsNull
                                 .Query.Load("AND")
                             End With
                             If .RowCount > 0 Then
@@ -110,7 +110,7 @@ Partial Public Class frmTournament
                                     .Where.Round.Operator = WhereParameter.Operand.Equal
 
                                     .Where.WinID.Conjuction = WhereParameter.Conj.And
-                                    .Where.WinID.Operator = WhereParameter.Operand.IsNotNull
+                                    .Where.WinID.Operator = WhereParameter.Operand.IsNull
                                     .Query.Load("AND")
                                 End With
                                 If .RowCount > 0 Then
