@@ -118,8 +118,7 @@ Friend Module Potvrda
     End Sub
 
     Private Sub PrviRed(ByVal forma As Control, ByVal bs As BindingSource)
-        Dim red As DataRowView = TryCast(If(bs.Count = 1 AndAlso bs.Position = 0, bs.Current, Nothing), DataRowView)
-        If red Is Nothing OrElse Not red.IsNew Then Return
+        If bs.Count <> 1 OrElse bs.Position <> 0 Then Return
         For Each veza As Binding In Veze(forma)
             ' A list box whose list has not caught up yet is left to do so.
             Try

@@ -396,6 +396,10 @@ Public Class MainWindowTests
                 ' The country's first city can be typed in.
                 Assert.True(f.pnlGrad.Enabled)
                 Polje(f.txtNazivGrada, "Beč")
+                ' The first city shows its own ID (its row went straight into the table) and is
+                ' committed when the name is left.
+                Assert.Equal(CType(f.bsGrad.Current, DataRowView)("ID_Grad").ToString(), f.txtID_Grad.Text)
+                f.SelectNextControl(f.txtNazivGrada, True, True, True, True)
                 f.ToolStripButton2.PerformClick()
             End Sub)
         Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblGrad g INNER JOIN tblDrzava d ON g.ID_Drzava = d.ID_Drzava WHERE d.Drzava = N'Austrija' AND g.NazivGrada = N'Beč'"))
