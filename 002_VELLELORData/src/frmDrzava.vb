@@ -95,6 +95,11 @@ Public Class frmDrzava
         ' The relation is given once its parent is the caller's dataset: Mono drops a relation given
         ' before its parent's list is made, and fails when the parent changes under it.
         BindingSource1.DataMember = "FK_tblGrad_tblDrzava"
+        ' Unsaved countries and cities count down from -1, IDs the database never gives: counting up
+        ' from 0, a second new country took the ID saved for the first, and with it its cities.
+        For Each stupac As DataColumn In {VELLELOR_DatabaseDataSet.tblDrzava.ID_DrzavaColumn, VELLELOR_DatabaseDataSet.tblGrad.ID_GradColumn}
+            If stupac.AutoIncrementStep > 0 Then stupac.AutoIncrementStep = -1 : stupac.AutoIncrementSeed = -1
+        Next
 
         ' Populate AutoComplete lists with Country names
         Dim qDrzave = From dr In VELLELOR_DatabaseDataSet.tblDrzava Select dr.Drzava

@@ -385,6 +385,8 @@ Public Class MainWindowTests
             End Sub)
         Assert.Equal({"Ponuda", "Upit"}, pocetna.VELLELOR_DatabaseDataSet.tblKategorijaKontakti.Select(Function(r) r.KategorijaNaziv).ToArray())
         Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblKategorijaKontakti WHERE KategorijaNaziv = N'Upit'"))
+        ' A country someone else saved meanwhile: the database's next ID is past the dataset's.
+        Dim drugi As Long = Exec("INSERT INTO tblDrzava (Drzava, DrzavaSkraceno) VALUES (N'Njemačka', N'DE')")
         Dijalog(Of frmDrzava)(pocetna.DrzavePartneraMenuItem,
             Sub(f)
                 Assert.InRange(f.Width, 406, 1000)
@@ -400,9 +402,18 @@ Public Class MainWindowTests
                 ' committed when the name is left.
                 Assert.Equal(CType(f.bsGrad.Current, DataRowView)("ID_Grad").ToString(), f.txtID_Grad.Text)
                 f.SelectNextControl(f.txtNazivGrada, True, True, True, True)
+                ' A second new country with its city, saved together with the first.
+                f.navDrzavaAddNew.PerformClick()
+                Polje(f.txtDrzava, "Italija")
+                Polje(f.txtDrzavaSkraceno, "IT")
+                Polje(f.txtPozivniBroj, "39")
+                f.navGradAddNew.PerformClick()
+                Polje(f.txtNazivGrada, "Rim")
+                f.SelectNextControl(f.txtNazivGrada, True, True, True, True)
                 f.ToolStripButton2.PerformClick()
             End Sub)
-        Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblGrad g INNER JOIN tblDrzava d ON g.ID_Drzava = d.ID_Drzava WHERE d.Drzava = N'Austrija' AND g.NazivGrada = N'Beč'"))
+        Assert.Equal(2, Broj("SELECT COUNT(*) FROM tblGrad g INNER JOIN tblDrzava d ON g.ID_Drzava = d.ID_Drzava WHERE d.Drzava = N'Austrija' AND g.NazivGrada = N'Beč' OR d.Drzava = N'Italija' AND g.NazivGrada = N'Rim'"))
+        Exec("DELETE FROM tblDrzava WHERE ID_Drzava = @p0", drugi)
     End Sub
 
     <Fact>
