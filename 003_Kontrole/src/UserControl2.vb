@@ -110,7 +110,6 @@ Public Class UserControl2
         Dim PrviDanMj1 As DateTime
         Dim PrviDm As Integer
         Dim Datum11 As DateTime
-        Dim strin As String
         Dim st As String
         Dim Dat12 As Date
         Dim LLLL As IList
