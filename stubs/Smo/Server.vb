@@ -6,7 +6,6 @@ Imports Microsoft.SqlServer.Management.Common
 
 Namespace Smo
     Public Class Server
-        Public ReadOnly Property Name As String
         Public ReadOnly Property ConnectionContext As ServerConnection
         Public ReadOnly Property Databases As DatabaseCollection
 
@@ -16,7 +15,6 @@ Namespace Smo
         End Sub
 
         Public Sub New(name As String)
-            Me.Name = name
             ConnectionContext = New ServerConnection(name)
             Databases = New DatabaseCollection(Me)
         End Sub
@@ -62,17 +60,12 @@ Namespace Smo
     End Class
 
     Public NotInheritable Class SmoApplication
-        ''' <summary>The servers known here: the one VELLELOR_SQL_SERVER names (column 0 is its name).</summary>
+        ''' <summary>The servers known here: the one VELLELOR_SQL_SERVER names, in the column Name.</summary>
         Public Shared Function EnumAvailableSqlServers() As DataTable
             Dim t As New DataTable("SqlServers")
             t.Columns.Add("Name", GetType(String))
-            t.Columns.Add("Server", GetType(String))
-            t.Columns.Add("Instance", GetType(String))
-            t.Columns.Add("IsClustered", GetType(Boolean))
-            t.Columns.Add("Version", GetType(String))
-            t.Columns.Add("IsLocal", GetType(Boolean))
             Dim name As String = Environment.GetEnvironmentVariable("VELLELOR_SQL_SERVER")
-            If Not String.IsNullOrEmpty(name) Then t.Rows.Add(name, name.Split(","c)(0), "", False, "", True)
+            If Not String.IsNullOrEmpty(name) Then t.Rows.Add(name)
             Return t
         End Function
     End Class
