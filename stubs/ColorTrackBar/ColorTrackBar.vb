@@ -1,10 +1,9 @@
-' Stand-in for GradientControls.ColorTrackBar: a slider drawn as a bar with a tracker that the user
-' drags (or clicks to) between Minimum and Maximum; the code reads and writes Value. The designers
-' of 001_vellelor spell the same setting of each enumeration differently, so each spelling is here,
-' with the value the designers give it.
+' Stand-in for GradientControls.ColorTrackBar: a slider drawn as a horizontal bar (every designer lays
+' it so) with a tracker that the user drags (or clicks to) between Minimum and Maximum; the code reads
+' and writes Value. The designers of 001_vellelor spell the same setting of each enumeration
+' differently, so each spelling is here, with the value the designers give it.
 
 Public Enum Orientations
-    Vertical = 0
     Horizontal = 1
 End Enum
 
@@ -77,24 +76,17 @@ Public Class ColorTrackBar
         End Set
     End Property
 
-    Private ReadOnly Property Horizontal As Boolean
-        Get
-            Return BarOrientation = Orientations.Horizontal
-        End Get
-    End Property
-
     ' The length along the bar that the tracker's centre can travel.
     Private ReadOnly Property Travel As Integer
         Get
-            Return Math.Max(1, If(Horizontal, Width, Height) - TrackerSize)
+            Return Math.Max(1, Width - TrackerSize)
         End Get
     End Property
 
     Private Function TrackerRect() As Rectangle
         Dim span As Integer = Math.Max(1, m_Maximum - m_Minimum)
         Dim pos As Integer = CInt((m_Value - m_Minimum) * CLng(Travel) \ span)
-        If Horizontal Then Return New Rectangle(pos, 0, TrackerSize, Height - 1)
-        Return New Rectangle(0, Height - TrackerSize - pos, Width - 1, TrackerSize)
+        Return New Rectangle(pos, 0, TrackerSize, Height - 1)
     End Function
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
@@ -111,7 +103,7 @@ Public Class ColorTrackBar
     End Sub
 
     Private Sub MoveTo(ByVal pt As Point)
-        Dim along As Integer = If(Horizontal, pt.X, Height - pt.Y) - TrackerSize \ 2
+        Dim along As Integer = pt.X - TrackerSize \ 2
         Value = m_Minimum + CInt(Math.Round(along * (m_Maximum - m_Minimum) / CDbl(Travel)))
     End Sub
 
