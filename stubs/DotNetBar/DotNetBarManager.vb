@@ -22,9 +22,6 @@ Public Class DotNetBarManager
 
     Private m_ParentForm As Form
 
-    Public Sub New()
-    End Sub
-
     Public Sub New(ByVal container As IContainer)
         container.Add(Me)
     End Sub
