@@ -7,14 +7,9 @@ Imports CrystalDecisions.Shared
 
 Namespace Windows.Forms
 
+    ''' <summary>Arguments of Navigate, raised when ShowNthPage moves to another page.</summary>
     Public Class NavigateEventArgs
         Inherits EventArgs
-        Public Sub New(ByVal currentPageNumber As Integer, ByVal newPageNumber As Integer)
-            Me.CurrentPageNumber = currentPageNumber
-            Me.NewPageNumber = newPageNumber
-        End Sub
-        Public ReadOnly Property CurrentPageNumber As Integer
-        Public ReadOnly Property NewPageNumber As Integer
     End Class
 
     ''' <summary>Arguments of DrillDownSubreport (the stand-in has no drill-down, so never raised).</summary>
@@ -178,7 +173,7 @@ Namespace Windows.Forms
         Public Sub ShowNthPage(ByVal pageNumber As Integer)
             Dim current As Integer = _view.CurrentPage
             _view.ShowPage(pageNumber)
-            If _view.CurrentPage <> current Then RaiseEvent Navigate(Me, New NavigateEventArgs(current, _view.CurrentPage))
+            If _view.CurrentPage <> current Then RaiseEvent Navigate(Me, New NavigateEventArgs())
         End Sub
 
         Public Sub ShowFirstPage()

@@ -23,7 +23,7 @@
 '     </subreport>
 '   </report>
 '
-' Every object takes name= and may take left=, top=, width=, height= (integers, twips).
+' Every object takes name= and may take left=, width=, height= (integers, twips).
 ' table=: the DataTable of the data source (SetDataSource) that the report lists; without it, the
 '   DataTable given, or the data set's first table that has rows.
 ' columns=: the columns shown, in that order; without it, every column but binary ones.

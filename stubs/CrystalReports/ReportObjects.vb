@@ -73,7 +73,6 @@ Namespace CrystalReports.Engine
     Public MustInherit Class ReportObject
         Public Property Name As String
         Public Property Left As Integer
-        Public Property Top As Integer
         Public Property Width As Integer
         Public Property Height As Integer
 
@@ -89,7 +88,6 @@ Namespace CrystalReports.Engine
             End Select
             obj.Name = CStr(el.Attribute("name"))
             obj.Left = If(CType(el.Attribute("left"), Integer?), 0)
-            obj.Top = If(CType(el.Attribute("top"), Integer?), 0)
             obj.Width = If(CType(el.Attribute("width"), Integer?), 0)
             obj.Height = If(CType(el.Attribute("height"), Integer?), 0)
             Return obj
