@@ -693,10 +693,10 @@ Public Class frmDrzava
             pnlDrzava.Enabled = True
         End If
 
-        ' An empty city ID means no city is shown. The panel is enabled only if the country has
-        ' cities, and the partner check is skipped.
+        ' The city panel is enabled only if the country has cities, the one shown or others.
+        pnlGrad.Enabled = CBool(Math.Sign(bsGrad.Count))
+        ' An empty city ID means no city is shown, and the partner check is skipped.
         If txtID_Grad.TextLength < 1 Then
-            pnlGrad.Enabled = CBool(Math.Sign(bsGrad.Count))
             navGrad.Enabled = True
             navGradDelete.Enabled = bsGrad.Count > 0 And (frmPocetna.Brisanje = True Or JeliNoviIDGrad)
             navGradDelete.ToolTipText = tooltipovi.ToolTipBrisanje(bsGrad.Count, navGradDelete.Enabled)

@@ -394,6 +394,10 @@ Public Class MainWindowTests
                 Polje(f.txtDrzava, "Austrija")
                 Polje(f.txtDrzavaSkraceno, "AT")
                 Polje(f.txtPozivniBroj, "43")
+                ' Another country's cities can be picked after this one without any.
+                f.bsDrzava.Position = f.bsDrzava.Find("Drzava", "HR")
+                Assert.True(f.pnlGrad.Enabled)
+                f.bsDrzava.Position = f.bsDrzava.Find("Drzava", "Austrija")
                 f.navGradAddNew.PerformClick()
                 ' The country's first city can be typed in.
                 Assert.True(f.pnlGrad.Enabled)
