@@ -137,7 +137,7 @@ Friend Class Engine
         InTransaction = False
     End Sub
 
-    Public Sub Run(sql As String)
+    Private Sub Run(sql As String)
         Try
             Exec(sql)
         Catch ex As SqliteException

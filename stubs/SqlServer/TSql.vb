@@ -364,19 +364,17 @@ Friend Module TSql
                 i = close + 1
                 Continue While
             End If
-            If call_ AndAlso t.Is_("SCOPE_IDENTITY", "IDENT_CURRENT") Then
+            If call_ AndAlso t.Is_("SCOPE_IDENTITY") Then
                 out.AddRange(Tokenize("last_insert_rowid()"))
                 i = CloseOf(toks, i + 1) + 1
                 Continue While
             End If
-            If (call_ AndAlso t.Is_("GETDATE", "SYSDATETIME")) OrElse t.Is_("CURRENT_TIMESTAMP") Then
+            If call_ AndAlso t.Is_("GETDATE") Then
                 out.AddRange(Tokenize("strftime('%Y-%m-%d %H:%M:%f','now','localtime')"))
-                i = If(call_, CloseOf(toks, i + 1) + 1, i + 1)
+                i = CloseOf(toks, i + 1) + 1
                 Continue While
             End If
-            If t.Kind = TokKind.Param AndAlso t.Text.Equals("@@IDENTITY", StringComparison.OrdinalIgnoreCase) Then
-                out.AddRange(Tokenize("last_insert_rowid()"))
-            ElseIf t.Kind = TokKind.Param AndAlso t.Text.Equals("@@ROWCOUNT", StringComparison.OrdinalIgnoreCase) Then
+            If t.Kind = TokKind.Param AndAlso t.Text.Equals("@@ROWCOUNT", StringComparison.OrdinalIgnoreCase) Then
                 out.AddRange(Tokenize("changes()"))
             ElseIf call_ AndAlso t.Is_("ISNULL") Then
                 out.Add(New Tok(TokKind.Word, "IFNULL"))
@@ -411,11 +409,7 @@ Friend Module TSql
                 last = p + 1
                 limit = New List(Of Tok) From {toks(p + 1)}
             End If
-            Dim percent As Boolean = last + 1 < toks.Count AndAlso toks(last + 1).Is_("PERCENT")
-            If percent Then last += 1
-            If last + 2 < toks.Count AndAlso toks(last + 1).Is_("WITH") AndAlso toks(last + 2).Is_("TIES") Then last += 2
             toks.RemoveRange(p, last - p + 1)
-            If percent Then Continue For
             ' The query ends at the parenthesis that closes around it, or at the end.
             Dim depth As Integer = 0
             Dim e As Integer = toks.Count

@@ -529,23 +529,14 @@ Friend Class TdsSession
                     env.U8(8) : env.Raw(BitConverter.GetBytes(transactionId))
                     env.U8(0)
                 Case 7, 8
-                    Dim savepoint As String = r.BVarChar()
-                    If kind = 8 AndAlso savepoint <> "" Then
-                        engine.Run("ROLLBACK TO """ & savepoint.Replace("""", """""") & """")
-                        env = Nothing
-                    Else
-                        If kind = 7 Then engine.Commit() Else engine.Rollback()
-                        env.U8(If(kind = 7, 9, 10))
-                        env.U8(0)
-                        env.U8(8) : env.Raw(descriptor)
-                    End If
-                Case 9
-                    engine.Run("SAVEPOINT """ & r.BVarChar().Replace("""", """""") & """")
-                    env = Nothing
+                    If kind = 7 Then engine.Commit() Else engine.Rollback()
+                    env.U8(If(kind = 7, 9, 10))
+                    env.U8(0)
+                    env.U8(8) : env.Raw(descriptor)
                 Case Else
                     Throw New SqlError(3933, "This transaction request is not supported by this SQL Server stand-in.")
             End Select
-            If env IsNot Nothing Then w.Token(&HE3, env)
+            w.Token(&HE3, env)
             Done(w, &HFD, 0, 0, 0)
         Catch ex As SqlError
             ErrorToken(w, ex)
