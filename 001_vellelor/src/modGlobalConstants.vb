@@ -1,6 +1,6 @@
 Module modGlobalConstants
     'Connection String
-    Public dbConn As String = "Data Source=" + Application.StartupPath + "\vellelor2.db;New=False;Compress=True;Synchronous=Off;Version=3"
+    Public dbConn As String = "Data Source=" + Application.StartupPath + "/vellelor2.db;New=False;Compress=True;Synchronous=Off;Version=3"
 
     'New line
     Public Const CRLF As String = vbLf & vbCr

@@ -10,34 +10,14 @@ Public Class SQLiteConnection
         Me.ConnectionString = connectionString
     End Sub
 
-    ''' <summary>
-    ''' The Data Source may be written the Windows way (folder\vellelor2.db): SQLite gets it with
-    ''' forward slashes (MONO_IOMAP does not reach SQLite), or, when that names no file, the file of
-    ''' that name beside the program, so an existing database is opened rather than an empty one
-    ''' created elsewhere.
-    ''' </summary>
     Public Property ConnectionString As String Implements IDbConnection.ConnectionString
         Get
             Return Inner.ConnectionString
         End Get
         Set(value As String)
-            Dim parts = value.Split(";"c)
-            For i = 0 To parts.Length - 1
-                Dim equals = parts(i).IndexOf("="c)
-                If equals > 0 AndAlso String.Equals(parts(i).Substring(0, equals).Trim(), "Data Source", StringComparison.OrdinalIgnoreCase) Then
-                    parts(i) = "Data Source=" & LocateFile(parts(i).Substring(equals + 1).Trim())
-                End If
-            Next
-            Inner.ConnectionString = String.Join(";", parts)
+            Inner.ConnectionString = value
         End Set
     End Property
-
-    Private Shared Function LocateFile(fileName As String) As String
-        Dim forward = fileName.Replace("\"c, "/"c)
-        Dim besideProgram = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Path.GetFileName(forward))
-        If Not File.Exists(forward) AndAlso File.Exists(besideProgram) Then Return besideProgram
-        Return forward
-    End Function
 
     Public Sub Open() Implements IDbConnection.Open
         Inner.Open()

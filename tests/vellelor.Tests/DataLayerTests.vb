@@ -3,15 +3,14 @@ Imports vellelor
 ' Both tests read the vellelor2.db that the build puts beside the program, and change nothing.
 Public Class DataLayerTests
 
+    ' dbConn as it reads when the program starts from its own folder (here it names the test host's).
+    Private ReadOnly _conn As String = "Data Source=" & AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & dbConn.Substring(dbConn.IndexOf("/vellelor2.db"))
+
     <Fact>
     Public Sub ProgramConnectionStringOpensTheDatabaseBesideTheProgram()
-        ' dbConn as it reads here, and as it reads when the program starts from its own folder
-        Dim fromProgramFolder = "Data Source=" & AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c) & dbConn.Substring(dbConn.IndexOf("\vellelor2.db"))
-        For Each conn In {dbConn, fromProgramFolder}
-            Dim levels As New Levels With {.ConnectionString = conn}
-            levels.LoadAll()
-            Assert.Equal(7, levels.RowCount)
-        Next
+        Dim levels As New Levels With {.ConnectionString = _conn}
+        levels.LoadAll()
+        Assert.Equal(7, levels.RowCount)
     End Sub
 
     ' Every view of the schema has its entity class of the same name, and loads with every column that
@@ -19,7 +18,7 @@ Public Class DataLayerTests
     <Fact>
     Public Sub EveryViewAnswersTheColumnsOfItsClass()
         Dim views As New List(Of String)
-        Using cn As New SQLiteConnection(dbConn)
+        Using cn As New SQLiteConnection(_conn)
             cn.Open()
             Dim cmd = cn.CreateCommand()
             cmd.CommandText = "SELECT name FROM sqlite_master WHERE type = 'view'"
@@ -33,7 +32,7 @@ Public Class DataLayerTests
         For Each view In views
             Dim entity = DirectCast(Activator.CreateInstance(GetType(Levels).Assembly.GetType("vellelor." & view)), BusinessEntity)
             Assert.Equal(view, entity.QuerySource)
-            entity.ConnectionString = dbConn
+            entity.ConnectionString = _conn
             entity.Query.Load()
             entity.AddNew()
             Dim columns = entity.GetType().GetNestedType("ColumnNames")

@@ -4,6 +4,11 @@ Imports vellelor
 ' The main window as the program starts it (My.MyApplication.OnCreateMainForm), on the shipped database.
 Public Class MainWindowTests
 
+    ' The program's own dbConn, as it reads when the program starts from the folder it is built in.
+    Public Sub New()
+        dbConn = dbConn.Replace(Application.StartupPath, AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c))
+    End Sub
+
     Private Shared Function MenuItems(items As ItemCollection) As IEnumerable(Of BaseItem)
         Return items.SelectMany(Function(i) {i}.Concat(MenuItems(i.SubItems)))
     End Function
