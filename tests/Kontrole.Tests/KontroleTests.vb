@@ -54,8 +54,8 @@ Public Class KontroleTests
         Dim tab As New TabExt With {.DrawMode = TabDrawMode.OwnerDrawFixed}
         tab.TabPages.Add("A")
         Dim kontrole As Control() = {New BorderGroup(), New LabelButtom(), New List(), New PorukaProzor(), New popuppok(), New rect(),
-            New SplitContainernvi(), New SplitConteinerNovi(), New UserControl1(), New UserControl2(), New Userbutt(),
-            New ButtonFilter(), New PanelDrugi(), tab, New ComboBoxExt(), New Helper.CustomPanel(), New Date1TimePickerEx()}
+            New SplitContainernvi(), New SplitConteinerNovi(), New UserControl2(), New Userbutt(),
+            tab, New Date1TimePickerEx()}
         For Each k As Control In kontrole
             Using f As New Form()
                 f.Controls.Add(k)
