@@ -87,7 +87,7 @@ Public Class EntryJobs
                              End Sub, Drive.Answer("OK"))
             Drive.Click(CType(Main.ActiveMdiChild, frmPlayerDetailsDouble).but_Edit)
         End Using
-        Assert.Equal(-1L, Scalar("SELECT EndParthner FROM MD WHERE MDID = " & mdid))
+        Assert.Equal(-1L, Scalar("SELECT EndParthner FROM MD WHERE MDID = @p0", mdid))
     End Sub
 
     <Fact>

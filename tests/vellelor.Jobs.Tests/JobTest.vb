@@ -54,11 +54,15 @@ UPDATE MS SET Performance = MSID WHERE MSID < 3; UPDATE MD SET Performance = MDI
         vellelor.modLib.LoadCurrentTournament()
     End Sub
 
-    Protected Function Scalar(sql As String) As Object
+    ' Runs sql with the values bound to @p0, @p1, ... in order.
+    Protected Function Scalar(sql As String, ParamArray values() As Object) As Object
         Using cn As New SQLiteConnection(dbConn)
             cn.Open()
             Dim cmd = cn.CreateCommand()
             cmd.CommandText = sql
+            For i = 0 To values.Length - 1
+                cmd.Parameters.Add(New SQLiteParameter("@p" & i, Data.DbType.Object) With {.Value = values(i)})
+            Next
             Return cmd.ExecuteScalar()
         End Using
     End Function

@@ -28,7 +28,7 @@ Public Class TournamentJobs
                              End Sub, Drive.Answer("OK"))
             Drive.Click(list.but_Edit)
         End Using
-        Assert.Equal("Autumn 0", Scalar("SELECT Description || ' ' || HostCountry FROM TournamentOrg WHERE OrgID = " & org.Name))
+        Assert.Equal("Autumn 0", Scalar("SELECT Description || ' ' || HostCountry FROM TournamentOrg WHERE OrgID = @p0", CInt(org.Name)))
         Using d As New Drive(Drive.Answer("Yes"))
             Drive.Click(list.but_Delete)
         End Using
@@ -66,7 +66,7 @@ Public Class TournamentJobs
             ClickNode(Panel.TreeViewCalendars, "0")
             Assert.Empty(d.Messages)
         End Using
-        Assert.Equal("20090810 Schedule -1", Scalar("SELECT StartDate || ' ' || Status || ' ' || MSEvents FROM Tournaments WHERE HostCountry = '" & BidWinCountry & "' AND HostCity = '" & BidWinCity & "'"))
+        Assert.Equal("20090810 Schedule -1", Scalar("SELECT StartDate || ' ' || Status || ' ' || MSEvents FROM Tournaments WHERE HostCountry = @p0 AND HostCity = @p1", BidWinCountry, BidWinCity))
         Dim id = CStr(CurrentTournament.TournamentID)
         Assert.Equal("[Aug10] World Championships", Panel.TreeViewCalendars.Nodes.Find(id, True).Single().Text)
 
