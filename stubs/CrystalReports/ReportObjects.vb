@@ -30,12 +30,6 @@ Namespace CrystalReports.Engine
             End Get
         End Property
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _list.Count
-            End Get
-        End Property
-
         Public Function Contains(ByVal name As String) As Boolean
             Return _byName.ContainsKey(name)
         End Function
