@@ -50,13 +50,15 @@ Friend Module Potvrda
         Next
     End Sub
 
-    Private Iterator Function Veze(ByVal kontrola As Control) As IEnumerable(Of Binding)
+    Private Function Veze(ByVal kontrola As Control) As IEnumerable(Of Binding)
+        Return Sve(kontrola).SelectMany(Function(c) c.DataBindings.Cast(Of Binding)())
+    End Function
+
+    Private Iterator Function Sve(ByVal kontrola As Control) As IEnumerable(Of Control)
         For Each c As Control In kontrola.Controls
-            For Each veza As Binding In c.DataBindings
-                Yield veza
-            Next
-            For Each veza As Binding In Veze(c)
-                Yield veza
+            Yield c
+            For Each d As Control In Sve(c)
+                Yield d
             Next
         Next
     End Function
@@ -80,6 +82,17 @@ Friend Module Potvrda
         AddHandler forma.FormClosed, AddressOf Zatvorena
         AddHandler forma.Load, Sub(o, e) Popisi(forma)
         If forma.AutoSize Then Velicina(forma)
+        For Each kombo As ComboBox In Sve(forma).OfType(Of ComboBox)().Where(Function(k) k.DropDownStyle = ComboBoxStyle.DropDown)
+            AddHandler kombo.Leave, AddressOf Odaberi
+        Next
+    End Sub
+
+    ' As Windows' combo box does when it is left, the item whose text was typed is selected (Mono's
+    ' keeps none selected, so the row never got what was typed).
+    Private Sub Odaberi(ByVal sender As Object, ByVal e As EventArgs)
+        Dim kombo As ComboBox = DirectCast(sender, ComboBox)
+        Dim i As Integer = kombo.FindStringExact(kombo.Text)
+        If i >= 0 AndAlso i <> kombo.SelectedIndex Then kombo.SelectedIndex = i
     End Sub
 
     ' A form that sizes itself to its docked panels (AutoSize) Mono makes a few pixels wide (it

@@ -148,6 +148,13 @@ Public Class MainWindowTests
 
     ' Types or picks a value as a user does: the control gets the focus first, so the one left
     ' before it is validated.
+    ' Types into a combo box's text as a user does (Mono's own text box; setting Text would select
+    ' the item at once).
+    Private Shared Sub Utipkaj(kombo As ComboBox, tekst As String)
+        kombo.Focus()
+        CType(GetType(ComboBox).GetField("textbox_ctrl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(kombo), TextBox).Text = tekst
+    End Sub
+
     Private Shared Sub Polje(c As Control, v As Object)
         c.Focus()
         If TypeOf c Is ComboBox AndAlso Not TypeOf v Is String Then CType(c, ComboBox).SelectedValue = v Else c.Text = CStr(v)
@@ -307,9 +314,12 @@ Public Class MainWindowTests
         Dijalog(Of FormPartner)(pocetna.navPartnerAddNew,
             Sub(f)
                 Polje(f.txtNazivFirme, "Gama")
-                Polje(f.cbxDjelatnost, id("Trgovina"))
-                Polje(f.cbxDrzava, id("HR"))
-                Polje(f.cbxGrad, id("Zagreb"))
+                Utipkaj(f.cbxDjelatnost, "Trgovina")
+                Utipkaj(f.cbxDrzava, "HR")
+                Utipkaj(f.cbxGrad, "Zagreb")
+                Polje(f.txtTelBr, "01 234")
+                ' What was typed was taken: the partner is complete, so persons can be added.
+                Assert.True(f.navPartnerKontaktOsoba.Enabled)
                 f.btnSave.PerformClick()
             End Sub)
         Assert.Equal("Gama", pocetna.txtNazivFirme.Text)
