@@ -161,62 +161,29 @@ Friend Class TdsReader
 
     ''' <summary>
     ''' A parameter's TYPE_INFO and value, as the engine keeps it: Long, Double, String (dates as
-    ''' their stored text), Byte() or Nothing.
+    ''' their stored text), Byte() or Nothing. SqlClient sends 002's parameters (SqlDbType BigInt,
+    ''' Int, Bit, Float, DateTime, NVarChar and Image) as intn, bitn, floatn, datetimen, nvarchar
+    ''' and image.
     ''' </summary>
     Public Function TypedValue() As Object
         Dim t As Byte = U8()
         Select Case t
-            Case &H1F : Return Nothing
-            Case &H30 : Return CLng(U8())
-            Case &H32 : Return CLng(U8())
-            Case &H34 : Return CLng(BitConverter.ToInt16(Bytes(2), 0))
-            Case &H38 : Return CLng(I32())
-            Case &H7F : Return BitConverter.ToInt64(Bytes(8), 0)
-            Case &H3B : Return CDbl(BitConverter.ToSingle(Bytes(4), 0))
-            Case &H3E : Return BitConverter.ToDouble(Bytes(8), 0)
-            Case &H3D, &H3A, &H3C, &H7A : Return Fixed(t, If(t = &H3D OrElse t = &H3C, 8, 4))
-            Case &H26, &H68, &H6D, &H6F, &H6E, &H24
+            Case &H26, &H68, &H6D, &H6F
                 U8()
                 Dim n As Integer = U8()
                 If n = 0 Then Return Nothing
                 Select Case t
-                    Case &H26 : Return Fixed(CByte(If(n = 1, &H30, If(n = 2, &H34, If(n = 4, &H38, &H7F)))), n)
+                    Case &H26 : Return If(n = 1, CLng(U8()), If(n = 2, CLng(BitConverter.ToInt16(Bytes(2), 0)), If(n = 4, CLng(I32()), BitConverter.ToInt64(Bytes(8), 0))))
                     Case &H68 : Return CLng(U8())
                     Case &H6D : Return If(n = 4, CDbl(BitConverter.ToSingle(Bytes(4), 0)), BitConverter.ToDouble(Bytes(8), 0))
-                    Case &H6F : Return Fixed(If(n = 8, &H3D, &H3A), n)
-                    Case &H6E : Return Fixed(If(n = 8, &H3C, &H7A), n)
-                    Case Else : Return New Guid(Bytes(16)).ToString()
+                    Case Else
+                        If n = 4 Then Return Values.DateText(Values.BaseDate.AddDays(U16()).AddMinutes(U16()))
+                        Dim days As Integer = I32()
+                        Return Values.DateText(Values.FromTds(days, CUInt(I32() And &HFFFFFFFFL)))
                 End Select
-            Case &H6A, &H6C, &H37, &H3F
-                U8()
-                U8()
-                Dim scale As Byte = U8()
-                Dim n As Integer = U8()
-                If n = 0 Then Return Nothing
-                Dim positive As Boolean = U8() = 1
-                Dim m(11) As Byte
-                Array.Copy(Bytes(n - 1), m, Math.Min(n - 1, 12))
-                Return CDbl(New Decimal(BitConverter.ToInt32(m, 0), BitConverter.ToInt32(m, 4), BitConverter.ToInt32(m, 8), Not positive, scale))
-            Case &H28
-                Dim n As Integer = U8()
-                If n = 0 Then Return Nothing
-                Return Values.DateText(DateFrom3(Bytes(3)))
-            Case &H29, &H2A, &H2B
-                Dim scale As Integer = U8()
-                Dim n As Integer = U8()
-                If n = 0 Then Return Nothing
-                Dim timeLen As Integer = If(scale <= 2, 3, If(scale <= 4, 4, 5))
-                Dim tb(7) As Byte
-                Array.Copy(Bytes(timeLen), tb, timeLen)
-                Dim time As Long = BitConverter.ToInt64(tb, 0) * CLng(Math.Pow(10, 7 - scale))
-                If t = &H29 Then Return Values.DateText(Values.BaseDate.AddTicks(time))
-                Dim d As DateTime = DateFrom3(Bytes(3)).AddTicks(time)
-                If t = &H2B Then Pos += 2
-                Return Values.DateText(d)
-            Case &HA7, &HAF, &HE7, &HEF, &HA5, &HAD
+            Case &HE7
                 Dim max As Integer = U16()
-                Dim isText As Boolean = t <> &HA5 AndAlso t <> &HAD
-                If isText Then Pos += 5
+                Pos += 5
                 Dim data As Byte()
                 If max = &HFFFF Then
                     data = Plp()
@@ -224,44 +191,15 @@ Friend Class TdsReader
                     Dim n As Integer = U16()
                     data = If(n = &HFFFF, Nothing, Bytes(n))
                 End If
-                If data Is Nothing OrElse Not isText Then Return data
-                Return If(t = &HE7 OrElse t = &HEF, Encoding.Unicode.GetString(data), Encoding.GetEncoding(1252).GetString(data))
-            Case &H23, &H63, &H22
+                Return If(data Is Nothing, Nothing, Encoding.Unicode.GetString(data))
+            Case &H22
                 I32()
-                If t <> &H22 Then Pos += 5
                 Dim n As Integer = I32()
                 If n < 0 Then Return Nothing
-                Dim data As Byte() = Bytes(n)
-                If t = &H22 Then Return data
-                Return If(t = &H63, Encoding.Unicode.GetString(data), Encoding.GetEncoding(1252).GetString(data))
+                Return Bytes(n)
             Case Else
                 Throw New SqlError(8016, "The parameter type 0x" & t.ToString("X2") & " is not supported by this SQL Server stand-in.")
         End Select
-    End Function
-
-    ''' <summary>Fixed-length integer, datetime and money values.</summary>
-    Private Function Fixed(t As Byte, n As Integer) As Object
-        Select Case t
-            Case &H30 : Return CLng(U8())
-            Case &H34 : Return CLng(BitConverter.ToInt16(Bytes(2), 0))
-            Case &H38 : Return CLng(I32())
-            Case &H7F : Return BitConverter.ToInt64(Bytes(8), 0)
-            Case &H3D
-                Dim days As Integer = I32()
-                Return Values.DateText(Values.FromTds(days, CUInt(I32() And &HFFFFFFFFL)))
-            Case &H3A
-                Dim days As Integer = U16()
-                Return Values.DateText(Values.BaseDate.AddDays(days).AddMinutes(U16()))
-            Case &H3C
-                Dim hi As Long = I32()
-                Return ((hi << 32) Or (CLng(I32()) And &HFFFFFFFFL)) / 10000.0R
-            Case Else
-                Return I32() / 10000.0R
-        End Select
-    End Function
-
-    Private Shared Function DateFrom3(b As Byte()) As DateTime
-        Return New DateTime(1, 1, 1).AddDays(b(0) Or (CInt(b(1)) << 8) Or (CInt(b(2)) << 16))
     End Function
 End Class
 
