@@ -649,6 +649,16 @@ Partial Public Class frmPocetna
 
 #End Region
 
+    ''' <summary>
+    ''' The partner column shows the partner's name, as .NET's combo box column does (Mono's shows
+    ''' the ID it holds).
+    ''' </summary>
+    Private Sub dgvKontakti_CellFormatting(ByVal sender As Object, ByVal e As DataGridViewCellFormattingEventArgs) Handles dgvKontakti.CellFormatting
+        If e.ColumnIndex <> dgvPartner.Index OrElse e.Value Is Nothing OrElse IsDBNull(e.Value) Then Return
+        Dim i As Integer = ViewKontaktPartnerListBindingSource.Find(dgvPartner.ValueMember, e.Value)
+        If i >= 0 Then e.Value = CType(ViewKontaktPartnerListBindingSource(i), DataRowView)(dgvPartner.DisplayMember) : e.FormattingApplied = True
+    End Sub
+
 End Class
 
 ''' <summary>

@@ -187,6 +187,7 @@ Public Class MainWindowTests
         Next
         Assert.Equal(Drawing.Color.LightPink, pocetna.dgvKontakti.Item("dvgDanaDo", 1).Style.BackColor)
         Assert.Equal(-3, CInt(pocetna.dgvKontakti.Item("dvgDanaDo", 1).Value))
+        Assert.Equal("Beta", pocetna.dgvKontakti.Item("dgvPartner", 2).FormattedValue)
         pocetna.PageSizeKontakti = 2
         pocetna.FiltrirajButtonn.PerformClick()
         Assert.Equal({"Treci", "Prvi"}, Projekti())
