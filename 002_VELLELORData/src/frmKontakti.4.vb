@@ -416,7 +416,7 @@ Partial Public Class frmKontakti
         Dim tipac As Boolean = False
         ' Only a plain TextBox is checked. A multiline control of any derived type still has Enter
         ' moved to the next control.
-        If Me.ActiveControl.GetType Is GetType(TextBox) Then
+        If Me.ActiveControl IsNot Nothing AndAlso Me.ActiveControl.GetType Is GetType(TextBox) Then
             Textboxic = Me.ActiveControl
             tipac = Textboxic.Multiline
         End If

@@ -55,9 +55,10 @@ Partial Public Class frmKontakti
     End Sub
 
     Private Sub BiljeskeDateTimePicker_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtpDatumBiljeske.DatumChanged
-        ' Both sides of the And are always evaluated, so the completeness check runs even when
-        ' there are no notes.
-        If bsBiljeskeKontakti.Count > 0 And BiljeskeProvjeraPopunjenosti Then
+        ' With no note there is no date to check (the designer's date comes before any note, and
+        ' locking the panels then left a contact without notes uneditable).
+        If bsBiljeskeKontakti.Count = 0 Then Return
+        If BiljeskeProvjeraPopunjenosti Then
 
             Zavrsi(Me, bsBiljeskeKontakti)
             ErrorProvider.SetError(dtpDatumBiljeske, "")

@@ -215,6 +215,8 @@ Public Class MainWindowTests
         Assert.Equal("Novi", pocetna.txtNazivProjekta.Text)
         Dijalog(Of frmKontakti)(pocetna.navKontaktiEdit,
             Sub(f)
+                ' A contact without notes can be edited.
+                Assert.True(f.pnlKontakti.Enabled)
                 Polje(f.cbxNazivProjekta, "Promijenjeni")
                 f.ToolStripButton2.PerformClick()
             End Sub)
