@@ -153,7 +153,7 @@ Public Class TrialOver
             s = regGetBuyURL("VALVAVIA Business Solutions Ltd.", "VALVAVIA Business Contact Manager 7", "0")
             ' Falls back to the fixed purchase page when neither registry hive has a buy link.
             If s Is Nothing Then s = "www.valvavia.hr/VELLELOR_files/kupi.asp"
-            Process.Start(s)
+            WinAPI.ShellExecute(s)
 
         Else
             Dim dlgBuy As New frmBuy

@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The user32 window-style calls MyRender makes to draw the menus slightly translucent. Windows has
 ''' them; elsewhere there is no user32, so they do nothing and return 0 and the menus stay opaque.
+''' ShellExecute opens the program's links and Help.
 ''' </summary>
 Public Class WinAPI
 
@@ -24,5 +25,13 @@ Public Class WinAPI
         If Not NaWindowsu Then Return 0
         Return SetLayeredWindowAttributesUser32(hWnd, crKey, CByte(bAlpha), dwFlags)
     End Function
+
+    ''' <summary>
+    ''' Opens a page, mail link or file with the program the desktop gives it: the Windows shell through
+    ''' Process.Start; elsewhere Mono's Process.Start can't open a link, so xdg-open does.
+    ''' </summary>
+    Public Shared Sub ShellExecute(ByVal target As String)
+        If NaWindowsu Then Process.Start(target) Else Process.Start("xdg-open", """" & target & """")
+    End Sub
 
 End Class

@@ -25,7 +25,7 @@ Public Class frmBuy
 
     Private Sub lnkProdavac_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkProdavac.LinkClicked
         Try
-            System.Diagnostics.Process.Start("http://" & lnkProdavac.Text)
+            WinAPI.ShellExecute("http://" & lnkProdavac.Text)
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try

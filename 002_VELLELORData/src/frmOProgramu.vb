@@ -98,7 +98,7 @@ Public NotInheritable Class frmOProgramu
                 sInfo.FileName = "http://www.developer-site.example/product.htm"
             End If
 
-            System.Diagnostics.Process.Start(sInfo)
+            WinAPI.ShellExecute(sInfo.FileName)
         Catch exception As System.Exception
 
         End Try
@@ -108,7 +108,7 @@ Public NotInheritable Class frmOProgramu
         Try
             ' The link's own text is used as the recipient address.
             Dim url As String = "mailto:" & LinkLabel1.Text & "?subject=" & "Version:" & frmPocetna.OprgVerzija 'Message subject
-            System.Diagnostics.Process.Start(url)
+            WinAPI.ShellExecute(url)
         Catch exception As System.Exception
 
         End Try

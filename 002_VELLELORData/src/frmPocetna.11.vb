@@ -335,20 +335,20 @@ Partial Public Class frmPocetna
         Try
 
             Dim Config As Configuration = ConfigurationManager.OpenExeConfiguration(ConfigurationUserLevel.None)
-            Dim path As String = Config.FilePath.ToLower
+            Dim path As String = Config.FilePath
             ' Only the Croatian culture gets the hr subfolder. Every other culture opens the
             ' default help page.
             If My.Resources.Jezik.Culture.ThreeLetterWindowsLanguageName = "HRV" Then
-                path = path.Replace("vellelor.data.exe.config", "Help\hr\VELLELOR_Help.htm")
+                path = Replace(path, "vellelor.data.exe.config", "Help\hr\VELLELOR_Help.htm", Compare:=CompareMethod.Text)
             Else
-                path = path.Replace("vellelor.data.exe.config", "Help\VELLELOR_Help.htm")
+                path = Replace(path, "vellelor.data.exe.config", "Help\VELLELOR_Help.htm", Compare:=CompareMethod.Text)
             End If
 
             path = path.Replace("\", "/")
             path = "file://" & path
             ' Any failure in building the path or starting the browser is shown to the user
             ' instead of being thrown.
-            System.Diagnostics.Process.Start(path)
+            WinAPI.ShellExecute(path)
 
 
         Catch ex As Exception
@@ -423,7 +423,7 @@ Partial Public Class frmPocetna
         Else
             Dim buyUrl As Object = regGetBuyURL("VALVAVIA Business Solutions Ltd.", "VALVAVIA Business Contact Manager 7", "0")
             If buyUrl Is Nothing Then buyUrl = "www.valvavia.example/VELLELOR_files/kupi.asp"
-            System.Diagnostics.Process.Start(buyUrl)
+            WinAPI.ShellExecute(buyUrl)
         End If
 
     End Sub
@@ -455,14 +455,14 @@ Partial Public Class frmPocetna
             emailAdd = "mailto:" & Me.txtPKEmail.Text
         End If
 
-        Process.Start(emailAdd)
+        WinAPI.ShellExecute(emailAdd)
 
     End Sub
 
     Private Sub OpeMenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenMenu.Click
-        ' The web field's text is passed unchanged to Process.Start, which opens it with the
+        ' The web field's text is passed unchanged to the shell, which opens it with the
         ' associated program.
-        Process.Start(Me.txtWeb.Text)
+        WinAPI.ShellExecute(Me.txtWeb.Text)
     End Sub
 
     ''' <summary>

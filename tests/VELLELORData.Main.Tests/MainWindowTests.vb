@@ -515,6 +515,33 @@ Public Class MainWindowTests
             End Sub)
     End Sub
 
+    ' The web and mail links go to the desktop's opener: here an xdg-open that writes down what it gets.
+    <Fact>
+    Public Sub WebAndMailLinksOpenOnTheDesktop()
+        Dim mapa As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Dim zapis As String = IO.Path.Combine(mapa, "zapis")
+        IO.Directory.CreateDirectory(mapa)
+        IO.File.WriteAllText(IO.Path.Combine(mapa, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> '" & zapis & "'" & vbLf)
+        Process.Start("chmod", "+x " & IO.Path.Combine(mapa, "xdg-open")).WaitForExit()
+        Dim put As String = Environment.GetEnvironmentVariable("PATH")
+        Environment.SetEnvironmentVariable("PATH", mapa & ":" & put)
+        Try
+            pocetna.txtWeb.Text = "http://alfa.example"
+            pocetna.OpenMenu.PerformClick()
+            pocetna.txtEmail.Text = "ured@alfa.example"
+            ' A right click on the box names it the menu's source (Mono's Show alone does not).
+            GetType(ContextMenuStrip).GetMethod("SetSourceControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pocetna.OpenEmailContextMenuStrip, {pocetna.txtEmail})
+            pocetna.OpenEmailMenu.PerformClick()
+            For i = 1 To 100
+                If IO.File.Exists(zapis) AndAlso IO.File.ReadAllLines(zapis).Length = 2 Then Exit For
+                Threading.Thread.Sleep(50)
+            Next
+        Finally
+            Environment.SetEnvironmentVariable("PATH", put)
+        End Try
+        Assert.Equal({"http://alfa.example", "mailto:ured@alfa.example"}, IO.File.ReadAllLines(zapis).OrderBy(Function(l) l))
+    End Sub
+
     <Fact>
     Public Sub ConnectionFormTestsTheServer()
         Dijalog(Of frmKonekcija)(pocetna.KonekcijaNaServerMenuItem,
