@@ -88,17 +88,16 @@ Public NotInheritable Class frmOProgramu
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         Try
-            Dim sInfo As New System.Diagnostics.ProcessStartInfo()
-            sInfo.UseShellExecute = True
+            Dim adresa As String
 
             ' Keep these targets in step with the link text set in Load.
             If frmPocetna.DrugaVerzija Then
-                sInfo.FileName = "http://www.product-site.example"
+                adresa = "http://www.product-site.example"
             Else
-                sInfo.FileName = "http://www.developer-site.example/product.htm"
+                adresa = "http://www.developer-site.example/product.htm"
             End If
 
-            WinAPI.ShellExecute(sInfo.FileName)
+            WinAPI.ShellExecute(adresa)
         Catch exception As System.Exception
 
         End Try
