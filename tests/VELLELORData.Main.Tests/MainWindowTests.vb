@@ -9,26 +9,6 @@ Public Class MainWindowTests
     Private Shared ReadOnly podaci As New Lazy(Of Boolean)(AddressOf Unesi)
     Private ReadOnly pocetna As frmPocetna
 
-    Private Shared Function Exec(sql As String, ParamArray values() As Object) As Long
-        Using c As New SqlConnection(StandIn.ConnectionString()), cmd As New SqlCommand(sql & "; SELECT SCOPE_IDENTITY()", c)
-            c.Open()
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return CLng(cmd.ExecuteScalar())
-        End Using
-    End Function
-
-    Private Shared Function Broj(sql As String, ParamArray values() As Object) As Integer
-        Using c As New SqlConnection(StandIn.ConnectionString()), cmd As New SqlCommand(sql, c)
-            c.Open()
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return CInt(cmd.ExecuteScalar())
-        End Using
-    End Function
-
     ' Partners Alfa (Croatia, Zagreb, customer) and Beta (Slovenia, Ljubljana, supplier), each with a
     ' contact person; employees Ana and Marko; Ana's contacts Prvi (overdue), Drugi (in two days),
     ' Marko's Treci (no next date).

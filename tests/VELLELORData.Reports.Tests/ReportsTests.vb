@@ -14,16 +14,6 @@ Public Class ReportsTests
     Private Shared ReadOnly podaci As New Lazy(Of Boolean)(AddressOf Unesi)
     Private ReadOnly pocetna As frmPocetna
 
-    Private Shared Function Exec(sql As String, ParamArray values() As Object) As Long
-        Using c As New SqlConnection(StandIn.ConnectionString()), cmd As New SqlCommand(sql & "; SELECT SCOPE_IDENTITY()", c)
-            c.Open()
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return CLng(cmd.ExecuteScalar())
-        End Using
-    End Function
-
     ' Alfa (Croatia, contact person Iva Ivić) and Beta (Slovenia, Jan Novak); Ana's contacts "Prvi"
     ' (overdue, with Iva and a note) and "Drugi" (in two days), Marko's "Treci" (in three days).
     Private Shared Function Unesi() As Boolean
