@@ -1,36 +1,25 @@
 Imports vellelor
-Imports Finisar.SQLite
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
-' Each job test starts the main window on its own copy of the shipped database, with the flag and
-' photo folders beside the tests (photos in a folder of its own).
+' Each job test starts the main window on its own copy of the shipped database (ShippedCopyTest),
+' with the flags beside the tests and the photos in a folder of its own.
 Public MustInherit Class JobTest
-    Implements IDisposable
+    Inherits ShippedCopyTest
 
-    Private ReadOnly _file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".db")
-    Private ReadOnly _saved As String() = {dbConn, FLAGSPATH, FLAGBPATH, PLAYERPATH}
     Protected ReadOnly Photos As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString()) & "/"
     Protected ReadOnly Main As frmMain
     Protected ReadOnly Panel As frmMenuPanel
 
     Protected Sub New()
-        Dim base = AppDomain.CurrentDomain.BaseDirectory
-        File.Copy(Path.Combine(base, "vellelor2.db"), _file)
         Directory.CreateDirectory(Photos)
-        File.Copy(Path.Combine(base, "players", "No Photo.jpg"), Photos & "No Photo.jpg")
-        dbConn = "Data Source=" & _file & ";New=False;Compress=True;Synchronous=Off;Version=3"
-        FLAGSPATH = Path.Combine(base, "images", "flag_small") & "/"
-        FLAGBPATH = Path.Combine(base, "images", "flag_big") & "/"
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "players", "No Photo.jpg"), Photos & "No Photo.jpg")
         PLAYERPATH = Photos
         Main = Start()
         Panel = CType(Main.DotNetBarManager1.Bars(2).Controls(0), frmMenuPanel)
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         Main.Dispose()
-        dbConn = _saved(0) : FLAGSPATH = _saved(1) : FLAGBPATH = _saved(2) : PLAYERPATH = _saved(3)
-        File.Delete(_file)
+        MyBase.Dispose()
         Directory.Delete(Photos, True)
     End Sub
 
@@ -53,19 +42,6 @@ INSERT INTO Ranking (RankDate, Events, ID, Point, Total) VALUES
 UPDATE MS SET Performance = MSID WHERE MSID < 3; UPDATE MD SET Performance = MDID WHERE MDID < 3")
         vellelor.modLib.LoadCurrentTournament()
     End Sub
-
-    ' Runs sql with the values bound to @p0, @p1, ... in order.
-    Protected Function Scalar(sql As String, ParamArray values() As Object) As Object
-        Using cn As New SQLiteConnection(dbConn)
-            cn.Open()
-            Dim cmd = cn.CreateCommand()
-            cmd.CommandText = sql
-            For i = 0 To values.Length - 1
-                cmd.Parameters.Add(New SQLiteParameter("@p" & i, Data.DbType.Object) With {.Value = values(i)})
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
 
     ' Clicks an item of the main menu.
     Protected Sub Menu(name As String)

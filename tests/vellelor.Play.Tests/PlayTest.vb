@@ -1,36 +1,24 @@
 Imports vellelor
-Imports Finisar.SQLite
 
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
-' Each test plays on its own copy of the shipped database, with the flags and photos beside the
-' tests. A timer answers the modal windows that a job opens, as a user would: message boxes with
-' OK or Yes, every other window with the test's Answer.
+' Each test plays on its own copy of the shipped database (ShippedCopyTest). A timer answers the
+' modal windows that a job opens, as a user would: message boxes with OK or Yes, every other window
+' with the test's Answer.
 Public MustInherit Class PlayTest
-    Implements IDisposable
+    Inherits ShippedCopyTest
 
-    Private ReadOnly _file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".db")
-    Private ReadOnly _saved As String() = {dbConn, FLAGSPATH, FLAGBPATH, PLAYERPATH}
     Private ReadOnly _timer As New Timer With {.Interval = 50}
     Private ReadOnly _answered As New HashSet(Of Form)
     Protected ReadOnly Messages As New List(Of String)
     Protected Answer As Action(Of Form) = Sub(f) Throw New InvalidOperationException("unexpected window " & f.Text)
 
     Protected Sub New()
-        Dim base = AppDomain.CurrentDomain.BaseDirectory
-        File.Copy(Path.Combine(base, "vellelor2.db"), _file)
-        dbConn = "Data Source=" & _file & ";New=False;Compress=True;Synchronous=Off;Version=3"
-        FLAGSPATH = Path.Combine(base, "images", "flag_small") & "/"
-        FLAGBPATH = Path.Combine(base, "images", "flag_big") & "/"
-        PLAYERPATH = Path.Combine(base, "players") & "/"
         AddHandler _timer.Tick, AddressOf Tick
         _timer.Start()
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overrides Sub Dispose()
         _timer.Dispose()
-        dbConn = _saved(0) : FLAGSPATH = _saved(1) : FLAGBPATH = _saved(2) : PLAYERPATH = _saved(3)
-        File.Delete(_file)
+        MyBase.Dispose()
     End Sub
 
     ' Answered after the tick returns: an answer may open the next window and wait on it. A window
@@ -47,16 +35,6 @@ Public MustInherit Class PlayTest
             f.BeginInvoke(Sub() Answer(f))
         End If
     End Sub
-
-    Protected Function Scalar(sql As String) As Object
-        Using cn As New SQLiteConnection(dbConn)
-            cn.Open()
-            With cn.CreateCommand()
-                .CommandText = sql
-                Return .ExecuteScalar()
-            End With
-        End Using
-    End Function
 
     ' Raises a control's event as a user's click or press does (OnClick, OnMouseDown, ...).
     Protected Shared Sub Raise(target As Control, method As String, args As EventArgs)

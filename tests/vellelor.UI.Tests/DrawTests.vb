@@ -1,36 +1,15 @@
 Imports vellelor
-Imports Finisar.SQLite
-
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ' The draws read a copy of the shipped database with one tournament and some played matches.
 Public Class DrawTests
-    Implements IDisposable
-
-    Private ReadOnly _file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".db")
-    Private ReadOnly _dbConn As String = dbConn
-    Private ReadOnly _flags As String = FLAGSPATH
+    Inherits ShippedCopyTest
 
     Public Sub New()
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "vellelor2.db"), _file)
-        dbConn = "Data Source=" & _file & ";New=False;Compress=True;Synchronous=Off;Version=3"
-        FLAGSPATH = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "images", "flag_small") & "/"
-        Using cn As New SQLiteConnection(dbConn)
-            cn.Open()
-            Dim cmd = cn.CreateCommand()
-            cmd.CommandText = "INSERT INTO Tournaments (TournamentID, OrgID, StartDate, Status) VALUES (1, 3, '20080105', 'InProgress');
+        Scalar("INSERT INTO Tournaments (TournamentID, OrgID, StartDate, Status) VALUES (1, 3, '20080105', 'InProgress');
 INSERT INTO Matches (TournamentID, Events, GameNo, Round, ID1, ID2, Score1, Score2, Score3, WinID) VALUES
  (1, 'MS', 1, '1', 1, 2, '21-15', '18-21', '21-19', 2), (1, 'MS', 33, '2', 2, NULL, NULL, NULL, NULL, NULL),
  (1, 'MS', 63, 'Final', 1, 3, '21-10', '21-12', '', 3),
- (1, 'MD', 48, '2', 1, 2, '21-17', '21-19', '', 1), (1, 'MD', 56, '3', NULL, 1, NULL, NULL, NULL, NULL)"
-            cmd.ExecuteNonQuery()
-        End Using
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        dbConn = _dbConn
-        FLAGSPATH = _flags
-        File.Delete(_file)
+ (1, 'MD', 48, '2', 1, 2, '21-17', '21-19', '', 1), (1, 'MD', 56, '3', NULL, 1, NULL, NULL, NULL, NULL)")
     End Sub
 
     <Fact>
