@@ -73,16 +73,6 @@ Friend Class Drive
                End Sub
     End Function
 
-    ' Raises a control's Click as a mouse click does (PanelEx buttons are not Buttons).
-    Friend Shared Sub Click(ctl As Control)
-        Raise(ctl, "OnClick", EventArgs.Empty)
-    End Sub
-
-    ' Raises one of a control's events through its On... method, as the control does.
-    Friend Shared Sub Raise(ctl As Control, onEvent As String, e As EventArgs)
-        ctl.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(ctl, {e})
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
         _timer.Dispose()
         If _failure IsNot Nothing Then Throw New InvalidOperationException("answering a window failed", _failure)

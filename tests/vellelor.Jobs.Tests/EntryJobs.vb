@@ -29,7 +29,7 @@ Public Class EntryJobs
                                  CType(f, frmAddEditMS).bar_Speed.Value = 90
                                  CType(f, frmAddEditMS).but_Save.PerformClick()
                              End Sub, Drive.Answer("OK"))
-            Drive.Click(man.but_Edit)
+            Click(man.but_Edit)
         End Using
         Assert.Equal(90, man.bar_Speed.Value)
 
@@ -43,7 +43,7 @@ Public Class EntryJobs
         DoubleClick(ws.lst_WS, 0)
         Dim woman = CType(Main.ActiveMdiChild, frmPlayerDetailsSingle)
         Using d As New Drive(Drive.Answer("Yes"))
-            Drive.Click(woman.but_delete)
+            Click(woman.but_delete)
         End Using
         Assert.True(woman.IsDisposed)
         Assert.Equal(167L, Scalar("SELECT COUNT(*) FROM WS"))
@@ -85,7 +85,7 @@ Public Class EntryJobs
                                  CType(f, frmAddEditMD).chk_end.Checked = True
                                  CType(f, frmAddEditMD).but_Save.PerformClick()
                              End Sub, Drive.Answer("OK"))
-            Drive.Click(CType(Main.ActiveMdiChild, frmPlayerDetailsDouble).but_Edit)
+            Click(CType(Main.ActiveMdiChild, frmPlayerDetailsDouble).but_Edit)
         End Using
         Assert.Equal(-1L, Scalar("SELECT EndParthner FROM MD WHERE MDID = @p0", mdid))
     End Sub

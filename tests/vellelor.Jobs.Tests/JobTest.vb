@@ -45,8 +45,7 @@ UPDATE MS SET Performance = MSID WHERE MSID < 3; UPDATE MD SET Performance = MDI
 
     ' Clicks an item of the main menu.
     Protected Sub Menu(name As String)
-        Dim strip = Main.DotNetBarManager1.Bars(0).Controls.OfType(Of MenuStrip)().Single()
-        strip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripItem)()).Single(Function(i) i.Name = name).PerformClick()
+        MenuItem(Main, name).PerformClick()
     End Sub
 
     ' Clicks a button of the navigation pane, which shows its tree.
@@ -64,19 +63,19 @@ UPDATE MS SET Performance = MSID WHERE MSID < 3; UPDATE MD SET Performance = MDI
         tree.Focus()
         tree.BeginInvoke(Sub()
                              Try
-                                 Drive.Raise(tree, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, b.X + 12, b.Y + b.Height, 0))
-                                 Drive.Raise(tree, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, b.X + 12, b.Y + b.Height, 0))
+                                 Raise(tree, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, b.X + 12, b.Y + b.Height, 0))
+                                 Raise(tree, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, b.X + 12, b.Y + b.Height, 0))
                              Catch ex As Exception
                                  failure = ex
                              End Try
                          End Sub)
-        Drive.Raise(tree, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, b.X + 2, b.Y + b.Height \ 2, 0))
+        Raise(tree, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, b.X + 2, b.Y + b.Height \ 2, 0))
         Application.DoEvents()
         If failure IsNot Nothing Then Throw failure
     End Sub
 
     ' Double-clicks a grid cell.
     Protected Shared Sub DoubleClick(grid As DataGridView, row As Integer, Optional column As Integer = 0)
-        Drive.Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(column, row))
+        Raise(grid, "OnCellDoubleClick", New DataGridViewCellEventArgs(column, row))
     End Sub
 End Class

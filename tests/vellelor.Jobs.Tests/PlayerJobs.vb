@@ -16,9 +16,9 @@ Public Class PlayerJobs
         Assert.Equal(168, list.lst_Players.Rows.Count)
         list.txt_PlayerName.Text = "Men 1"
         list.cbo_Country.SelectedIndex = list.cbo_Country.FindStringExact("China")
-        Drive.Click(list.but_Find)
+        Click(list.but_Find)
         Assert.Equal("CHN Men 1", Assert.Single(list.lst_Players.Rows.Cast(Of DataGridViewRow)).Cells(0).Value)
-        Drive.Raise(list.lst_Players, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
+        Raise(list.lst_Players, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
         Assert.Equal({"CHN Men 1", "China", "15-Jul-1994", "Events Entered", "Men Single", "Men Double", "Mix Double"},
                      {list.lbl_PlayerName.Text, list.lbl_Country.Text, list.lbl_Birthday.Text, list.lbl_EventsEntered.Text, list.lbl_Event1.Text, list.lbl_Event2.Text, list.lbl_Event3.Text})
     End Sub
@@ -34,11 +34,11 @@ Public Class PlayerJobs
                                  Dim p = CType(f, frmAddEditPlayer)
                                  p.txt_PlayerName.Text = "New Man"
                                  p.cbo_Country.SelectedIndex = 3
-                                 Drive.Click(p.Pic_CalendarIcon)
+                                 Click(p.Pic_CalendarIcon)
                                  p.but_attach.PerformClick()
                                  p.but_Save.PerformClick()
                              End Sub, Drive.PickDate(New Date(1990, 3, 7)), Drive.OpenFile(photo), Drive.Answer("OK"))
-            Drive.Click(list.but_Add)
+            Click(list.but_Add)
             Assert.Equal({"New player New Man added sucessful!"}, d.Messages)
         End Using
         Assert.Equal({"New Man", "Korea", "07-Mar-1990"}, {list.lbl_PlayerName.Text, list.lbl_Country.Text, list.lbl_Birthday.Text})
@@ -48,13 +48,13 @@ Public Class PlayerJobs
                                  CType(f, frmAddEditPlayer).txt_PlayerName.Text = "Newer Man"
                                  CType(f, frmAddEditPlayer).but_Save.PerformClick()
                              End Sub, Drive.Answer("OK"))
-            Drive.Click(list.but_Edit)
+            Click(list.but_Edit)
         End Using
         Assert.Equal("Newer Man", list.lbl_PlayerName.Text)
         Assert.True(File.Exists(Photos & "Newer Man.jpg"))
 
         Using d As New Drive(Drive.Answer("Yes"))
-            Drive.Click(list.but_Delete)
+            Click(list.but_Delete)
         End Using
         Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM Players WHERE PlayerName LIKE 'New%'"))
         Assert.DoesNotContain(list.lst_Players.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells(0).Value) = "Newer Man")
@@ -64,10 +64,10 @@ Public Class PlayerJobs
     Public Sub DeleteIsRefusedForAPlayerWithMatches()
         Played()
         Dim list = MenList()
-        Drive.Raise(list.lst_Players, "OnCellClick", New DataGridViewCellEventArgs(0, 24))
+        Raise(list.lst_Players, "OnCellClick", New DataGridViewCellEventArgs(0, 24))
         Assert.Equal("CHN Men 1", list.lbl_PlayerName.Text)
         Using d As New Drive(Drive.Answer("Yes"), Drive.Answer("OK"))
-            Drive.Click(list.but_Delete)
+            Click(list.but_Delete)
             Assert.StartsWith("Player already participant in tournament", d.Messages(1))
         End Using
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM Players p JOIN MS ON MS.PlayerID = p.PlayerID WHERE PlayerName = 'CHN Men 1'"))

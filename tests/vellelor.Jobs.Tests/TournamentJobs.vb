@@ -26,11 +26,11 @@ Public Class TournamentJobs
                                  CType(f, frmAddEditTournamentOrg).txt_Description.Text = "Autumn"
                                  CType(f, frmAddEditTournamentOrg).but_Save.PerformClick()
                              End Sub, Drive.Answer("OK"))
-            Drive.Click(list.but_Edit)
+            Click(list.but_Edit)
         End Using
         Assert.Equal("Autumn 0", Scalar("SELECT Description || ' ' || HostCountry FROM TournamentOrg WHERE OrgID = @p0", CInt(org.Name)))
         Using d As New Drive(Drive.Answer("Yes"))
-            Drive.Click(list.but_Delete)
+            Click(list.but_Delete)
         End Using
         Assert.True(list.IsDisposed)
         Assert.DoesNotContain(Panel.TreeViewTournaments.Nodes(0).Nodes.Cast(Of TreeNode), Function(n) n.Text = "Test Open")
@@ -48,9 +48,9 @@ Public Class TournamentJobs
         Using d As New Drive(Sub(f)
                                  Dim t = CType(f, frmAddEditTournament)
                                  t.cbo_TournamentOrg.SelectedIndex = t.cbo_TournamentOrg.FindStringExact("World Championships")
-                                 Drive.Click(t.Pic_CalendarIcon)
+                                 Click(t.Pic_CalendarIcon)
                                  t.chk_MS.Checked = True
-                                 Drive.Click(t.but_bidding)
+                                 Click(t.but_bidding)
                                  t.but_Save.PerformClick()
                              End Sub, Drive.PickDate(New Date(2009, 8, 10)),
                              Sub(f)

@@ -36,15 +36,6 @@ Public MustInherit Class PlayTest
         End If
     End Sub
 
-    ' Raises a control's event as a user's click or press does (OnClick, OnMouseDown, ...).
-    Protected Shared Sub Raise(target As Control, method As String, args As EventArgs)
-        target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {args.GetType()}, Nothing).Invoke(target, {args})
-    End Sub
-
-    Protected Shared Sub Click(target As Control)
-        Raise(target, "OnClick", EventArgs.Empty)
-    End Sub
-
     Protected Shared Sub SelectItem(combo As ComboBox, name As String)
         combo.SelectedIndex = Enumerable.Range(0, combo.Items.Count).First(Function(i) combo.Items(i).Name = name)
     End Sub

@@ -55,16 +55,11 @@ Public Class PlayTests
         End Select
     End Sub
 
-    Private Shared Sub StartPlay(main As frmMain)
-        Dim strip = main.DotNetBarManager1.Bars(0).Controls.OfType(Of MenuStrip)().Single()
-        strip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripItem)()).Single(Function(i) i.Name = "mnu_StartPlay").PerformClick()
-    End Sub
-
     <Fact>
     Public Sub StartPlayRunsTheWizardAndPlayingEveryDayCompletesTheTournamentWithItsPoints()
         Answer = AddressOf Individual
         Using main = Start()
-            StartPlay(main)
+            MenuItem(main, "mnu_StartPlay").PerformClick()
             Dim t = main.MdiChildren.OfType(Of frmTournament)().Single()
             Assert.Equal("InProgress", Scalar("SELECT Status FROM Tournaments"))
             ' The top seed faces the first bye and goes through to round 2.
@@ -119,7 +114,7 @@ Public Class PlayTests
             Assert.Equal("Statistics not avialable", Messages.Last())
             ' A second team wizard seeds in a window of its own; closed, it leaves the edition unplayed.
             Uber = True
-            StartPlay(main)
+            MenuItem(main, "mnu_StartPlay").PerformClick()
             Assert.Single(main.MdiChildren.OfType(Of frmTournamentTeam)())
             Assert.Equal("Schedule", Scalar("SELECT Status FROM Tournaments WHERE OrgID = 2"))
             Dim seeds = Seeding.OfType(Of frmSeedsTeam)().ToList()

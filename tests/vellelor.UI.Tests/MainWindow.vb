@@ -2,7 +2,8 @@ Imports vellelor
 Imports Microsoft.VisualBasic.ApplicationServices
 Imports System.Reflection
 
-' Starts the main window as the program does (My.MyApplication.OnCreateMainForm); linked by the other 001 test projects.
+' Starts the main window as the program does (My.MyApplication.OnCreateMainForm) and works its controls as a
+' user does; linked by the other 001 test projects.
 Friend Module MainWindow
 
     ' Makes and shows the main window; My.Forms keeps one default frmMain for each thread.
@@ -25,4 +26,20 @@ Friend Module MainWindow
         Application.DoEvents()
         Return main
     End Function
+
+    ' The item of that name in the main menu's drop-downs.
+    Friend Function MenuItem(main As frmMain, name As String) As ToolStripItem
+        Dim strip = main.DotNetBarManager1.Bars(0).Controls.OfType(Of MenuStrip)().Single()
+        Return strip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripItem)()).Single(Function(i) i.Name = name)
+    End Function
+
+    ' Raises one of a control's events through its On... method (OnClick, OnMouseDown, ...), as the control does.
+    Friend Sub Raise(ctl As Control, onEvent As String, e As EventArgs)
+        ctl.GetType().GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(ctl, {e})
+    End Sub
+
+    ' Raises a control's Click as a mouse click does (PanelEx buttons are not Buttons).
+    Friend Sub Click(ctl As Control)
+        Raise(ctl, "OnClick", EventArgs.Empty)
+    End Sub
 End Module

@@ -34,8 +34,7 @@ Public Class MainWindowTests
     <Fact>
     Public Sub MenuClickOpensItsViewInOneTab()
         Using main = Start()
-            Dim strip = main.DotNetBarManager1.Bars(0).Controls.OfType(Of MenuStrip)().Single()
-            Dim item = strip.Items.OfType(Of ToolStripMenuItem)().SelectMany(Function(m) m.DropDownItems.OfType(Of ToolStripItem)()).Single(Function(i) i.Name = "mnu_RankingSystem")
+            Dim item = MenuItem(main, "mnu_RankingSystem")
             item.PerformClick()
             item.PerformClick()
             Assert.Single(main.MdiChildren.OfType(Of frmRankingSystem)())
