@@ -107,35 +107,9 @@ Friend Module TSql
                 Dim e As Integer = sql.IndexOf("*/", i + 2, StringComparison.Ordinal)
                 i = If(e < 0, n, e + 2)
             ElseIf c = "'"c OrElse ((c = "N"c OrElse c = "n"c) AndAlso nx = "'"c) Then
-                Dim s As Integer = If(c = "'"c, i, i + 1)
-                Dim j As Integer = s + 1
-                While j < n
-                    If sql(j) = "'"c Then
-                        If j + 1 < n AndAlso sql(j + 1) = "'"c Then
-                            j += 2
-                            Continue While
-                        End If
-                        Exit While
-                    End If
-                    j += 1
-                End While
-                toks.Add(New Tok(TokKind.Str, sql.Substring(s, Math.Min(j, n - 1) - s + 1)))
-                i = j + 1
+                i = AddQuoted(toks, TokKind.Str, sql, If(c = "'"c, i, i + 1), "'"c)
             ElseIf c = "["c OrElse c = """"c Then
-                Dim close As Char = If(c = "["c, "]"c, """"c)
-                Dim j As Integer = i + 1
-                While j < n
-                    If sql(j) = close Then
-                        If j + 1 < n AndAlso sql(j + 1) = close Then
-                            j += 2
-                            Continue While
-                        End If
-                        Exit While
-                    End If
-                    j += 1
-                End While
-                toks.Add(New Tok(TokKind.Quoted, sql.Substring(i, Math.Min(j, n - 1) - i + 1)))
-                i = j + 1
+                i = AddQuoted(toks, TokKind.Quoted, sql, i, If(c = "["c, "]"c, """"c))
             ElseIf Char.IsLetter(c) OrElse c = "_"c OrElse c = "#"c Then
                 Dim j As Integer = i + 1
                 While j < n AndAlso (Char.IsLetterOrDigit(sql(j)) OrElse sql(j) = "_"c OrElse sql(j) = "$"c OrElse sql(j) = "#"c)
@@ -171,6 +145,27 @@ Friend Module TSql
             End If
         End While
         Return toks
+    End Function
+
+    ''' <summary>
+    ''' Adds the quoted text that opens at start and ends at close (a doubled close stands for itself)
+    ''' as one token; returns where the text after it starts.
+    ''' </summary>
+    Private Function AddQuoted(toks As List(Of Tok), kind As TokKind, sql As String, start As Integer, close As Char) As Integer
+        Dim n As Integer = sql.Length
+        Dim j As Integer = start + 1
+        While j < n
+            If sql(j) = close Then
+                If j + 1 < n AndAlso sql(j + 1) = close Then
+                    j += 2
+                    Continue While
+                End If
+                Exit While
+            End If
+            j += 1
+        End While
+        toks.Add(New Tok(kind, sql.Substring(start, Math.Min(j, n - 1) - start + 1)))
+        Return j + 1
     End Function
 
     ''' <summary>Splits a batch at the semicolons outside parentheses and rewrites each statement.</summary>
