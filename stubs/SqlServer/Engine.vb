@@ -174,12 +174,8 @@ Friend Class Engine
     Private Sub CreateDatabase(st As Stmt)
         If st.ForAttach Then Throw New SqlError(5120, "Unable to open the physical file: this SQL Server stand-in cannot attach database files.")
         If Exists(st.Target) Then Throw New SqlError(1801, "Database '" & st.Target & "' already exists. Choose a different database name.")
-        Using c As New SqliteConnection("Data Source=" & FileOf(st.Target))
-            c.Open()
-            Using cmd As New SqliteCommand("CREATE TABLE _tds_identity (tbl TEXT, col TEXT, type TEXT)", c)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        ' An empty file is an empty SQLite database; Open adds the identity table.
+        File.Create(FileOf(st.Target)).Dispose()
     End Sub
 
     Private Sub DropDatabase(db As String)
