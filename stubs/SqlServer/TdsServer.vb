@@ -240,10 +240,7 @@ Friend Class TdsSession
                         Done(w, &HFD, &H20, 0, 0)
                         Send(w)
                     Case Else
-                        Dim w As New TdsWriter
-                        ErrorToken(w, New SqlError(4002, "The incoming tabular data stream (TDS) protocol stream is incorrect."))
-                        Done(w, &HFD, 2, 0, 0)
-                        Send(w)
+                        SendErrors(&HFD, New SqlError(4002, "The incoming tabular data stream (TDS) protocol stream is incorrect."))
                 End Select
             Loop
         Catch ex As IOException
@@ -337,22 +334,18 @@ Friend Class TdsSession
         Dim user As String = text(40)
         Dim database As String = text(68)
         If database = "" Then database = "master"
-        Dim w As New TdsWriter
         If (data(25) And &H80) <> 0 Then
-            ErrorToken(w, New SqlError(18452, "Login failed. This SQL Server stand-in accepts SQL Server logins only (User ID and Password), not Windows authentication.", 14))
-            Done(w, &HFD, 2, 0, 0)
-            Send(w)
+            SendErrors(&HFD, New SqlError(18452, "Login failed. This SQL Server stand-in accepts SQL Server logins only (User ID and Password), not Windows authentication.", 14))
             Return False
         End If
         If Not engine.Exists(database) Then
-            ErrorToken(w, New SqlError(4060, "Cannot open database """ & database & """ requested by the login. The login failed.", 11))
-            ErrorToken(w, New SqlError(18456, "Login failed for user '" & user & "'.", 14))
-            Done(w, &HFD, 2, 0, 0)
-            Send(w)
+            SendErrors(&HFD, New SqlError(4060, "Cannot open database """ & database & """ requested by the login. The login failed.", 11),
+                       New SqlError(18456, "Login failed for user '" & user & "'.", 14))
             Return False
         End If
         engine.Open(database)
         engine.LoginDatabase = database
+        Dim w As New TdsWriter
         Dim size As Integer = If(requested <= 0, 4096, Math.Max(512, Math.Min(32767, requested)))
         EnvChange(w, 1, database, "master")
         Dim col As New TdsWriter
@@ -388,17 +381,11 @@ Friend Class TdsSession
                 args.Add(New KeyValuePair(Of String, Object)(name, r.TypedValue()))
             End While
         Catch ex As SqlError
-            Dim w As New TdsWriter
-            ErrorToken(w, ex)
-            Done(w, &HFE, 2, 0, 0)
-            Send(w)
+            SendErrors(&HFE, ex)
             Return
         End Try
         If Not proc.EndsWith("sp_executesql", StringComparison.OrdinalIgnoreCase) OrElse args.Count = 0 Then
-            Dim w As New TdsWriter
-            ErrorToken(w, New SqlError(2812, "Could not find stored procedure '" & proc & "'."))
-            Done(w, &HFE, 2, 0, 0)
-            Send(w)
+            SendErrors(&HFE, New SqlError(2812, "Could not find stored procedure '" & proc & "'."))
             Return
         End If
         Dim params As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
@@ -455,10 +442,8 @@ Friend Class TdsSession
         Dim r As New TdsReader(data, 0)
         r.SkipHeaders()
         Dim kind As Integer = r.U16()
-        Dim w As New TdsWriter
+        Dim env As New TdsWriter
         Try
-            Dim descriptor As Byte() = BitConverter.GetBytes(transactionId)
-            Dim env As New TdsWriter
             Select Case kind
                 Case 5
                     engine.BeginTransaction()
@@ -470,16 +455,27 @@ Friend Class TdsSession
                     If kind = 7 Then engine.Commit() Else engine.Rollback()
                     env.U8(If(kind = 7, 9, 10))
                     env.U8(0)
-                    env.U8(8) : env.Raw(descriptor)
+                    env.U8(8) : env.Raw(BitConverter.GetBytes(transactionId))
                 Case Else
                     Throw New SqlError(3933, "This transaction request is not supported by this SQL Server stand-in.")
             End Select
-            w.Token(&HE3, env)
-            Done(w, &HFD, 0, 0, 0)
         Catch ex As SqlError
-            ErrorToken(w, ex)
-            Done(w, &HFD, 2, 0, 0)
+            SendErrors(&HFD, ex)
+            Return
         End Try
+        Dim w As New TdsWriter
+        w.Token(&HE3, env)
+        Done(w, &HFD, 0, 0, 0)
+        Send(w)
+    End Sub
+
+    ''' <summary>Sends the errors, closed by a DONE (&amp;HFD) or DONEPROC (&amp;HFE) token that marks the error.</summary>
+    Private Sub SendErrors(doneToken As Integer, ParamArray errors() As SqlError)
+        Dim w As New TdsWriter
+        For Each e In errors
+            ErrorToken(w, e)
+        Next
+        Done(w, doneToken, 2, 0, 0)
         Send(w)
     End Sub
 
