@@ -6,8 +6,6 @@ Imports Mono.Data.Sqlite
 Friend Enum SqlType
     BigInt
     Int
-    SmallInt
-    TinyInt
     Bit
     Float
     DateTime
@@ -260,26 +258,15 @@ Friend Class Engine
             d = "bigint"
             identityTypes.TryGetValue(table & "." & column, d)
         End If
+        Dim t As SqlType? = TSql.SqlTypeOf(d)
+        If t Is Nothing Then Return False
+        c.Type = t.Value
         c.Size = size
-        Select Case d
-            Case "bigint" : c.Type = SqlType.BigInt
-            Case "int" : c.Type = SqlType.Int
-            Case "smallint" : c.Type = SqlType.SmallInt
-            Case "tinyint" : c.Type = SqlType.TinyInt
-            Case "bit", "boolean" : c.Type = SqlType.Bit
-            Case "float", "real", "double", "decimal", "numeric", "money", "smallmoney" : c.Type = SqlType.Float
-            Case "datetime", "smalldatetime", "date", "datetime2" : c.Type = SqlType.DateTime
-            Case "image" : c.Type = SqlType.Image
-            Case "varbinary", "binary", "blob" : c.Type = SqlType.VarBinary
-            Case "nvarchar", "varchar", "nchar", "char", "sysname", "uniqueidentifier"
-                c.Type = SqlType.NVarChar
-                If size = 0 Then c.Size = 4000
-            Case "ntext", "text"
-                c.Type = SqlType.NVarChar
-                c.Size = -1
-            Case Else
-                Return False
-        End Select
+        If d = "ntext" OrElse d = "text" Then
+            c.Size = -1
+        ElseIf c.Type = SqlType.NVarChar AndAlso size = 0 Then
+            c.Size = 4000
+        End If
         Return True
     End Function
 

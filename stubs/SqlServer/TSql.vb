@@ -292,18 +292,32 @@ Friend Module TSql
         Return result
     End Function
 
-    Private Function IsDateType(typeName As String) As Boolean
-        Return {"DATETIME", "SMALLDATETIME", "DATE", "DATETIME2"}.Contains(typeName.ToUpperInvariant())
+    ''' <summary>
+    ''' The SqlType a T-SQL type name (without its size) stands for, in a CAST or a column's declaration;
+    ''' Nothing for a name it does not know. smallint and tinyint are sent as int.
+    ''' </summary>
+    Friend Function SqlTypeOf(typeName As String) As SqlType?
+        Select Case typeName.ToLowerInvariant()
+            Case "bigint" : Return SqlType.BigInt
+            Case "int", "smallint", "tinyint" : Return SqlType.Int
+            Case "bit", "boolean" : Return SqlType.Bit
+            Case "float", "real", "double", "decimal", "numeric", "money", "smallmoney" : Return SqlType.Float
+            Case "datetime", "smalldatetime", "date", "datetime2" : Return SqlType.DateTime
+            Case "image" : Return SqlType.Image
+            Case "varbinary", "binary", "blob" : Return SqlType.VarBinary
+            Case "nvarchar", "varchar", "nchar", "char", "sysname", "uniqueidentifier", "ntext", "text" : Return SqlType.NVarChar
+        End Select
+        Return Nothing
     End Function
 
-    ''' <summary>SQLite's CAST type for a T-SQL type name.</summary>
+    ''' <summary>SQLite's CAST type for a T-SQL type name; a name SqlTypeOf does not know is TEXT.</summary>
     Private Function SqliteCastType(typeName As String) As String
-        Select Case typeName.ToUpperInvariant()
-            Case "INT", "BIGINT", "SMALLINT", "TINYINT", "BIT"
+        Select Case SqlTypeOf(typeName).GetValueOrDefault(SqlType.NVarChar)
+            Case SqlType.BigInt, SqlType.Int, SqlType.Bit
                 Return "INTEGER"
-            Case "FLOAT", "REAL", "DECIMAL", "NUMERIC", "MONEY", "SMALLMONEY"
+            Case SqlType.Float
                 Return "REAL"
-            Case "BINARY", "VARBINARY", "IMAGE"
+            Case SqlType.VarBinary, SqlType.Image
                 Return "BLOB"
             Case Else
                 Return "TEXT"
@@ -319,7 +333,7 @@ Friend Module TSql
 
     ''' <summary>CONVERT/CAST(type, expr) as SQLite: a date literal becomes the stored date text.</summary>
     Private Function Cast(typeName As String, expr As List(Of Tok), style As Integer) As List(Of Tok)
-        If IsDateType(typeName) Then
+        If SqlTypeOf(typeName) = SqlType.DateTime Then
             If expr.Count = 1 AndAlso expr(0).Kind = TokKind.Str Then
                 Return New List(Of Tok) From {Tok.Literal(Values.ParseDateLiteral(expr(0).StrValue, style))}
             End If
@@ -486,7 +500,7 @@ Friend Module TSql
                     col.AddRange(typeToks)
                 End If
                 col.AddRange(tail)
-                If {"NVARCHAR", "VARCHAR", "NCHAR", "CHAR", "NTEXT", "TEXT"}.Contains(typeName.ToUpperInvariant()) Then
+                If SqlTypeOf(typeName) = SqlType.NVarChar Then
                     col.AddRange(Tokenize("COLLATE NOCASE"))
                 End If
             End If

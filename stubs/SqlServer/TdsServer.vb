@@ -513,7 +513,7 @@ Friend Class TdsSession
             w.I32(0)
             w.U16(1)
             Select Case c.Type
-                Case SqlType.BigInt, SqlType.Int, SqlType.SmallInt, SqlType.TinyInt
+                Case SqlType.BigInt, SqlType.Int
                     w.U8(&H26) : w.U8(IntSize(c.Type))
                 Case SqlType.Bit
                     w.U8(&H68) : w.U8(1)
@@ -534,7 +534,7 @@ Friend Class TdsSession
     End Sub
 
     Private Shared Function IntSize(t As SqlType) As Integer
-        Return If(t = SqlType.BigInt, 8, If(t = SqlType.Int, 4, If(t = SqlType.SmallInt, 2, 1)))
+        Return If(t = SqlType.BigInt, 8, 4)
     End Function
 
     Private Shared Sub WriteValue(w As TdsWriter, c As ColumnInfo, v As Object)
@@ -548,7 +548,7 @@ Friend Class TdsSession
             Return
         End If
         Select Case c.Type
-            Case SqlType.BigInt, SqlType.Int, SqlType.SmallInt, SqlType.TinyInt
+            Case SqlType.BigInt, SqlType.Int
                 Dim n As Integer = IntSize(c.Type)
                 w.U8(n)
                 w.Raw(BitConverter.GetBytes(Values.ToLong(v)).Take(n).ToArray())
