@@ -1,5 +1,5 @@
 ' Stand-in for Crystal Reports' shared types (CrystalDecisions.Shared), which can't be had here:
-' export options and the parameter and request types the code names.
+' export options and the request type a cached report takes.
 
 Namespace [Shared]
 
@@ -14,13 +14,6 @@ Namespace [Shared]
     Public Class ExportOptions
         Public Property ExportFormatType As ExportFormatType
         Public Property DiskFileName As String
-    End Class
-
-    Public Class ParameterField
-    End Class
-
-    Public Class ParameterFields
-        Inherits List(Of ParameterField)
     End Class
 
     ''' <summary>The request a cached report is made for.</summary>
