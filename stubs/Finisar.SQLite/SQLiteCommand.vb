@@ -9,23 +9,23 @@ Public Class SQLiteCommand
 
     Public ReadOnly Property Parameters As New SQLiteParameterCollection(Inner.Parameters)
 
-    Public Property Connection As SQLiteConnection
+    Public Property Connection As IDbConnection Implements IDbCommand.Connection
         Get
             Return _connection
         End Get
-        Set(value As SQLiteConnection)
-            _connection = value
-            Inner.Connection = If(value Is Nothing, Nothing, value.Inner)
+        Set(value As IDbConnection)
+            _connection = DirectCast(value, SQLiteConnection)
+            Inner.Connection = If(_connection Is Nothing, Nothing, _connection.Inner)
         End Set
     End Property
 
-    Public Property Transaction As SQLiteTransaction
+    Public Property Transaction As IDbTransaction Implements IDbCommand.Transaction
         Get
             Return _transaction
         End Get
-        Set(value As SQLiteTransaction)
-            _transaction = value
-            Inner.Transaction = If(value Is Nothing, Nothing, value.Inner)
+        Set(value As IDbTransaction)
+            _transaction = DirectCast(value, SQLiteTransaction)
+            Inner.Transaction = If(_transaction Is Nothing, Nothing, _transaction.Inner)
         End Set
     End Property
 
@@ -62,24 +62,6 @@ Public Class SQLiteCommand
     Public Function ExecuteScalar() As Object Implements IDbCommand.ExecuteScalar
         Return Inner.ExecuteScalar()
     End Function
-
-    Private Property AnyConnection As IDbConnection Implements IDbCommand.Connection
-        Get
-            Return Connection
-        End Get
-        Set(value As IDbConnection)
-            Connection = DirectCast(value, SQLiteConnection)
-        End Set
-    End Property
-
-    Private Property AnyTransaction As IDbTransaction Implements IDbCommand.Transaction
-        Get
-            Return Transaction
-        End Get
-        Set(value As IDbTransaction)
-            Transaction = DirectCast(value, SQLiteTransaction)
-        End Set
-    End Property
 
     Private ReadOnly Property AnyParameters As IDataParameterCollection Implements IDbCommand.Parameters
         Get
