@@ -1,6 +1,8 @@
 ' Stand-in for MyGeneration.dOOdads.WhereParameter and AggregateParameter: one condition, or one
 ' aggregate, on a column. Only what is set takes part in the query; the enums carry every spelling
 ' the callers use.
+Imports Finisar.SQLite
+
 Public Class WhereParameter
 
     Public Enum Operand
@@ -41,7 +43,7 @@ Public Class WhereParameter
     Friend IsDirty As Boolean
     Friend HasConjuction As Boolean
 
-    Public Sub New(column As String, param As IDataParameter, Optional op As Operand = Operand.Equal)
+    Public Sub New(column As String, param As SQLiteParameter, Optional op As Operand = Operand.Equal)
         Me.Column = column
         Type = param.DbType
         _operator = op
@@ -90,7 +92,7 @@ Public Class AggregateParameter
     Friend ReadOnly Column As String
     Friend IsDirty As Boolean
 
-    Public Sub New(column As String, param As IDataParameter)
+    Public Sub New(column As String, param As SQLiteParameter)
         Me.Column = column
     End Sub
 
