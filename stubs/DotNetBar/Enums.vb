@@ -28,7 +28,6 @@ Public Enum eColorSchemePart
 End Enum
 
 <Flags()> Public Enum eBorderSide
-    None = 0
     Left = 1
     Right = 2
     Top = 4
@@ -46,18 +45,15 @@ Public Enum eTabItemColor
 End Enum
 
 Public Enum eBackgroundImagePosition
-    Stretch
     Center
     Tile
 End Enum
 
 Public Enum eTabLayoutType
-    FitContainer
     FixedWithNavigationBox
 End Enum
 
 Public Enum eTabStripStyle
-    Flat
     OneNote
     VS2005
     RoundHeader
@@ -85,6 +81,5 @@ Public Enum eDotNetBarStyle
 End Enum
 
 Public Enum eButtonStyle
-    [Default]
     ImageAndText
 End Enum

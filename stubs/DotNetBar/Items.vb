@@ -10,9 +10,6 @@ Public Class BaseItem
     ''' <summary>The Windows Forms item that shows this item on its bar, if any.</summary>
     Friend ShownAs As ToolStripItem
 
-    Public Sub New()
-    End Sub
-
     Public Property Name As String = ""
     Public Property Displayed As Boolean
     Public ReadOnly Property SubItems As New ItemCollection

@@ -45,7 +45,7 @@ Public Class ItemStyle
     Public Property GradientAngle As Integer = 90
     Public Property Border As eBorderType = eBorderType.None
     Public Property BorderSide As eBorderSide = eBorderSide.All
-    Public Property BackgroundImagePosition As eBackgroundImagePosition = eBackgroundImagePosition.Stretch
+    Public Property BackgroundImagePosition As eBackgroundImagePosition
     Public Property MarginLeft As Integer
 
     ''' <summary>True while no colour is set: such a mouse style leaves the normal look.</summary>

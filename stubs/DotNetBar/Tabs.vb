@@ -5,10 +5,8 @@ Imports System.Collections.ObjectModel
 
 Public Class TabStripTabChangedEventArgs
     Inherits EventArgs
-    Public ReadOnly Property OldTab As TabItem
     Public ReadOnly Property NewTab As TabItem
-    Public Sub New(ByVal oldTab As TabItem, ByVal newTab As TabItem)
-        Me.OldTab = oldTab
+    Public Sub New(ByVal newTab As TabItem)
         Me.NewTab = newTab
     End Sub
 End Class
@@ -135,14 +133,13 @@ Public Class TabStrip
         End Get
         Set(ByVal value As TabItem)
             If value Is m_Selected Then Return
-            Dim old As TabItem = m_Selected
             m_Selected = value
             ShowSelectedPage()
             Invalidate()
             If Not m_Syncing AndAlso value IsNot Nothing AndAlso TypeOf value.AttachedControl Is Form Then
                 DirectCast(value.AttachedControl, Form).Activate()
             End If
-            RaiseEvent SelectedTabChanged(Me, New TabStripTabChangedEventArgs(old, value))
+            RaiseEvent SelectedTabChanged(Me, New TabStripTabChangedEventArgs(value))
         End Set
     End Property
 
