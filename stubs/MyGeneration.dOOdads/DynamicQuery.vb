@@ -119,8 +119,6 @@ Public Class DynamicQuery
     Private Shared Function Condition(cmd As IDbCommand, parameter As WhereParameter) As String
         Dim column = "[" & parameter.Column & "] "
         Select Case parameter.Operator
-            Case WhereParameter.Operand.IsNotNull
-                Return column & "IS NOT NULL"
             Case WhereParameter.Operand.IsNull
                 Return column & "IS NULL"
             Case WhereParameter.Operand.In

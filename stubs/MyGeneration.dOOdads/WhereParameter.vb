@@ -16,7 +16,6 @@ Public Class WhereParameter
         LessThan
         LessThanOrEqual
         [Like]
-        IsNotNull
         IsNull
         [In]
     End Enum
