@@ -1,3 +1,4 @@
+Imports vellelor.bcmwee
 Imports System.Data.OleDb
 Partial Public Class frmTournamentTeam
     Inherits System.Windows.Forms.Form

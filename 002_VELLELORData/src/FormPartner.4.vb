@@ -1,3 +1,5 @@
+Imports VELLELOR.Data.ControlExtender
+Imports VELLELOR.Data.Funkcije
 Imports System.ComponentModel
 
 

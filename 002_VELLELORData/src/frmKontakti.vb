@@ -1,3 +1,5 @@
+Imports PToolTip = Kontrole.ProToolTip.ProToolTip
+Imports Kontrole.ProToolTip
 Imports System.Runtime.InteropServices
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _

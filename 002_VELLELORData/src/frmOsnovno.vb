@@ -1,7 +1,9 @@
+Imports VELLELOR.Data.ClassLibrary1
 Imports System.Data.SqlClient
 Imports System.Windows.Forms
 Imports Kontrole
 Imports System.IO.MemoryStream
+Imports Kontrole.frmOpcije
 
 Public Class frmOsnovno
 

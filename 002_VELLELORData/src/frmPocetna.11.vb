@@ -1,3 +1,8 @@
+Imports VELLELOR.Legacy
+Imports VELLELOR.Legacy.Brojevi
+Imports VELLELOR.Legacy.Datumi
+Imports VELLELOR.Legacy.SqlWhereExpression
+Imports VELLELOR.Legacy.Tekstovi
 Imports System.Configuration
 
 Imports Microsoft.VisualBasic.MsgBoxStyle

@@ -1,5 +1,7 @@
 Imports Kontrole
+Imports Kontrole.KontrolaKonstante
 Imports System.Data.SqlClient
+Imports VELLELOR.Data.KonstantePostavke
 Imports VELLELOR.Data.VELLELOR_DatabaseDataSet
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared

@@ -3,6 +3,9 @@ Imports System.Data.Linq
 Imports System.Data
 Imports System.Web
 Imports System.Security.AccessControl
+Imports VELLELOR.Data.dsVELLELOR
+Imports VELLELOR.Data.dsVELLELORTableAdapters
+Imports VELLELOR.Functions
 Imports System.Drawing.Printing
 Imports CrystalDecisions.ReportSource
 Imports CrystalDecisions.CrystalReports.Engine

@@ -1,4 +1,5 @@
 Imports System.Data.SqlClient
+Imports VELLELOR.BaznePodatkak
 Imports Kontrole
 
 Partial Public Class frmPocetna

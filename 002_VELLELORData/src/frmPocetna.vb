@@ -3,6 +3,9 @@ Imports System.ComponentModel
 Imports System.Runtime.InteropServices
 Imports System.Net.Sockets
 Imports Kontrole
+Imports VELLELOR.Tools.Validations
+Imports Kontrole.ReportForms
+Imports VELLELOR.MultiUser
 Imports System.Net.Mail
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
