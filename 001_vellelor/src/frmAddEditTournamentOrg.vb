@@ -91,7 +91,7 @@ Public Class frmAddEditTournamentOrg
             MsgBox("Please enter Tournament Name.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Setup Tournament")
             txt_TournamentName.Focus()
             Exit Sub
-        ElseIf rdo_Permenant.Checked = True AndAlso cbo_Country.SelectedIndex < 1 Then
+        ElseIf rdo_Permenant.Checked = True AndAlso cbo_Country.SelectedIndex < 0 Then
             MsgBox("Please select host country.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "Setup Tournament")
             cbo_Country.Focus()
             Exit Sub

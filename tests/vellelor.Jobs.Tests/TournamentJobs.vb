@@ -18,6 +18,19 @@ Public Class TournamentJobs
             ClickNode(Panel.TreeViewTournaments, "0")
             Assert.Equal({"New tournament Test Open created sucessful!"}, d.Messages)
         End Using
+        ' A permanent host may be the first country of the list (China).
+        Using d As New Drive(Sub(f)
+                                 Dim o = CType(f, frmAddEditTournamentOrg)
+                                 o.txt_TournamentName.Text = "Test Cup"
+                                 o.rdo_Permenant.Checked = True
+                                 o.cbo_Country.SelectedIndex = 0
+                                 o.cbo_Level.SelectedIndex = 4
+                                 o.but_Save.PerformClick()
+                                 o.Close()
+                             End Sub, Drive.Answer("OK"))
+            ClickNode(Panel.TreeViewTournaments, "0")
+        End Using
+        Assert.Equal("China", Scalar("SELECT CountryName FROM TournamentOrg JOIN Countries ON HostCountry = CountryID WHERE TournamentName = 'Test Cup'"))
         Dim org = Panel.TreeViewTournaments.Nodes(0).Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "Test Open")
         ClickNode(Panel.TreeViewTournaments, org.Name)
         Dim list = CType(Main.ActiveMdiChild, frmTournamentList)
