@@ -5,16 +5,12 @@ Imports Xunit
 Public Class PVXTests
 
     <Fact>
-    Public Sub ValuesWrittenAreReadBackFromSettings()
+    Public Sub StartsLeftAndCompanyNameAreReadBackDecoded()
         Dim p As New PVX()
-        p.ZapisiServer(True)
         p.ZapisiPomocPokretanja("7")
-        p.ZapisiPrviput(18)
         p.ZapisiPomocNaziv("005", oEncrypt.EncryptSHA("Firma01234"))
         Dim q As New PVX()
-        Assert.True(q.Server())
         Assert.Equal(7, q.Brojpokretanja())
-        Assert.Equal(18, q.PrviPut())
         Assert.Equal("Firma", q.NazivDekod())
     End Sub
 

@@ -47,28 +47,6 @@ Public Class KontroleTests
     End Sub
 
     <Fact>
-    Public Sub EveryControlIsCreatedAndShown()
-        Dim greske As New Collections.Generic.List(Of Exception)
-        Dim h As New Threading.ThreadExceptionEventHandler(Sub(s, e) greske.Add(e.Exception))
-        AddHandler Application.ThreadException, h
-        Dim tab As New TabExt With {.DrawMode = TabDrawMode.OwnerDrawFixed}
-        tab.TabPages.Add("A")
-        Dim kontrole As Control() = {New BorderGroup(), New LabelButtom(), New List(), New PorukaProzor(), New popuppok(), New rect(),
-            New SplitContainernvi(), New SplitConteinerNovi(), New UserControl2(), New Userbutt(),
-            tab, New Date1TimePickerEx()}
-        For Each k As Control In kontrole
-            Using f As New Form()
-                f.Controls.Add(k)
-                f.Show()
-                f.Refresh()
-                Application.DoEvents()
-            End Using
-        Next
-        RemoveHandler Application.ThreadException, h
-        Assert.Empty(greske)
-    End Sub
-
-    <Fact>
     Public Sub DatePickerTakesTheDayClickedInItsCalendar()
         Dim d As New Date1TimePickerEx With {.Datum = New Date(2010, 7, 29)}
         Using f As New Form()

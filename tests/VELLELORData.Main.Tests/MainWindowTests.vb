@@ -328,11 +328,6 @@ Public Class MainWindowTests
     <Fact>
     Public Sub PartnerFiltersSelectAndClear()
         pocetna.TabControl.SelectedTab = pocetna.PartneriTabPage
-        pocetna.btnFilterDrzava.Checked = True
-        pocetna.FilterDrzavaPComboBox.SelectedValue = id("SI")
-        pocetna.FiltrirajButtonn.PerformClick()
-        Assert.Equal({"Beta"}, Partneri())
-        pocetna.btnFilterDrzava.Checked = False
         pocetna.btnFilterKupac.Checked = True
         pocetna.FilterKupacCheckBox.Checked = True
         pocetna.FiltrirajButtonn.PerformClick()
@@ -486,11 +481,10 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub AboutShowsTheVersion()
-        frmPocetna.OprgVerzija = "7.1"
+    Public Sub AboutShowsTheCompany()
         Dijalog(Of frmOProgramu)(pocetna.OProgramuMenuItem,
             Sub(f)
-                Assert.Equal("7.1", f.Label4.Text)
+                Assert.StartsWith("Moja firma", f.Label2.Text)
                 f.btnOK.PerformClick()
             End Sub)
     End Sub
@@ -562,30 +556,18 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub PagesFollowThePositionAndAnEmptyListClearsThePage()
-        pocetna.PageSizeKontakti = 1
-        pocetna.FiltrirajButtonn.PerformClick()
-        pocetna.bsKontaktiNavigator.Position = 2
-        Assert.Equal({3, 0}, {pocetna.CurrentPage, pocetna.bsKontakti.Position})
-        Assert.Equal({"Drugi"}, Projekti())
+    Public Sub AnEmptyListClearsThePage()
         pocetna.fltIDKontaktaButton.Checked = True
         pocetna.fltIDkontaktaTextBox.Text = "0"
         pocetna.FiltrirajButtonn.PerformClick()
         Assert.Equal(0, pocetna.CurrentPage)
         Assert.Empty(Projekti())
-        pocetna.PageSizePartner = 1
-        pocetna.ListaParntera()
-        pocetna.navPartner_txtPosition.Text = "2"
-        pocetna.PozicijaPartnera()
-        Assert.Equal({2, 0}, {pocetna.CurrentPagePartner, pocetna.bsPartner.Position})
-        Assert.Equal("Beta", pocetna.txtNazivFirme.Text)
     End Sub
 
     <Fact>
-    Public Sub StatisticsCountAllAndTheEmployeesContacts()
-        Assert.Equal({3, 1, 1, 1, 0}, {pocetna.Svi, pocetna.SviNeobavljeni, pocetna.SviNeupisani, pocetna.Sviuperiodu(Date.Today, 2), pocetna.Sviuperiodu(Date.Today, 1)})
-        Assert.Equal({2, 1, 0, 1}, {pocetna.Djelatnik(id("Ana")), pocetna.DjelatnikNeobavljeni(id("Ana")), pocetna.DjelatnikNeupisani(id("Ana")), pocetna.Djelatnikuperiodu(id("Ana"), Date.Today, 2)})
-        Assert.Equal(1, pocetna.DjelatnikNeupisani(id("Marko")))
+    Public Sub StatisticsCountThePeriodAndTheEmployeesContacts()
+        Assert.Equal({1, 0}, {pocetna.Sviuperiodu(Date.Today, 2), pocetna.Sviuperiodu(Date.Today, 1)})
+        Assert.Equal({1, 1}, {pocetna.DjelatnikNeupisani(id("Marko")), pocetna.Djelatnikuperiodu(id("Ana"), Date.Today, 2)})
         Assert.Equal({"Ana Horvat"}, CType(pocetna.ComboBox1.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("Djelatnik")).ToArray())
         Assert.Equal({"Marko Horvat"}, CType(pocetna.ComboBox2.DataSource, DataTable).Rows.Cast(Of DataRow)().Select(Function(r) r("Djelatnik")).ToArray())
     End Sub

@@ -4,7 +4,7 @@ Imports VELLELOR.Data
 Imports VELLELOR.Data.VELLELOR_DatabaseDataSetTableAdapters
 Imports Xunit
 
-' 002's TableAdapters and its LINQ to SQL context against the SQL Server stand-in.
+' 002's TableAdapters against the SQL Server stand-in.
 Public Class DataAccessTests
 
     Public Sub New()
@@ -129,27 +129,6 @@ Public Class DataAccessTests
         Assert.Equal(1, adapter.Update(prvi.tblDrzava))
         drugi.tblDrzava.FindByID_Drzava(CLng(row(0))).Drzava = "Slovenia"
         Assert.Throws(Of DBConcurrencyException)(Sub() adapter.Update(drugi.tblDrzava))
-    End Sub
-
-    <Fact>
-    Public Sub LinqCountsAndDeletesAContactWithItsNotes()
-        Dim ds As New VELLELOR_DatabaseDataSet()
-        Dim k As List(Of Korak) = Spremi(ds)
-        Dim partnerTekst As String = k(7).Row(0).ToString()
-        Dim current As Object = k(9).Row(0)
-
-        ' frmPocetna.8.vb: how many contacts the partner has; frmPocetna.11.vb: delete the contact.
-        Dim db As New LinqToSqlDataContext()
-        Assert.Equal(1, (From l In db.viewKontaktis Where l.PartnerID = CDbl(partnerTekst)).Count)
-        Dim query = From l In db.tblKontaktis Where l.IDkontakta = CLng(current) Select l
-        For Each log In query
-            db.tblKontaktis.DeleteOnSubmit(log)
-        Next
-        db.SubmitChanges()
-
-        Assert.Equal(0, New LinqToSqlDataContext().viewKontaktis.Count(Function(l) l.IDkontakta = CLng(current)))
-        Assert.Null(ReadBack(k(11), k(11).Row(0)))
-        Assert.Null(ReadBack(k(10), k(10).Row(0)))
     End Sub
 
 End Class

@@ -18,8 +18,8 @@ Friend Module StandIn
     End Function
 
     ''' <summary>The stand-in as 002's installer reaches it: SMO with SQL Server authentication.</summary>
-    Public Function SmoServer(Optional address As String = Nothing) As Server
-        Dim srv As New Server(If(address, StandIn.Address))
+    Private Function SmoServer(address As String) As Server
+        Dim srv As New Server(address)
         srv.ConnectionContext.LoginSecure = False
         srv.ConnectionContext.Login = "sa"
         srv.ConnectionContext.Password = "test"
