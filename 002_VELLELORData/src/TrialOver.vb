@@ -8,8 +8,9 @@ Imports System.Runtime.InteropServices
 Public Class TrialOver
     Private Sub DialogBuy_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Only the close button sets appclose, so any other way of closing this form dismisses it
-        ' without ending the application.
+        ' without ending the application. It is cleared first: Mono's Exit closes this form again.
         If appclose = True Then
+            appclose = False
             Application.Exit()
         End If
     End Sub

@@ -56,13 +56,28 @@ Public Class frmGlavna
     End Sub
 
     ''' <summary>
+    ''' The number last checked by clsConfig.UpisivanjeProvjerakoda, and whether it passed.
+    ''' </summary>
+    Private Shared provjereniBroj As String
+    Private Shared prihvacen As Boolean
+
+    ''' <summary>
     ''' True when the registration number is the trial's or names no version: the first digit of
-    ''' clsConfig.Verzija is the type, 1 the trial, and clsConfig.verzije lists the types.
+    ''' clsConfig.Verzija is the type, 1 the trial, and clsConfig.verzije lists the types. On the
+    ''' server installation another type counts only where the check of a typed code
+    ''' (UpisivanjeProvjerakoda) accepts the number; a client keeps the server's number as
+    ''' frmBaseInst.ProcitajKod copied it.
     ''' </summary>
     Public Shared Function JeLiTrial() As Boolean
         Dim tip As Integer
         Try
             tip = CInt(clsConfig.Verzija().Substring(0, 1))
+            If clsConfig.Server And tip > 1 And clsConfig.RegNo <> provjereniBroj Then
+                provjereniBroj = clsConfig.RegNo
+                prihvacen = False
+                prihvacen = clsConfig.UpisivanjeProvjerakoda(provjereniBroj.Substring(0, 4), provjereniBroj.Substring(4, 4), provjereniBroj.Substring(8, 4), provjereniBroj.Substring(12, 4), provjereniBroj.Substring(16, 4))
+            End If
+            If clsConfig.Server And Not prihvacen Then tip = 0
         Catch ex As Exception
             tip = 0
         End Try
@@ -88,6 +103,8 @@ Public Class frmGlavna
         clsConfig.UpisiUregistry(clsConfig.DatumTiks, dana, pokretanja)
         If Not gotovo Then Return True
 
+        ' TrialOver's Buy reads the flags.
+        Licenca()
         Dim dlg As New TrialOver
         dlg.ShowDialog()
         ' Read back what is on file: UpisivanjeProvjerakoda writes only an accepted code there.

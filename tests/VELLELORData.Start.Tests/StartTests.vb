@@ -125,21 +125,43 @@ Public Class StartTests
         Assert.Equal(4, clsConfig.BrPokretanja)
     End Sub
 
+    ' With no runs left TrialOver opens: a trial's Buy shows frmBuy and the close button ends the
+    ' program (once). A stored number of a paid type that the code check refuses is a trial too.
     <Fact>
     Public Sub TrialBezPokretanjaStajeNaTrialOver()
+        Dim regNo As String = clsConfig.RegNo
         clsConfig.BrPokretanja = 0
-        Dim otvoren As Boolean = False
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As TrialOver In Application.OpenForms.OfType(Of TrialOver)().ToList()
-                                   otvoren = True
-                                   f.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Assert.False(frmGlavna.ProvjeraLicence(True))
-        t.Stop()
-        Assert.True(otvoren)
+        Dim koraci As New List(Of String)
+        ' Idle comes in every dialog's loop, Buy's too.
+        Dim korak As EventHandler = Sub(o, e)
+                                        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Visible).ToList()
+                                            If TypeOf f Is TrialOver And koraci.Count = 0 Then
+                                                koraci.Add("TrialOver")
+                                                DirectCast(f, TrialOver).btnBuy.PerformClick()
+                                                koraci.Add("Izlaz")
+                                                DirectCast(f, TrialOver).NavigatorCancel.PerformClick()
+                                            ElseIf TypeOf f Is frmBuy Then
+                                                koraci.Add("frmBuy")
+                                                f.Close()
+                                            ElseIf f.GetType().Name.Contains("MessageBox") Then
+                                                f.Close()
+                                            End If
+                                        Next
+                                    End Sub
+        AddHandler Application.Idle, korak
+        Try
+            Assert.False(frmGlavna.ProvjeraLicence(True))
+            Assert.Equal({"TrialOver", "frmBuy", "Izlaz"}, koraci)
+            ' Single user by its type digit: frmUpisKoda refuses it.
+            clsConfig.RegNo = "AAAACAAAAAAAAAAAAAAA"
+            koraci.Clear()
+            Assert.False(frmGlavna.ProvjeraLicence(True))
+            Assert.Equal({"TrialOver", "frmBuy", "Izlaz"}, koraci)
+        Finally
+            RemoveHandler Application.Idle, korak
+            clsConfig.RegNo = regNo
+            clsConfig.UpisiFile()
+        End Try
     End Sub
 
     <Fact>
