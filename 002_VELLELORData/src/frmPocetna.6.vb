@@ -250,7 +250,7 @@ Partial Public Class frmPocetna
 
     Private Sub fltDSKButton_CheckedChange(ByVal sender As Object, ByVal e As System.EventArgs) Handles fltDSKButton.CheckedChange
         If fltDSKButton.Checked = True Then
-            If txtDSK.Text = "" Then
+            If Not IsDate(txtDSK.Text) Then
                 FilterDatumSljedecegKontaktaDateTimePickerEx.Datum = Now.Date
             Else
                 FilterDatumSljedecegKontaktaDateTimePickerEx.Datum = txtDSK.Text

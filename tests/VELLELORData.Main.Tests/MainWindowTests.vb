@@ -431,20 +431,27 @@ Public Class MainWindowTests
         Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblAppUsers WHERE username = N'ikovac' AND password <> N'tajna1'"))
     End Sub
 
+    ' The next start's main window applies the saved filter: next contact date, 14 days from today.
     <Fact>
     Public Sub UserSettingsKeepTheDefaultFilters()
         Dim postavke = Global.VELLELOR.Data.My.MySettings.Default
-        Dim bilo As Boolean = postavke.fltNeobavljeno
         Try
             Dijalog(Of frmKorisnickaPodesavanja)(pocetna.KorisnickaPostavkeMenuItem,
                 Sub(f)
-                    f.chkNeobavljeni.Checked = True
+                    f.chkDSK.Checked = True
+                    f.txtDana.Text = "14"
                     f.ToolStripButton1.PerformClick()
                     f.ToolStripButton2.PerformClick()
                 End Sub)
-            Assert.True(postavke.fltNeobavljeno)
+            Assert.True(postavke.fltDSK)
+            Global.VELLELOR.Data.My.MyProject.Forms.frmPocetna = Nothing
+            Dim sljedeci As frmPocetna = Global.VELLELOR.Data.My.MyProject.Forms.frmPocetna
+            Assert.True(sljedeci.fltDSKButton.Checked)
+            Assert.Equal({"Drugi"}, sljedeci.VELLELOR_DatabaseDataSet.viewKontakti.Select(Function(r) r.NazivProjekta).ToArray())
         Finally
-            postavke.fltNeobavljeno = bilo
+            postavke.fltDSK = False
+            postavke.fltBrojDana = 7
+            postavke.Save()
         End Try
     End Sub
 
