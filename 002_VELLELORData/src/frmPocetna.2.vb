@@ -223,6 +223,11 @@ Partial Public Class frmPocetna
 
         ToolTipoviStatusStrip()
 
+        ' Mono's text boxes show their own Undo/Cut/Copy/Paste menu ahead of a ContextMenuStrip.
+        For Each t As TextBox In {txtEmail, txtOsobaEmail, txtPKEmail, txtWeb}
+            t.ContextMenu = Nothing
+        Next
+
         ' In single-user mode the button is forced on whatever the saved setting says. Its handler
         ' is detached so that no later change to it reruns the filtering.
         fltPratiDjelatnikButton.Checked = My.Settings.fltDjelatnik Or Not MultiUser

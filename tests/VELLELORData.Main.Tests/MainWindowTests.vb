@@ -502,7 +502,9 @@ Public Class MainWindowTests
             End Sub)
     End Sub
 
-    ' The web and mail links go to the desktop's opener: here an xdg-open that writes down what it gets.
+    ' A right click on the partner's and the contact persons' mail and web boxes opens the program's
+    ' menu, whose item hands the link to the desktop's opener: here an xdg-open that writes down what
+    ' it gets.
     <Fact>
     Public Sub WebAndMailLinksOpenOnTheDesktop()
         Dim mapa As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
@@ -512,21 +514,29 @@ Public Class MainWindowTests
         Process.Start("chmod", "+x " & IO.Path.Combine(mapa, "xdg-open")).WaitForExit()
         Dim put As String = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", mapa & ":" & put)
+        Dim skriveno = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Try
-            pocetna.txtWeb.Text = "http://alfa.example"
-            pocetna.OpenMenu.PerformClick()
-            pocetna.txtEmail.Text = "ured@alfa.example"
-            ' A right click on the box names it the menu's source (Mono's Show alone does not).
-            GetType(ContextMenuStrip).GetMethod("SetSourceControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pocetna.OpenEmailContextMenuStrip, {pocetna.txtEmail})
-            pocetna.OpenEmailMenu.PerformClick()
+            For Each p In {(pocetna.txtWeb, "http://alfa.example", pocetna.OpenMenu), (pocetna.txtEmail, "ured@alfa.example", pocetna.OpenEmailMenu),
+                           (pocetna.txtPKEmail, "iva@alfa.example", pocetna.OpenEmailMenu), (pocetna.txtOsobaEmail, "jan@beta.example", pocetna.OpenEmailMenu)}
+                ' Mono's own menu would come first (and keep the test in its loop).
+                Assert.Null(GetType(Control).GetField("context_menu", skriveno).GetValue(p.Item1))
+                ' A right click sends the box WM_CONTEXTMENU.
+                GetType(Control).GetMethod("WndProc", skriveno).Invoke(p.Item1, {Message.Create(p.Item1.Handle, &H7B, p.Item1.Handle, New IntPtr(-1))})
+                Dim meni As ContextMenuStrip = DirectCast(p.Item3.Owner, ContextMenuStrip)
+                Assert.True(meni.Visible)
+                Assert.Same(p.Item1, meni.SourceControl)
+                p.Item1.Text = p.Item2
+                p.Item3.PerformClick()
+                meni.Close()
+            Next
             For i = 1 To 100
-                If IO.File.Exists(zapis) AndAlso IO.File.ReadAllLines(zapis).Length = 2 Then Exit For
+                If IO.File.Exists(zapis) AndAlso IO.File.ReadAllLines(zapis).Length = 4 Then Exit For
                 Threading.Thread.Sleep(50)
             Next
         Finally
             Environment.SetEnvironmentVariable("PATH", put)
         End Try
-        Assert.Equal({"http://alfa.example", "mailto:ured@alfa.example"}, IO.File.ReadAllLines(zapis).OrderBy(Function(l) l))
+        Assert.Equal({"http://alfa.example", "mailto:iva@alfa.example", "mailto:jan@beta.example", "mailto:ured@alfa.example"}, IO.File.ReadAllLines(zapis).OrderBy(Function(l) l))
     End Sub
 
     <Fact>
