@@ -39,15 +39,16 @@ Partial Public Class frmPocetna
 
     Private Sub UcitajPodatke()
 
-        ' The Format handlers change only the displayed text. No Parse handler is attached, so the
-        ' bound fields are not rewritten from these boxes.
-        Dim b1 As New Binding("Text", Me.bsKontakti, "DatumSljedecegKontakta")
+        ' The Format handlers change only the displayed text, and the bound fields are never
+        ' rewritten from these boxes (Mono's validation would fail to read that text back and keep
+        ' the form from closing).
+        Dim b1 As New Binding("Text", Me.bsKontakti, "DatumSljedecegKontakta", False, DataSourceUpdateMode.Never)
         AddHandler b1.Format, AddressOf KontaktDanado
         Me.txtDanaDo.DataBindings.Add(b1)
-        Dim b2 As New Binding("Text", Me.bsPartner, "Dobavljac")
+        Dim b2 As New Binding("Text", Me.bsPartner, "Dobavljac", False, DataSourceUpdateMode.Never)
         AddHandler b2.Format, AddressOf DobavljacFormat
         Me.txtDobavljac.DataBindings.Add(b2)
-        Dim b3 As New Binding("Text", Me.bsPartner, "Kupac")
+        Dim b3 As New Binding("Text", Me.bsPartner, "Kupac", False, DataSourceUpdateMode.Never)
         AddHandler b3.Format, AddressOf KupacFormat
         Me.txtKupac.DataBindings.Add(b3)
 

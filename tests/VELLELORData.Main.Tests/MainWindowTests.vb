@@ -628,4 +628,21 @@ Public Class MainWindowTests
         Kontakt("Prvi")
         Assert.False(pocetna.navKontaktiEdit.Enabled)
     End Sub
+
+    ' The close button closes the main window once its display-only boxes have shown a contact's
+    ' days to the next date and a supplier.
+    <Fact>
+    Public Sub TheCloseButtonClosesTheMainWindow()
+        pocetna.Show()
+        Kontakt("Prvi")
+        pocetna.TabControl1.SelectTab(pocetna.tbpKontakti)
+        Application.DoEvents()
+        Assert.Equal("-3 dana", pocetna.txtDanaDo.Text)
+        pocetna.TabControl.SelectedTab = pocetna.PartneriTabPage
+        pocetna.bsPartner.Position = pocetna.bsPartner.Find("NazivFirme", "Beta")
+        Application.DoEvents()
+        Assert.NotEqual("", pocetna.txtDobavljac.Text)
+        pocetna.Close()
+        Assert.True(pocetna.IsDisposed)
+    End Sub
 End Class
