@@ -426,20 +426,27 @@ Public Class MainWindowTests
         Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblAppUsers WHERE username = N'ikovac' AND password <> N'tajna1'"))
     End Sub
 
+    ' The next start's main window applies the saved filter: next contact date, 14 days from today.
     <Fact>
     Public Sub UserSettingsKeepTheDefaultFilters()
         Dim postavke = Global.VELLELOR.Data.My.MySettings.Default
-        Dim bilo As Boolean = postavke.fltNeobavljeno
         Try
             Dijalog(Of frmKorisnickaPodesavanja)(pocetna.KorisnickaPostavkeMenuItem,
                 Sub(f)
-                    f.chkNeobavljeni.Checked = True
+                    f.chkDSK.Checked = True
+                    f.txtDana.Text = "14"
                     f.ToolStripButton1.PerformClick()
                     f.ToolStripButton2.PerformClick()
                 End Sub)
-            Assert.True(postavke.fltNeobavljeno)
+            Assert.True(postavke.fltDSK)
+            Global.VELLELOR.Data.My.MyProject.Forms.frmPocetna = Nothing
+            Dim sljedeci As frmPocetna = Global.VELLELOR.Data.My.MyProject.Forms.frmPocetna
+            Assert.True(sljedeci.fltDSKButton.Checked)
+            Assert.Equal({"Drugi"}, sljedeci.VELLELOR_DatabaseDataSet.viewKontakti.Select(Function(r) r.NazivProjekta).ToArray())
         Finally
-            postavke.fltNeobavljeno = bilo
+            postavke.fltDSK = False
+            postavke.fltBrojDana = 7
+            postavke.Save()
         End Try
     End Sub
 
@@ -489,7 +496,9 @@ Public Class MainWindowTests
             End Sub)
     End Sub
 
-    ' The web and mail links go to the desktop's opener: here an xdg-open that writes down what it gets.
+    ' A right click on the partner's and the contact persons' mail and web boxes opens the program's
+    ' menu, whose item hands the link to the desktop's opener: here an xdg-open that writes down what
+    ' it gets.
     <Fact>
     Public Sub WebAndMailLinksOpenOnTheDesktop()
         Dim mapa As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
@@ -499,21 +508,29 @@ Public Class MainWindowTests
         Process.Start("chmod", "+x " & IO.Path.Combine(mapa, "xdg-open")).WaitForExit()
         Dim put As String = Environment.GetEnvironmentVariable("PATH")
         Environment.SetEnvironmentVariable("PATH", mapa & ":" & put)
+        Dim skriveno = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Try
-            pocetna.txtWeb.Text = "http://alfa.example"
-            pocetna.OpenMenu.PerformClick()
-            pocetna.txtEmail.Text = "ured@alfa.example"
-            ' A right click on the box names it the menu's source (Mono's Show alone does not).
-            GetType(ContextMenuStrip).GetMethod("SetSourceControl", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(pocetna.OpenEmailContextMenuStrip, {pocetna.txtEmail})
-            pocetna.OpenEmailMenu.PerformClick()
+            For Each p In {(pocetna.txtWeb, "http://alfa.example", pocetna.OpenMenu), (pocetna.txtEmail, "ured@alfa.example", pocetna.OpenEmailMenu),
+                           (pocetna.txtPKEmail, "iva@alfa.example", pocetna.OpenEmailMenu), (pocetna.txtOsobaEmail, "jan@beta.example", pocetna.OpenEmailMenu)}
+                ' Mono's own menu would come first (and keep the test in its loop).
+                Assert.Null(GetType(Control).GetField("context_menu", skriveno).GetValue(p.Item1))
+                ' A right click sends the box WM_CONTEXTMENU.
+                GetType(Control).GetMethod("WndProc", skriveno).Invoke(p.Item1, {Message.Create(p.Item1.Handle, &H7B, p.Item1.Handle, New IntPtr(-1))})
+                Dim meni As ContextMenuStrip = DirectCast(p.Item3.Owner, ContextMenuStrip)
+                Assert.True(meni.Visible)
+                Assert.Same(p.Item1, meni.SourceControl)
+                p.Item1.Text = p.Item2
+                p.Item3.PerformClick()
+                meni.Close()
+            Next
             For i = 1 To 100
-                If IO.File.Exists(zapis) AndAlso IO.File.ReadAllLines(zapis).Length = 2 Then Exit For
+                If IO.File.Exists(zapis) AndAlso IO.File.ReadAllLines(zapis).Length = 4 Then Exit For
                 Threading.Thread.Sleep(50)
             Next
         Finally
             Environment.SetEnvironmentVariable("PATH", put)
         End Try
-        Assert.Equal({"http://alfa.example", "mailto:ured@alfa.example"}, IO.File.ReadAllLines(zapis).OrderBy(Function(l) l))
+        Assert.Equal({"http://alfa.example", "mailto:iva@alfa.example", "mailto:jan@beta.example", "mailto:ured@alfa.example"}, IO.File.ReadAllLines(zapis).OrderBy(Function(l) l))
     End Sub
 
     <Fact>
@@ -592,5 +609,22 @@ Public Class MainWindowTests
         End Try
         Kontakt("Prvi")
         Assert.False(pocetna.navKontaktiEdit.Enabled)
+    End Sub
+
+    ' The close button closes the main window once its display-only boxes have shown a contact's
+    ' days to the next date and a supplier.
+    <Fact>
+    Public Sub TheCloseButtonClosesTheMainWindow()
+        pocetna.Show()
+        Kontakt("Prvi")
+        pocetna.TabControl1.SelectTab(pocetna.tbpKontakti)
+        Application.DoEvents()
+        Assert.Equal("-3 dana", pocetna.txtDanaDo.Text)
+        pocetna.TabControl.SelectedTab = pocetna.PartneriTabPage
+        pocetna.bsPartner.Position = pocetna.bsPartner.Find("NazivFirme", "Beta")
+        Application.DoEvents()
+        Assert.NotEqual("", pocetna.txtDobavljac.Text)
+        pocetna.Close()
+        Assert.True(pocetna.IsDisposed)
     End Sub
 End Class
