@@ -194,7 +194,9 @@ Partial Public Class frmKontakti
                 Me.ToolStripLabel1.Image = My.Resources.add2_16
                 Me.Text = Me.ToolStripLabel1.Text
                 ' The table is emptied first, so the navigator holds only the row that the add-new
-                ' click below creates.
+                ' click below creates; so are its persons and notes, which Mono lists under a new row.
+                Me.VELLELOR_DatabaseDataSet.tblOsobeKontakti.Clear()
+                Me.VELLELOR_DatabaseDataSet.tbkBiljeskeKontakti.Clear()
                 Me.VELLELOR_DatabaseDataSet.tblKontakti.Clear()
                 Me.navKontaktiAddNew.PerformClick()
             Case Kako.EditKontakt

@@ -28,15 +28,11 @@ Partial Public Class frmPocetna
 
             context.SubmitChanges()
 
-            ' The position is saved before RemoveCurrent, because removing a row moves the
-            ' navigator.
+            ' The position is saved before the lists and the page are read again without the
+            ' deleted contact, as after an add.
             Dim position As Integer = bsKontaktiNavigator.Position
-            bsKontakti.RemoveCurrent()
-            bsKontaktiNavigator.RemoveCurrent()
-
-            ' The database row is already gone through the LINQ context, so AcceptChanges stops
-            ' the dataset from keeping the removed view row as a pending deletion.
-            VELLELOR_DatabaseDataSet.viewKontakti.AcceptChanges()
+            CurrentPage = -1
+            ListakontakataFiltrirano(FilterExpr.ToString)
             ' This recalculates the statistics with the current filter values. DanaSComboBox.Text
             ' must parse as an integer for CInt.
             StatistikaKontakataCalculate(CLng(FilterDjelatnikComboBox.SelectedValue), FilterDatumSljedecegKontaktaDateTimePickerEx.Datum, CInt(DanaSComboBox.Text))
@@ -49,6 +45,7 @@ Partial Public Class frmPocetna
                 position = position - 1
             End If
             bsKontaktiNavigator.Position = position
+            PozicijaKontakta()
         End If
     End Sub
     Private Sub navOsobeKontaktiDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles navOsobeKontaktiDelete.Click

@@ -181,7 +181,12 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub ContactIsAddedEditedAndDeleted()
-        frmPocetna._Partner1 = id("Beta")
+        ' A person of Treci, loaded by Treci's editor.
+        Dim osoba As Long = Exec("INSERT INTO tblOsobeKontakti (IDkontakta, ID_PartnerKontaktOsoba) VALUES (@p0, @p1)", id("Treci"), id("Iva"))
+        Dim pitanje As String = Nothing
+        Kontakt("Treci")
+        Dijalog(Of frmKontakti)(pocetna.navKontaktiEdit, Sub(f) f.ToolStripButton2.PerformClick())
+        frmPocetna._Partner1 = Nothing
         frmPocetna._Kategorija = id("Ponuda")
         frmPocetna._Program = id("CRM")
         frmPocetna._Djelatnik = id("Ana")
@@ -189,9 +194,15 @@ Public Class MainWindowTests
             Sub(f)
                 ' As wide and high as its panels (the form sizes itself to them).
                 Assert.Equal(New Drawing.Size(f.Panel1.Width, f.Panel1.Height + f.pnlKontakti.Height + f.pnlOsobe.Height + f.pnlBiljeske.Height) + f.Padding.Size, f.ClientSize)
-                Polje(f.cbxNazivProjekta, "Novi")
+                ' A new contact has no persons to lose when its partner is picked; it comes last.
+                Polje(f.cbxPartner, id("Alfa"))
+                pitanje = Poruka(Sub() Polje(f.cbxNazivProjekta, "Novi"))
+                f.dtpDatumSljedecegKontakta.Datum = Date.Today.AddDays(9)
                 f.ToolStripButton2.PerformClick()
             End Sub)
+        Assert.Null(pitanje)
+        Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblOsobeKontakti WHERE IDpodatka = @p0", osoba))
+        Exec("DELETE FROM tblOsobeKontakti WHERE IDpodatka = @p0", osoba)
         Assert.Equal("Novi", pocetna.txtNazivProjekta.Text)
         Dijalog(Of frmKontakti)(pocetna.navKontaktiEdit,
             Sub(f)
@@ -205,6 +216,10 @@ Public Class MainWindowTests
         Da(AddressOf pocetna.navKontaktiDelete.PerformClick)
         Assert.Equal(0, Broj("SELECT COUNT(*) FROM tblKontakti WHERE NazivProjekta = N'Promijenjeni'"))
         Assert.DoesNotContain("Promijenjeni", Projekti())
+        ' The navigator (and its count) and the search lists hold exactly the other contacts.
+        Assert.Equal({"Treci", "Prvi", "Drugi"}, pocetna.m_KontaktiListCopyNP.Cast(Of String)())
+        Assert.Equal({id("Treci"), id("Prvi"), id("Drugi")}, pocetna.m_KontaktiListCopy.Cast(Of Long)())
+        Assert.Equal({id("Treci"), id("Prvi"), id("Drugi")}, pocetna.bsKontaktiNavigator.Cast(Of Long)())
     End Sub
 
     <Fact>
