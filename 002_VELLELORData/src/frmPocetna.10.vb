@@ -154,6 +154,7 @@ Partial Public Class frmPocetna
         posmaster = Me.bsBiljeske.Position
         Dim frmTmp As New frmKontakti(frmKontakti.Kako.EditBiljeska, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), 0, Me.bsBiljeskeCurrent("ID_BiljeskaKontakta"), 0, posmaster, Nothing, StatusStrip1)
         frmTmp.ShowDialog()
+        LoadOsobeKontakte()
         Me.Cursor = Cursors.Default
     End Sub
 
@@ -162,6 +163,7 @@ Partial Public Class frmPocetna
         Me.Cursor = anycursor.Cursor
         Dim frmTmp As New frmKontakti(frmKontakti.Kako.AddNewBiljeska, Me.VELLELOR_DatabaseDataSet, Me.bsKontaktiCurrent("idkontakta"), 0, 0, 0, 0, Nothing, StatusStrip1)
         frmTmp.ShowDialog()
+        LoadOsobeKontakte()
         Me.Cursor = Cursors.Default
     End Sub
 

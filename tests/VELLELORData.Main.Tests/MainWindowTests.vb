@@ -224,6 +224,8 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub ContactPersonAndNoteAreAddedAndDeleted()
+        Dim biljeska As Long = Exec("INSERT INTO tbkBiljeskeKontakti (ID_kontakta, Datum, BiljeskaKontakta) VALUES (@p0, @p1, N'Nazvati')", id("Prvi"), Date.Today)
+        pocetna.FiltrirajButtonn.PerformClick()
         Kontakt("Treci")
         Dijalog(Of frmKontakti)(pocetna.navOsobeKontakti_btnAddNew,
             Sub(f)
@@ -241,6 +243,11 @@ Public Class MainWindowTests
                 f.ToolStripButton2.PerformClick()
             End Sub)
         Assert.Equal("Poslana ponuda", pocetna.txtBiljeskaKontakta.Text)
+        ' The first note is listed at once, and the next contact, with a note of its own, opens.
+        Assert.Equal(1, pocetna.lbxBiljeske.Items.Count)
+        pocetna.navKontakti_btnMoveNext.PerformClick()
+        pocetna.navKontakti_btnMovePrevious.PerformClick()
+        Exec("DELETE FROM tbkBiljeskeKontakti WHERE ID_BiljeskaKontakta = @p0", biljeska)
         Assert.False(pocetna.navKontaktiDelete.Enabled)
         Da(AddressOf pocetna.navBiljeskeDelete.PerformClick)
         Da(AddressOf pocetna.navOsobeKontaktiDelete.PerformClick)
