@@ -36,15 +36,16 @@ Public Class Popup
     ''' <summary>Milliseconds per step of the opening animation (not animated here).</summary>
     Public Property AnimationSpeed As Integer
 
-    ''' <summary>Colour of the one-pixel frame around the content.</summary>
+    ''' <summary>Colour of the one-pixel frame drawn around the content (not the window's, which
+    ''' the content would take).</summary>
     Public Property BorderColor As Color
-        Get
-            Return BackColor
-        End Get
-        Set(ByVal value As Color)
-            BackColor = value
-        End Set
-    End Property
+
+    Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+        MyBase.OnPaint(e)
+        Using pen As New Pen(BorderColor)
+            e.Graphics.DrawRectangle(pen, 0, 0, ClientSize.Width - 1, ClientSize.Height - 1)
+        End Using
+    End Sub
 
     ''' <summary>Shows the window below the owner item, owned by the item's form.</summary>
     Public Shadows Sub Show()

@@ -282,6 +282,8 @@ Public Class MainWindowTests
         Dijalog(Of Popup)(gumb,
             Sub(p)
                 Dim s As Sort = p.Controls.OfType(Of Sort)().Single()
+                ' The list's text stands out from its ground (not the popup frame's colour).
+                Assert.NotEqual(s.ListBox1.ForeColor.ToArgb(), s.ListBox1.BackColor.ToArgb())
                 s.ListBox1.SelectedIndex = s.ListBox1.Items.IndexOf(naziv)
                 s.btnFirst.PerformClick()
                 p.Close()
