@@ -181,7 +181,12 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub ContactIsAddedEditedAndDeleted()
-        frmPocetna._Partner1 = id("Beta")
+        ' A person of Treci, loaded by Treci's editor.
+        Dim osoba As Long = Exec("INSERT INTO tblOsobeKontakti (IDkontakta, ID_PartnerKontaktOsoba) VALUES (@p0, @p1)", id("Treci"), id("Iva"))
+        Dim pitanje As String = Nothing
+        Kontakt("Treci")
+        Dijalog(Of frmKontakti)(pocetna.navKontaktiEdit, Sub(f) f.ToolStripButton2.PerformClick())
+        frmPocetna._Partner1 = Nothing
         frmPocetna._Kategorija = id("Ponuda")
         frmPocetna._Program = id("CRM")
         frmPocetna._Djelatnik = id("Ana")
@@ -189,9 +194,15 @@ Public Class MainWindowTests
             Sub(f)
                 ' As wide and high as its panels (the form sizes itself to them).
                 Assert.Equal(New Drawing.Size(f.Panel1.Width, f.Panel1.Height + f.pnlKontakti.Height + f.pnlOsobe.Height + f.pnlBiljeske.Height) + f.Padding.Size, f.ClientSize)
-                Polje(f.cbxNazivProjekta, "Novi")
+                ' A new contact has no persons to lose when its partner is picked; it comes last.
+                Polje(f.cbxPartner, id("Alfa"))
+                pitanje = Poruka(Sub() Polje(f.cbxNazivProjekta, "Novi"))
+                f.dtpDatumSljedecegKontakta.Datum = Date.Today.AddDays(9)
                 f.ToolStripButton2.PerformClick()
             End Sub)
+        Assert.Null(pitanje)
+        Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblOsobeKontakti WHERE IDpodatka = @p0", osoba))
+        Exec("DELETE FROM tblOsobeKontakti WHERE IDpodatka = @p0", osoba)
         Assert.Equal("Novi", pocetna.txtNazivProjekta.Text)
         Dijalog(Of frmKontakti)(pocetna.navKontaktiEdit,
             Sub(f)
@@ -205,10 +216,16 @@ Public Class MainWindowTests
         Da(AddressOf pocetna.navKontaktiDelete.PerformClick)
         Assert.Equal(0, Broj("SELECT COUNT(*) FROM tblKontakti WHERE NazivProjekta = N'Promijenjeni'"))
         Assert.DoesNotContain("Promijenjeni", Projekti())
+        ' The navigator (and its count) and the search lists hold exactly the other contacts.
+        Assert.Equal({"Treci", "Prvi", "Drugi"}, pocetna.m_KontaktiListCopyNP.Cast(Of String)())
+        Assert.Equal({id("Treci"), id("Prvi"), id("Drugi")}, pocetna.m_KontaktiListCopy.Cast(Of Long)())
+        Assert.Equal({id("Treci"), id("Prvi"), id("Drugi")}, pocetna.bsKontaktiNavigator.Cast(Of Long)())
     End Sub
 
     <Fact>
     Public Sub ContactPersonAndNoteAreAddedAndDeleted()
+        Dim biljeska As Long = Exec("INSERT INTO tbkBiljeskeKontakti (ID_kontakta, Datum, BiljeskaKontakta) VALUES (@p0, @p1, N'Nazvati')", id("Prvi"), Date.Today)
+        pocetna.FiltrirajButtonn.PerformClick()
         Kontakt("Treci")
         Dijalog(Of frmKontakti)(pocetna.navOsobeKontakti_btnAddNew,
             Sub(f)
@@ -226,6 +243,11 @@ Public Class MainWindowTests
                 f.ToolStripButton2.PerformClick()
             End Sub)
         Assert.Equal("Poslana ponuda", pocetna.txtBiljeskaKontakta.Text)
+        ' The first note is listed at once, and the next contact, with a note of its own, opens.
+        Assert.Equal(1, pocetna.lbxBiljeske.Items.Count)
+        pocetna.navKontakti_btnMoveNext.PerformClick()
+        pocetna.navKontakti_btnMovePrevious.PerformClick()
+        Exec("DELETE FROM tbkBiljeskeKontakti WHERE ID_BiljeskaKontakta = @p0", biljeska)
         Assert.False(pocetna.navKontaktiDelete.Enabled)
         Da(AddressOf pocetna.navBiljeskeDelete.PerformClick)
         Da(AddressOf pocetna.navOsobeKontaktiDelete.PerformClick)
@@ -260,6 +282,8 @@ Public Class MainWindowTests
         Dijalog(Of Popup)(gumb,
             Sub(p)
                 Dim s As Sort = p.Controls.OfType(Of Sort)().Single()
+                ' The list's text stands out from its ground (not the popup frame's colour).
+                Assert.NotEqual(s.ListBox1.ForeColor.ToArgb(), s.ListBox1.BackColor.ToArgb())
                 s.ListBox1.SelectedIndex = s.ListBox1.Items.IndexOf(naziv)
                 s.btnFirst.PerformClick()
                 p.Close()
