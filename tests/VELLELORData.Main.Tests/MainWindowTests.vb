@@ -344,12 +344,20 @@ Public Class MainWindowTests
     <Fact>
     Public Sub RefreshReadsWhatOthersSaved()
         Dim novi As Long = Exec("INSERT INTO tblKontakti (NazivProjekta, PartnerID, PratiDjelatnikID, KategorijaID, ProgramID) VALUES (N'Cetvrti', @p0, @p1, @p2, @p3)", id("Alfa"), id("Marko"), id("Ponuda"), id("CRM"))
+        Dim partner As Long = Exec("INSERT INTO tblPartner (NazivFirme, ID_Drzava, ID_Grad, ID_Djelatnost, Kupac, Dobavljac, Obrt) VALUES (N'Delta', @p0, @p1, @p2, 0, 0, 0)", id("SI"), id("Ljubljana"), id("Trgovina"))
         Try
             pocetna.ToolStripButton1.PerformClick()
             Assert.Contains("Cetvrti", Projekti())
             Assert.Equal("2/4", pocetna.lblSKSviNepl.Text)
+            ' The partners' Refresh keeps their country filter.
+            pocetna.TabControl.SelectedTab = pocetna.PartneriTabPage
+            pocetna.btnFilterDrzava.Checked = True
+            pocetna.FilterDrzavaPComboBox.SelectedValue = id("SI")
+            pocetna.ToolStripButton2.PerformClick()
+            Assert.Equal({"Beta", "Delta"}, Partneri())
         Finally
             Exec("DELETE FROM tblKontakti WHERE IDkontakta = @p0", novi)
+            Exec("DELETE FROM tblPartner WHERE ID_Partner = @p0", partner)
         End Try
     End Sub
 
