@@ -33,8 +33,8 @@ Partial Public Class frmPocetna
     Private Sub bsPartner_CurrentItemChanged(sender As System.Object, e As System.EventArgs) Handles bsPartner.CurrentItemChanged
         LoadPartnerOsobe()
 
-        ' Edit needs at least one partner, the Izmjene right, and the current ID in _ID_Partner.
-        navPartnerEdit.Enabled = If(bsPartner.Count = 0 OrElse (Not Izmjene Or Not JeLiNoviIDPARTNER), False, True)
+        ' Edit needs at least one partner, and the Izmjene right or the current ID in _ID_Partner.
+        navPartnerEdit.Enabled = If(bsPartner.Count = 0 OrElse (Not Izmjene And Not JeLiNoviIDPARTNER), False, True)
         navPartnerEdit.ToolTipText = ToolTipovi.ToolTipEdit(navPartnerEdit.Enabled)
 
         ' Delete needs a partner with no linked contacts, the Brisanje right, and the ID in

@@ -618,5 +618,9 @@ Public Class MainWindowTests
         End Try
         Kontakt("Prvi")
         Assert.False(pocetna.navKontaktiEdit.Enabled)
+        ' With the right to change, a partner of an earlier run can be edited.
+        frmPocetna.Izmjene = True
+        pocetna.bsPartner.Position = 1
+        Assert.True(pocetna.navPartnerEdit.Enabled)
     End Sub
 End Class
