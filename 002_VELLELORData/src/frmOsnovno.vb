@@ -151,6 +151,14 @@ Public Class frmOsnovno
         If VELLELOROsnovnoBindingSource.Count < 1 Then
             VELLELOROsnovnoBindingSource.AddNew()
         End If
+        ' Each field is shown on its own: Mono's binding cannot show a missing logo (DBNull) as no
+        ' image, as .NET's does, and its failure left the fields after it empty.
+        For Each veza As Binding In VELLELOROsnovnoBindingSource.CurrencyManager.Bindings
+            Try
+                veza.ReadValue()
+            Catch ex As Exception
+            End Try
+        Next
 
         KojiJezik()
 

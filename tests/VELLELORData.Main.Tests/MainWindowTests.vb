@@ -462,6 +462,8 @@ Public Class MainWindowTests
         Call New Drawing.Bitmap(8, 4).Save(logo, Drawing.Imaging.ImageFormat.Png)
         Dijalog(Of frmOsnovno)(pocetna.OsnovniPodaciOTvrtciMenuItem,
             Sub(f)
+                ' The stored data shows without a logo.
+                Assert.Equal("Moja firma", f.KratkiNazivFirmeTextBox.Text)
                 Polje(f.KratkiNazivFirmeTextBox, "Moja firma d.o.o.")
                 Polje(f.PuniNazivFirmeTextBox, "Moja firma, društvo s ograničenom odgovornošću")
                 f.LogotipFirmePictureBox.Image = Drawing.Image.FromStream(logo)
