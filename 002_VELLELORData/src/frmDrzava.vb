@@ -95,6 +95,9 @@ Public Class frmDrzava
         ' The relation is given once its parent is the caller's dataset: Mono drops a relation given
         ' before its parent's list is made, and fails when the parent changes under it.
         BindingSource1.DataMember = "FK_tblGrad_tblDrzava"
+        ' The city list follows bsGrad's position, not its own binding: Mono set that before the list
+        ' held a new country's first city and threw, and the cities added after it were lost.
+        lbxGrad.DataBindings("SelectedValue").ControlUpdateMode = ControlUpdateMode.Never
         ' Unsaved countries and cities count down from -1, IDs the database never gives: counting up
         ' from 0, a second new country took the ID saved for the first, and with it its cities.
         For Each stupac As DataColumn In {VELLELOR_DatabaseDataSet.tblDrzava.ID_DrzavaColumn, VELLELOR_DatabaseDataSet.tblGrad.ID_GradColumn}

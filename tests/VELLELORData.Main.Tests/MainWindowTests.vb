@@ -415,9 +415,13 @@ Public Class MainWindowTests
                 f.navGradAddNew.PerformClick()
                 Polje(f.txtNazivGrada, "Rim")
                 f.SelectNextControl(f.txtNazivGrada, True, True, True, True)
+                ' Its second city is a row of its own.
+                f.navGradAddNew.PerformClick()
+                Polje(f.txtNazivGrada, "Milano")
+                f.SelectNextControl(f.txtNazivGrada, True, True, True, True)
                 f.ToolStripButton2.PerformClick()
             End Sub)
-        Assert.Equal(2, Broj("SELECT COUNT(*) FROM tblGrad g INNER JOIN tblDrzava d ON g.ID_Drzava = d.ID_Drzava WHERE d.Drzava = N'Austrija' AND g.NazivGrada = N'Beč' OR d.Drzava = N'Italija' AND g.NazivGrada = N'Rim'"))
+        Assert.Equal(3, Broj("SELECT COUNT(*) FROM tblGrad g INNER JOIN tblDrzava d ON g.ID_Drzava = d.ID_Drzava WHERE d.Drzava = N'Austrija' AND g.NazivGrada = N'Beč' OR d.Drzava = N'Italija' AND g.NazivGrada IN (N'Rim', N'Milano')"))
         Exec("DELETE FROM tblDrzava WHERE ID_Drzava = @p0", drugi)
     End Sub
 
