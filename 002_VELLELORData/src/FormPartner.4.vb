@@ -73,7 +73,7 @@ Partial Public Class FormPartner
 
             ' The country is unchanged from the stored row, so the city is kept and no lookup is
             ' done.
-            If cbxDrzava.SelectedValue.Equals(bsPartnerCurrent("ID_Drzava")) Then Exit Sub
+            If Object.Equals(cbxDrzava.SelectedValue, bsPartnerCurrent("ID_Drzava")) Then Exit Sub
 
             Dim CBXDrzavaText As String = cbxDrzava.Text
 

@@ -166,10 +166,11 @@ Public Class frmDrzava
 
             Case frmDrzava.Kako.DrzavaAddNew
                 ' The new row is added before stri is assigned, so the passed-in name goes into
-                ' the new record.
+                ' the new record (into the row: Mono shows the row's own value again once the form
+                ' is shown, and the typed name was lost).
                 navDrzavaAddNew_Click(Me, EventArgs.Empty)
                 txtDrzava.Focus()
-                txtDrzava.Text = stri
+                bsDrzavaCurrent("Drzava") = stri
 
                 ' With selection off and focus redirected, the user stays on the one record this
                 ' mode opened.

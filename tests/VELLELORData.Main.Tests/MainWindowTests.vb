@@ -298,14 +298,24 @@ Public Class MainWindowTests
             Sub(f)
                 Polje(f.txtNazivFirme, "Gama")
                 Utipkaj(f.cbxDjelatnost, "Trgovina")
+                ' A country not on the list is offered and added.
+                Utipkaj(f.cbxDrzava, "Slovenija")
+                Dijalog(Of frmDrzava)(Sub() Da(AddressOf f.cbxGrad.Focus),
+                    Sub(d)
+                        Polje(d.txtDrzavaSkraceno, "SLO")
+                        d.ToolStripButton2.PerformClick()
+                    End Sub)
+                ' A city not on the list is added to its country, no other city changed.
                 Utipkaj(f.cbxDrzava, "HR")
-                Utipkaj(f.cbxGrad, "Zagreb")
-                Polje(f.txtTelBr, "01 234")
+                Utipkaj(f.cbxGrad, "Split")
+                Dijalog(Of frmDrzava)(Sub() Da(Sub() Polje(f.txtTelBr, "01 234")), Sub(d) d.ToolStripButton2.PerformClick())
                 ' What was typed was taken: the partner is complete, so persons can be added.
                 Assert.True(f.navPartnerKontaktOsoba.Enabled)
                 f.btnSave.PerformClick()
             End Sub)
         Assert.Equal("Gama", pocetna.txtNazivFirme.Text)
+        Assert.Equal({1, 3, 1}, {Broj("SELECT COUNT(*) FROM tblDrzava WHERE Drzava = N'Slovenija'"), Broj("SELECT COUNT(*) FROM tblGrad WHERE ID_Drzava = @p0 AND NazivGrada IN (N'Zagreb', N'Split') OR NazivGrada = N'Ljubljana'", id("HR")),
+                                 Broj("SELECT COUNT(*) FROM tblPartner p INNER JOIN tblGrad g ON p.ID_Grad = g.ID_Grad AND p.ID_Drzava = g.ID_Drzava WHERE p.NazivFirme = N'Gama' AND g.NazivGrada = N'Split'")})
         Dijalog(Of FormPartner)(pocetna.navPartnerKontaktOsobeAddNew,
             Sub(f)
                 Polje(f.txtIme, "Ana")
