@@ -64,6 +64,8 @@ Public Class MainWindowTests
     Public Sub Dispose() Implements IDisposable.Dispose
         frmPocetna.KontaktSort = " ORDER BY DatumSljedecegKontakta, IDkontakta"
         frmPocetna.PartnerSort = " ORDER BY NazivFirme, ID_Partner, Drzava, NazivGrada, NazivDjelatnosti, Obrt DESC, Kupac DESC, Dobavljac DESC"
+        ' A country filter left on gives the next new partner its country.
+        frmPocetna._Drzava = 0
         Global.VELLELOR.Data.My.MyProject.Forms.frmPocetna = Nothing
     End Sub
 
