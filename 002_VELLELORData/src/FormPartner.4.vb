@@ -9,7 +9,8 @@ Partial Public Class FormPartner
     'Ako korisnik napiše djelatnost koja još nije u bazi ponudi mu dodavanje 
     Private Sub cbxDjelatnost_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxDjelatnost.Validating
         Try
-
+            ' A new partner cancelled has no row left when Mono validates every box as the form closes.
+            If bsPartnerCurrent Is Nothing Then Exit Sub
             Dim CBXDjelatnostText As String = cbxDjelatnost.Text.Trim(New Char() {" "c})
 
             ' In VB, a string compared with Nothing is equal when empty, so blank or all-space
@@ -59,6 +60,8 @@ Partial Public Class FormPartner
     Private Sub cbxdrzava_Validating(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbxDrzava.Validating
 
         Try
+            ' A new partner cancelled has no row left when Mono validates every box as the form closes.
+            If bsPartnerCurrent Is Nothing Then Exit Sub
             ' City choices depend on the country, so an empty country also clears the city.
             If cbxDrzava.Text = Nothing Then
                 If Not bsPartnerCurrent.IsNew Then

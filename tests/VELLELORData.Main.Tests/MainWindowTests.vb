@@ -106,17 +106,15 @@ Public Class MainWindowTests
         Assert.NotNull(Poruka(klik))
     End Sub
 
-    ' Runs klik and answers the message it shows with the first button; returns its text
-    ' (Nothing when none was shown).
+    ' Runs klik and answers the messages it shows with the first button; returns the first one's
+    ' text (Nothing when none was shown).
     Private Shared Function Poruka(klik As Action) As String
         Dim tekst As String = Nothing
-        Dim gotovo As Boolean = False
         Dim radi As EventHandler =
             Sub(s, e)
                 Dim f As Form = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name.Contains("MessageBox"))
-                If f Is Nothing OrElse gotovo Then Return
-                gotovo = True
-                tekst = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                If f Is Nothing Then Return
+                If tekst Is Nothing Then tekst = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
                 f.Controls.OfType(Of Button)().First().PerformClick()
             End Sub
         AddHandler Application.Idle, radi
@@ -296,6 +294,8 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub PartnerAndItsContactPersonAreAddedEditedAndDeleted()
+        ' A new partner cancelled closes without an error.
+        Dijalog(Of FormPartner)(pocetna.navPartnerAddNew, Sub(f) Assert.Null(Poruka(AddressOf f.btnCancel.PerformClick)))
         Dijalog(Of FormPartner)(pocetna.navPartnerAddNew,
             Sub(f)
                 Polje(f.txtNazivFirme, "Gama")
