@@ -95,6 +95,9 @@ Public Class frmDrzava
         ' The relation is given once its parent is the caller's dataset: Mono drops a relation given
         ' before its parent's list is made, and fails when the parent changes under it.
         BindingSource1.DataMember = "FK_tblGrad_tblDrzava"
+        ' The city list follows bsGrad's position, not its own binding: Mono set that before the list
+        ' held a new country's first city and threw, and the cities added after it were lost.
+        lbxGrad.DataBindings("SelectedValue").ControlUpdateMode = ControlUpdateMode.Never
         ' Unsaved countries and cities count down from -1, IDs the database never gives: counting up
         ' from 0, a second new country took the ID saved for the first, and with it its cities.
         For Each stupac As DataColumn In {VELLELOR_DatabaseDataSet.tblDrzava.ID_DrzavaColumn, VELLELOR_DatabaseDataSet.tblGrad.ID_GradColumn}
@@ -163,10 +166,11 @@ Public Class frmDrzava
 
             Case frmDrzava.Kako.DrzavaAddNew
                 ' The new row is added before stri is assigned, so the passed-in name goes into
-                ' the new record.
+                ' the new record (into the row: Mono shows the row's own value again once the form
+                ' is shown, and the typed name was lost).
                 navDrzavaAddNew_Click(Me, EventArgs.Empty)
                 txtDrzava.Focus()
-                txtDrzava.Text = stri
+                bsDrzavaCurrent("Drzava") = stri
 
                 ' With selection off and focus redirected, the user stays on the one record this
                 ' mode opened.

@@ -64,6 +64,8 @@ Public Class MainWindowTests
     Public Sub Dispose() Implements IDisposable.Dispose
         frmPocetna.KontaktSort = " ORDER BY DatumSljedecegKontakta, IDkontakta"
         frmPocetna.PartnerSort = " ORDER BY NazivFirme, ID_Partner, Drzava, NazivGrada, NazivDjelatnosti, Obrt DESC, Kupac DESC, Dobavljac DESC"
+        ' A country filter left on gives the next new partner its country.
+        frmPocetna._Drzava = 0
         Global.VELLELOR.Data.My.MyProject.Forms.frmPocetna = Nothing
     End Sub
 
@@ -104,17 +106,15 @@ Public Class MainWindowTests
         Assert.NotNull(Poruka(klik))
     End Sub
 
-    ' Runs klik and answers the message it shows with the first button; returns its text
-    ' (Nothing when none was shown).
+    ' Runs klik and answers the messages it shows with the first button; returns the first one's
+    ' text (Nothing when none was shown).
     Private Shared Function Poruka(klik As Action) As String
         Dim tekst As String = Nothing
-        Dim gotovo As Boolean = False
         Dim radi As EventHandler =
             Sub(s, e)
                 Dim f As Form = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso x.GetType().Name.Contains("MessageBox"))
-                If f Is Nothing OrElse gotovo Then Return
-                gotovo = True
-                tekst = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
+                If f Is Nothing Then Return
+                If tekst Is Nothing Then tekst = CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f))
                 f.Controls.OfType(Of Button)().First().PerformClick()
             End Sub
         AddHandler Application.Idle, radi
@@ -318,18 +318,30 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub PartnerAndItsContactPersonAreAddedEditedAndDeleted()
+        ' A new partner cancelled closes without an error.
+        Dijalog(Of FormPartner)(pocetna.navPartnerAddNew, Sub(f) Assert.Null(Poruka(AddressOf f.btnCancel.PerformClick)))
         Dijalog(Of FormPartner)(pocetna.navPartnerAddNew,
             Sub(f)
                 Polje(f.txtNazivFirme, "Gama")
                 Utipkaj(f.cbxDjelatnost, "Trgovina")
+                ' A country not on the list is offered and added.
+                Utipkaj(f.cbxDrzava, "Slovenija")
+                Dijalog(Of frmDrzava)(Sub() Da(AddressOf f.cbxGrad.Focus),
+                    Sub(d)
+                        Polje(d.txtDrzavaSkraceno, "SLO")
+                        d.ToolStripButton2.PerformClick()
+                    End Sub)
+                ' A city not on the list is added to its country, no other city changed.
                 Utipkaj(f.cbxDrzava, "HR")
-                Utipkaj(f.cbxGrad, "Zagreb")
-                Polje(f.txtTelBr, "01 234")
+                Utipkaj(f.cbxGrad, "Split")
+                Dijalog(Of frmDrzava)(Sub() Da(Sub() Polje(f.txtTelBr, "01 234")), Sub(d) d.ToolStripButton2.PerformClick())
                 ' What was typed was taken: the partner is complete, so persons can be added.
                 Assert.True(f.navPartnerKontaktOsoba.Enabled)
                 f.btnSave.PerformClick()
             End Sub)
         Assert.Equal("Gama", pocetna.txtNazivFirme.Text)
+        Assert.Equal({1, 3, 1}, {Broj("SELECT COUNT(*) FROM tblDrzava WHERE Drzava = N'Slovenija'"), Broj("SELECT COUNT(*) FROM tblGrad WHERE ID_Drzava = @p0 AND NazivGrada IN (N'Zagreb', N'Split') OR NazivGrada = N'Ljubljana'", id("HR")),
+                                 Broj("SELECT COUNT(*) FROM tblPartner p INNER JOIN tblGrad g ON p.ID_Grad = g.ID_Grad AND p.ID_Drzava = g.ID_Drzava WHERE p.NazivFirme = N'Gama' AND g.NazivGrada = N'Split'")})
         Dijalog(Of FormPartner)(pocetna.navPartnerKontaktOsobeAddNew,
             Sub(f)
                 Polje(f.txtIme, "Ana")
@@ -363,12 +375,20 @@ Public Class MainWindowTests
     <Fact>
     Public Sub RefreshReadsWhatOthersSaved()
         Dim novi As Long = Exec("INSERT INTO tblKontakti (NazivProjekta, PartnerID, PratiDjelatnikID, KategorijaID, ProgramID) VALUES (N'Cetvrti', @p0, @p1, @p2, @p3)", id("Alfa"), id("Marko"), id("Ponuda"), id("CRM"))
+        Dim partner As Long = Exec("INSERT INTO tblPartner (NazivFirme, ID_Drzava, ID_Grad, ID_Djelatnost, Kupac, Dobavljac, Obrt) VALUES (N'Delta', @p0, @p1, @p2, 0, 0, 0)", id("SI"), id("Ljubljana"), id("Trgovina"))
         Try
             pocetna.ToolStripButton1.PerformClick()
             Assert.Contains("Cetvrti", Projekti())
             Assert.Equal("2/4", pocetna.lblSKSviNepl.Text)
+            ' The partners' Refresh keeps their country filter.
+            pocetna.TabControl.SelectedTab = pocetna.PartneriTabPage
+            pocetna.btnFilterDrzava.Checked = True
+            pocetna.FilterDrzavaPComboBox.SelectedValue = id("SI")
+            pocetna.ToolStripButton2.PerformClick()
+            Assert.Equal({"Beta", "Delta"}, Partneri())
         Finally
             Exec("DELETE FROM tblKontakti WHERE IDkontakta = @p0", novi)
+            Exec("DELETE FROM tblPartner WHERE ID_Partner = @p0", partner)
         End Try
     End Sub
 
@@ -426,9 +446,13 @@ Public Class MainWindowTests
                 f.navGradAddNew.PerformClick()
                 Polje(f.txtNazivGrada, "Rim")
                 f.SelectNextControl(f.txtNazivGrada, True, True, True, True)
+                ' Its second city is a row of its own.
+                f.navGradAddNew.PerformClick()
+                Polje(f.txtNazivGrada, "Milano")
+                f.SelectNextControl(f.txtNazivGrada, True, True, True, True)
                 f.ToolStripButton2.PerformClick()
             End Sub)
-        Assert.Equal(2, Broj("SELECT COUNT(*) FROM tblGrad g INNER JOIN tblDrzava d ON g.ID_Drzava = d.ID_Drzava WHERE d.Drzava = N'Austrija' AND g.NazivGrada = N'Beč' OR d.Drzava = N'Italija' AND g.NazivGrada = N'Rim'"))
+        Assert.Equal(3, Broj("SELECT COUNT(*) FROM tblGrad g INNER JOIN tblDrzava d ON g.ID_Drzava = d.ID_Drzava WHERE d.Drzava = N'Austrija' AND g.NazivGrada = N'Beč' OR d.Drzava = N'Italija' AND g.NazivGrada IN (N'Rim', N'Milano')"))
         Exec("DELETE FROM tblDrzava WHERE ID_Drzava = @p0", drugi)
     End Sub
 
@@ -480,6 +504,8 @@ Public Class MainWindowTests
         Call New Drawing.Bitmap(8, 4).Save(logo, Drawing.Imaging.ImageFormat.Png)
         Dijalog(Of frmOsnovno)(pocetna.OsnovniPodaciOTvrtciMenuItem,
             Sub(f)
+                ' The stored data shows without a logo.
+                Assert.Equal("Moja firma", f.KratkiNazivFirmeTextBox.Text)
                 Polje(f.KratkiNazivFirmeTextBox, "Moja firma d.o.o.")
                 Polje(f.PuniNazivFirmeTextBox, "Moja firma, društvo s ograničenom odgovornošću")
                 f.LogotipFirmePictureBox.Image = Drawing.Image.FromStream(logo)
@@ -633,6 +659,10 @@ Public Class MainWindowTests
         End Try
         Kontakt("Prvi")
         Assert.False(pocetna.navKontaktiEdit.Enabled)
+        ' With the right to change, a partner of an earlier run can be edited.
+        frmPocetna.Izmjene = True
+        pocetna.bsPartner.Position = 1
+        Assert.True(pocetna.navPartnerEdit.Enabled)
     End Sub
 
     ' The close button closes the main window once its display-only boxes have shown a contact's
