@@ -210,6 +210,12 @@ Partial Public Class FormPartner
     End Sub
 #End Region
 
+    ' A city list made while the country list was empty stays empty under Mono (a new
+    ' installation's first country); the country list is read again once it has a row.
+    Private Sub bsDrzava_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles bsDrzava.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Not TypeOf bsGrad.List Is DataView Then bsDrzava.ResetBindings(False)
+    End Sub
+
 #Region "Tooltipovi"
     Sub StatusStrip_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
     End Sub

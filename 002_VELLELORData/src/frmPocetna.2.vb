@@ -228,6 +228,14 @@ Partial Public Class frmPocetna
             t.ContextMenu = Nothing
         Next
 
+        ' The filter lists follow their binding source's position, not their own ID binding: Mono set
+        ' that when a list's box was first shown after its first row was added in the session, and
+        ' the box threw (e.g. the City filter after a new installation's first country).
+        For Each kombo As ComboBox In {FilterGradComboBox, FilterDrzavaComboBox, FilterDjelatnikComboBox, FilterKategorijaComboBox,
+                                       FilterProgramComboBox, FilterGradPComboBox, FilterDrzavaPComboBox, FilterDjelatnostPComboBox}
+            kombo.DataBindings("SelectedValue").ControlUpdateMode = ControlUpdateMode.Never
+        Next
+
         ' In single-user mode the button is forced on whatever the saved setting says. Its handler
         ' is detached so that no later change to it reruns the filtering.
         fltPratiDjelatnikButton.Checked = My.Settings.fltDjelatnik Or Not MultiUser

@@ -30,6 +30,13 @@ Partial Public Class frmPocetna
 #Region "Bindings"
 
 #Region " Current Changed "
+    ' A city list made while its country list was empty stays empty under Mono (a new
+    ' installation's first country); the country list is read again once it has a row.
+    Private Sub fDrzavaBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles fDrzavaBindingSource.ListChanged, fDrzavaPBindingSource.ListChanged
+        Dim gradovi As BindingSource = If(sender Is fDrzavaBindingSource, fGradBindingSource, fGradPBindingSource)
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso Not TypeOf gradovi.List Is DataView Then CType(sender, BindingSource).ResetBindings(False)
+    End Sub
+
     Private Sub bsPartner_CurrentItemChanged(sender As System.Object, e As System.EventArgs) Handles bsPartner.CurrentItemChanged
         LoadPartnerOsobe()
 

@@ -454,6 +454,24 @@ Public Class MainWindowTests
             End Sub)
         Assert.Equal(3, Broj("SELECT COUNT(*) FROM tblGrad g INNER JOIN tblDrzava d ON g.ID_Drzava = d.ID_Drzava WHERE d.Drzava = N'Austrija' AND g.NazivGrada = N'Beč' OR d.Drzava = N'Italija' AND g.NazivGrada IN (N'Rim', N'Milano')"))
         Exec("DELETE FROM tblDrzava WHERE ID_Drzava = @p0", drugi)
+        ' A new installation's first country: the main window shown with no countries gets one
+        ' with a city, and the city filters offer it at once.
+        pocetna.Show()
+        Dim ds = pocetna.VELLELOR_DatabaseDataSet
+        ds.EnforceConstraints = False
+        ds.tblGrad.Clear()
+        ds.tblDrzava.Clear()
+        pocetna.fDrzavaBindingSource.ResetBindings(False)
+        pocetna.fDrzavaPBindingSource.ResetBindings(False)
+        Dim prva = ds.tblDrzava.NewtblDrzavaRow()
+        prva.Drzava = "Malta"
+        prva.DrzavaSkraceno = "MT"
+        ds.tblDrzava.AddtblDrzavaRow(prva)
+        ds.tblGrad.AddtblGradRow(prva, "Valletta", "")
+        pocetna.fltGradButton.Checked = True
+        For Each kombo In {pocetna.FilterGradComboBox, pocetna.FilterGradPComboBox}
+            Assert.Equal({"Valletta"}, kombo.Items.Cast(Of DataRowView)().Select(Function(r) r("NazivGrada").ToString()).ToArray())
+        Next
     End Sub
 
     <Fact>
