@@ -37,22 +37,24 @@ Partial Public Class frmPocetna
         navPartnerEdit.Enabled = If(bsPartner.Count = 0 OrElse (Not Izmjene And Not JeLiNoviIDPARTNER), False, True)
         navPartnerEdit.ToolTipText = ToolTipovi.ToolTipEdit(navPartnerEdit.Enabled)
 
-        ' Delete needs a partner with no linked contacts, the Brisanje right, and the ID in
-        ' _ID_Partner. An empty list fails that last check.
-        navPartnerDelete.Enabled = If(Not PartnerConstraint() OrElse (Not Brisanje Or Not JeLiNoviIDPARTNER), False, True)
+        ' Delete needs a partner with no linked contacts, and the Brisanje right or the ID in
+        ' _ID_Partner. An empty list fails the first check.
+        navPartnerDelete.Enabled = If(Not PartnerConstraint() OrElse (Not Brisanje And Not JeLiNoviIDPARTNER), False, True)
         navPartnerDelete.ToolTipText = ToolTipovi(bsPartner.Count, navPartnerDelete.Enabled)
     End Sub
 
     ''' <summary>
-    ''' Returns True only when the partner in txtIDPartnera has no contacts in viewKontakti and the
-    ''' loaded viewKontaktOsobaPartner table is empty. Empty text returns False.
+    ''' Returns True only when the current partner has no contacts in viewKontakti and the loaded
+    ''' viewKontaktOsobaPartner table is empty. An empty list returns False. The ID is the current
+    ''' row's: txtIDPartnera shows it only after the current-changed handlers have run.
     ''' </summary>
     Private Function PartnerConstraint() As Boolean
-        If txtIDPartnera.Text = "" Then Return False
+        Dim red As DataRowView = Tekuci(bsPartner)
+        If red Is Nothing Then Return False
 
         Dim db2 As New LinqToSqlDataContext(My.Settings.VELLELOR_DatabaseConnectionString)
 
-        Dim gf = From l In db2.viewKontaktis Where l.PartnerID = CDbl(txtIDPartnera.Text) Select l.IDkontakta
+        Dim gf = From l In db2.viewKontaktis Where l.PartnerID = CDbl(red("ID_Partner")) Select l.IDkontakta
 
         If gf.Count > 0 Then Return False
         If VELLELOR_DatabaseDataSet.viewKontaktOsobaPartner.Count > 0 Then Return False

@@ -663,6 +663,16 @@ Public Class MainWindowTests
         frmPocetna.Izmjene = True
         pocetna.bsPartner.Position = 1
         Assert.True(pocetna.navPartnerEdit.Enabled)
+        ' With the right to delete, an older partner without contacts can be deleted.
+        Dim partner As Long = Exec("INSERT INTO tblPartner (NazivFirme, ID_Drzava, ID_Grad, ID_Djelatnost, Kupac, Dobavljac, Obrt) VALUES (N'Delta', @p0, @p1, @p2, 0, 0, 0)", id("SI"), id("Ljubljana"), id("Trgovina"))
+        Try
+            frmPocetna.Brisanje = True
+            pocetna.ListaParntera()
+            pocetna.bsPartner.Position = pocetna.bsPartner.Find("NazivFirme", "Delta")
+            Assert.True(pocetna.navPartnerDelete.Enabled)
+        Finally
+            Exec("DELETE FROM tblPartner WHERE ID_Partner = @p0", partner)
+        End Try
     End Sub
 
     ' The close button closes the main window once its display-only boxes have shown a contact's
