@@ -374,6 +374,9 @@ Partial Public Class FormPartner
         ' Panel1 is hidden in the contact modes, so the partner check runs only when partner
         ' fields are shown.
         If Panel1.Visible = True Then
+            ' The combos show the partner's own activity, country and city before the check writes
+            ' them back (Mono's still show their lists' first items).
+            Popisi(Me)
             PartneriProvjeriEdit()
         End If
     End Sub

@@ -114,7 +114,7 @@ Friend Module Potvrda
 
     ' A list box or combo bound to a row's value shows that value once its list is filled (Mono's
     ' show the list's first item when the list came after the binding).
-    Private Sub Popisi(ByVal forma As Control)
+    Friend Sub Popisi(ByVal forma As Control)
         For Each veza As Binding In Veze(forma)
             Dim lista As ListControl = TryCast(veza.Control, ListControl)
             If lista Is Nothing OrElse lista.DataSource Is Nothing OrElse lista.DataSource Is veza.DataSource Then Continue For

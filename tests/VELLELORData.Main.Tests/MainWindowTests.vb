@@ -359,6 +359,16 @@ Public Class MainWindowTests
         Da(AddressOf pocetna.navPartnerDelete.PerformClick)
         Assert.Equal({"Alfa", "Beta"}, Partneri())
         Assert.Equal(0, Broj("SELECT COUNT(*) FROM tblPartnerKontaktOsoba WHERE Prezime = N'Anić'"))
+        ' An older partner's name alone is changed: its own country and city show and stay.
+        pocetna.bsPartner.Position = pocetna.bsPartner.Find("NazivFirme", "Beta")
+        Dijalog(Of FormPartner)(pocetna.navPartnerEdit,
+            Sub(f)
+                Assert.Equal({"SI", "Ljubljana"}, {f.cbxDrzava.Text, f.cbxGrad.Text})
+                Polje(f.txtNazivFirme, "Beta 2")
+                f.btnSave.PerformClick()
+            End Sub)
+        Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblPartner WHERE NazivFirme = N'Beta 2' AND ID_Drzava = @p0 AND ID_Grad = @p1", id("SI"), id("Ljubljana")))
+        Exec("UPDATE tblPartner SET NazivFirme = N'Beta' WHERE ID_Partner = @p0", id("Beta"))
     End Sub
 
     <Fact>
