@@ -359,6 +359,16 @@ Public Class MainWindowTests
         Da(AddressOf pocetna.navPartnerDelete.PerformClick)
         Assert.Equal({"Alfa", "Beta"}, Partneri())
         Assert.Equal(0, Broj("SELECT COUNT(*) FROM tblPartnerKontaktOsoba WHERE Prezime = N'Anić'"))
+        ' An older partner's name alone is changed: its own country and city show and stay.
+        pocetna.bsPartner.Position = pocetna.bsPartner.Find("NazivFirme", "Beta")
+        Dijalog(Of FormPartner)(pocetna.navPartnerEdit,
+            Sub(f)
+                Assert.Equal({"SI", "Ljubljana"}, {f.cbxDrzava.Text, f.cbxGrad.Text})
+                Polje(f.txtNazivFirme, "Beta 2")
+                f.btnSave.PerformClick()
+            End Sub)
+        Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblPartner WHERE NazivFirme = N'Beta 2' AND ID_Drzava = @p0 AND ID_Grad = @p1", id("SI"), id("Ljubljana")))
+        Exec("UPDATE tblPartner SET NazivFirme = N'Beta' WHERE ID_Partner = @p0", id("Beta"))
     End Sub
 
     <Fact>
@@ -681,6 +691,16 @@ Public Class MainWindowTests
         frmPocetna.Izmjene = True
         pocetna.bsPartner.Position = 1
         Assert.True(pocetna.navPartnerEdit.Enabled)
+        ' With the right to delete, an older partner without contacts can be deleted.
+        Dim partner As Long = Exec("INSERT INTO tblPartner (NazivFirme, ID_Drzava, ID_Grad, ID_Djelatnost, Kupac, Dobavljac, Obrt) VALUES (N'Delta', @p0, @p1, @p2, 0, 0, 0)", id("SI"), id("Ljubljana"), id("Trgovina"))
+        Try
+            frmPocetna.Brisanje = True
+            pocetna.ListaParntera()
+            pocetna.bsPartner.Position = pocetna.bsPartner.Find("NazivFirme", "Delta")
+            Assert.True(pocetna.navPartnerDelete.Enabled)
+        Finally
+            Exec("DELETE FROM tblPartner WHERE ID_Partner = @p0", partner)
+        End Try
     End Sub
 
     ' The close button closes the main window once its display-only boxes have shown a contact's
