@@ -229,8 +229,8 @@ Partial Public Class frmPocetna
         Next
 
         ' The filter lists follow their binding source's position, not their own ID binding: Mono set
-        ' that when a list's box was first shown after its first row was added in the session, and
-        ' the box threw (e.g. the City filter after a new installation's first country).
+        ' that before the box held its list again, and the box threw (the City filter first shown
+        ' after a new installation's first country; the filters restored after Refresh's fills).
         For Each kombo As ComboBox In {FilterGradComboBox, FilterDrzavaComboBox, FilterDjelatnikComboBox, FilterKategorijaComboBox,
                                        FilterProgramComboBox, FilterGradPComboBox, FilterDrzavaPComboBox, FilterDjelatnostPComboBox}
             kombo.DataBindings("SelectedValue").ControlUpdateMode = ControlUpdateMode.Never

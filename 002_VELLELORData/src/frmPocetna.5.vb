@@ -24,9 +24,12 @@ Partial Public Class frmPocetna
         Dim sDrzavaP As String = FilterDrzavaPComboBox.Text
         Dim sGradP As String = FilterGradPComboBox.Text
         My.Settings.Loading = True
-        ' The tables are filled row by row, as the lists show them: after BeginLoadData, Mono's
-        ' combo boxes bound to their own list kept the list the fill cleared (restoring a filter
-        ' below threw), as the reset EndLoadData gives pushes the value before the list.
+        ' BeginLoadData suspends notifications, index upkeep and constraint checks during the
+        ' fills. EndLoadData below turns them back on and can throw if the loaded rows break a
+        ' constraint.
+        For Each tablica As DataTable In VELLELOR_DatabaseDataSet.Tables
+            tablica.BeginLoadData()
+        Next
         Try
             CType(bsPartnerList, System.ComponentModel.ISupportInitialize).BeginInit()
             CType(VELLELOR_DatabaseDataSet, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -106,6 +109,11 @@ Partial Public Class frmPocetna
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "")
             DjelatnostTableAdapter.Fill(VELLELOR_DatabaseDataSet.tblDjelatnost)
         End Try
+        ' This runs whether or not either catch fired, so the tables do not stay in load mode
+        ' after a handled error.
+        For Each tablica As DataTable In VELLELOR_DatabaseDataSet.Tables
+            tablica.EndLoadData()
+        Next
         My.Settings.Loading = False
         CType(bsPartnerList, System.ComponentModel.ISupportInitialize).EndInit()
         CType(VELLELOR_DatabaseDataSet, System.ComponentModel.ISupportInitialize).EndInit()
