@@ -16,6 +16,9 @@ Partial Public Class frmPocetna
         OsnovniPodaciOTvrtciMenuItem.Enabled = Administracija
         bsKontakti_CurrentItemChanged(Me, e)
         bsPartnerKontaktOsoba_CurrentItemChanged(Me, e)
+        For Each bs As BindingSource In {bsKontakti, bsOsobeKontakti, bsBiljeske, bsPartner, bsPartnerKontaktOsoba}
+            PrazanPopis(bs, e)
+        Next
     End Sub
 
     Private Sub frmPocetna_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
@@ -139,6 +142,17 @@ Partial Public Class frmPocetna
         ' A partner with contact persons cannot be deleted.
         navPartnerDelete.Enabled = PartnerConstraint() AndAlso (Brisanje Or JeLiNoviIDPARTNER)
         navPartnerDelete.ToolTipText = ToolTipovi(bsPartner.Count, navPartnerDelete.Enabled)
+    End Sub
+
+    ''' <summary>
+    ''' The boxes bound to an empty list show nothing, as on .NET (Mono's Binding leaves them as they were).
+    ''' </summary>
+    Private Sub PrazanPopis(ByVal sender As Object, ByVal e As EventArgs) Handles bsKontakti.ListChanged, bsOsobeKontakti.ListChanged, bsBiljeske.ListChanged, bsPartner.ListChanged, bsPartnerKontaktOsoba.ListChanged
+        Dim bs As BindingSource = DirectCast(sender, BindingSource)
+        If bs.Count > 0 Then Exit Sub
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            If b.PropertyName = "Text" Then b.Control.Text = ""
+        Next
     End Sub
 
 #End Region

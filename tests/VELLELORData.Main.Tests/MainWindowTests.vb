@@ -255,6 +255,30 @@ Public Class MainWindowTests
         Assert.True(pocetna.navKontaktiDelete.Enabled)
     End Sub
 
+    ' Boxes bound to a list that is or becomes empty show nothing: a deleted only person's, and a
+    ' partner's without persons (first after the partners' Refresh, and again when it is picked).
+    <Fact>
+    Public Sub BoxesOfAnEmptyListShowNothing()
+        Exec("INSERT INTO tblOsobeKontakti (IDkontakta, ID_PartnerKontaktOsoba, Napomena) VALUES (@p0, @p1, N'Zamjenik')", id("Treci"), id("Iva"))
+        Dim partner As Long = Exec("INSERT INTO tblPartner (NazivFirme, ID_Drzava, ID_Grad, ID_Djelatnost, Kupac, Dobavljac, Obrt) VALUES (N'Aaa', @p0, @p1, @p2, 0, 0, 0)", id("HR"), id("Zagreb"), id("Trgovina"))
+        Try
+            pocetna.Show()
+            pocetna.TabControl.SelectedTab = pocetna.PartneriTabPage
+            pocetna.ToolStripButton2.PerformClick()
+            Assert.Equal({"Aaa", "", ""}, {pocetna.txtNazivFirme.Text, pocetna.TextBox9.Text, pocetna.txtPKEmail.Text})
+            pocetna.bsPartner.Position = pocetna.bsPartner.Find("NazivFirme", "Beta")
+            Assert.Equal("Novak Jan", pocetna.TextBox9.Text)
+            pocetna.bsPartner.Position = pocetna.bsPartner.Find("NazivFirme", "Aaa")
+            Assert.Equal("", pocetna.TextBox9.Text)
+            Kontakt("Treci")
+            Assert.Equal("Zamjenik", pocetna.txtOKNapomena.Text)
+            Da(AddressOf pocetna.navOsobeKontaktiDelete.PerformClick)
+            Assert.Equal({"", ""}, {pocetna.txtOsobaKontakt.Text, pocetna.txtOKNapomena.Text})
+        Finally
+            Exec("DELETE FROM tblPartner WHERE ID_Partner = @p0", partner)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ContactFiltersSelectAndClear()
         pocetna.fltPratiDjelatnikButton.Checked = True
