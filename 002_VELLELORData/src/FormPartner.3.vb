@@ -385,6 +385,7 @@ Partial Public Class FormPartner
             Popisi(Me)
             PartneriProvjeriEdit()
         End If
+        frmPocetna.PrazniPopisi(bsPartnerKontaktOsoba)
     End Sub
 
 

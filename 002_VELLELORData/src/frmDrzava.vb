@@ -237,6 +237,7 @@ Public Class frmDrzava
     Private Sub frmDrzava_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         DrzavaOnOf()
         GradOnOff()
+        frmPocetna.PrazniPopisi(bsGrad)
     End Sub
 
     ''' <summary>

@@ -328,6 +328,7 @@ Partial Public Class frmKontakti
     Private Sub frmKontakti_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         ' The cursor is reset once the form is actually shown.
         Cursor = Cursors.Default
+        frmPocetna.PrazniPopisi(bsOsobeKontakti, bsBiljeskeKontakti)
     End Sub
     Private Sub navKontaktiDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles navKontaktiDelete.Click
         Try

@@ -16,9 +16,7 @@ Partial Public Class frmPocetna
         OsnovniPodaciOTvrtciMenuItem.Enabled = Administracija
         bsKontakti_CurrentItemChanged(Me, e)
         bsPartnerKontaktOsoba_CurrentItemChanged(Me, e)
-        For Each bs As BindingSource In {bsKontakti, bsOsobeKontakti, bsBiljeske, bsPartner, bsPartnerKontaktOsoba}
-            PrazanPopis(bs, e)
-        Next
+        PrazniPopisi(bsKontakti, bsOsobeKontakti, bsBiljeske, bsPartner, bsPartnerKontaktOsoba)
     End Sub
 
     Private Sub frmPocetna_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
@@ -145,9 +143,17 @@ Partial Public Class frmPocetna
     End Sub
 
     ''' <summary>
-    ''' The boxes bound to an empty list show nothing, as on .NET (Mono's Binding leaves them as they were).
+    ''' From now on the boxes bound to these lists show nothing while a list is empty, as on .NET
+    ''' (Mono's Binding leaves them as they were).
     ''' </summary>
-    Private Sub PrazanPopis(ByVal sender As Object, ByVal e As EventArgs) Handles bsKontakti.ListChanged, bsOsobeKontakti.ListChanged, bsBiljeske.ListChanged, bsPartner.ListChanged, bsPartnerKontaktOsoba.ListChanged
+    Friend Shared Sub PrazniPopisi(ByVal ParamArray popisi() As BindingSource)
+        For Each bs As BindingSource In popisi
+            AddHandler bs.ListChanged, AddressOf PrazanPopis
+            PrazanPopis(bs, Nothing)
+        Next
+    End Sub
+
+    Private Shared Sub PrazanPopis(ByVal sender As Object, ByVal e As EventArgs)
         Dim bs As BindingSource = DirectCast(sender, BindingSource)
         If bs.Count > 0 Then Exit Sub
         For Each b As Binding In bs.CurrencyManager.Bindings

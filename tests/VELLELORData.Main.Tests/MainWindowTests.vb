@@ -256,7 +256,8 @@ Public Class MainWindowTests
     End Sub
 
     ' Boxes bound to a list that is or becomes empty show nothing: a deleted only person's, and a
-    ' partner's without persons (first after the partners' Refresh, and again when it is picked).
+    ' partner's without persons (first after the partners' Refresh, again when it is picked, and in
+    ' its editor).
     <Fact>
     Public Sub BoxesOfAnEmptyListShowNothing()
         Exec("INSERT INTO tblOsobeKontakti (IDkontakta, ID_PartnerKontaktOsoba, Napomena) VALUES (@p0, @p1, N'Zamjenik')", id("Treci"), id("Iva"))
@@ -270,6 +271,11 @@ Public Class MainWindowTests
             Assert.Equal("Novak Jan", pocetna.TextBox9.Text)
             pocetna.bsPartner.Position = pocetna.bsPartner.Find("NazivFirme", "Aaa")
             Assert.Equal("", pocetna.TextBox9.Text)
+            Dijalog(Of FormPartner)(pocetna.navPartnerEdit,
+                Sub(f)
+                    Assert.Equal("", f.txtEmailOsoba.Text)
+                    Poruka(AddressOf f.btnCancel.PerformClick)
+                End Sub)
             Kontakt("Treci")
             Assert.Equal("Zamjenik", pocetna.txtOKNapomena.Text)
             Da(AddressOf pocetna.navOsobeKontaktiDelete.PerformClick)
@@ -464,6 +470,7 @@ Public Class MainWindowTests
                 f.bsDrzava.Position = f.bsDrzava.Find("Drzava", "HR")
                 Assert.True(f.pnlGrad.Enabled)
                 f.bsDrzava.Position = f.bsDrzava.Find("Drzava", "Austrija")
+                Assert.Equal("", f.txtNazivGrada.Text)
                 f.navGradAddNew.PerformClick()
                 ' The country's first city can be typed in.
                 Assert.True(f.pnlGrad.Enabled)
