@@ -11,8 +11,8 @@ Public Class FrmListMS
 
         With Countries
             .ConnectionString = dbConn
-            .LoadAll()
             .Query.AddOrderBy("CountryName", WhereParameter.Dir.ASC)
+            .Query.Load("AND")
             If .RowCount > 0 Then
                 Do While Not .EOF
                     cbo_Country.Items.Add(New ComboBoxItems(Countries.CountryName, CInt(Countries.CountryID)))
