@@ -11,8 +11,8 @@ Public Class FrmListWS
         cbo_Country.Items.Add(New ComboBoxItems("", 0))
         With clsc
             .ConnectionString = modGlobalConstants.dbConn
-            .LoadAll()
             .Query.AddOrderBy("CountryName", WhereParameter.Dir.ASC)
+            .Query.Load("AND")
             If .RowCount > 0 Then
                 Do While Not .EOF
                     cbo_Country.Items.Add(New ComboBoxItems(clsc.CountryName, CType(clsc.CountryID, Integer)))
