@@ -316,9 +316,10 @@ Public MustInherit Class _RankSystem
 
 		Public Overridable Function LoadByPrimaryKey(ID As Long) As Boolean
 
-			' Where.ID is cached, so repeated calls set the value of one parameter instead of
-			' adding more. The filter stays on the query afterwards, until WhereClauseReset or
+			' Earlier where parameters are cleared first, so only the key filters the load. The
+			' filter stays on the query afterwards, until WhereClauseReset or
 			' FlushData.
+			Where.WhereClauseReset()
 			Where.ID.Value = ID
 
 		 	Return Me.Query.Load("AND")
