@@ -63,8 +63,8 @@ Public Class frmAddEditMD
             but_Back.Visible = True
             With objcty
                 .ConnectionString = dbConn
-                .LoadAll()
                 .Query.AddOrderBy(Countries.ColumnNames.CountryName, WhereParameter.Dir.ASC)
+                .Query.Load()
             End With
             If objcty.RowCount > 0 Then
                 While Not objcty.EOF
@@ -169,7 +169,9 @@ Public Class frmAddEditMD
             ' The label text comes from the combo item, not from the query row.
             lbl_Country1.Text = cbo_Country1.Items(cbo_Country1.SelectedIndex).Name
             If System.IO.File.Exists(FLAGBPATH & Trim(objPlayers.CountryName) & ".gif") Then
-                Pic_Country1.Image = Image.FromFile(FLAGBPATH & Trim(objPlayers.CountryName) & ".gif")
+                Using img As Image = Image.FromFile(FLAGBPATH & Trim(objPlayers.CountryName) & ".gif")
+                    Pic_Country1.Image = New Bitmap(img)
+                End Using
             End If
             While Not objPlayers.EOF
                 lst_Player1.Items.Add(New ComboBoxItems(objPlayers.PlayerName, objPlayers.PlayerID))
@@ -210,7 +212,9 @@ Public Class frmAddEditMD
             objPlayers.Rewind()
             lbl_Country2.Text = cbo_Country2.Items(cbo_Country2.SelectedIndex).Name
             If System.IO.File.Exists(FLAGBPATH & Trim(objPlayers.CountryName) & ".gif") Then
-                Pic_Country2.Image = Image.FromFile(FLAGBPATH & Trim(objPlayers.CountryName) & ".gif")
+                Using img As Image = Image.FromFile(FLAGBPATH & Trim(objPlayers.CountryName) & ".gif")
+                    Pic_Country2.Image = New Bitmap(img)
+                End Using
             End If
             While Not objPlayers.EOF
                 lst_Player2.Items.Add(New ComboBoxItems(objPlayers.PlayerName, objPlayers.PlayerID))
@@ -236,8 +240,8 @@ Public Class frmAddEditMD
         ' pictures empty and does not enable Next from this list.
         If cbo.ID = 0 Then Exit Sub
         lbl_PlayerName1.Text = cbo.Name
-        ' Next is enabled only once the other list also has a selection.
-        If lst_Player2.SelectedIndex >= 0 Then
+        ' Next is enabled only once the other list also has a real player selected.
+        If lst_Player2.SelectedIndex >= 0 AndAlso CType(lst_Player2.Items(lst_Player2.SelectedIndex), ComboBoxItems).ID <> 0 Then
             but_next.Enabled = True
         End If
         Pic_Player1.Image = GetPlayerPhoto(cbo.Name)
@@ -261,7 +265,7 @@ Public Class frmAddEditMD
         cbo = CType(lst_Player2.Items(lst_Player2.SelectedIndex), ComboBoxItems)
         If cbo.ID = 0 Then Exit Sub
         lbl_PlayerName2.Text = cbo.Name
-        If lst_Player1.SelectedIndex >= 0 Then
+        If lst_Player1.SelectedIndex >= 0 AndAlso CType(lst_Player1.Items(lst_Player1.SelectedIndex), ComboBoxItems).ID <> 0 Then
             but_next.Enabled = True
         End If
         Pic_Player2.Image = GetPlayerPhoto(cbo.Name)
