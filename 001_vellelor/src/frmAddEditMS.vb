@@ -215,7 +215,7 @@ Public Class frmAddEditMS
         With dbMS_2
             .ConnectionString = dbConn
 
-            If lmode = "Add" Then
+            If lmode <> "Edit" Then
                 .AddNew()
                 .Performance = 999999
                 .PlayerID = lst_Player.Items(lst_Player.SelectedIndex).ID
