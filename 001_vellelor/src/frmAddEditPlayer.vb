@@ -39,7 +39,9 @@ Public Class frmAddEditPlayer
                         ' keeps the file locked while the image lives. This same file may later be
                         ' deleted by the remove button or renamed in UpdatePlayer.
                         Dim fs As New System.IO.FileStream(PLAYERPATH & Trim(.PlayerName) & ".jpg", FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
-                        Pic_Player.Image = System.Drawing.Image.FromStream(fs)
+                        Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                            Pic_Player.Image = New System.Drawing.Bitmap(img)
+                        End Using
                         fs.Close()
                         but_attach.Text = "Remove Photo"
                     Else
@@ -75,8 +77,8 @@ Public Class frmAddEditPlayer
         End If
         With Countries
             .ConnectionString = dbConn
-            .LoadAll()
             .Query.AddOrderBy("CountryName", WhereParameter.Dir.ASC)
+            .Query.Load()
             If .RowCount > 0 Then
                 Do While Not .EOF()
                     cbo_Country.Items.Add(New ComboBoxItems(.CountryName, CInt(.CountryID)))
@@ -121,7 +123,8 @@ Public Class frmAddEditPlayer
             Pic_Player.Refresh()
             ' Removal deletes the stored file at once, not on Save, so closing without saving does
             ' not bring the photo back.
-            File.Delete(PLAYERPATH & Trim(txt_PlayerName.Text) & ".jpg")
+            File.Delete(PLAYERPATH & Trim(lPlayerName) & ".jpg")
+            but_attach.Text = "Attach Photo"
         End If
     End Sub
     Private Sub Pic_CalendarIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pic_CalendarIcon.Click
