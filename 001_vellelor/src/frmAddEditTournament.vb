@@ -67,7 +67,7 @@ Public Class frmAddEditTournament
                         Pic_BWFMember.Visible = True
                     End If
                 End If
-                If lTournamentID = CurrentTournament.TournamentID Then
+                If CurrentTournament.RowCount > 0 AndAlso lTournamentID = CurrentTournament.TournamentID Then
                     but_Save.Text = "Continue"
                 End If
             End With
@@ -116,8 +116,8 @@ Public Class frmAddEditTournament
         With tCountries
             .ConnectionString = dbConn
 
-            .LoadAll()
             .Query.AddOrderBy("CountryName", MyGeneration.dOOdads.WhereParameter.Dir.ASC)
+            .Query.Load("AND")
 
             If .RowCount > 0 Then
                 While Not .EOF
@@ -464,8 +464,8 @@ Public Class frmAddEditTournament
         With tCountries
             .ConnectionString = dbConn
 
-            .LoadAll()
             .Query.AddOrderBy("CountryName", MyGeneration.dOOdads.WhereParameter.Dir.ASC)
+            .Query.Load("AND")
 
             If .RowCount > 0 Then
                 While Not .EOF
