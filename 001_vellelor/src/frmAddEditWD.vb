@@ -75,8 +75,8 @@ Public Class frmAddEditWD
             but_Back.Visible = True
             With vcontry
                 .ConnectionString = dbConn
-                .LoadAll()
                 .Query.AddOrderBy(Countries.ColumnNames.CountryName, WhereParameter.Dir.ASC)
+                .Query.Load("AND")
                 If .RowCount > 0 Then
                     Do While Not .EOF
                         ' Both combos get the same list. Each item carries the CountryID that
@@ -162,6 +162,7 @@ Public Class frmAddEditWD
         lst_Player1.Items.Clear()
         Pic_Player1.Image = Nothing
         Pic_Player3.Image = Nothing
+        If Pic_Country1.Image IsNot Nothing Then Pic_Country1.Image.Dispose()
         Pic_Country1.Image = Nothing
         lbl_PlayerName1.Text = ""
 
@@ -213,6 +214,7 @@ GetNextPlayer:
         lst_Player2.Items.Clear()
         Pic_Player2.Image = Nothing
         Pic_Player4.Image = Nothing
+        If Pic_Country2.Image IsNot Nothing Then Pic_Country2.Image.Dispose()
         Pic_Country2.Image = Nothing
         lbl_PlayerName2.Text = ""
         lbl_Country2.Text = ""
@@ -265,7 +267,7 @@ GetNextPlayer:
         lbl_PlayerName1.Text = vItem.Name
 
         ' Next needs a selection in both lists.
-        If lst_Player2.SelectedIndex >= 0 Then but_next.Enabled = True
+        If lst_Player2.SelectedIndex >= 0 AndAlso lst_Player2.Items(lst_Player2.SelectedIndex).ID <> 0 Then but_next.Enabled = True
 
         Pic_Player1.Image = GetPlayerPhoto(vItem.Name)
         ' The same Image object is shown on both panels.
@@ -288,7 +290,7 @@ GetNextPlayer:
 
         lbl_PlayerName2.Text = vItem.Name
 
-        If lst_Player1.SelectedIndex >= 0 Then but_next.Enabled = True
+        If lst_Player1.SelectedIndex >= 0 AndAlso lst_Player1.Items(lst_Player1.SelectedIndex).ID <> 0 Then but_next.Enabled = True
 
         Pic_Player2.Image = GetPlayerPhoto(vItem.Name)
         ' The same Image object is shown on both panels.
