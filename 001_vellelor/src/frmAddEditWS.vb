@@ -63,8 +63,8 @@ Public Class frmAddEditWS
             DBctrx = Ctrx
             With DBctrx
                 .ConnectionString = dbConn
-                .LoadAll()
                 .Query.AddOrderBy("CountryName", MyGeneration.dOOdads.WhereParameter.Dir.ASC)
+                .Query.Load()
 
                 ' fill Country List
                 If .RowCount > 0 Then
