@@ -66,8 +66,8 @@ Public Class frmAddEditXD
 
             With Countries
                 .ConnectionString = dbConn
-                .LoadAll()
                 .Query.AddOrderBy(Countries.ColumnNames.CountryName, WhereParameter.Dir.ASC)
+                .Query.Load()
 
                 If .RowCount > 0 Then
                     Do While Not .EOF
@@ -151,6 +151,7 @@ Public Class frmAddEditXD
             lst_Player1.Items.Clear()
             Pic_Player1.Image = Nothing
             Pic_Player3.Image = Nothing
+            If Pic_Country1.Image IsNot Nothing Then Pic_Country1.Image.Dispose()
             Pic_Country1.Image = Nothing
             lbl_PlayerName1.Text = ""
             lbl_Country1.Text = ""
@@ -206,6 +207,7 @@ Public Class frmAddEditXD
             lst_Player2.Items.Clear()
             Pic_Player2.Image = Nothing
             Pic_Player4.Image = Nothing
+            If Pic_Country2.Image IsNot Nothing Then Pic_Country2.Image.Dispose()
             Pic_Country2.Image = Nothing
             lbl_PlayerName2.Text = ""
             lbl_Country2.Text = ""
@@ -266,7 +268,7 @@ Public Class frmAddEditXD
         lbl_PlayerName1.Text = lItem.Name
 
         ' Next is enabled only when the other list also has a selection.
-        If lst_Player2.SelectedIndex >= 0 Then
+        If lst_Player2.SelectedIndex >= 0 AndAlso lst_Player2.Items(lst_Player2.SelectedIndex).ID <> 0 Then
             but_next.Enabled = True
         End If
 
@@ -298,7 +300,7 @@ Public Class frmAddEditXD
 
         lbl_PlayerName2.Text = lItem.Name
 
-        If lst_Player1.SelectedIndex >= 0 Then
+        If lst_Player1.SelectedIndex >= 0 AndAlso lst_Player1.Items(lst_Player1.SelectedIndex).ID <> 0 Then
             but_next.Enabled = True
         End If
 
