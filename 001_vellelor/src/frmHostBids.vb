@@ -256,8 +256,8 @@ Public Class frmHostBids
         With oCountry
             .ConnectionString = dbConn
 
-            .LoadAll()
             .Query.AddOrderBy("CountryName", MyGeneration.dOOdads.WhereParameter.Dir.ASC)
+            .Query.Load()
             If .RowCount > 0 Then
                 Do While Not .EOF
                     ' Every box gets identical items in identical order, which the
