@@ -12,8 +12,8 @@ Public Class frmListMD
         With aCountries
 
             .ConnectionString = dbConn
-            .LoadAll()
             .Query.AddOrderBy("CountryName", MyGeneration.dOOdads.WhereParameter.Dir.ASC)
+            .Query.Load()
 
             'Countries List
             If .RowCount > 0 Then
@@ -120,8 +120,8 @@ Public Class frmListMD
         Dim intCount As Integer
 
         ' Index -1 means nothing is picked in the combo. Index 0 is the blank entry, so choosing
-        ' it passes this check but adds no country filter below.
-        If Trim(txt_PlayerName.Text) = "" And cbo_Country.SelectedIndex = -1 Then
+        ' it counts as no country here and adds no country filter below.
+        If Trim(txt_PlayerName.Text) = "" And cbo_Country.SelectedIndex <= 0 Then
             MsgBox("Please enter Player Name or Country", MsgBoxStyle.Information, "Player Lists")
             txt_PlayerName.Focus()
             Exit Sub
