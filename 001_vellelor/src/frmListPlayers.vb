@@ -3,6 +3,7 @@ Imports MyGeneration.dOOdads
 Public Class frmListPlayers
     Dim lGender As String
     Dim lPlayerID As Integer
+    Dim lFlagImage As System.Drawing.Image
 
     Public Sub Passdata(ByVal Gender As String)
         Dim ctrl As New Countries
@@ -15,8 +16,8 @@ Public Class frmListPlayers
         cbo_Country.Items.Add(New ComboBoxItems("", 0))
         With ctrl
             .ConnectionString = modGlobalConstants.dbConn
-            .LoadAll()
             .Query.AddOrderBy(Countries.ColumnNames.CountryName, MyGeneration.dOOdads.WhereParameter.Dir.ASC)
+            .Query.Load()
             If .RowCount > 0 Then
                 Do While Not .EOF
                     cbo_Country.Items.Add(New ComboBoxItems(.CountryName, .CountryID))
@@ -63,7 +64,12 @@ Public Class frmListPlayers
                 ' The flag file name is the trimmed country name plus ".gif". If the file is
                 ' missing, Pic_Country keeps whatever image it last had.
                 If System.IO.File.Exists(modGlobalConstants.FLAGBPATH & Trim(ctrl.CountryName) & ".gif") Then
-                    Pic_Country.Image = System.Drawing.Image.FromFile(modGlobalConstants.FLAGBPATH & Trim(ctrl.CountryName) & ".gif")
+                    Dim lOldFlag As System.Drawing.Image = lFlagImage
+                    lFlagImage = System.Drawing.Image.FromFile(modGlobalConstants.FLAGBPATH & Trim(ctrl.CountryName) & ".gif")
+                    Pic_Country.Image = lFlagImage
+                    If lOldFlag IsNot Nothing Then
+                        lOldFlag.Dispose()
+                    End If
                 End If
                 lbl_PlayerName.Text = ctrl.PlayerName
                 lbl_Country.Text = ctrl.CountryName
@@ -148,7 +154,15 @@ Public Class frmListPlayers
             If .RowCount > 0 Then
                 .Rewind()
                 i = 0
+                Dim lStatus As String
                 Do While Not .EOF
+                    lStatus = ""
+                    If .Injure <> 0 Then
+                        lStatus = lStatus & "I "
+                    End If
+                    If .Retire <> 0 Then
+                        lStatus = lStatus & "R"
+                    End If
                     lst_Players.Rows.Add()
                     ' Row i exists because one row is added per record and the grid was cleared
                     ' first.
@@ -157,6 +171,7 @@ Public Class frmListPlayers
                     lst_Players.Rows(i).Cells(0).Tag = .PlayerID
                     lst_Players.Rows(i).Cells(1).Value = .CountryName
                     lst_Players.Rows(i).Cells(2).Value = modLib.GetSamllFlagIcon(.CountryName)
+                    lst_Players.Rows(i).Cells(3).Value = Trim(lStatus)
                     .MoveNext()
                     i = i + 1
                 Loop
@@ -536,7 +551,7 @@ CheckDelete:
             ' Cell 0's Tag carries the PlayerID, the same value Add searches for.
             ShowPlayerDetails(lst_Players.Rows(e.RowIndex).Cells(0).Tag)
         Else
-            If lst_Players.CurrentRow.Index > -1 Then
+            If lst_Players.CurrentRow IsNot Nothing AndAlso lst_Players.CurrentRow.Index > -1 Then
                 lst_Players.Rows(lst_Players.CurrentRow.Index).Selected = False
             End If
         End If
