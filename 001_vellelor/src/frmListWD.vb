@@ -10,8 +10,8 @@ Public Class frmListWD
         cbo_Country.Items.Add(New ComboBoxItems("", 0))
         With _Countries
             .ConnectionString = dbConn
-            .LoadAll()
             .Query.AddOrderBy("CountryName", WhereParameter.Dir.ASC)
+            .Query.Load()
             If .RowCount > 0 Then
                 Do Until .EOF
                     cbo_Country.Items.Add(New ComboBoxItems(.CountryName, .CountryID))
@@ -95,7 +95,7 @@ Public Class frmListWD
         Dim _count As Integer
         _ComboBoxItems = New ComboBoxItems
 
-        If Trim(txt_PlayerName.Text) = "" And cbo_Country.SelectedIndex = -1 Then
+        If Trim(txt_PlayerName.Text) = "" And cbo_Country.SelectedIndex <= 0 Then
             MsgBox("Please enter Player Name or Country", 64, "Player Lists")
             txt_PlayerName.Focus()
             Exit Sub
