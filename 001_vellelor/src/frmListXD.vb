@@ -9,8 +9,8 @@ Public Class frmListXD
         cbo_Country.Items.Add(New ComboBoxItems("", 0))
         With countryList
             .ConnectionString = dbConn
-            .LoadAll()
             .Query.AddOrderBy(countryList.ColumnNames.CountryName, dOOdads.WhereParameter.Dir.ASC)
+            .Query.Load()
             If .RowCount > 0 Then
                 Do Until .EOF
                     cbo_Country.Items.Add(New ComboBoxItems(.CountryName, CInt(.CountryID)))
@@ -95,7 +95,7 @@ Public Class frmListXD
         Dim CboItem As New ComboBoxItems
         Dim i As Integer
 
-        If (Trim(txt_PlayerName.Text) = "") And (cbo_Country.SelectedIndex = -1) Then
+        If (Trim(txt_PlayerName.Text) = "") And (cbo_Country.SelectedIndex <= 0) Then
             MsgBox("Please enter Player Name or Country", MsgBoxStyle.Information, "Player Lists")
             txt_PlayerName.Focus()
             Exit Sub
