@@ -121,6 +121,7 @@ Partial Public Class frmLiveDouble
                 Selectcontrol.ShowDialog()
                 PickID = Selectcontrol.PickUserControlID
                 PickName = Selectcontrol.PickName
+                Selectcontrol.Dispose()
             End If
 
         End If

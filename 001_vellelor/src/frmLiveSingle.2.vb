@@ -107,6 +107,7 @@ Partial Public Class frmLiveSingle
                 aform.ShowDialog()
                 PickID = aform.PickUserControlID
                 PickName = aform.PickName
+                aform.Dispose()
             End If
 
         End If
