@@ -297,18 +297,27 @@ Partial Public Class frmLiveDouble
                             H2Hs(num_htohs).TournamentName = .StartDate.Substring(0, 4) & " " & .TournamentName
                             H2Hs(num_htohs).RoundName = modLib.RoundName(.Stage)
 
-                            ' The stored score is used when lineup 1 won and reversed otherwise.
+                            ' The score is shown from lID1's side: stored order is kept when lID1
+                            ' is ID1 and reversed when lID1 is ID2.
                             If .WinnerID = .LineUpID1 Then
                                 H2Hs(num_htohs).CountryName = .CountryName1
                                 H2Hs(num_htohs).PlayerName1 = .PlayerName11
                                 H2Hs(num_htohs).PlayerName2 = .PlayerName12
-                                H2Hs(num_htohs).Score = .Score1 & " " & .Score2 & " " & .Score3
+                                If .ID2 = lID1 Then
+                                    H2Hs(num_htohs).Score = modLib.ReverseScore(.Score1) & " " & modLib.ReverseScore(.Score2) & " " & modLib.ReverseScore(.Score3)
+                                Else
+                                    H2Hs(num_htohs).Score = .Score1 & " " & .Score2 & " " & .Score3
+                                End If
 
                             Else
                                 H2Hs(num_htohs).CountryName = .CountryName2
                                 H2Hs(num_htohs).PlayerName1 = .PlayerName21
                                 H2Hs(num_htohs).PlayerName2 = .PlayerName22
-                                H2Hs(num_htohs).Score = modLib.ReverseScore(.Score1) & " " & modLib.ReverseScore(.Score2) & " " & modLib.ReverseScore(.Score3)
+                                If .ID1 = lID1 Then
+                                    H2Hs(num_htohs).Score = .Score1 & " " & .Score2 & " " & .Score3
+                                Else
+                                    H2Hs(num_htohs).Score = modLib.ReverseScore(.Score1) & " " & modLib.ReverseScore(.Score2) & " " & modLib.ReverseScore(.Score3)
+                                End If
                             End If
                             intRow = intRow + 1
                         End If

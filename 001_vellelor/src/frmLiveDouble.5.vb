@@ -215,19 +215,22 @@ Partial Public Class frmLiveDouble
                         D(i) = .StartDate
                         Head2Head(i).TournamentName = .StartDate.Substring(0, 4) & " " & .TournamentName
                         Head2Head(i).RoundName = RoundName(.Stage)
-                        ' Here the score is reversed exactly when lineup 2 won.
+                        ' The score is shown from lID1's side, as in the rows above.
                         If .WinnerID = .LineUpID1 Then
                             Head2Head(i).CountryName = .CountryName1
                             Head2Head(i).PlayerName1 = .PlayerName11
                             Head2Head(i).PlayerName2 = .PlayerName12
-                            Head2Head(i).Score = .Score1 & " " & .Score2 & " " & .Score3
 
                         Else
                             Head2Head(i).CountryName = .CountryName2
                             Head2Head(i).PlayerName1 = .PlayerName21
                             Head2Head(i).PlayerName2 = .PlayerName22
-                            Head2Head(i).Score = ReverseScore(.Score1) & " " & ReverseScore(.Score2) & " " & ReverseScore(.Score3)
 
+                        End If
+                        If .ID1 = lID1 Then
+                            Head2Head(i).Score = .Score1 & " " & .Score2 & " " & .Score3
+                        Else
+                            Head2Head(i).Score = ReverseScore(.Score1) & " " & ReverseScore(.Score2) & " " & ReverseScore(.Score3)
                         End If
 
                         j += 1
