@@ -16,7 +16,7 @@ Partial Public Class frmLiveDouble
     ''' goes up by one, the scorer's win type is recorded and the score labels are refreshed.
     ''' </summary>
     Private Sub PlayingPoint()
-        Dim i As Integer = ran.Next(1, 10)
+        Dim i As Integer = ran.Next(1, 11)
         Select Case i
             Case 1
                 Dim j1 As Integer, j2 As Integer, y As Integer = 0
