@@ -419,21 +419,23 @@ Partial Public Class frmLiveSingle
                                     sXX(oRecordListTNS) = .StartDate
                                     H2HsMS(oRecordListTNS).TournamentName = .StartDate.Substring(0, 4) & " " & .TournamentName
                                     H2HsMS(oRecordListTNS).RoundName = RoundName(.Stage)
-                                    ' Here orientation follows the lineup side: stored when lineup
-                                    ' 1 won, reversed for any other WinnerID.
+                                    ' The score is shown from lID1's side, as in the rows above.
                                     If .WinnerID = .LineUpID1 Then
 
                                         H2HsMS(oRecordListTNS).CountryName = .CountryName1
                                         H2HsMS(oRecordListTNS).PlayerName = .PlayerName11
-                                        H2HsMS(oRecordListTNS).Score = .Score1 & " " & .Score2 & " " & .Score3
 
 
                                     Else
                                         H2HsMS(oRecordListTNS).CountryName = .CountryName2
                                         H2HsMS(oRecordListTNS).PlayerName = .PlayerName21
+
+
+                                    End If
+                                    If .ID1 = lID1 Then
+                                        H2HsMS(oRecordListTNS).Score = .Score1 & " " & .Score2 & " " & .Score3
+                                    Else
                                         H2HsMS(oRecordListTNS).Score = ReverseScore(.Score1) & " " & ReverseScore(.Score2) & " " & ReverseScore(.Score3)
-
-
                                     End If
                                     oRecordListTN = oRecordListTN + 1
                                 End If

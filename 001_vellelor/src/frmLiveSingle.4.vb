@@ -198,10 +198,13 @@ Partial Public Class frmLiveSingle
                             If .WinnerID = .LineUpID1 Then
                                 H2HResults(ct).CountryName = .CountryName1
                                 H2HResults(ct).PlayerName = .PlayerName11
-                                H2HResults(ct).Score = .Score1 & " " & .Score2 & " " & .Score3
                             Else
                                 H2HResults(ct).CountryName = .CountryName2
                                 H2HResults(ct).PlayerName = .PlayerName21
+                            End If
+                            If .ID1 = lID1 Then
+                                H2HResults(ct).Score = .Score1 & " " & .Score2 & " " & .Score3
+                            Else
                                 H2HResults(ct).Score = ReverseScore(.Score1) & " " & ReverseScore(.Score2) & " " & ReverseScore(.Score3)
                             End If
                             i = i + 1
