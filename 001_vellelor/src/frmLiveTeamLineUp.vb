@@ -42,6 +42,10 @@ Public Class frmLiveTeamLineUp
         lTournamentID = TournamentID
         PlayerID1 = 0
         PlayerID2 = 0
+        TotalSingle = 0
+        TotalDouble = 0
+        lst_SelectedSingleLineUp.Rows.Clear()
+        lst_SelectedDoubleLineUp.Rows.Clear()
         LineUpStatus = False
         VSCountry = GetCountryName(CountryID2)
         Load_TeamPlayers(CountryID1)
@@ -245,6 +249,11 @@ Public Class frmLiveTeamLineUp
     Private Sub lst_TeamDoubleLineUp_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles lst_TeamDoubleLineUp.CellContentClick
 
         If e.ColumnIndex = 7 AndAlso e.RowIndex <> -1 Then
+            ' Odd rows hold the second player of a pair, so a click there ticks nothing.
+            If (e.RowIndex Mod 2) <> 0 Then
+                lst_TeamDoubleLineUp.CancelEdit()
+                Exit Sub
+            End If
             If Not IsNothing(lst_TeamDoubleLineUp(7, e.RowIndex).EditedFormattedValue) Then
 
                 ' EditedFormattedValue is the state the box is toggling to, before it reaches
@@ -526,6 +535,10 @@ Public Class frmLiveTeamLineUp
     ''' </summary>
     Private Sub lst_TeamDoubleLineUp_CellContentDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles lst_TeamDoubleLineUp.CellContentDoubleClick
         If e.ColumnIndex = 7 AndAlso e.RowIndex <> -1 Then
+            If (e.RowIndex Mod 2) <> 0 Then
+                lst_TeamDoubleLineUp.CancelEdit()
+                Exit Sub
+            End If
             If Not IsNothing(lst_TeamDoubleLineUp(7, e.RowIndex).EditedFormattedValue) Then
 
                 If lst_TeamDoubleLineUp(7, e.RowIndex).EditedFormattedValue = True Then
