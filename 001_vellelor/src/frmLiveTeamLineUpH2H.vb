@@ -127,6 +127,7 @@ Public Class frmLiveTeamLineUpH2H
             ' or on side 2 with it on side 1.
             .Query.AddConjunction(WhereParameter.Conj.AND_)
             .Query.OpenParenthesis()
+            .Query.OpenParenthesis()
             .Where.ID1.Value = lExistID
             .Where.ID1.Operator = WhereParameter.Operand.Equal
             .Where.Country2.Conjuction = WhereParameter.Conj.And_
@@ -140,6 +141,7 @@ Public Class frmLiveTeamLineUpH2H
             .Where.Country1.Conjuction = WhereParameter.Conj.And_
             .Where.Country1.Value = lVSCountry
             .Where.Country1.Operator = WhereParameter.Operand.Equal
+            .Query.CloseParenthesis()
             .Query.CloseParenthesis()
             ' This ordering only holds within this source. The merged array is sorted again after
             ' all three queries.
@@ -207,6 +209,7 @@ Public Class frmLiveTeamLineUpH2H
             End With
             .Query.AddConjunction(WhereParameter.Conj.And_)
             .Query.OpenParenthesis()
+            .Query.OpenParenthesis()
 
             .Where.ID1.Value = lExistID
             .Where.ID1.Operator = WhereParameter.Operand.Equal
@@ -224,6 +227,7 @@ Public Class frmLiveTeamLineUpH2H
             .Where.CountryName1.Value = lVSCountry
             .Where.CountryName1.Operator = WhereParameter.Operand.Equal
 
+            .Query.CloseParenthesis()
             .Query.CloseParenthesis()
             .Query.AddOrderBy(V_TeamH2H.ColumnNames.StartDate, WhereParameter.Dir.ASC)
             .Query.Load("AND")
@@ -420,6 +424,7 @@ Public Class frmLiveTeamLineUpH2H
             End With
             .Query.AddConjunction(WhereParameter.Conj.AND_)
             .Query.OpenParenthesis()
+            .Query.OpenParenthesis()
             .Where.ID1.Value = lExistID
             .Where.ID1.Operator = WhereParameter.Operand.Equal
             .Where.Country2.Conjuction = WhereParameter.Conj.And_
@@ -433,6 +438,7 @@ Public Class frmLiveTeamLineUpH2H
             .Where.Country1.Conjuction = WhereParameter.Conj.And_
             .Where.Country1.Value = lVSCountry
             .Where.Country1.Operator = WhereParameter.Operand.Equal
+            .Query.CloseParenthesis()
             .Query.CloseParenthesis()
             .Query.AddOrderBy(V_MatchesWS.ColumnNames.StartDate, WhereParameter.Dir.ASC)
             .Query.Load("AND")
@@ -489,6 +495,7 @@ Public Class frmLiveTeamLineUpH2H
             End With
             .Query.AddConjunction(WhereParameter.Conj.And_)
             .Query.OpenParenthesis()
+            .Query.OpenParenthesis()
 
             .Where.ID1.Value = lExistID
             .Where.ID1.Operator = WhereParameter.Operand.Equal
@@ -506,6 +513,7 @@ Public Class frmLiveTeamLineUpH2H
             .Where.CountryName1.Value = lVSCountry
             .Where.CountryName1.Operator = WhereParameter.Operand.Equal
 
+            .Query.CloseParenthesis()
             .Query.CloseParenthesis()
             .Query.AddOrderBy(V_TeamH2H.ColumnNames.StartDate, WhereParameter.Dir.ASC)
             .Query.Load("AND")
@@ -716,6 +724,7 @@ Public Class frmLiveTeamLineUpH2H
             End With
             .Query.AddConjunction(WhereParameter.Conj.And_)
             .Query.OpenParenthesis()
+            .Query.OpenParenthesis()
 
             .Where.ID1.Value = lExistID
             .Where.ID1.Operator = WhereParameter.Operand.Equal
@@ -741,6 +750,7 @@ Public Class frmLiveTeamLineUpH2H
             .Where.CountryName1b.Value = lVSCountry
             .Where.CountryName1b.Operator = WhereParameter.Operand.Equal
 
+            .Query.CloseParenthesis()
             .Query.CloseParenthesis()
             .Query.AddOrderBy(V_MatchesMD.ColumnNames.StartDate, WhereParameter.Dir.ASC)
             .Query.Load("AND")
@@ -800,6 +810,7 @@ Public Class frmLiveTeamLineUpH2H
             End With
             .Query.AddConjunction(WhereParameter.Conj.And_)
             .Query.OpenParenthesis()
+            .Query.OpenParenthesis()
 
             .Where.ID1.Value = lExistID
             .Where.ID1.Operator = WhereParameter.Operand.Equal
@@ -817,6 +828,7 @@ Public Class frmLiveTeamLineUpH2H
             .Where.CountryName1.Value = lVSCountry
             .Where.CountryName1.Operator = WhereParameter.Operand.Equal
 
+            .Query.CloseParenthesis()
             .Query.CloseParenthesis()
             .Query.AddOrderBy(V_TeamH2H.ColumnNames.StartDate, WhereParameter.Dir.ASC)
             .Query.Load("AND")
@@ -1006,6 +1018,7 @@ Public Class frmLiveTeamLineUpH2H
             End With
             .Query.AddConjunction(WhereParameter.Conj.And_)
             .Query.OpenParenthesis()
+            .Query.OpenParenthesis()
 
             .Where.ID1.Value = lExistID
             .Where.ID1.Operator = WhereParameter.Operand.Equal
@@ -1030,6 +1043,7 @@ Public Class frmLiveTeamLineUpH2H
             .Where.CountryName1b.Value = lVSCountry
             .Where.CountryName1b.Operator = WhereParameter.Operand.Equal
 
+            .Query.CloseParenthesis()
             .Query.CloseParenthesis()
             .Query.AddOrderBy(V_MatchesWD.ColumnNames.StartDate, WhereParameter.Dir.ASC)
             .Query.Load("AND")
@@ -1087,6 +1101,7 @@ Public Class frmLiveTeamLineUpH2H
             End With
             .Query.AddConjunction(WhereParameter.Conj.And_)
             .Query.OpenParenthesis()
+            .Query.OpenParenthesis()
 
             .Where.ID1.Value = lExistID
             .Where.ID1.Operator = WhereParameter.Operand.Equal
@@ -1104,6 +1119,7 @@ Public Class frmLiveTeamLineUpH2H
             .Where.CountryName1.Value = lVSCountry
             .Where.CountryName1.Operator = WhereParameter.Operand.Equal
 
+            .Query.CloseParenthesis()
             .Query.CloseParenthesis()
             .Query.AddOrderBy(V_TeamH2H.ColumnNames.StartDate, WhereParameter.Dir.ASC)
             .Query.Load("AND")
