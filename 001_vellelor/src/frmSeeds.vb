@@ -585,6 +585,7 @@ Public Class frmSeeds
     ''' The draw runs on Worker so the progress form keeps painting while it works.
     ''' </summary>
     Private Sub but_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles but_Next.Click
+        If Worker.IsBusy Then Return
         frm = New frmInProgress
         frm.lbl_Description.Text = "Matches Drawing....."
         frm.Show()
@@ -1189,7 +1190,8 @@ Public Class frmSeeds
     ''' </summary>
     Private Sub Worker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted
         frm.Close()
-        lCoutinueWizard = True
+        If e.Error IsNot Nothing Then MsgBox(e.Error.Message, MsgBoxStyle.Critical)
+        lCoutinueWizard = (e.Error Is Nothing)
         Me.Close()
     End Sub
 
