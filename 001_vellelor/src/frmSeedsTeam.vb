@@ -81,8 +81,8 @@ Public Class frmSeedsTeam
 
 #Region "  Local Data  "
     ''' <summary>
-    ''' Set True only when the worker completes and False by Close. The caller reads it after the
-    ''' form closes.
+    ''' Set True only when the worker completes without error, and False otherwise and by Close.
+    ''' The caller reads it after the form closes.
     ''' </summary>
     Public lCoutinueWizard As Boolean
     ''' <summary>
@@ -225,6 +225,7 @@ Public Class frmSeedsTeam
     Private Sub LineUpPlayers(ByVal CountryID As Integer)
 
         Dim TotalSingles As Integer
+        Dim PassStart As Integer
         Dim DoubleAssigned As Boolean
         Dim j As Integer
         Dim k As Integer
@@ -258,6 +259,7 @@ Public Class frmSeedsTeam
         ' keeps.
         TotalSingles = SingleLineUp.Length
         Do While SingleLineUp.Length < NeedS
+            PassStart = TotalSingles
             For j = 0 To SelectedPlayers.Length - 1
                 If SelectedPlayers(j).PlayInSingle Then
                     If SelectedPlayers(j).AssignS = False Then
@@ -313,6 +315,7 @@ Public Class frmSeedsTeam
                         SingleLineUp(TotalSingles).AVGSkills = (SingleLineUp(TotalSingles).Consistence + SingleLineUp(TotalSingles).NetShot + _
                                                                 SingleLineUp(TotalSingles).Serve + SingleLineUp(TotalSingles).Speed + SingleLineUp(TotalSingles).Stamina) / 5
                         TotalSingles += 1
+                        SelectedPlayers(j).AssignS = True
 
                         ' Stops once NeedS entries exist. Otherwise the outer Do While runs the
                         ' scan again.
@@ -321,6 +324,7 @@ Public Class frmSeedsTeam
 
                 End If
             Next j
+            If TotalSingles = PassStart Then Exit Do
         Loop
 
         ' Doubles are paired after the singles are complete, using the PlayInDouble flags set
@@ -2783,11 +2787,11 @@ Public Class frmSeedsTeam
                 DBCommand.CommandText = SQLExpression
                 DBCommand.ExecuteNonQuery()
             Catch ex As Exception
-                ' Any failed insert rolls back all of this team's rows and returns without
-                ' raising. The caller moves on to the next team.
+                ' Any failed insert rolls back all of this team's rows and raises the error to
+                ' the caller.
                 DBCommand.Transaction.Rollback()
                 SQLConn.Close() : SQLConn = Nothing
-                Exit Sub
+                Throw
             End Try
         Next i
 
@@ -2821,7 +2825,7 @@ Public Class frmSeedsTeam
             Catch ex As Exception
                 DBCommand.Transaction.Rollback()
                 SQLConn.Close() : SQLConn = Nothing
-                Exit Sub
+                Throw
             End Try
 
         Next i
@@ -2855,7 +2859,7 @@ Public Class frmSeedsTeam
             Catch ex As Exception
                 DBCommand.Transaction.Rollback()
                 SQLConn.Close() : SQLConn = Nothing
-                Exit Sub
+                Throw
             End Try
         Next i
 
@@ -2909,7 +2913,7 @@ Public Class frmSeedsTeam
     ''' <summary>
     ''' Writes the group and knockout schedule and the empty games for each match. It relies on
     ''' SelectedTeam being in slot order from Grouping, indices 0 to 11. A failed statement rolls
-    ''' back the open transaction and returns without raising.
+    ''' back the open transaction and raises the error to the caller.
     ''' </summary>
     Private Sub SaveMatches()
 
@@ -2974,7 +2978,7 @@ Public Class frmSeedsTeam
             Catch ex As Exception
                 DBCommand.Transaction.Rollback()
                 SQLConn.Close() : SQLConn = Nothing
-                Exit Sub
+                Throw
             End Try
         Next SeedNo
 
@@ -3012,7 +3016,7 @@ Public Class frmSeedsTeam
             Catch ex As Exception
                 DBCommand.Transaction.Rollback()
                 SQLConn.Close() : SQLConn = Nothing
-                Exit Sub
+                Throw
             End Try
             MatchNo += 1
         Next
@@ -3048,7 +3052,7 @@ Public Class frmSeedsTeam
             Catch ex As Exception
                 DBCommand.Transaction.Rollback()
                 SQLConn.Close() : SQLConn = Nothing
-                Exit Sub
+                Throw
             End Try
             MatchNo += 1
         Next
@@ -3084,7 +3088,7 @@ Public Class frmSeedsTeam
             Catch ex As Exception
                 DBCommand.Transaction.Rollback()
                 SQLConn.Close() : SQLConn = Nothing
-                Exit Sub
+                Throw
             End Try
             MatchNo += 1
         Next
@@ -3160,7 +3164,7 @@ Public Class frmSeedsTeam
                     Catch ex As Exception
                         DBCommand.Transaction.Rollback()
                         SQLConn.Close() : SQLConn = Nothing
-                        Exit Sub
+                        Throw
                     End Try
 
                     .MoveNext()
@@ -3174,7 +3178,7 @@ Public Class frmSeedsTeam
     End Sub
 
     Private Sub but_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles but_Next.Click
-
+        If Worker.IsBusy Then Return
         frm = New frmInProgress
         frm.lbl_Description.Text = "Scheduling....."
 
@@ -3227,6 +3231,12 @@ Public Class frmSeedsTeam
     ''' </summary>
     Private Sub Worker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted
         frm.Close()
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message)
+            Me.lCoutinueWizard = False
+            Me.Close()
+            Exit Sub
+        End If
         Me.lCoutinueWizard = True
         Me.Close()
     End Sub
