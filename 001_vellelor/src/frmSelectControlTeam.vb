@@ -493,7 +493,7 @@ Public Class frmSelectControlTeam
         ReDim Preserve SelectedDoubleID(-1)
         cnt = 0
         For rcnt = 1 To DoubleID.Length - 1
-            If DoubleID(rcnt - 1) = DoubleID(rcnt) Then
+            If DoubleID(rcnt) <> 0 AndAlso DoubleID(rcnt - 1) = DoubleID(rcnt) Then
                 ReDim Preserve SelectedDoubleID(cnt)
                 SelectedDoubleID(cnt) = DoubleID(rcnt)
                 cnt = cnt + 1
@@ -538,7 +538,7 @@ Public Class frmSelectControlTeam
         ReDim Preserve SelectedDoubleID(-1)
         cnt = 0
         For rcnt = 1 To DoubleID.Length - 1
-            If DoubleID(rcnt - 1) = DoubleID(rcnt) Then
+            If DoubleID(rcnt) <> 0 AndAlso DoubleID(rcnt - 1) = DoubleID(rcnt) Then
                 ReDim Preserve SelectedDoubleID(cnt)
                 SelectedDoubleID(cnt) = DoubleID(rcnt)
                 cnt = cnt + 1
