@@ -68,6 +68,8 @@ Public Class frmSelectPlayers
         ' message is shown, later events are not collected and the background fill does not start.
         Dim i, iSelect, Count As Integer
 
+        If Worker.IsBusy Then Exit Sub
+
         '-- get Selected MS
         If CurrentTournament.MSEvents And ValidateSelectedMS() > 56 Then
             ' The comparison binds before And, and And does not short-circuit, so the recount runs
@@ -633,8 +635,8 @@ Public Class frmSelectPlayers
 
             End If
 
-            ' RowCount is the query total and includes pairs left out by the Olympic rule.
-            If .RowCount < 56 Then
+            ' Counts the rows loaded into the grid, so pairs left out by the Olympic rule are not counted.
+            If lst_MD.Rows.Count < 56 Then
                 WarningMsg = WarningMsg & "MD "
             End If
 
@@ -713,7 +715,7 @@ Public Class frmSelectPlayers
 
             End If
 
-            If .RowCount < 56 Then
+            If lst_WD.Rows.Count < 56 Then
                 WarningMsg = WarningMsg & "WD "
             End If
 
@@ -790,7 +792,7 @@ Public Class frmSelectPlayers
 
             End If
 
-            If .RowCount < 56 Then
+            If lst_XD.Rows.Count < 56 Then
                 WarningMsg = WarningMsg & "XD "
             End If
 
@@ -912,6 +914,17 @@ Public Class frmSelectPlayers
     End Sub
 
     ''' <summary>
+    ''' Counts the System-controlled rows of a grid whose Select cell is not ticked.
+    ''' </summary>
+    Private Function CountOpenSystemRows(ByVal lst As DataGridView, ByVal ControlCol As Integer, ByVal SelectCol As Integer) As Integer
+        Dim r, n As Integer
+        For r = 0 To lst.Rows.Count - 1
+            If lst.Rows(r).Cells(ControlCol).Value = "System" AndAlso CInt(lst.Rows(r).Cells(SelectCol).Value) = 0 Then n += 1
+        Next
+        Return n
+    End Function
+
+    ''' <summary>
     ''' Tops SelMS up to 56 with random System-controlled rows not already picked. The user's picks
     ''' keep their slots, e.g. 10 picks lead to 46 random additions.
     ''' </summary>
@@ -922,11 +935,11 @@ Public Class frmSelectPlayers
 
         ' The upper bound equals the current pick count because index 0 is unused.
         j = SelMS.GetUpperBound(0)
-        ' Ends only once 56 distinct entries are held, so the grid must offer enough unpicked
-        ' System rows beyond row 0.
-        Do While j < 56
-            ' Next(1, Max_Row) returns 1 to Max_Row - 1, so row 0 is never drawn here.
-            rnd = rnd_class.Next(1, Max_Row)
+        Dim Limit As Integer = j + CountOpenSystemRows(lst_MS, 3, 4)
+        ' Ends once 56 distinct entries are held or every unpicked System row has been added.
+        Do While j < 56 AndAlso j < Limit
+            ' Next(0, Max_Row) can draw any row, row 0 included.
+            rnd = rnd_class.Next(0, Max_Row)
 
             If lst_MS.Rows(rnd).Cells(3).Value = "System" Then
                 ' Compares against the ids already gathered; if none match, the loop finishes with
@@ -957,8 +970,9 @@ Public Class frmSelectPlayers
         Dim Max_Row As Integer = lst_WS.Rows.Count
 
         j = SelWS.GetUpperBound(0)
-        Do While j < 56
-            rnd = rnd_class.Next(1, Max_Row)
+        Dim Limit As Integer = j + CountOpenSystemRows(lst_WS, 3, 4)
+        Do While j < 56 AndAlso j < Limit
+            rnd = rnd_class.Next(0, Max_Row)
 
             If lst_WS.Rows(rnd).Cells(3).Value = "System" Then
                 For i = 1 To j
@@ -987,8 +1001,9 @@ Public Class frmSelectPlayers
         Dim Max_Row As Integer = lst_MD.Rows.Count
 
         j = SelMD.GetUpperBound(0)
-        Do While j < 56
-            rnd = rnd_class.Next(1, Max_Row)
+        Dim Limit As Integer = j + CountOpenSystemRows(lst_MD, 6, 7)
+        Do While j < 56 AndAlso j < Limit
+            rnd = rnd_class.Next(0, Max_Row)
 
             If lst_MD.Rows(rnd).Cells(6).Value = "System" Then
                 For i = 1 To j
@@ -1014,8 +1029,9 @@ Public Class frmSelectPlayers
         Dim Max_Row As Integer = lst_WD.Rows.Count
 
         j = SelWD.GetUpperBound(0)
-        Do While j < 56
-            rnd = rnd_class.Next(1, Max_Row)
+        Dim Limit As Integer = j + CountOpenSystemRows(lst_WD, 6, 7)
+        Do While j < 56 AndAlso j < Limit
+            rnd = rnd_class.Next(0, Max_Row)
 
             If lst_WD.Rows(rnd).Cells(6).Value = "System" Then
                 For i = 1 To j
@@ -1041,8 +1057,9 @@ Public Class frmSelectPlayers
         Dim Max_Row As Integer = lst_XD.Rows.Count
 
         j = SelXD.GetUpperBound(0)
-        Do While j < 56
-            rnd = rnd_class.Next(1, Max_Row)
+        Dim Limit As Integer = j + CountOpenSystemRows(lst_XD, 6, 7)
+        Do While j < 56 AndAlso j < Limit
+            rnd = rnd_class.Next(0, Max_Row)
 
             If lst_XD.Rows(rnd).Cells(6).Value = "System" Then
                 For i = 1 To j
@@ -1077,6 +1094,10 @@ Public Class frmSelectPlayers
         ' The worker was started from the UI thread, so this handler runs there and can close
         ' forms directly.
         frm.Close()
+        If e.Error IsNot Nothing Then
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical, "Select Players")
+            Exit Sub
+        End If
         ' Set before Close, so it is already True when the form's closing is observed.
         lCoutinueWizard = True
         Me.Close()
@@ -1218,8 +1239,8 @@ Public Class frmSelectPlayers
     End Sub
 
     ''' <summary>
-    ''' Ticks 56 distinct System-controlled rows at random and sets the tally to 56; the loop
-    ''' finishes only if at least 56 such rows exist.
+    ''' Ticks up to 56 distinct System-controlled rows at random and sets the tally to the number
+    ''' ticked; fewer are ticked when fewer such rows exist.
     ''' </summary>
     Private Sub Auto_Select_MS()
         Dim i, j, rnd As Integer
@@ -1228,7 +1249,8 @@ Public Class frmSelectPlayers
         Dim Max_Row As Integer = lst_MS.Rows.Count
 
         j = 0
-        Do While j < 56
+        Dim Limit As Integer = CountOpenSystemRows(lst_MS, 3, 4)
+        Do While j < 56 AndAlso j < Limit
             ' Next(0, Max_Row) can draw any row, row 0 included.
             rnd = rnd_class.Next(0, Max_Row)
 
@@ -1248,7 +1270,7 @@ Public Class frmSelectPlayers
             End If
         Loop
 
-        ' j is 56 here.
+        ' j is 56 here, or fewer when the grid holds fewer System rows.
         SelectedMS = j
         Updated_SelectedLabel("MS")
     End Sub
@@ -1259,7 +1281,8 @@ Public Class frmSelectPlayers
         Dim Max_Row As Integer = lst_WS.Rows.Count
 
         j = 0
-        Do While j < 56
+        Dim Limit As Integer = CountOpenSystemRows(lst_WS, 3, 4)
+        Do While j < 56 AndAlso j < Limit
             rnd = rnd_class.Next(0, Max_Row)
 
             If lst_WS.Rows(rnd).Cells(3).Value = "System" Then
@@ -1288,7 +1311,8 @@ Public Class frmSelectPlayers
         Dim Max_Row As Integer = lst_MD.Rows.Count
 
         j = 0
-        Do While j < 56
+        Dim Limit As Integer = CountOpenSystemRows(lst_MD, 6, 7)
+        Do While j < 56 AndAlso j < Limit
             rnd = rnd_class.Next(0, Max_Row)
 
             If lst_MD.Rows(rnd).Cells(6).Value = "System" Then
@@ -1314,7 +1338,8 @@ Public Class frmSelectPlayers
         Dim Max_Row As Integer = lst_WD.Rows.Count
 
         j = 0
-        Do While j < 56
+        Dim Limit As Integer = CountOpenSystemRows(lst_WD, 6, 7)
+        Do While j < 56 AndAlso j < Limit
             rnd = rnd_class.Next(0, Max_Row)
 
             If lst_WD.Rows(rnd).Cells(6).Value = "System" Then
@@ -1340,7 +1365,8 @@ Public Class frmSelectPlayers
         Dim Max_Row As Integer = lst_XD.Rows.Count
 
         j = 0
-        Do While j < 56
+        Dim Limit As Integer = CountOpenSystemRows(lst_XD, 6, 7)
+        Do While j < 56 AndAlso j < Limit
             rnd = rnd_class.Next(0, Max_Row)
 
             If lst_XD.Rows(rnd).Cells(6).Value = "System" Then
