@@ -100,7 +100,7 @@ Public Class frmSelectTeams
             .Where.Status.Conjuction = WhereParameter.Conj.And
             .Where.Status.Value = "Completed"
             .Where.Status.Operator = WhereParameter.Operand.Equal
-            .Query.AddOrderBy("StartDate", WhereParameter.Dir.ASC)
+            .Query.AddOrderBy("StartDate", WhereParameter.Dir.DESC)
             .Query.Top = 1
             .Query.Load("AND")
 
@@ -571,6 +571,7 @@ Public Class frmSelectTeams
     ''' prevented at tick time.
     ''' </summary>
     Private Sub but_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles but_Next.Click
+        If Worker.IsBusy Then Exit Sub
 
         'Check ... Have all slot of zone have filled full
         If TotalAfrica < Africa Then
@@ -609,8 +610,8 @@ Public Class frmSelectTeams
 
         Next
 
-        ' The progress form stays open until Worker_RunWorkerCompleted closes it together with
-        ' this form.
+        ' The progress form stays open until Worker_RunWorkerCompleted closes it, together with
+        ' this form when seeding succeeds.
         frm = New frmInProgress
         frm.lbl_Description.Text = "Teams Seeding....."
         frm.Show()
@@ -647,6 +648,10 @@ Public Class frmSelectTeams
     ''' </summary>
     Private Sub Worker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted
         frm.Close()
+        If e.Error IsNot Nothing Then
+            MsgBox("Teams seeding could not be completed: " & e.Error.Message, MsgBoxStyle.Critical, "Select Teams")
+            Exit Sub
+        End If
         lCoutinueWizard = True
         Me.Close()
     End Sub
@@ -717,7 +722,11 @@ Public Class frmSelectTeams
             ' Worked example: singles 900, 800, 700, 600 and doubles 500, 400, 300 give V = 4200
             ' and tNumberPlayer = 7, so Points = 600. The / is a floating division rounded into
             ' the Integer array, so 4201 / 7 also stores 600.
-            Points(I) = V / tNumberPlayer
+            If tNumberPlayer > 0 Then
+                Points(I) = V / tNumberPlayer
+            Else
+                Points(I) = 0
+            End If
         Next
         'Load Seed With Highest To Lowest Point
         Array.Sort(Points, SelectedTeam, rev)
@@ -785,7 +794,11 @@ Public Class frmSelectTeams
                     Next
                 End If
             End With
-            Points(I) = V / tNumberPlayer
+            If tNumberPlayer > 0 Then
+                Points(I) = V / tNumberPlayer
+            Else
+                Points(I) = 0
+            End If
         Next
         'Load Seed With Highest To Lowest Point
         Array.Sort(Points, SelectedTeam, rev)
@@ -850,7 +863,11 @@ Public Class frmSelectTeams
             ' Worked example: singles 3, 5, 10 and doubles 4, 8 give 30 / 5 = 6. The divisor is
             ' the number of rows actually found, so a country with fewer players is averaged over
             ' fewer results.
-            Points(I) = V / (VMS.RowCount + VMD.RowCount)
+            If VMS.RowCount + VMD.RowCount > 0 Then
+                Points(I) = V / (VMS.RowCount + VMD.RowCount)
+            Else
+                Points(I) = Integer.MaxValue
+            End If
 
         Next
 
@@ -912,7 +929,11 @@ Public Class frmSelectTeams
 
             End With
             ReDim Preserve Points(I)
-            Points(I) = V / (VWS.RowCount + VWD.RowCount)
+            If VWS.RowCount + VWD.RowCount > 0 Then
+                Points(I) = V / (VWS.RowCount + VWD.RowCount)
+            Else
+                Points(I) = Integer.MaxValue
+            End If
 
         Next
 
