@@ -290,6 +290,7 @@ Public Class frmSelectedPlayers
     Private Sub but_Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles but_Next.Click
         ' A new progress window replaces the one created with the form, so the completion handler
         ' closes the window shown by this click.
+        If Worker.IsBusy Then Exit Sub
         frm = New frmInProgress
         frm.lbl_Description.Text = "Players seeding....."
         frm.Show()
