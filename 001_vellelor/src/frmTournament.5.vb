@@ -105,10 +105,13 @@ Partial Public Class frmTournament
                     ' index.
                     i += 1
 
+                Else
+                    i += 1
                 End If
             End With
 
         Catch ex As Exception
+            i += 1
         End Try
 WSTEvents:
 
@@ -207,10 +210,13 @@ WSTEvents:
                     ' Moves i past the last partner row so the next event's header gets a fresh
                     ' index.
                     i += 1
+                Else
+                    i += 1
                 End If
             End With
 
         Catch ex As Exception
+            i += 1
         End Try
 WDTEvents:
         ' Women's singles use the same match order and four-row layout as men's singles.
@@ -279,10 +285,13 @@ WDTEvents:
                     Next
 
                     i += 1
+                Else
+                    i += 1
                 End If
             End With
 
         Catch ex As Exception
+            i += 1
         End Try
 XDTEvents:
 
@@ -371,10 +380,13 @@ XDTEvents:
                     Next
 
                     i += 1
+                Else
+                    i += 1
                 End If
             End With
 
         Catch ex As Exception
+            i += 1
         End Try
 WT_End:
         ' Mixed doubles use the same match order and two-rows-per-slot layout as the other doubles
@@ -463,10 +475,13 @@ WT_End:
                     Next
 
                     i += 1
+                Else
+                    i += 1
                 End If
             End With
 
         Catch ex As Exception
+            i += 1
         End Try
 WXT_End:
 
