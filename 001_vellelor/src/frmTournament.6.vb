@@ -284,146 +284,150 @@ Partial Public Class frmTournament
 
         i = iMin
 
-        While contin = True
-            If lst_Match.Rows(i).Cells(10).Value = "Auto" Then
-                ' Auto matches never stop the run; only a live match can end it early.
-                PlayingMatch(CInt(lst_Match.Rows(i).Cells(1).Tag), i)
-            Else
-                If lst_Match.Rows(i).Cells(1).Value = "MD" Then
-                    ' When a live match returns False, the run stops and the days are unlocked.
-                    ' Later matches keep blank scores, so the next Play resumes at the first of
-                    ' them.
-                    If Not PlayLiveDouble(CInt(lTournamentID), CStr(lst_Match.Rows(i).Cells(1).Value), CInt(lst_Match.Rows(i).Cells(1).Tag), i) Then
-                        contin = False
-                        lbl_Day1.Enabled = True
-                        lbl_Day2.Enabled = True
-                        lbl_Day3.Enabled = True
-                        lbl_Day4.Enabled = True
-                        lbl_Day5.Enabled = True
-                        lbl_Day6.Enabled = True
-                        Playing = False
-                        Exit Sub
-                    Else
-                        contin = True
-                    End If
-                ElseIf lst_Match.Rows(i).Cells(1).Value = "WD" Then
-                    If Not PlayLiveDouble(CInt(lTournamentID), CStr(lst_Match.Rows(i).Cells(1).Value), CInt(lst_Match.Rows(i).Cells(1).Tag), i) Then
-                        contin = False
-                        lbl_Day1.Enabled = True
-                        lbl_Day2.Enabled = True
-                        lbl_Day3.Enabled = True
-                        lbl_Day4.Enabled = True
-                        lbl_Day5.Enabled = True
-                        lbl_Day6.Enabled = True
-                        Playing = False
-                        Exit Sub
-                    Else
-                        contin = True
-                    End If
-                ElseIf lst_Match.Rows(i).Cells(1).Value = "XD" Then
-                    If Not PlayLiveDouble(CInt(lTournamentID), CStr(lst_Match.Rows(i).Cells(1).Value), CInt(lst_Match.Rows(i).Cells(1).Tag), i) Then
-                        contin = False
-                        lbl_Day1.Enabled = True
-                        lbl_Day2.Enabled = True
-                        lbl_Day3.Enabled = True
-                        lbl_Day4.Enabled = True
-                        lbl_Day5.Enabled = True
-                        lbl_Day6.Enabled = True
-                        Playing = False
-                        Exit Sub
-                    Else
-                        contin = True
-                    End If
-
+        ' A failed save ends the run with its error; Play can then be pressed again.
+        Try
+            While contin = True
+                If lst_Match.Rows(i).Cells(10).Value = "Auto" Then
+                    ' Auto matches never stop the run; only a live match can end it early.
+                    PlayingMatch(CInt(lst_Match.Rows(i).Cells(1).Tag), i)
                 Else
-                    If Not PlayLiveSingle(CInt(lTournamentID), CStr(lst_Match.Rows(i).Cells(1).Value), CInt(lst_Match.Rows(i).Cells(1).Tag), i) Then
-                        contin = False
-                        lbl_Day1.Enabled = True
-                        lbl_Day2.Enabled = True
-                        lbl_Day3.Enabled = True
-                        lbl_Day4.Enabled = True
-                        lbl_Day5.Enabled = True
-                        lbl_Day6.Enabled = True
-                        Playing = False
-                        Exit Sub
-                    Else
-                        contin = True
-                    End If
-                End If
-            End If
-            ' The event is read before i moves past this match, because the final-day save below
-            ' needs the event of the match just played.
-            l_Event = lst_Match.Rows(i).Cells(1).Value
-            If lst_Match.Rows(i).Cells(1).Value = "MD" Then
-                i = i + 2
-            ElseIf lst_Match.Rows(i).Cells(1).Value = "WD" Then
-                i = i + 2
-            ElseIf lst_Match.Rows(i).Cells(1).Value = "XD" Then
-                i = i + 2
-            Else
-                i = i + 1
-            End If
-
-            ' On the final day the tournament record is saved after every match, so winners of
-            ' finished events survive a live match that is abandoned later. Each event's value is
-            ' whatever its Win field holds at that point, and those fields start at 0 for each
-            ' run.
-            If GetDayNo() = "Day 6" Then
-                Dim t As New Tournaments
-                With t
-                    .ConnectionString = dbConn
-                    .LoadByPrimaryKey(lTournamentID)
-                    If .RowCount > 0 Then
-                        Select Case l_Event
-                            Case "MS"
-                                .MSWin = WinMSID
-                            Case "MD"
-                                .MDWin = WinMDID
-                            Case "WS"
-                                .WSWin = WinWSID
-                            Case "WD"
-                                .WDWin = WinWDID
-                            Case "XD"
-                                .XDWin = WinXDID
-                        End Select
-                        ' i equals the row count only after the last match's rows are consumed.
-                        ' Stepping always lands exactly on a match's first row, so it cannot
-                        ' overshoot.
-                        If i = lst_Match.Rows.Count Then
-                            .Status = "Completed"
+                    If lst_Match.Rows(i).Cells(1).Value = "MD" Then
+                        ' When a live match returns False, the run stops and the days are unlocked.
+                        ' Later matches keep blank scores, so the next Play resumes at the first of
+                        ' them.
+                        If Not PlayLiveDouble(CInt(lTournamentID), CStr(lst_Match.Rows(i).Cells(1).Value), CInt(lst_Match.Rows(i).Cells(1).Tag), i) Then
+                            contin = False
+                            lbl_Day1.Enabled = True
+                            lbl_Day2.Enabled = True
+                            lbl_Day3.Enabled = True
+                            lbl_Day4.Enabled = True
+                            lbl_Day5.Enabled = True
+                            lbl_Day6.Enabled = True
+                            Playing = False
+                            Exit Sub
+                        Else
+                            contin = True
                         End If
-                        .Save()
+                    ElseIf lst_Match.Rows(i).Cells(1).Value = "WD" Then
+                        If Not PlayLiveDouble(CInt(lTournamentID), CStr(lst_Match.Rows(i).Cells(1).Value), CInt(lst_Match.Rows(i).Cells(1).Tag), i) Then
+                            contin = False
+                            lbl_Day1.Enabled = True
+                            lbl_Day2.Enabled = True
+                            lbl_Day3.Enabled = True
+                            lbl_Day4.Enabled = True
+                            lbl_Day5.Enabled = True
+                            lbl_Day6.Enabled = True
+                            Playing = False
+                            Exit Sub
+                        Else
+                            contin = True
+                        End If
+                    ElseIf lst_Match.Rows(i).Cells(1).Value = "XD" Then
+                        If Not PlayLiveDouble(CInt(lTournamentID), CStr(lst_Match.Rows(i).Cells(1).Value), CInt(lst_Match.Rows(i).Cells(1).Tag), i) Then
+                            contin = False
+                            lbl_Day1.Enabled = True
+                            lbl_Day2.Enabled = True
+                            lbl_Day3.Enabled = True
+                            lbl_Day4.Enabled = True
+                            lbl_Day5.Enabled = True
+                            lbl_Day6.Enabled = True
+                            Playing = False
+                            Exit Sub
+                        Else
+                            contin = True
+                        End If
+
+                    Else
+                        If Not PlayLiveSingle(CInt(lTournamentID), CStr(lst_Match.Rows(i).Cells(1).Value), CInt(lst_Match.Rows(i).Cells(1).Tag), i) Then
+                            contin = False
+                            lbl_Day1.Enabled = True
+                            lbl_Day2.Enabled = True
+                            lbl_Day3.Enabled = True
+                            lbl_Day4.Enabled = True
+                            lbl_Day5.Enabled = True
+                            lbl_Day6.Enabled = True
+                            Playing = False
+                            Exit Sub
+                        Else
+                            contin = True
+                        End If
                     End If
-                End With
-                t = Nothing
-            End If
-
-            ' After the last match on the final day, ranking points are calculated on the
-            ' background worker. The main form stays disabled when this method returns.
-            If i = lst_Match.Rows.Count Then
-
-                If GetDayNo() = "Day 6" Then
-                    Call LoadCurrentTournament()
-
-                    frm = New frmInProgress()
-                    frm.lbl_Description.Text = "Calculate ranking points....."
-                    frm.Show()
-                    frmMain.Enabled = False
-                    Me.Worker.RunWorkerAsync()
-                Else
-                    MsgBox("All match for " & GetDayNo() & " completed.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "")
                 End If
-                contin = False
-            End If
-        End While
-        Playing = False
+                ' The event is read before i moves past this match, because the final-day save below
+                ' needs the event of the match just played.
+                l_Event = lst_Match.Rows(i).Cells(1).Value
+                If lst_Match.Rows(i).Cells(1).Value = "MD" Then
+                    i = i + 2
+                ElseIf lst_Match.Rows(i).Cells(1).Value = "WD" Then
+                    i = i + 2
+                ElseIf lst_Match.Rows(i).Cells(1).Value = "XD" Then
+                    i = i + 2
+                Else
+                    i = i + 1
+                End If
 
-        lbl_Day1.Enabled = True
-        lbl_Day2.Enabled = True
-        lbl_Day3.Enabled = True
-        lbl_Day4.Enabled = True
-        lbl_Day5.Enabled = True
-        lbl_Day6.Enabled = True
+                ' On the final day the tournament record is saved after every match, so winners of
+                ' finished events survive a live match that is abandoned later. Each event's value is
+                ' whatever its Win field holds at that point, and those fields start at 0 for each
+                ' run.
+                If GetDayNo() = "Day 6" Then
+                    Dim t As New Tournaments
+                    With t
+                        .ConnectionString = dbConn
+                        .LoadByPrimaryKey(lTournamentID)
+                        If .RowCount > 0 Then
+                            Select Case l_Event
+                                Case "MS"
+                                    .MSWin = WinMSID
+                                Case "MD"
+                                    .MDWin = WinMDID
+                                Case "WS"
+                                    .WSWin = WinWSID
+                                Case "WD"
+                                    .WDWin = WinWDID
+                                Case "XD"
+                                    .XDWin = WinXDID
+                            End Select
+                            ' i equals the row count only after the last match's rows are consumed.
+                            ' Stepping always lands exactly on a match's first row, so it cannot
+                            ' overshoot.
+                            If i = lst_Match.Rows.Count Then
+                                .Status = "Completed"
+                            End If
+                            .Save()
+                        End If
+                    End With
+                    t = Nothing
+                End If
+
+                ' After the last match on the final day, ranking points are calculated on the
+                ' background worker. The main form stays disabled when this method returns.
+                If i = lst_Match.Rows.Count Then
+
+                    If GetDayNo() = "Day 6" Then
+                        Call LoadCurrentTournament()
+
+                        frm = New frmInProgress()
+                        frm.lbl_Description.Text = "Calculate ranking points....."
+                        frm.Show()
+                        frmMain.Enabled = False
+                        Me.Worker.RunWorkerAsync()
+                    Else
+                        MsgBox("All match for " & GetDayNo() & " completed.", MsgBoxStyle.OkOnly + MsgBoxStyle.Information, "")
+                    End If
+                    contin = False
+                End If
+            End While
+        Finally
+            Playing = False
+
+            lbl_Day1.Enabled = True
+            lbl_Day2.Enabled = True
+            lbl_Day3.Enabled = True
+            lbl_Day4.Enabled = True
+            lbl_Day5.Enabled = True
+            lbl_Day6.Enabled = True
+        End Try
     End Sub
 
 End Class

@@ -397,7 +397,7 @@ Partial Public Class frmTournament
             SqliteConn.Close()
             SqliteConn = Nothing
 
-            Return
+            Throw
         End Try
 
         ' In this numbering match 63 is the last, so its winner is the event winner. Its
