@@ -324,6 +324,7 @@ Partial Public Class frmTournament
             If .RowCount > 0 Then
                 .Rewind()
                 x = .ID
+                Events = .Events
                 First = True
                 pos = 0
                 total = 0
@@ -337,8 +338,8 @@ Partial Public Class frmTournament
                 cn.BeginTransaction()
 
                 Do While Not .EOF
-                    'ID Not the same, the competing begin
-                    If x = .ID Then
+                    'ID or event not the same, the competing begin
+                    If x = .ID AndAlso Events = .Events Then
                         ' Results beyond the tenth in a run are skipped; e.g. twelve results keep
                         ' the best ten and the Total column gets 10.
                         If pos < 10 Then
@@ -370,7 +371,7 @@ Partial Public Class frmTournament
                             command.Transaction.Rollback()
                             cn.Close()
                             cn = Nothing
-                            Exit Sub
+                            Throw
                         End Try
                         ' The row that ended the previous run is the first of the new one, so it
                         ' starts the new sum instead of being dropped.
@@ -400,6 +401,7 @@ Partial Public Class frmTournament
                 st1 = st1 & "'" & Replace(Events, "'", "''") & "',"
                 st1 = st1 & pos.ToString & ");"
 
+                command = cn.CreateCommand
                 Try
                     command.CommandText = st1
                     command.ExecuteNonQuery()
@@ -408,7 +410,7 @@ Partial Public Class frmTournament
 
                     cn.Close()
                     cn = Nothing
-                    Exit Sub
+                    Throw
                 End Try
                 command.Transaction.Commit()
                 cn.Close()
@@ -462,7 +464,7 @@ Partial Public Class frmTournament
 
             cn.Close()
             cn = Nothing
-            Exit Sub
+            Throw
         End Try
 
         'begin to update ms table
@@ -497,7 +499,7 @@ Partial Public Class frmTournament
                         command.Transaction.Rollback()
                         cn.Close()
                         cn = Nothing
-                        Exit Sub
+                        Throw
                     End Try
 
                     i = i + 1
@@ -534,7 +536,7 @@ Partial Public Class frmTournament
                         command.Transaction.Rollback()
                         cn.Close()
                         cn = Nothing
-                        Exit Sub
+                        Throw
                     End Try
 
                     i = i + 1
@@ -571,7 +573,7 @@ Partial Public Class frmTournament
                         command.Transaction.Rollback()
                         cn.Close()
                         cn = Nothing
-                        Exit Sub
+                        Throw
                     End Try
 
                     i = i + 1
@@ -607,7 +609,7 @@ Partial Public Class frmTournament
                         command.Transaction.Rollback()
                         cn.Close()
                         cn = Nothing
-                        Exit Sub
+                        Throw
                     End Try
 
                     i = i + 1
@@ -643,7 +645,7 @@ Partial Public Class frmTournament
                         command.Transaction.Rollback()
                         cn.Close()
                         cn = Nothing
-                        Exit Sub
+                        Throw
                     End Try
 
                     i = i + 1
