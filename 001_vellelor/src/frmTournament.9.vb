@@ -134,6 +134,7 @@ Partial Public Class frmTournament
         ' the ranking panel are reloaded.
         frmMain.Enabled = True
         frm.Close()
+        If e.Error IsNot Nothing Then MsgBox(e.Error.Message, MsgBoxStyle.Critical)
 
         Load_WinnerTab()
         frmMain.RefreshMainPanel_Ranking()
@@ -141,7 +142,7 @@ Partial Public Class frmTournament
     Private Sub lst_Match_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles lst_Match.CellDoubleClick
         ' Only column 9 opens match statistics. It passes the Tag and Value of cell 1 and the
         ' Value of cell 8 from the clicked row.
-        If e.ColumnIndex = 9 Then
+        If e.ColumnIndex = 9 AndAlso e.RowIndex >= 0 Then
             MatchStatistics(lTournamentID, lst_Match.Rows(e.RowIndex).Cells(1).Tag, lst_Match.Rows(e.RowIndex).Cells(1).Value, lst_Match.Rows(e.RowIndex).Cells(8).Value)
         End If
     End Sub
