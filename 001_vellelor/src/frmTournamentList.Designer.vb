@@ -297,7 +297,7 @@ Partial Class frmTournamentList
         Me.XD_Flag.Name = "XD_Flag"
         Me.XD_Flag.ReadOnly = True
         Me.XD_Flag.Resizable = System.Windows.Forms.DataGridViewTriState.[True]
-        Me.XD_Flag.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.Automatic
+        Me.XD_Flag.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.XD_Flag.Width = 33
         '
         'MX
