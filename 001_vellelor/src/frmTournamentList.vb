@@ -97,10 +97,6 @@ Public Class frmTournamentList
             ' band.
             cRowColor = Color.Linen
 
-            ' This overwrites the "Level: ... Host: ..." text that Passdata just built with the
-            ' raw Level value of the first edition.
-            lbl_Grade.Text = .Level
-
             Do Until .EOF
 
                 If cRowColor = Color.White Then
@@ -227,8 +223,6 @@ Public Class frmTournamentList
 
             cRowColor = Color.Linen
 
-            lbl_Grade.Text = .Level
-
             Do Until .EOF
 
                 If cRowColor = Color.White Then
@@ -317,9 +311,7 @@ Public Class frmTournamentList
         Dim dm_Tournament As New Tournaments
         Dim cRowColor As Color = Nothing
         Dim lCountryID As Integer
-        ' This local lLevel hides the class field, so Passdata2 never sets the level that
-        ' but_Delete_Click and but_Edit_Click check. Only Passdata sets it.
-        Dim lLevel As Integer
+        ' Passdata2 sets the class field lLevel that but_Delete_Click and but_Edit_Click check.
         Dim dm_Level As New Levels
         Dim sLevel As String = ""
 
@@ -393,9 +385,8 @@ Public Class frmTournamentList
 
                     grd_Tournament.Rows(i).Cells(0).Value = dm_Tournament.StartDate.Substring(0, 4)
 
-                    ' An ID that is empty or 0 means no winner is recorded. MD is checked only for
-                    ' empty. If a lookup finds no row, the Add...WinDetails method writes nothing,
-                    ' and those flag cells get no image.
+                    ' An ID that is empty or 0 means no winner is recorded. If a lookup finds no row,
+                    ' the Add...WinDetails method writes nothing, and those flag cells get no image.
                     If .s_MSWin <> "" AndAlso .s_MSWin <> 0 Then
                         AddMSWinDetails(i, .MSWin)
                     Else
@@ -403,7 +394,7 @@ Public Class frmTournamentList
                         grd_Tournament.Rows(i + 1).Cells(1).Value = GetSamllFlagIcon("blank")
                     End If
 
-                    If .s_MDWin <> "" Then
+                    If .s_MDWin <> "" AndAlso .s_MDWin <> 0 Then
                         AddMDWinDetails(i, .MDWin)
                     Else
                         grd_Tournament.Rows(i).Cells(3).Value = GetSamllFlagIcon("blank")
