@@ -117,7 +117,7 @@ Public Class frmTournamentSummary
             Dim TournamentName As String = lst_Tournament.Rows(e.RowIndex).Cells(1).Tag
             frmMain.LoadfrmTournament(TournamentID, TournamentName)
         Else
-            If lst_Tournament.CurrentRow.Index > -1 Then
+            If lst_Tournament.CurrentRow IsNot Nothing AndAlso lst_Tournament.CurrentRow.Index > -1 Then
                 lst_Tournament.Rows(lst_Tournament.CurrentRow.Index).Selected = False
             End If
         End If
@@ -240,14 +240,14 @@ Public Class frmTournamentSummary
             .Where.StartDate.Operator = MyGeneration.dOOdads.WhereParameter.Operand.Like
             .Query.AddOrderBy("Startdate", MyGeneration.dOOdads.WhereParameter.Dir.ASC)
             .Query.Load("AND")
+            ' The grid is cleared before the rows are checked, so a year with no tournaments
+            ' shows an empty grid.
+            lst_Tournament.Rows.Clear()
             If .RowCount > 0 Then
                 ctr = 0
                 ' RowColor is toggled before its first use, so the first tournament is White and
                 ' later ones alternate with Linen.
                 RowColor = Color.Linen
-                ' The grid is cleared only when the query returns rows. For a year with no
-                ' tournaments, the previous contents stay on screen.
-                lst_Tournament.Rows.Clear()
                 While Not .EOF
                     If RowColor = Color.White Then
                         RowColor = Color.Linen
