@@ -298,7 +298,7 @@ Partial Public Class frmTournamentTeam
         End If
         Myconn.Open()
         ' Every update is sent as one batch inside a single transaction. If any statement fails,
-        ' the whole batch is rolled back, and the code after the Try still runs.
+        ' the whole batch is rolled back, the error is shown, and the code after the Try is skipped.
         Myconn.BeginTransaction()
         MySqlCommand = Myconn.CreateCommand()
         Dim sqlStmt As String
@@ -366,6 +366,8 @@ Partial Public Class frmTournamentTeam
             MySqlCommand.Transaction.Rollback()
             Myconn.Close()
             Myconn = Nothing
+            System.Windows.Forms.MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         ' A team tie is won at 3 rubbers. The winning and losing team IDs come from cells 4 and 6
