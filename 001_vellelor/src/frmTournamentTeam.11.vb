@@ -313,7 +313,7 @@ Partial Public Class frmTournamentTeam
 
         ' Only one match number is kept, the last one set above.
         If StatusLive <> 0 Then
-            SqlUpdate = SqlUpdate & "Update TeamMatchDetails set PlayType = 'Live' where MatchNo = " & StatusLive.ToString & ";"
+            SqlUpdate = SqlUpdate & "Update TeamMatchDetails set PlayType = 'Live' where TournamentID = " & lTournamentID & " and MatchNo = " & StatusLive.ToString & ";"
         End If
 
         ' All statements go in one command under one transaction, so either every slot is filled
@@ -330,6 +330,7 @@ Partial Public Class frmTournamentTeam
 
             DBMat.Close()
             DBMat = Nothing
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         Load_KonckOutStageTab()
@@ -387,7 +388,7 @@ Partial Public Class frmTournamentTeam
         SqlStr = SqlStr & "where TournamentID = " & lTournamentID & " and MatchNo = " & SetTo & ";"
 
         If ControlCountryID = WinCountryID Then
-            SqlStr = SqlStr & "Update TeamMatchDetails set PlayType = 'Live' where Matchno = " & SetTo & ";"
+            SqlStr = SqlStr & "Update TeamMatchDetails set PlayType = 'Live' where TournamentID = " & lTournamentID & " and Matchno = " & SetTo & ";"
         End If
 
         'set winner for teamline up
@@ -429,6 +430,7 @@ Partial Public Class frmTournamentTeam
 
             DBtMac.Close()
             DBtMac = Nothing
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
         Load_KonckOutStageTab()
