@@ -140,11 +140,13 @@ Partial Public Class frmTournamentTeam
             oCon = Nothing
 
         Catch errdb As Exception
-            ' A failed update is rolled back without notice, while the grid already shows the new
-            ' value.
+            ' A failed update is rolled back and reported, and the match grid is reloaded from
+            ' the database on the round in play.
             oCmd.Transaction.Rollback()
             oCon.Close()
             oCon = Nothing
+            MsgBox("The play type could not be saved: " & errdb.Message, MsgBoxStyle.Exclamation)
+            Load_MatchesTab(GetInCompleteRound())
         End Try
     End Sub
 #End Region
@@ -457,11 +459,11 @@ Partial Public Class frmTournamentTeam
                         oCmd.ExecuteNonQuery()
                     Catch errStage As Exception
                         ' Any failed insert rolls back every row already inserted in this call and
-                        ' exits, so nothing is stored.
+                        ' passes the error on, so nothing is stored.
                         oCmd.Transaction.Rollback()
                         oCon.Close()
                         oCon = Nothing
-                        Exit Sub
+                        Throw
                     End Try
                     .MoveNext()
                 Loop
@@ -510,8 +512,8 @@ Partial Public Class frmTournamentTeam
                 oCmd = New SQLite.SQLiteCommand
 
                 ' No transaction is opened here. Each Save and each update stands alone, so a
-                ' failed update exits with earlier rows already linked and the just-saved MD
-                ' record left unlinked.
+                ' failed update removes the just-saved MD record and passes the error on, with
+                ' earlier rows already linked.
                 oCon.Open()
 
                 Do Until .EOF
@@ -581,7 +583,9 @@ Partial Public Class frmTournamentTeam
                         Catch errStage As Exception
                             oCon.Close()
                             oCon = Nothing
-                            Exit Sub
+                            oMD.MarkAsDeleted()
+                            oMD.Save()
+                            Throw
                         End Try
                     End If
                     .MoveNext()
