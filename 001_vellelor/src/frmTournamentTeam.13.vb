@@ -90,15 +90,17 @@ Partial Public Class frmTournamentTeam
                     strSQL = strSQL + "Where LineUpID = "
                     strSQL = strSQL + ts.LineUpID.ToString + ";"
 
-                    ' If this update fails the loop stops, but the WD row saved above stays in the
-                    ' table.
+                    ' If this update fails the loop stops, the WD row saved above is removed and the
+                    ' error is passed on.
                     Try
                         DBcomm.CommandText = strSQL
                         DBcomm.ExecuteNonQuery()
                     Catch ex As Exception
                         DBconn.Close()
                         DBconn = Nothing
-                        Exit Sub
+                        tw.MarkAsDeleted()
+                        tw.Save()
+                        Throw
                     End Try
                     .MoveNext()
                 End While
@@ -394,6 +396,7 @@ Partial Public Class frmTournamentTeam
             pw.Rewind()
 
             prevID = pw.ID
+            Evt = pw.Events
             First = True
             RowCount = 0
             Dim TotalPoint As Integer = 0
@@ -411,11 +414,11 @@ Partial Public Class frmTournamentTeam
             While pw.EOF = False
                 ' After ten rows, later rows of the same ID match neither branch and are ignored.
                 ' Example: with 12 results only the top 10 count, and Total is stored as 10.
-                If prevID = pw.ID AndAlso RowCount < 10 Then
+                If prevID = pw.ID AndAlso Evt = pw.Events AndAlso RowCount < 10 Then
                     TotalPoint += pw.Points
                     Evt = pw.Events
                     RowCount += 1
-                ElseIf prevID <> pw.ID Then
+                ElseIf prevID <> pw.ID OrElse Evt <> pw.Events Then
 
                     ' An ID change closes the previous group: write its total, then start the new
                     ' group with the current row.
@@ -507,13 +510,14 @@ Partial Public Class frmTournamentTeam
     End Sub
     ''' <summary>
     ''' Runs once the ranking work ends, on the starting thread. It re-enables the main form, closes
-    ''' the progress form, then records the result.
+    ''' the progress form, reports an error the work ended with, then records the result.
     ''' </summary>
     Private Sub Worler_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted
 
         'Completed
         frmMain.Enabled = True
         frm.Close()
+        If e.Error IsNot Nothing Then MsgBox("The ranking points could not be saved: " & e.Error.Message, MsgBoxStyle.Exclamation)
 
         Load_WinnerTab()
         ' UpdateTournamentStatusCompleted reads CountryIDWin(0) to (3), so the array must hold at
@@ -560,7 +564,7 @@ Partial Public Class frmTournamentTeam
     'DGV event
     Private Sub lst_Match_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles lst_Match.CellDoubleClick
         ' Column 9 opens match statistics, with the match of cell 1, the game code of cell 2 and the score of cell 8.
-        If e.ColumnIndex = 9 Then
+        If e.ColumnIndex = 9 AndAlso e.RowIndex >= 0 Then
             Call MatchStatistics(lTournamentID, lst_Match.Rows(e.RowIndex).Cells(1).Tag, lst_Match.Rows(e.RowIndex).Cells(2).Value, lst_Match.Rows(e.RowIndex).Cells(8).Value)
         End If
     End Sub
