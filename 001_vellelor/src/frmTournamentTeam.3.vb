@@ -366,38 +366,38 @@ Partial Public Class frmTournamentTeam
                 flag_21a.Image = GetSamllFlagIcon(.CountryName1)
                 flag_21b.Image = GetSamllFlagIcon(.CountryName2)
 
-            End If
+                ' The tenth and eleventh rows in MatchNo order fill slots 22 and 23.
+                .MoveNext()
+                If .CountryID1 = 0 AndAlso .CountryID2 = 0 Then
+                    lbl_22a.Text = ""
+                    lbl_22b.Text = ""
+                    lbl_Score22a.Text = ""
+                    lbl_Score22b.Text = ""
+                Else
+                    lbl_22a.Text = .CountryName1
+                    lbl_22b.Text = .CountryName2
+                    lbl_Score22a.Text = .CountryID1Score
+                    lbl_Score22b.Text = .CountryID2Score
+                End If
+                flag_22a.Image = GetSamllFlagIcon(.CountryName1)
+                flag_22b.Image = GetSamllFlagIcon(.CountryName2)
 
-            ' The tenth and eleventh rows in MatchNo order fill slots 22 and 23.
-            .MoveNext()
-            If .CountryID1 = 0 AndAlso .CountryID2 = 0 Then
-                lbl_22a.Text = ""
-                lbl_22b.Text = ""
-                lbl_Score22a.Text = ""
-                lbl_Score22b.Text = ""
-            Else
-                lbl_22a.Text = .CountryName1
-                lbl_22b.Text = .CountryName2
-                lbl_Score22a.Text = .CountryID1Score
-                lbl_Score22b.Text = .CountryID2Score
-            End If
-            flag_22a.Image = GetSamllFlagIcon(.CountryName1)
-            flag_22b.Image = GetSamllFlagIcon(.CountryName2)
+                .MoveNext()
+                If .CountryID1 = 0 AndAlso .CountryID2 = 0 Then
+                    lbl_23a.Text = ""
+                    lbl_23b.Text = ""
+                    lbl_Score23a.Text = ""
+                    lbl_Score23b.Text = ""
+                Else
+                    lbl_23a.Text = .CountryName1
+                    lbl_23b.Text = .CountryName2
+                    lbl_Score23a.Text = .CountryID1Score
+                    lbl_Score23b.Text = .CountryID2Score
+                End If
+                flag_23a.Image = GetSamllFlagIcon(.CountryName1)
+                flag_23b.Image = GetSamllFlagIcon(.CountryName2)
 
-            .MoveNext()
-            If .CountryID1 = 0 AndAlso .CountryID2 = 0 Then
-                lbl_23a.Text = ""
-                lbl_23b.Text = ""
-                lbl_Score23a.Text = ""
-                lbl_Score23b.Text = ""
-            Else
-                lbl_23a.Text = .CountryName1
-                lbl_23b.Text = .CountryName2
-                lbl_Score23a.Text = .CountryID1Score
-                lbl_Score23b.Text = .CountryID2Score
             End If
-            flag_23a.Image = GetSamllFlagIcon(.CountryName1)
-            flag_23b.Image = GetSamllFlagIcon(.CountryName2)
 
         End With
 
