@@ -26,13 +26,13 @@ Partial Public Class frmTournamentTeam
             ' are loaded.
             .Query.Load("AND")
 
+            lst_Players.Rows.Clear()
+
             If .RowCount > 0 Then
                 ' Rewind starts the loop from the first loaded row, and EOF ends it after the
                 ' last.
                 .Rewind()
                 iRowNo = 0
-
-                lst_Players.Rows.Clear()
 
                 While Not .EOF
                     lst_Players.Rows.Add()
@@ -57,9 +57,9 @@ Partial Public Class frmTournamentTeam
                     iRowNo = iRowNo + 1
                 End While
             End If
-            ' If the player query returns no rows, lst_Players keeps the previous country's rows,
-            ' since Clear only runs inside the If.
-            lst_Players.Rows.Item(0).Selected = False
+            ' If the player query returns no rows, lst_Players is left empty, since Clear runs
+            ' before the If.
+            If lst_Players.Rows.Count > 0 Then lst_Players.Rows.Item(0).Selected = False
             lst_Players.RowHeadersVisible = False
         End With
 
@@ -79,11 +79,11 @@ Partial Public Class frmTournamentTeam
             .Query.AddOrderBy("TeamRanking", WhereParameter.Dir.ASC)
             .Query.Load("AND")
 
+            lst_TeamSingleLineUp.Rows.Clear()
+
             If .RowCount > 0 Then
                 .Rewind()
                 iRowNo = 0
-
-                lst_TeamSingleLineUp.Rows.Clear()
 
                 While Not .EOF
                     lst_TeamSingleLineUp.Rows.Add()
@@ -101,7 +101,7 @@ Partial Public Class frmTournamentTeam
                     iRowNo = iRowNo + 1
                 End While
             End If
-            lst_TeamSingleLineUp.Rows.Item(0).Selected = False
+            If lst_TeamSingleLineUp.Rows.Count > 0 Then lst_TeamSingleLineUp.Rows.Item(0).Selected = False
             lst_TeamSingleLineUp.RowHeadersVisible = False
         End With
 
@@ -119,11 +119,11 @@ Partial Public Class frmTournamentTeam
             .Query.AddOrderBy("TeamRanking", WhereParameter.Dir.ASC)
             .Query.Load("AND")
 
+            lst_TeamDoubleLineUp.Rows.Clear()
             If .RowCount > 0 Then
                 .Rewind()
                 iRowNo = 0
                 intTempCount = 1
-                lst_TeamDoubleLineUp.Rows.Clear()
 
                 While Not .EOF
                     'backcolor
@@ -165,10 +165,9 @@ Partial Public Class frmTournamentTeam
                     intTempCount = intTempCount + 1
                 End While
             End If
-            ' If the double query returns no rows, the grid is not cleared and still holds the
-            ' previous country's pairs, so this row 0 is the old data. This line assumes the grid
-            ' has at least one row.
-            lst_TeamDoubleLineUp.Rows.Item(0).Selected = False
+            ' If the double query returns no rows, the grid is left empty, since Clear runs
+            ' before the If.
+            If lst_TeamDoubleLineUp.Rows.Count > 0 Then lst_TeamDoubleLineUp.Rows.Item(0).Selected = False
             lst_TeamDoubleLineUp.RowHeadersVisible = False
         End With
     End Sub
