@@ -91,7 +91,7 @@ Partial Public Class frmTournamentTeam
 
                 Else
                     '3 player win a team
-                    If lst_Match.Rows(RowNo).Cells(0).Tag = "" Then
+                    If lst_Match.Rows(TeamIndex).Cells(0).Tag = "" Then
                         'Check match is end
                         If lst_Match.Rows(TeamIndex).Cells(5).Tag < 3 AndAlso _
                 lst_Match.Rows(TeamIndex).Cells(10).Tag < 3 Then
@@ -147,7 +147,7 @@ Partial Public Class frmTournamentTeam
 
                 Else
                     '3 player win a team
-                    If lst_Match.Rows(RowNo).Cells(0).Tag = "" Then
+                    If lst_Match.Rows(TeamIndex).Cells(0).Tag = "" Then
                         'Check match is end
                         If lst_Match.Rows(TeamIndex).Cells(5).Tag < 3 AndAlso _
                 lst_Match.Rows(TeamIndex).Cells(10).Tag < 3 Then
