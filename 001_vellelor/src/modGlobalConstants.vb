@@ -3,7 +3,7 @@ Module modGlobalConstants
     Public dbConn As String = "Data Source=" + Application.StartupPath + "/vellelor2.db;New=False;Compress=True;Synchronous=Off;Version=3"
 
     'New line
-    Public Const CRLF As String = vbLf & vbCr
+    Public Const CRLF As String = vbCr & vbLf
 
     'Main Path
     Public IMGPATH As String = Application.StartupPath + "/images/"
