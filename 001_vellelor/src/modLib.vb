@@ -30,7 +30,9 @@ Module modLib
             ' FileShare.ReadWrite allows the photo to be opened even while another handle has it
             ' open for writing. The name is trimmed before building the path.
             Dim PhotoStream As System.IO.FileStream = New System.IO.FileStream(PLAYERPATH & Trim(PlayerName) & ".jpg", IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
-            GetPlayerPhoto = Image.FromStream(PhotoStream)
+            Dim StreamPhoto As Image = Image.FromStream(PhotoStream)
+            GetPlayerPhoto = New Bitmap(StreamPhoto)
+            StreamPhoto.Dispose()
             PhotoStream.Close()
         ElseIf (System.IO.File.Exists(PLAYERPATH & "No Photo.jpg")) Then
             GetPlayerPhoto = Image.FromFile(PLAYERPATH & "No Photo.jpg")
@@ -606,8 +608,8 @@ Module modLib
             .ConnectionString = dbConn
             ' The count is read back through the TournamentID property because the Count aggregate
             ' is applied to that column. Only completed tournaments are counted, restricted to
-            ' those whose event column is non-zero. "XD" and unknown codes add no event filter, so
-            ' they count every completed tournament.
+            ' those whose event column is non-zero. Unknown codes add no event filter, so they
+            ' count every completed tournament.
             .Aggregate.TournamentID.Function = AggregateParameter.Func.Count
             .Where.Status.Value = "Completed"
             .Where.Status.Operator = WhereParameter.Operand.Equal
@@ -628,6 +630,10 @@ Module modLib
                     .Where.WDEvents.Conjuction = WhereParameter.Conj.And
                     .Where.WDEvents.Value = 0
                     .Where.WDEvents.Operator = WhereParameter.Operand.NotEqual
+                Case "XD"
+                    .Where.XDEvents.Conjuction = WhereParameter.Conj.And
+                    .Where.XDEvents.Value = 0
+                    .Where.XDEvents.Operator = WhereParameter.Operand.NotEqual
             End Select
             .Query.Load("AND")
             If .RowCount > 0 Then
