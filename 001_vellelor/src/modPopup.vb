@@ -75,69 +75,80 @@ Module modPopup
         Dim SkipPlayers As Boolean
         Dim frmHostBid As New frmHostBids
         Dim frmSelectPlayers As New frmSelectPlayers
-        Dim Tournament As String
-        ' Takes the first four characters of StartDate as the year, so StartDate must hold at
-        ' least four characters or Substring throws.
-        Tournament = CurrentTournament.StartDate.Substring(0, 4) & " " & CurrentTournament.TournamentName
-        ' Host bidding runs only while no host country is set; in that case the Close and Delete
-        ' buttons on the player selection step are hidden.
-        If Trim(CurrentTournament.HostCountry) = "" Then
-            frmHostBid.Text = Tournament & " - Host Bidding"
-            frmHostBid.ShowDialog()
-            SkipPlayers = True
-            ' Each step gates the next: if a dialog reports the wizard should not continue, the
-            ' later steps and the tournament window are never opened.
-            If frmHostBid.lCoutinueWizard = False Then Exit Sub
-        End If
-        If SkipPlayers Then
-            frmSelectPlayers.but_Close.Visible = False
-            frmSelectPlayers.but_Delete.Visible = False
-        End If
-        frmSelectPlayers.Text = Tournament & " - Select Players"
-        frmSelectPlayers.ShowDialog()
-        If frmSelectPlayers.lCoutinueWizard = False Then Exit Sub
-        ' The default My.Forms instances of an earlier run are dropped, so each run gets fresh ones
-        ' like the two dialogs above.
-        My.Forms.frmSelectedPlayers = Nothing : My.Forms.frmSeeds = Nothing
-        My.Forms.frmSelectedPlayers.Text = Tournament & " - Players List"
-        My.Forms.frmSelectedPlayers.ShowDialog()
-        If My.Forms.frmSelectedPlayers.lCoutinueWizard = False Then Exit Sub
-        My.Forms.frmSeeds.Text = Tournament & " - Seeds"
-        My.Forms.frmSeeds.ShowDialog()
-        If My.Forms.frmSeeds.lCoutinueWizard = False Then Exit Sub
-        ' The window title puts the name before the year, the reverse of the dialog titles.
-        My.Forms.frmMain.LoadfrmTournament(CInt(CurrentTournament.TournamentID), CurrentTournament.TournamentName & " " & CurrentTournament.StartDate.Substring(0, 4))
+        Try
+            Dim Tournament As String
+            ' Takes the first four characters of StartDate as the year, so StartDate must hold at
+            ' least four characters or Substring throws.
+            Tournament = CurrentTournament.StartDate.Substring(0, 4) & " " & CurrentTournament.TournamentName
+            ' Host bidding runs only while no host country is set; in that case the Close and Delete
+            ' buttons on the player selection step are hidden.
+            If Trim(CurrentTournament.HostCountry) = "" Then
+                frmHostBid.Text = Tournament & " - Host Bidding"
+                frmHostBid.ShowDialog()
+                SkipPlayers = True
+                ' Each step gates the next: if a dialog reports the wizard should not continue, the
+                ' later steps and the tournament window are never opened.
+                If frmHostBid.lCoutinueWizard = False Then Exit Sub
+            End If
+            If SkipPlayers Then
+                frmSelectPlayers.but_Close.Visible = False
+                frmSelectPlayers.but_Delete.Visible = False
+            End If
+            frmSelectPlayers.Text = Tournament & " - Select Players"
+            frmSelectPlayers.ShowDialog()
+            If frmSelectPlayers.lCoutinueWizard = False Then Exit Sub
+            ' The default My.Forms instances of an earlier run are dropped, so each run gets fresh ones
+            ' like the two dialogs above.
+            My.Forms.frmSelectedPlayers = Nothing : My.Forms.frmSeeds = Nothing
+            My.Forms.frmSelectedPlayers.Text = Tournament & " - Players List"
+            My.Forms.frmSelectedPlayers.ShowDialog()
+            If My.Forms.frmSelectedPlayers.lCoutinueWizard = False Then Exit Sub
+            My.Forms.frmSeeds.Text = Tournament & " - Seeds"
+            My.Forms.frmSeeds.ShowDialog()
+            If My.Forms.frmSeeds.lCoutinueWizard = False Then Exit Sub
+            ' The window title puts the name before the year, the reverse of the dialog titles.
+            My.Forms.frmMain.LoadfrmTournament(CInt(CurrentTournament.TournamentID), CurrentTournament.TournamentName & " " & CurrentTournament.StartDate.Substring(0, 4))
+        Finally
+            frmHostBid.Dispose()
+            frmSelectPlayers.Dispose()
+        End Try
     End Sub
     Public Sub SetupTournamentTeamEventsWizard()
         Dim SkipPlayers As Boolean
         Dim frmHostBid As New frmHostBids
         Dim frmSelect As New frmSelectControlTeam
         Dim frmSelectTeam As New frmSelectTeams
-        Dim Tournament As String
-        Tournament = CurrentTournament.StartDate.Substring(0, 4) & " " & CurrentTournament.TournamentName
-        If Trim(CurrentTournament.HostCountry) = "" Then
-            frmHostBid.Text = Tournament & " - Host Bidding"
-            frmHostBid.ShowDialog()
-            SkipPlayers = True
-            If frmHostBid.lCoutinueWizard = False Then Exit Sub
-        End If
-        If SkipPlayers Then
-            frmSelect.but_Close.Visible = False
-            frmSelect.but_Delete.Visible = False
-        End If
-        frmSelect.Text = Tournament & " - Select User Control Team"
-        frmSelect.ShowDialog()
-        ' The team wizard follows the same rule: a stop at any step leaves the tournament window
-        ' unopened.
-        If frmSelect.lCoutinueWizard = False Then Exit Sub
-        frmSelectTeam.Text = Tournament & " - Select Other Qualify Team"
-        frmSelectTeam.ShowDialog()
-        If frmSelectTeam.lCoutinueWizard = False Then Exit Sub
-        My.Forms.frmSeedsTeam = Nothing
-        My.Forms.frmSeedsTeam.Text = Tournament & " - Seeds And Groups"
-        My.Forms.frmSeedsTeam.ShowDialog()
-        If My.Forms.frmSeedsTeam.lCoutinueWizard = False Then Exit Sub
-        My.Forms.frmMain.LoadfrmTournamentTeam(CInt(CurrentTournament.TournamentID), CurrentTournament.TournamentName & " " & CurrentTournament.StartDate.Substring(0, 4))
+        Try
+            Dim Tournament As String
+            Tournament = CurrentTournament.StartDate.Substring(0, 4) & " " & CurrentTournament.TournamentName
+            If Trim(CurrentTournament.HostCountry) = "" Then
+                frmHostBid.Text = Tournament & " - Host Bidding"
+                frmHostBid.ShowDialog()
+                SkipPlayers = True
+                If frmHostBid.lCoutinueWizard = False Then Exit Sub
+            End If
+            If SkipPlayers Then
+                frmSelect.but_Close.Visible = False
+                frmSelect.but_Delete.Visible = False
+            End If
+            frmSelect.Text = Tournament & " - Select User Control Team"
+            frmSelect.ShowDialog()
+            ' The team wizard follows the same rule: a stop at any step leaves the tournament window
+            ' unopened.
+            If frmSelect.lCoutinueWizard = False Then Exit Sub
+            frmSelectTeam.Text = Tournament & " - Select Other Qualify Team"
+            frmSelectTeam.ShowDialog()
+            If frmSelectTeam.lCoutinueWizard = False Then Exit Sub
+            My.Forms.frmSeedsTeam = Nothing
+            My.Forms.frmSeedsTeam.Text = Tournament & " - Seeds And Groups"
+            My.Forms.frmSeedsTeam.ShowDialog()
+            If My.Forms.frmSeedsTeam.lCoutinueWizard = False Then Exit Sub
+            My.Forms.frmMain.LoadfrmTournamentTeam(CInt(CurrentTournament.TournamentID), CurrentTournament.TournamentName & " " & CurrentTournament.StartDate.Substring(0, 4))
+        Finally
+            frmHostBid.Dispose()
+            frmSelect.Dispose()
+            frmSelectTeam.Dispose()
+        End Try
     End Sub
     Public Sub DrawSingle(ByVal EventType As String, ByVal TournamentID As Integer)
         Dim frmDraw As New frmDrawSingle
@@ -183,28 +194,32 @@ Module modPopup
     End Sub
     Public Function CalendarPicker(ByVal x As Integer, ByVal y As Integer, Optional ByVal PreSetDate As String = "") As String
         Dim frmc As New frmCalendarPicker
-        frmc.Location = New Point(x, y)
-        ' An empty PreSetDate leaves the calendar on its own default; otherwise CDate parses the
-        ' text with the current culture and throws on text it cannot read.
-        If PreSetDate <> "" Then
-            frmc.CalendarPicker.SetDate(CDate(PreSetDate))
-        End If
-        frmc.ShowDialog()
-        Dim sPick As String = frmc.PickDate
-        ' Callers must test for "Cancel" before treating the result as a date; "Clear" comes back
-        ' as an empty string.
-        If sPick = "Cancel" Then Return "Cancel"
-        If sPick = "Clear" Then Return ""
-        ' Only the start of the selection is used if a range is picked.
-        Dim dtPicked As Date = frmc.CalendarPicker.SelectionRange.Start
-        Dim sDay As String = dtPicked.Day.ToString.Trim
-        Dim sMonth As String = dtPicked.Month.ToString.Trim
-        Dim sYear As String = dtPicked.Year.ToString.Trim
-        ' Pads day and month to two digits to build year, month, day; month 3 and day 7 give
-        ' "0307" after the four-digit year.
-        If Len(sDay) = 1 Then sDay = "0" & sDay
-        If Len(sMonth) = 1 Then sMonth = "0" & sMonth
-        sPick = sYear & sMonth & sDay
-        Return DisplayDate(sPick)
+        Try
+            frmc.Location = New Point(x, y)
+            ' An empty PreSetDate leaves the calendar on its own default; otherwise CDate parses the
+            ' text with the current culture and throws on text it cannot read.
+            If PreSetDate <> "" Then
+                frmc.CalendarPicker.SetDate(CDate(PreSetDate))
+            End If
+            frmc.ShowDialog()
+            Dim sPick As String = frmc.PickDate
+            ' Callers must test for "Cancel" before treating the result as a date; "Clear" comes back
+            ' as an empty string.
+            If sPick = "Cancel" Then Return "Cancel"
+            If sPick = "Clear" Then Return ""
+            ' Only the start of the selection is used if a range is picked.
+            Dim dtPicked As Date = frmc.CalendarPicker.SelectionRange.Start
+            Dim sDay As String = dtPicked.Day.ToString.Trim
+            Dim sMonth As String = dtPicked.Month.ToString.Trim
+            Dim sYear As String = dtPicked.Year.ToString.Trim
+            ' Pads day and month to two digits to build year, month, day; month 3 and day 7 give
+            ' "0307" after the four-digit year.
+            If Len(sDay) = 1 Then sDay = "0" & sDay
+            If Len(sMonth) = 1 Then sMonth = "0" & sMonth
+            sPick = sYear & sMonth & sDay
+            Return DisplayDate(sPick)
+        Finally
+            frmc.Dispose()
+        End Try
     End Function
 End Module
