@@ -90,7 +90,7 @@ Public Class AniCursor
          Return m_frame
       End Get
       Set(ByVal Value As Integer)
-         If value < 0 OrElse value > m_frameCount Then
+         If value < 0 OrElse value >= m_frameCount Then
             Throw New ArgumentException("Frame must be between 0 and FrameCount-1", "Frame")
          Else
             m_frame = value
@@ -150,6 +150,11 @@ Public Class AniCursor
       ' this is not really documented, but apparently calling
       ' DrawIconEx() with an invalid frame number returns zero
       Dim ret As Integer = 1
+      If DrawIconEx(dc, 0, 0, hCur, 0, 0, Integer.MaxValue, IntPtr.Zero, DI_NORMAL) <> 0 Then
+         ' A static cursor ignores the frame index, so it is counted as one frame.
+         m_frameCount = 1
+         ret = 0
+      End If
       While ret <> 0
          ' Frames are counted by drawing index 0, 1, 2… until DrawIconEx returns zero. For three
          ' frames, indices 0 to 2 succeed, 3 fails, and FrameCount is 3.
@@ -159,6 +164,8 @@ Public Class AniCursor
          End If
       End While
       g.ReleaseHdc(dc)
+      g.Dispose()
+      bmp.Dispose()
    End Sub
 
    ' create the Cursor obhect from the handle
@@ -174,6 +181,7 @@ Public Class AniCursor
       End If
       If Not (Nothing Is Me.m_cursor) Then
          m_cursor.Dispose()
+         m_cursor = Nothing
       End If
    End Sub
 
