@@ -5,10 +5,10 @@ Public Class Config
         Dim imefile As String
 
 
-        Dim contrl As Control = Control.FromHandle(Windows.Forms.Form.ActiveForm.Handle)
+        Dim contrl As Control = If(Windows.Forms.Form.ActiveForm Is Nothing, Nothing, Control.FromHandle(Windows.Forms.Form.ActiveForm.Handle))
 
 
-        Dim fm As Form = contrl.FindForm
+        Dim fm As Form = If(contrl Is Nothing, Nothing, contrl.FindForm)
 
         imefile = "DDPS"
 
