@@ -19,7 +19,7 @@ Public Class Config_DB
         'MSSQLServer$companyExecutiveServer
         For J As Integer = 0 To dta.Rows.Count - 1
             cbNS_Instance.Items.Add(dta.Rows(J).Item(0) & "\" & dta.Rows(J).Item(1))
-            If dta.Rows(J).Item(1) = "companyExecutiveServer" Then
+            If dta.Rows(J).Item(1).ToString() = "companyExecutiveServer" Then
                 igfooja.ServiceName = ("MSSQL$" & dta.Rows(J).Item(1))
             Else
 
@@ -29,9 +29,13 @@ Public Class Config_DB
 
                 cbNS_Instance.SelectedIndex = 0
             End If
-            If igfooja.Status <> ServiceProcess.ServiceControllerStatus.Running Then
-                igfooja.Start()
-            End If
+            Try
+                igfooja.Refresh()
+                If igfooja.Status = ServiceProcess.ServiceControllerStatus.Stopped Then
+                    igfooja.Start()
+                End If
+            Catch ex As InvalidOperationException
+            End Try
         Next
 
     End Sub
