@@ -245,15 +245,21 @@ Partial Public Class FormPartner
     ''' </summary>
     Private Sub FormKont_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         'selected :
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, 1, Width - 1, 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), Width - 1, 1, Width - 1, Height - 1)
+        Using pSel As New Pen(Color.FromArgb(100, 255, 255, 255), 2)
+            e.Graphics.DrawLine(pSel, 1, 1, Width - 1, 1)
+            e.Graphics.DrawLine(pSel, Width - 1, 1, Width - 1, Height - 1)
+        End Using
 
         'unselected :
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Width - 1, Height - 1, 1, Height - 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), 1, Height - 1, 1, 1)
+        Using pUnsel As New Pen(Color.FromArgb(100, 0, 0, 0), 2)
+            e.Graphics.DrawLine(pUnsel, Width - 1, Height - 1, 1, Height - 1)
+            e.Graphics.DrawLine(pUnsel, 1, Height - 1, 1, 1)
+        End Using
 
         'always :
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(0, 0, 0), 1), 0, 0, Width - 1, Height - 1)
+        Using pAlways As New Pen(Color.FromArgb(0, 0, 0), 1)
+            e.Graphics.DrawRectangle(pAlways, 0, 0, Width - 1, Height - 1)
+        End Using
     End Sub
 
     ''' <summary>
@@ -285,9 +291,9 @@ Partial Public Class FormPartner
                 tr = 1
         End Select
         pa.AddArc(re.X, re.Y, tl, tl, 180, 90)
-        pa.AddArc(re.Width - tr, re.Y, tr, tr, 270, 90)
-        pa.AddArc(re.Width - br, re.Height - br, br, br, 0, 90)
-        pa.AddArc(re.X, re.Height - bl, bl, bl, 90, 90)
+        pa.AddArc(re.Right - tr, re.Y, tr, tr, 270, 90)
+        pa.AddArc(re.Right - br, re.Bottom - br, br, br, 0, 90)
+        pa.AddArc(re.X, re.Bottom - bl, bl, bl, 90, 90)
         pa.CloseFigure()
     End Sub
 #End Region
@@ -367,7 +373,9 @@ Partial Public Class FormPartner
         Visible = False
         ViewKontaktPartnerListTableAdapter1.Fill(VELLELOR_DatabaseDataSet.viewKontaktPartnerList)
 
-        frmPocetna.PartnerListID = bsPartnerCurrent(0)
+        If bsPartnerCurrent IsNot Nothing Then
+            frmPocetna.PartnerListID = bsPartnerCurrent(0)
+        End If
         Me.Close()
     End Sub
 
@@ -449,7 +457,8 @@ Partial Public Class FormPartner
             ' Validated handlers unlock it.
             GasiPaliNavPartner(False)
         Catch ex As Exception
-
+            MsgBox(ex.Message)
+            GasiPaliNavPartner(False)
         End Try
     End Sub
 #End Region
