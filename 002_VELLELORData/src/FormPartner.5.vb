@@ -39,7 +39,7 @@ Partial Public Class FormPartner
             ' Reselects the stored value, which is either the previous selection or whatever the
             ' dialog wrote.
             cbxDjelatnost.SelectedValue = NovaDjelatnost
-            If NovaDjelatnost <> cbxDjelatnost.SelectedValue Then cbxDjelatnost.SelectedValue = NovaDrzava
+            If NovaDjelatnost <> cbxDjelatnost.SelectedValue Then cbxDjelatnost.SelectedValue = NovaDjelatnost
 
         ElseIf Edit_DodajContextMenuStrip.SourceControl.Equals(cbxDrzava) Then
             NovaDrzava = cbxDrzava.SelectedValue
