@@ -129,6 +129,7 @@ Public Class Maticni
                     Navigator.Items(i).Visible = False
                 Next
                 BindingSource.AddNew()
+                arraList.Add(BindingSourceCurrent.Item(0))
                 ListBox.SelectionMode = SelectionMode.None
                 AddHandler ListBox.GotFocus, AddressOf ListBox_GotFocus
             Case Maticni.Kako.Edit
@@ -257,8 +258,9 @@ Public Class Maticni
         ' Only spaces are trimmed, and other whitespace stays part of the name.
         Dim NazivTestno As String = txtNaziv.Text.Trim(" ")
 
-        ' A blank name only sets the error icon, and Duplikat keeps its previous value.
+        ' A blank name sets the error icon and sets Duplikat, so the save is stopped.
         If NazivTestno.Length < 1 Then
+            Duplikat = True
             Select Case BrojTabl
                 Case 0
                     Me.ErrorProvider.SetError(txtNaziv, My.Resources.Jezik.TipDjelatnost)
