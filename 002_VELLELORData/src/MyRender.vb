@@ -53,6 +53,8 @@ Public Class MyRender
         ' pixels at each end.
         e.Graphics.DrawLine(p, 2, e.ToolStrip.ClientRectangle.X + 5, 2, e.ToolStrip.ClientRectangle.Height - 5)
         e.Graphics.DrawLine(p1, 3, e.ToolStrip.ClientRectangle.X + 5, 3, e.ToolStrip.ClientRectangle.Height - 5)
+        p.Dispose()
+        p1.Dispose()
 
     End Sub
 
@@ -134,6 +136,9 @@ Public Class MyRender
         End If
 
 
+
+        bm.Dispose()
+        ia.Dispose()
 
         If Not (e.Item.Enabled) Then
             ' Drawn on top of the image already painted above, so a disabled item shows both
@@ -263,7 +268,9 @@ Public Class MyRender
 
         ' The arrow is drawn last so it stays on top. For example, a height of 22 gives y =
         ' CInt(11 - 3) = 8.
-        e.Graphics.DrawImage(My.Resources.down, New Point(tl.DropDownButtonBounds.X + 1, CInt(tl.DropDownButtonBounds.Height / 2 - 3)))
+        Using downImg As Image = My.Resources.down
+            e.Graphics.DrawImage(downImg, New Point(tl.DropDownButtonBounds.X + 1, CInt(tl.DropDownButtonBounds.Height / 2 - 3)))
+        End Using
 
     End Sub
 
@@ -274,6 +281,7 @@ Public Class MyRender
         If e.Item.Tag = "s" Then
             Dim shadow As SolidBrush = New SolidBrush(Color.FromArgb(60, 0, 0, 0))
             e.Graphics.DrawString(e.Text, e.TextFont, shadow, 2.0F, CType(e.Item.Height / 2 - e.TextFont.GetHeight / 2.0F + 1, Single))
+            shadow.Dispose()
 
         End If
         ' The base text is drawn after the shadow so it sits on top.
@@ -323,10 +331,12 @@ Public Class MyRender
 
             Dim LG As LinearGradientBrush = New LinearGradientBrush(e.Graphics.VisibleClipBounds, c, ControlPaint.Light(Color.Transparent), LinearGradientMode.ForwardDiagonal)
 
-            e.Graphics.FillRectangle(New SolidBrush(c), e.AffectedBounds.X + 2, e.AffectedBounds.Y + 1, e.AffectedBounds.Width - 1, e.AffectedBounds.Height - 2)
-            e.Graphics.DrawRectangle(New Pen(Color.FromArgb(100, 0, 0, 255), 1.0F), e.AffectedBounds.X, e.AffectedBounds.Y, e.AffectedBounds.Width - 1, e.AffectedBounds.Height - 1)
-            ' Filling ConnectedArea covers the gap where the drop-down meets its owner item.
-            e.Graphics.FillRectangle(New SolidBrush(c), e.ConnectedArea)
+            Using cb As New SolidBrush(c), bp As New Pen(Color.FromArgb(100, 0, 0, 255), 1.0F)
+                e.Graphics.FillRectangle(cb, e.AffectedBounds.X + 2, e.AffectedBounds.Y + 1, e.AffectedBounds.Width - 1, e.AffectedBounds.Height - 2)
+                e.Graphics.DrawRectangle(bp, e.AffectedBounds.X, e.AffectedBounds.Y, e.AffectedBounds.Width - 1, e.AffectedBounds.Height - 1)
+                ' Filling ConnectedArea covers the gap where the drop-down meets its owner item.
+                e.Graphics.FillRectangle(cb, e.ConnectedArea)
+            End Using
 
             LG.Dispose()
         End If
@@ -450,7 +460,8 @@ Public Class MyRender
 
         ' The highlight covers the top third of the rectangle; a height of 22 gives CInt(7.33) =
         ' 7.
-        r = New Rectangle(New Point(0, 0), New Size(bu.Width, CInt(bu.Height / 3)))
+        r = New Rectangle(New Point(bu.X, bu.Y), New Size(bu.Width, CInt(bu.Height / 3)))
+        pa.Dispose()
         pa = New GraphicsPath()
         Dim m As Integer = _radius
         ' The corner is one pixel smaller for the highlight. The old value is restored below,
@@ -460,14 +471,19 @@ Public Class MyRender
         ' Only fairly opaque colours get the white sheen; PressColor's alpha of 185 still
         ' qualifies.
         If a0 > 80 Then
-            gr.FillPath(New SolidBrush(Color.FromArgb(60, 255, 255, 255)), pa)
+            Using sheen As New SolidBrush(Color.FromArgb(60, 255, 255, 255))
+                gr.FillPath(sheen, pa)
+            End Using
         End If
         _radius = m
 
         r = New Rectangle(New Point(bu.X, bu.Y), New Size(bu.Width - 1, bu.Height - 1))
+        pa.Dispose()
         pa = New GraphicsPath()
         Me.DrawArc(r, pa)
-        gr.DrawRectangle(New Pen(Color.FromArgb(100, 0, 0, 255), 1.0F), bu)
+        Using edge As New Pen(Color.FromArgb(100, 0, 0, 255), 1.0F)
+            gr.DrawRectangle(edge, bu)
+        End Using
         pa.Dispose()
         gbr.Dispose()
 
