@@ -60,11 +60,13 @@ Public Class PorukaDialog
             ' Semi-transparent white top and left edges with dark right and bottom edges give a
             ' raised bevel. The black rectangle drawn last outlines the borderless form. Width - 1
             ' and Height - 1 are the last pixel coordinates.
-            .DrawLine(New System.Drawing.Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, 1, Me.Width - 1, 1)
-            .DrawLine(New System.Drawing.Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
-            .DrawLine(New System.Drawing.Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
-            .DrawLine(New System.Drawing.Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, Me.Height - 1, 1, 1)
-            .DrawRectangle(New Pen(Color.FromArgb(0, 0, 0), 1), 0, 0, Me.Width - 1, Me.Height - 1)
+            Using penLight As New System.Drawing.Pen(Color.FromArgb(100, 255, 255, 255), 2), penDark As New System.Drawing.Pen(Color.FromArgb(100, 0, 0, 0), 2), penEdge As New Pen(Color.FromArgb(0, 0, 0), 1)
+                .DrawLine(penLight, 1, 1, Me.Width - 1, 1)
+                .DrawLine(penDark, Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
+                .DrawLine(penDark, Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
+                .DrawLine(penLight, 1, Me.Height - 1, 1, 1)
+                .DrawRectangle(penEdge, 0, 0, Me.Width - 1, Me.Height - 1)
+            End Using
 
         End With
 
@@ -106,9 +108,9 @@ Public Class PorukaDialog
 
 
         pa.AddArc(re.X, re.Y, xLT, xLT, 180, 90)
-        pa.AddArc(re.Width - xRB, re.Y, xRB, xRB, 270, 90)
-        pa.AddArc(re.Width - yRR, re.Height - yRR, yRR, yRR, 0, 90)
-        pa.AddArc(re.X, re.Height - yLL, yLL, yLL, 90, 90)
+        pa.AddArc(re.Right - xRB, re.Y, xRB, xRB, 270, 90)
+        pa.AddArc(re.Right - yRR, re.Bottom - yRR, yRR, yRR, 0, 90)
+        pa.AddArc(re.X, re.Bottom - yLL, yLL, yLL, 90, 90)
         pa.CloseFigure()
 
     End Sub

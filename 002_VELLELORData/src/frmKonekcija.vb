@@ -148,9 +148,9 @@ Public Class frmKonekcija
                 zRT = 1
         End Select
         pa.AddArc(re.X, re.Y, zLT, zLT, 180, 90)
-        pa.AddArc(re.Width - zRT, re.Y, zRT, zRT, 270, 90)
-        pa.AddArc(re.Width - zRB, re.Height - zRB, zRB, zRB, 0, 90)
-        pa.AddArc(re.X, re.Height - zLB, zLB, zLB, 90, 90)
+        pa.AddArc(re.Right - zRT, re.Y, zRT, zRT, 270, 90)
+        pa.AddArc(re.Right - zRB, re.Bottom - zRB, zRB, zRB, 0, 90)
+        pa.AddArc(re.X, re.Bottom - zLB, zLB, zLB, 90, 90)
         pa.CloseFigure()
     End Sub
 #End Region

@@ -46,11 +46,9 @@ Partial Public Class frmKontakti
 
         'select the appropriate arc from above
         pa.AddArc(re.X, re.Y, tl, tl, 180, 90) 'top left
-        ' The right and bottom arcs are placed from re.Width and re.Height. For example, with a
-        ' width of 100 and tr of 6, the top-right arc box starts at x 94 and is 6 wide.
-        pa.AddArc(re.Width - tr, re.Y, tr, tr, 270, 90) 'top right
-        pa.AddArc(re.Width - br, re.Height - br, br, br, 0, 90) 'bottom right
-        pa.AddArc(re.X, re.Height - bl, bl, bl, 90, 90) 'bottom left
+        pa.AddArc(re.Right - tr, re.Y, tr, tr, 270, 90) 'top right
+        pa.AddArc(re.Right - br, re.Bottom - br, br, br, 0, 90) 'bottom right
+        pa.AddArc(re.X, re.Bottom - bl, bl, bl, 90, 90) 'bottom left
         pa.CloseFigure()
 
     End Sub
