@@ -15,6 +15,8 @@ Public Class ReadOnlyComboProvider
     Private Class ComboBoxProperties
         Public IsReadOnly As Boolean = False
         Public OrigComboBoxStyle As System.Windows.Forms.ComboBoxStyle = ComboBoxStyle.DropDown
+        Public SavedIndex As Integer = -1
+        Public SavedText As String = ""
     End Class
 
 
@@ -44,6 +46,9 @@ Public Class ReadOnlyComboProvider
         End If
 
         GetControlFromHashtable(ctrl).IsReadOnly = value
+        If value = True Then
+            SaveSelection(combo)
+        End If
 
     End Sub
 
@@ -65,7 +70,7 @@ Public Class ReadOnlyComboProvider
 
     ''' <summary>
     ''' The first lookup of a control, even through a getter, creates its entry and attaches
-    ''' KeyPressHandler. Later lookups find that entry, so the handler is attached once per control.
+    ''' its handlers. Later lookups find that entry, so the handlers are attached once per control.
     ''' </summary>
     Private Function GetControlFromHashtable(ByVal ctrl As Control) _
         As ComboBoxProperties
@@ -74,6 +79,9 @@ Public Class ReadOnlyComboProvider
         Else
             Dim con As New ComboBoxProperties
             AddHandler ctrl.KeyPress, AddressOf KeyPressHandler
+            AddHandler ctrl.KeyDown, AddressOf KeyDownHandler
+            AddHandler ctrl.Enter, AddressOf EnterHandler
+            AddHandler CType(ctrl, ComboBox).SelectionChangeCommitted, AddressOf SelectionChangeCommittedHandler
             htProvidedProperties.Add(ctrl, con)
             Return con
         End If
@@ -90,6 +98,42 @@ Public Class ReadOnlyComboProvider
         Else
             e.Handled = False
         End If
+    End Sub
+
+    Private Sub KeyDownHandler(ByVal sender As System.Object, _
+    ByVal e As System.Windows.Forms.KeyEventArgs)
+        Dim combo As ComboBox = CType(sender, ComboBox)
+        If GetControlFromHashtable(combo).IsReadOnly = True Then
+            Select Case e.KeyCode
+                Case Keys.Delete, Keys.Up, Keys.Down, Keys.PageUp, Keys.PageDown
+                    e.Handled = True
+                    e.SuppressKeyPress = True
+            End Select
+        End If
+    End Sub
+
+    Private Sub EnterHandler(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim combo As ComboBox = CType(sender, ComboBox)
+        If GetControlFromHashtable(combo).IsReadOnly = True Then
+            SaveSelection(combo)
+        End If
+    End Sub
+
+    Private Sub SelectionChangeCommittedHandler(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim combo As ComboBox = CType(sender, ComboBox)
+        Dim props As ComboBoxProperties = GetControlFromHashtable(combo)
+        If props.IsReadOnly = True Then
+            combo.SelectedIndex = props.SavedIndex
+            If props.SavedIndex = -1 Then
+                combo.Text = props.SavedText
+            End If
+        End If
+    End Sub
+
+    Private Sub SaveSelection(ByVal combo As ComboBox)
+        Dim props As ComboBoxProperties = GetControlFromHashtable(combo)
+        props.SavedIndex = combo.SelectedIndex
+        props.SavedText = combo.Text
     End Sub
 
 End Class
