@@ -52,11 +52,14 @@ Public Class Reports
         myCommand.CommandText = CommText
         myCommand.CommandType = CommandType.Text
         Dim myDataAdapter As New SqlClient.SqlDataAdapter(myCommand)
-        My.Settings.Loading = True
-        Tablica.Clear()
-        myDataAdapter.Fill(Bcminst, ((Me.CurrentPage - 1) * Me.PageSize), Me.PageSize, Tablica.TableName())
-        My.Settings.Loading = False
-        myConnection.Close()
+        Try
+            My.Settings.Loading = True
+            Tablica.Clear()
+            myDataAdapter.Fill(Bcminst, ((Me.CurrentPage - 1) * Me.PageSize), Me.PageSize, Tablica.TableName())
+        Finally
+            My.Settings.Loading = False
+            myConnection.Close()
+        End Try
     End Sub
 
 
@@ -556,7 +559,7 @@ Public Class Reports
     End Sub
 
     Private Sub Next_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNext.Click
-        If Me.CrystalReportViewer1.GetCurrentPageNumber = Me.TotalInBlok Then
+        If Me.CrystalReportViewer1.GetCurrentPageNumber = Me.TotalInBlok And Me.CurrentPage < Me.Pages Then
             Me.CurrentPage += 1
             Me.NoviBlok()
             Me.CrystalReportViewer1.RefreshReport()
@@ -634,7 +637,7 @@ Public Class Reports
         Position(CrystalReportViewer1.GetCurrentPageNumber())
     End Sub
     Private Sub Find_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSearch.Click, txtSearch.Leave
-        If txtPosition.Text <> "" Then
+        If txtSearch.Text <> "" Then
             Me.CrystalReportViewer1.SearchForText(Me.txtSearch.Text)
             Position(CrystalReportViewer1.GetCurrentPageNumber())
         End If
@@ -642,19 +645,21 @@ Public Class Reports
 
 
     Private Sub ToolStripTextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPosition.KeyPress, cbxZoom.KeyPress
-        If CStr(e.KeyChar) < "0" Or CStr(e.KeyChar) > "9" Then
+        If (CStr(e.KeyChar) < "0" Or CStr(e.KeyChar) > "9") And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
 
     Private Sub ToolStripTextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPosition.Leave
-        Me.CrystalReportViewer1.ShowNthPage(CInt(Me.txtPosition.Text))
+        If Me.txtPosition.Text <> "" Then
+            Me.CrystalReportViewer1.ShowNthPage(CInt(Me.txtPosition.Text))
+        End If
         Position(CrystalReportViewer1.GetCurrentPageNumber())
     End Sub
 
     Private Sub Zoom_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbxZoom.Leave
         If Me.cbxZoom.SelectedIndex = -1 Then
-            If Not Me.cbxZoom.Text.EndsWith("%") Then
+            If Not Me.cbxZoom.Text.EndsWith("%") AndAlso Me.cbxZoom.Text <> "" Then
                 Me.CrystalReportViewer1.Zoom(CInt(Me.cbxZoom.Text))
                 Me.cbxZoom.Text &= "%"
             End If
