@@ -112,8 +112,8 @@ Public Class Sort
         strr(8) = "DatumZadnjegKontakta"
         strr(9) = "Djelatnik"
 
-        ' A clause of 50 characters or fewer, such as "ORDER BY IDkontakta" at 19, keeps the
-        ' defaults above.
+        ' A clause of 50 characters or fewer keeps the defaults above, except that
+        ' "ORDER BY IDkontakta" at 19 moves the ID column to the first slot.
         If ord.Length > 50 Then
             ' Strips the 10 characters of " ORDER BY ", so the incoming clause must start with
             ' exactly that text, including the leading space.
@@ -130,6 +130,9 @@ Public Class Sort
                 strr(stid) = s
                 stid = stid + 1
             Next
+        ElseIf ord.Trim() = "ORDER BY IDkontakta" Then
+            strr(0) = "IDkontakta"
+            strr(1) = "DatumSljedecegKontakta"
         End If
 
         Dim i As Int16
