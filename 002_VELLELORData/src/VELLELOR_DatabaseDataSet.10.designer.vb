@@ -489,7 +489,8 @@ Partial Public Class VELLELOR_DatabaseDataSet
             MyBase.Columns.Add(Me.columnIDiNaziv)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID_Partner}, true))
             Me.columnID_Partner.AutoIncrement = true
-            Me.columnID_Partner.AutoIncrementStep = 1000
+            Me.columnID_Partner.AutoIncrementSeed = -1
+            Me.columnID_Partner.AutoIncrementStep = -1
             Me.columnID_Partner.AllowDBNull = false
             Me.columnID_Partner.ReadOnly = true
             Me.columnID_Partner.Unique = true
