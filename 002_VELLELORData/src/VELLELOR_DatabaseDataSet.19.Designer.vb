@@ -56,7 +56,7 @@ Partial Public Class VELLELOR_DatabaseDataSet
             Me.columnID_PartnerKontaktOsoba.Unique = true
             Me.columnID_Partner.AllowDBNull = false
             Me.columnEmail.MaxLength = 100
-            Me.columnTelBr1.ReadOnly = true
+            Me.columnTelBr1.ReadOnly = false
             Me.columnGSMBr1.MaxLength = 50
             Me.columnFax.MaxLength = 50
             Me.columnPrezime.AllowDBNull = false
