@@ -169,7 +169,7 @@ Partial Public Class VELLELOR_DatabaseDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitExpressions()
-            Me.ImePrezimeColumn.Expression = "iif(isnull(titula,'')<>'',titula+', ','')+iif(isnull(titula,'')<>'',ime+' ','')+pre"& _
+            Me.ImePrezimeColumn.Expression = "iif(isnull(titula,'')<>'',titula+', ','')+iif(isnull(ime,'')<>'',ime+' ','')+pre"& _
                 "zime+iif(isnull(Polozaj,'')<>'',', '+polozaj,'')"
             Me.TelColumn.Expression = "'(++ '+isnull(PozivniBroj,'++')+' '+isnull(expr1,'++')+') ' + telbr1"
             Me.MobColumn.Expression = "'(++ '+isnull(PozivniBroj,'++')+' '+') ' + gsmbr1"
