@@ -20,7 +20,7 @@ Partial Public Class VELLELOR_DatabaseDataSet
         Me.viewKontaktOsobaPartner.MobitelColumn.Expression = "'(++ '+isnull(PozivniBroj,'++')+' '+') ' + gsmbr1"
         Me.viewKontaktOsobaPartner.PrezimeImeColumn.Expression = "isnull(Prezime,'') + ' ' + isnull(Ime,' ') "
         Me.viewKontaktOsobaPartner.AllColumn.Expression = "iif(isnull(titula,'')<>'',titula+', ','')+prezimeime+iif(isnull(Polozaj,'')<>'',', '+polozaj,'')"
-        Me.vievOsobeKontaktiKontakti.ImePrezimeColumn.Expression = "iif(isnull(titula,'')<>'',titula+', ','')+iif(isnull(titula,'')<>'',ime+' ','')+prezime+iif(isnull(Polozaj,'')<>'',', '+polozaj,'')"
+        Me.vievOsobeKontaktiKontakti.ImePrezimeColumn.Expression = "iif(isnull(titula,'')<>'',titula+', ','')+iif(isnull(ime,'')<>'',ime+' ','')+prezime+iif(isnull(Polozaj,'')<>'',', '+polozaj,'')"
         Me.vievOsobeKontaktiKontakti.TelColumn.Expression = "'(++ '+isnull(PozivniBroj,'++')+' '+isnull(expr1,'++')+') ' + telbr1"
         Me.vievOsobeKontaktiKontakti.MobColumn.Expression = "'(++ '+isnull(PozivniBroj,'++')+' '+') ' + gsmbr1"
         Me.vievOsobeKontaktiKontakti.FaxexColumn.Expression = "'(++ '+isnull(PozivniBroj,'++')+' '+isnull(EXPR1,'++')+') ' + fax"
