@@ -143,6 +143,8 @@ Public Class clsSecurity
 
             Catch e As Exception
                 Call NemaServera()
+            Finally
+                Conn.Dispose()
             End Try
 
         Else
