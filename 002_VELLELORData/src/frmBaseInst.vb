@@ -220,7 +220,11 @@ Public NotInheritable Class frmBaseInst
     Public Sub AttachDatabaseFile(FullPathFileName As String, DatabaseName As String)
         Dim name As String = TryCast(cbServers.SelectedItem, String)
         Dim sql As String = ""
-        Dim MDFConString As String = NoviConString
+        ' The database does not exist yet, so the attach connects to master.
+        Dim MDFBuilder As New SqlConnectionStringBuilder(NoviConString)
+        MDFBuilder.InitialCatalog = "master"
+        Dim MDFConString As String = MDFBuilder.ConnectionString
+        Dim sqlConn As SqlClient.SqlConnection = Nothing
         Try
             sql = "CREATE DATABASE [" + DatabaseName.Replace("]", "]]") + _
                     "] ON ( FILENAME = N'" & FullPathFileName.Replace("'", "''") & "' ) FOR ATTACH"
@@ -228,7 +232,6 @@ Public NotInheritable Class frmBaseInst
             Dim dbFileName() As String = {"", ""}
             Dim dr As SqlClient.SqlDataReader = Nothing
             Dim rowCount As Integer = 0
-            Dim sqlConn As SqlClient.SqlConnection
             Dim sqlCmd As SqlClient.SqlCommand
 
             sqlConn = New SqlClient.SqlConnection(MDFConString)
@@ -241,14 +244,14 @@ Public NotInheritable Class frmBaseInst
             Try
                 sqlCmd.ExecuteNonQuery()
             Catch ex As SqlClient.SqlException
-                sqlConn.Open()
+                If sqlConn.State <> ConnectionState.Open Then sqlConn.Open()
                 sqlCmd.ExecuteNonQuery()
             End Try
             Try
                 sqlCmd.CommandText = "ALTER DATABASE [" & DatabaseName.Replace("]", "]]") & "] SET RECOVERY SIMPLE "
                 sqlCmd.ExecuteNonQuery()
             Catch ex As SqlClient.SqlException
-                sqlConn.Open()
+                If sqlConn.State <> ConnectionState.Open Then sqlConn.Open()
                 sqlCmd.ExecuteNonQuery()
             End Try
             clsConfig.Prviput = False
@@ -258,6 +261,8 @@ Public NotInheritable Class frmBaseInst
         Catch ex As Exception
             TextBox1.Text = My.Resources.Jezik.txErrorDodaj
 
+        Finally
+            If sqlConn IsNot Nothing Then sqlConn.Dispose()
         End Try
 
 
@@ -330,7 +335,7 @@ Public NotInheritable Class frmBaseInst
     Private Sub CreateDB()
         Try
             TextBox1.Text = My.Resources.Jezik.txKreiramBazu
-            Dim Name As String = TryCast(cbServers.SelectedItem, String)
+            Dim Name As String = cbServers.Text
             Dim srv As Server
             Dim db As Database
             If Name Is Nothing Then
@@ -373,11 +378,11 @@ Public NotInheritable Class frmBaseInst
 
     ''' <summary>
     ''' Order matters: tables, then views, then procedures, then the user groups, then the two setup
-    ''' dialogs. Errors go to TextBox1 and are not rethrown, so CreateDB carries on either way.
+    ''' dialogs. Errors go to TextBox1 and are rethrown, so CreateDB stops without marking setup done.
     ''' </summary>
     Private Sub CreateTB()
         Try
-            Dim Name As String = TryCast(cbServers.SelectedItem, String)
+            Dim Name As String = cbServers.Text
             Dim srv As Server
             Dim db As Database
             If Name Is Nothing Then
@@ -394,6 +399,7 @@ Public NotInheritable Class frmBaseInst
             ' GLDIR is the working directory taken at Load, so the .sql scripts must sit there.
             Dim streader As IO.StreamReader = New IO.StreamReader(GLDIR + "\SQLQueryTables.sql")
             dbstring = streader.ReadToEnd
+            streader.Close()
             db.ExecuteNonQuery(dbstring)
             Dim streader2 As IO.StreamReader = New IO.StreamReader(GLDIR + "\SQLQueryViews.sql")
             dbstring = streader2.ReadToEnd()
@@ -411,6 +417,7 @@ Public NotInheritable Class frmBaseInst
 
         Catch ex As Exception
             TextBox1.Text = My.Resources.Jezik.txErrorKreiranje
+            Throw
 
         End Try
 
