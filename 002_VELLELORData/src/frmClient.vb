@@ -108,13 +108,15 @@ Public Class frmClient
 
         ' The lighter top and left edges and the darker right and bottom edges give a raised look.
         ' The form's 1-pixel padding keeps child controls off the outer outline.
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2.0F), 1, 1, Me.Width - 1, 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2.0F), Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2.0F), Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2.0F), 1, Me.Height - 1, 1, 1)
+        Using penLight As New Pen(Color.FromArgb(100, 255, 255, 255), 2.0F), penDark As New Pen(Color.FromArgb(100, 0, 0, 0), 2.0F), penBorder As New Pen(Color.FromArgb(0, 0, 0), 1.0F)
+            e.Graphics.DrawLine(penLight, 1, 1, Me.Width - 1, 1)
+            e.Graphics.DrawLine(penDark, Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
+            e.Graphics.DrawLine(penDark, Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
+            e.Graphics.DrawLine(penLight, 1, Me.Height - 1, 1, 1)
 
-        'draw the outer border 
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(0, 0, 0), 1.0F), 0, 0, Me.Width - 1, Me.Height - 1)
+            'draw the outer border 
+            e.Graphics.DrawRectangle(penBorder, 0, 0, Me.Width - 1, Me.Height - 1)
+        End Using
 
     End Sub
 
@@ -151,9 +153,9 @@ Public Class frmClient
                 club = 1
         End Select
         pa.AddArc(re.X, re.Y, angle, angle, 180, 90)
-        pa.AddArc(re.Width - club, re.Y, club, club, 270, 90)
-        pa.AddArc(re.Width - elab, re.Height - elab, elab, elab, 0, 90)
-        pa.AddArc(re.X, re.Height - curve, curve, curve, 90, 90)
+        pa.AddArc(re.Right - club, re.Y, club, club, 270, 90)
+        pa.AddArc(re.Right - elab, re.Bottom - elab, elab, elab, 0, 90)
+        pa.AddArc(re.X, re.Bottom - curve, curve, curve, 90, 90)
 
         pa.CloseFigure()
     End Sub
