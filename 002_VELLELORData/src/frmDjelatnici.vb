@@ -136,19 +136,21 @@ Public Class frmDjelatnici
 
     Private Sub FormKont_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
-        'white top
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, 1, Me.Width - 1, 1)
+        Using penWhite As New Pen(Color.FromArgb(100, 255, 255, 255), 2), penDark As New Pen(Color.FromArgb(100, 0, 0, 0), 2), penBlack As New Pen(Color.FromArgb(0, 0, 0), 1)
+            'white top
+            e.Graphics.DrawLine(penWhite, 1, 1, Me.Width - 1, 1)
 
-        'border right 
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
+            'border right 
+            e.Graphics.DrawLine(penDark, Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
 
-        'border bottom
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
+            'border bottom
+            e.Graphics.DrawLine(penDark, Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
 
-        'white border
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, Me.Height - 1, 1, 1)
+            'white border
+            e.Graphics.DrawLine(penWhite, 1, Me.Height - 1, 1, 1)
 
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(0, 0, 0), 1), 0, 0, Me.Width - 1, Me.Height - 1)
+            e.Graphics.DrawRectangle(penBlack, 0, 0, Me.Width - 1, Me.Height - 1)
+        End Using
 
     End Sub
 
@@ -185,9 +187,9 @@ Public Class frmDjelatnici
         End Select
 
         pa.AddArc(re.X, re.Y, RadiusTopLeft, RadiusTopLeft, 180, 90)                            '1
-        pa.AddArc(re.Width - RadiusTopRight, re.Y, RadiusTopRight, RadiusTopRight, 270, 90)     '2
-        pa.AddArc(re.Width - RadiusBottomRight, re.Height - RadiusBottomRight, RadiusBottomRight, RadiusBottomRight, 0, 90)  '4
-        pa.AddArc(re.X, re.Height - RadiusBottomLeft, RadiusBottomLeft, RadiusBottomLeft, 90, 90)
+        pa.AddArc(re.Right - RadiusTopRight, re.Y, RadiusTopRight, RadiusTopRight, 270, 90)     '2
+        pa.AddArc(re.Right - RadiusBottomRight, re.Bottom - RadiusBottomRight, RadiusBottomRight, RadiusBottomRight, 0, 90)  '4
+        pa.AddArc(re.X, re.Bottom - RadiusBottomLeft, RadiusBottomLeft, RadiusBottomLeft, 90, 90)
         pa.CloseFigure()
     End Sub
 
@@ -447,7 +449,7 @@ Public Class frmDjelatnici
     End Sub
 
     Private Sub ImeTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ImeTextBox.Validating
-        If IIf(strpass.Length > 0, ImeTextBox.Text.ToLower.StartsWith(strpass.ToLower), False) Or IIf(UsernameTextBox.TextLength > 0, ImeTextBox.Text.ToLower.StartsWith(UsernameTextBox.Text.ToLower), False) Then
+        If IIf(PasswordTextBox.TextLength > 0, ImeTextBox.Text.ToLower.StartsWith(PasswordTextBox.Text.ToLower), False) Or IIf(UsernameTextBox.TextLength > 0, ImeTextBox.Text.ToLower.StartsWith(UsernameTextBox.Text.ToLower), False) Then
             ErrorProvider.SetError(sender, My.Resources.Jezik.Zaporka_imePrezime)
             e.Cancel = True
         Else
@@ -457,7 +459,7 @@ Public Class frmDjelatnici
     End Sub
 
     Private Sub PrezimeTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrezimeTextBox.Validating
-        If IIf(strpass.Length > 0, PrezimeTextBox.Text.ToLower.StartsWith(strpass.ToLower), False) Or IIf(UsernameTextBox.TextLength > 0, PrezimeTextBox.Text.ToLower.StartsWith(UsernameTextBox.Text.ToLower), False) Then
+        If IIf(PasswordTextBox.TextLength > 0, PrezimeTextBox.Text.ToLower.StartsWith(PasswordTextBox.Text.ToLower), False) Or IIf(UsernameTextBox.TextLength > 0, PrezimeTextBox.Text.ToLower.StartsWith(UsernameTextBox.Text.ToLower), False) Then
             ErrorProvider.SetError(sender, My.Resources.Jezik.Zaporka_imePrezime)
             e.Cancel = True
         Else
@@ -617,6 +619,8 @@ Public Class frmDjelatnici
                 End If
             End If
 
+        Else
+            navKorisnici.Enabled = False
         End If
 
     End Sub
@@ -644,7 +648,7 @@ Public Class frmDjelatnici
 
         EmailBuisnessTextBox.Text = EmailBuisnessTextBox.Text.Trim(" ")
 
-        reg = New Regex("^([\w-\.]+)@((\[[0-9]{1,3}\.[0-9]{1,3}\.[0-9]{1,3}\.)|(([\w-]+\.)+))([a-zA-Z]{2,4}|[0-9]{1,3})(\]?)$")
+        reg = New Regex("^([\w-\.]+)@((\[[0-9]{1,3}\.[0-9]{1,3}\.[0-9]{1,3}\.)|(([\w-]+\.)+))([a-zA-Z]{2,}|[0-9]{1,3})(\]?)$")
         regMatch = reg.Match(EmailBuisnessTextBox.Text)
 
         If EmailBuisnessTextBox.Text <> "" Then
