@@ -3,17 +3,21 @@ Public Class frmDrzava
     Private Sub FormKont_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' The form has no border, so a two-pixel bevel is drawn: light top and left, dark right
         ' and bottom, at alpha 100.
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, &HFF, &HFF, &HFF), 2), 1, 1, Me.Width - 1, 1)
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, &H0, &H0, &H0), 2), Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, &H0, &H0, &H0), 2), Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, &HFF, &HFF, &HFF), 2), 1, Me.Height - 1, 1, 1)
+        Using penLight As New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, &HFF, &HFF, &HFF), 2), _
+              penDark As New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, &H0, &H0, &H0), 2), _
+              penOutline As New System.Drawing.Pen(System.Drawing.Color.FromArgb(&H0, 0, 0), 1)
+            e.Graphics.DrawLine(penLight, 1, 1, Me.Width - 1, 1)
+            e.Graphics.DrawLine(penDark, Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
+            e.Graphics.DrawLine(penDark, Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
+            e.Graphics.DrawLine(penLight, 1, Me.Height - 1, 1, 1)
 
-        ' A one-pixel black outline drawn last, over the bevel.
-        e.Graphics.DrawRectangle(New System.Drawing.Pen(System.Drawing.Color.FromArgb(&H0, 0, 0), 1), 0, 0, Me.Width - 1, Me.Height - 1)
+            ' A one-pixel black outline drawn last, over the bevel.
+            e.Graphics.DrawRectangle(penOutline, 0, 0, Me.Width - 1, Me.Height - 1)
+        End Using
     End Sub
     ''' <summary>
     ''' Corners use diameter 6, or 1 where a side joins a neighbour. The right and bottom arcs are
-    ''' placed from re.Width and re.Height, so re is taken to start at the origin.
+    ''' placed from re.Right and re.Bottom, so re may start anywhere.
     ''' </summary>
     Public Sub DrawArc(ByVal re As System.Drawing.Rectangle, ByVal pa As System.Drawing.Drawing2D.GraphicsPath)
 
@@ -43,9 +47,9 @@ Public Class frmDrzava
         End Select
 
         pa.AddArc(re.X, re.Y, LeftTop, LeftTop, 180, 90)
-        pa.AddArc(re.Width - RightTop, re.Y, RightTop, RightTop, 270, 90)
-        pa.AddArc(re.Width - RightBottom, re.Height - RightBottom, RightBottom, RightBottom, 0, 90)
-        pa.AddArc(re.X, re.Height - LeftBottom, LeftBottom, LeftBottom, 90, 90)
+        pa.AddArc(re.Right - RightTop, re.Y, RightTop, RightTop, 270, 90)
+        pa.AddArc(re.Right - RightBottom, re.Bottom - RightBottom, RightBottom, RightBottom, 0, 90)
+        pa.AddArc(re.X, re.Bottom - LeftBottom, LeftBottom, LeftBottom, 90, 90)
         pa.CloseFigure()
     End Sub
     Private _grouppos As e_groupPos
@@ -303,7 +307,7 @@ Public Class frmDrzava
         ' These run after Close. They clear the flag set by the add-new handlers and the caller's
         ' status message.
         VELLELOR_DatabaseDataSet.djeluj = False
-        statuss.Items("PorukaStripLabel").Text = ""
+        If statuss IsNot Nothing Then statuss.Items("PorukaStripLabel").Text = ""
     End Sub
 
 
@@ -342,11 +346,13 @@ Public Class frmDrzava
                 End If
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.OkOnly, "")
+                Exit Sub
             End Try
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "")
+            Exit Sub
         End Try
-        ' Reached after both Try blocks, so it runs whether or not the updates succeeded.
+        ' Reached only when both updates succeeded.
         FormPartner.NovaDrzava = bsDrzavaCurrent(0)
         ' Relies on the declaration order of Kako, where GradAddNew is 3 and GradEdit is 4. Only
         ' those two modes pass a city ID back, so reordering the enum changes which callers get
@@ -676,9 +682,10 @@ Public Class frmDrzava
         ErrorProviderDrzava.SetError(txtNazivGrada, "")
 
 
-        ' Runs on every change of the city list and overwrites what DrzavaOnOf set. A country's
+        ' Runs on every change of the city list and narrows what DrzavaOnOf sets. A country's
         ' delete button is on only when it has no cities and delete rights are granted.
-        navDrzavaDelete.Enabled = Math.Sign(bsGrad.Count) = 0 And frmPocetna.Brisanje = True
+        DrzavaOnOf()
+        navDrzavaDelete.Enabled = navDrzavaDelete.Enabled And Math.Sign(bsGrad.Count) = 0 And frmPocetna.Brisanje = True
         If navDrzavaDelete.Enabled = True Then
 
             navDrzavaDelete.ToolTipText = tooltipovi.ToolTipBrisanje(bsDrzava.Count, navDrzavaDelete.Enabled)
@@ -825,6 +832,7 @@ Public Class frmDrzava
     Private Sub statuss_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles statuss.GotFocus
         Dim kon1 As Control
         Dim thisPage As TabPage
+        If statuss Is Nothing Then Exit Sub
         kon1 = DirectCast(sender, Control)
         statuss.Items("PorukaStripLabel").Image = My.Resources.Information
         ' Date pickers, combo boxes and tab pages leave the message unchanged; other controls show
