@@ -100,12 +100,14 @@ Partial Public Class frmInstAdmin
     End Property
 
     Private Sub FormKont_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, Color.White), 2), 1, 1, Me.Width - 1, 1) 'bijela gornja
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, Color.Black), 2), Me.Width - 1, 1, Me.Width - 1, Me.Height - 1) 'sjena desna
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, Color.Black), 2), Me.Width - 1, Me.Height - 1, 1, Me.Height - 1) 'svjena donja
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, Color.White), 2), 1, Me.Height - 1, 1, 1) 'bijela lijeva
+        Using pBijela As New Pen(Color.FromArgb(100, Color.White), 2), pSjena As New Pen(Color.FromArgb(100, Color.Black), 2), pRub As New Pen(Color.FromArgb(0, 0, 0), 1)
+            e.Graphics.DrawLine(pBijela, 1, 1, Me.Width - 1, 1) 'bijela gornja
+            e.Graphics.DrawLine(pSjena, Me.Width - 1, 1, Me.Width - 1, Me.Height - 1) 'sjena desna
+            e.Graphics.DrawLine(pSjena, Me.Width - 1, Me.Height - 1, 1, Me.Height - 1) 'svjena donja
+            e.Graphics.DrawLine(pBijela, 1, Me.Height - 1, 1, 1) 'bijela lijeva
 
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(0, 0, 0), 1), 0, 0, Me.Width - 1, Me.Height - 1)
+            e.Graphics.DrawRectangle(pRub, 0, 0, Me.Width - 1, Me.Height - 1)
+        End Using
 
     End Sub
 
@@ -136,9 +138,9 @@ Partial Public Class frmInstAdmin
         End Select
         '180-gornji lijevi, 180+90=270 gornji desni
         pa.AddArc(re.X, re.Y, a, a, 180, 90)
-        pa.AddArc(re.Width - c, re.Y, c, c, 270, 90)
-        pa.AddArc(re.Width - d, re.Height - d, d, d, 0, 90)
-        pa.AddArc(re.X, re.Height - b, b, b, 90, 90)
+        pa.AddArc(re.Right - c, re.Y, c, c, 270, 90)
+        pa.AddArc(re.Right - d, re.Bottom - d, d, d, 0, 90)
+        pa.AddArc(re.X, re.Bottom - b, b, b, 90, 90)
         pa.CloseFigure()
     End Sub
 #End Region
@@ -294,7 +296,7 @@ Partial Public Class frmInstAdmin
     End Sub
 
     Private Sub ImeTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ImeTextBox.Validating
-        If IIf(strpass.Length > 0, ImeTextBox.Text.ToLower.StartsWith(strpass.ToLower), False) Or _
+        If IIf(PasswordTextBox.TextLength > 0, ImeTextBox.Text.ToLower.StartsWith(PasswordTextBox.Text.ToLower), False) Or _
            IIf(UsernameTextBox.TextLength > 0, ImeTextBox.Text.ToLower.StartsWith(UsernameTextBox.Text.ToLower), False) _
             Then
             ErrorProvider.SetError(sender, My.Resources.Jezik.Zaporka_imePrezime)
@@ -307,7 +309,7 @@ Partial Public Class frmInstAdmin
     End Sub
 
     Private Sub PrezimeTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles PrezimeTextBox.Validating
-        If IIf(strpass.Length > 0, PrezimeTextBox.Text.ToLower.StartsWith(strpass.ToLower), False) Or _
+        If IIf(PasswordTextBox.TextLength > 0, PrezimeTextBox.Text.ToLower.StartsWith(PasswordTextBox.Text.ToLower), False) Or _
            IIf(UsernameTextBox.TextLength > 0, PrezimeTextBox.Text.ToLower.StartsWith(UsernameTextBox.Text.ToLower), False) _
             Then
             ErrorProvider.SetError(sender, My.Resources.Jezik.Zaporka_imePrezime)
@@ -409,7 +411,7 @@ Partial Public Class frmInstAdmin
 
     Private Sub EmailBuisnessTextBox_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles EmailBuisnessTextBox.Validating
         EmailBuisnessTextBox.Text = EmailBuisnessTextBox.Text.Trim(" ")
-        Dim objRex As New System.Text.RegularExpressions.Regex("^([\w-\.]+)@((\[[0-9]{1,3}\.[0-9]{1,3}\.[0-9]{1,3}\.)|(([\w-]+\.)+))([a-zA-Z]{2,4}|[0-9]{1,3})(\]?)$")
+        Dim objRex As New System.Text.RegularExpressions.Regex("^([\w-\.]+)@((\[[0-9]{1,3}\.[0-9]{1,3}\.[0-9]{1,3}\.)|(([\w-]+\.)+))([a-zA-Z]{2,}|[0-9]{1,3})(\]?)$")
         Dim objMatch As System.Text.RegularExpressions.Match = objRex.Match(EmailBuisnessTextBox.Text)
         If EmailBuisnessTextBox.Text = "" Then
         ElseIf Not objMatch.Success Then
