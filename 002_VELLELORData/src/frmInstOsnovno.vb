@@ -90,6 +90,7 @@ Public Class frmInstOsnovno
 
         ElseIf sender.GetType.Equals(GetType(Kontrole.ComboBoxExt)) Then
             Dim cbo As Kontrole.ComboBoxExt = CType(sender, Kontrole.ComboBoxExt)
+            statuss.Items("PorukaStripLabel").Text = ToolTip.GetToolTip(f)
         ElseIf sender.GetType.Equals(GetType(System.Windows.Forms.TabPage)) Then
             Dim tab As System.Windows.Forms.TabPage = CType(sender, System.Windows.Forms.TabPage)
 
@@ -234,8 +235,10 @@ Public Class frmInstOsnovno
             LogoOpenFileDialog.CheckFileExists = False
             Select Case LogoOpenFileDialog.ShowDialog
                 Case Windows.Forms.DialogResult.OK
-                    logo = Bitmap.FromFile(LogoOpenFileDialog.FileName)
+                    logo = CType(Bitmap.FromStream(New System.IO.MemoryStream(System.IO.File.ReadAllBytes(LogoOpenFileDialog.FileName))), Bitmap)
+                    Dim stariLogo As Image = LogotipFirmePictureBox.Image
                     LogotipFirmePictureBox.Image = logo
+                    If stariLogo IsNot Nothing Then stariLogo.Dispose()
                 Case Windows.Forms.DialogResult.Cancel
             End Select
         Catch ex As Exception
@@ -246,7 +249,7 @@ Public Class frmInstOsnovno
 
     ''' <summary>
     ''' Rows(0) relies on exactly the one row that Load guarantees. Any exception skips the update,
-    ''' the language save and Close, so the form stays open with nothing reported.
+    ''' the language save and Close, so the form stays open and the error message is shown.
     ''' </summary>
     Private Sub Save_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Try
@@ -280,7 +283,7 @@ Public Class frmInstOsnovno
 
             Me.Close()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
 
@@ -288,14 +291,14 @@ Public Class frmInstOsnovno
 
     ''' <summary>
     ''' Draws the logo scaled into the box with its aspect ratio kept. For example, a 694x254 image
-    ''' in the 347x127 box gives factor 347/694 = 0.5, so it is drawn at 347x127. With no image, the
-    ''' Bitmap constructor throws and the empty catch leaves the box blank.
+    ''' in the 347x127 box gives factor 347/694 = 0.5, so it is drawn at 347x127. With no image,
+    ''' reading its size throws and the empty catch leaves the box blank.
     ''' </summary>
     Private Sub LogotipFirmePictureBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles LogotipFirmePictureBox.Paint
 
 
         Try
-            Dim logo As New System.Drawing.Bitmap(LogotipFirmePictureBox.Image)
+            Dim logo As Image = LogotipFirmePictureBox.Image
 
             Dim factor As Double
             Dim g As Graphics
@@ -348,11 +351,13 @@ Public Class frmInstOsnovno
     ''' </summary>
     Private Sub FormKont_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, 1, Me.Width - 1, 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, Me.Height - 1, 1, 1)
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(0, 0, 0), 1), 0, 0, Me.Width - 1, Me.Height - 1)
+        Using svijetla As New Pen(Color.FromArgb(100, 255, 255, 255), 2), tamna As New Pen(Color.FromArgb(100, 0, 0, 0), 2), okvir As New Pen(Color.FromArgb(0, 0, 0), 1)
+            e.Graphics.DrawLine(svijetla, 1, 1, Me.Width - 1, 1)
+            e.Graphics.DrawLine(tamna, Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
+            e.Graphics.DrawLine(tamna, Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
+            e.Graphics.DrawLine(svijetla, 1, Me.Height - 1, 1, 1)
+            e.Graphics.DrawRectangle(okvir, 0, 0, Me.Width - 1, Me.Height - 1)
+        End Using
 
     End Sub
 #Region "Paint"
@@ -367,8 +372,8 @@ Public Class frmInstOsnovno
     Dim _grouppos As e_groupPos
 
     ''' <summary>
-    ''' Corners are 6 by default and 1 on the sides that adjoin a neighbour. re.Width and re.Height
-    ''' are used as the right and bottom coordinates, which match only when re.X and re.Y are 0.
+    ''' Corners are 6 by default and 1 on the sides that adjoin a neighbour. re.Right and re.Bottom
+    ''' are used as the right and bottom coordinates.
     ''' </summary>
     Public Sub DrawArc(ByVal re As Rectangle, ByVal pa As System.Drawing.Drawing2D.GraphicsPath)
         Dim topLeftCorner As Integer = 6
@@ -395,9 +400,9 @@ Public Class frmInstOsnovno
                 topRightCorner = 1
         End Select
         pa.AddArc(re.X, re.Y, topLeftCorner, topLeftCorner, 180, 90)
-        pa.AddArc(re.Width - topRightCorner, re.Y, topRightCorner, topRightCorner, 270, 90)
-        pa.AddArc(re.Width - bottomRightCorner, re.Height - bottomRightCorner, bottomRightCorner, bottomRightCorner, 0, 90)
-        pa.AddArc(re.X, re.Height - bottomLeftCorner, bottomLeftCorner, bottomLeftCorner, 90, 90)
+        pa.AddArc(re.Right - topRightCorner, re.Y, topRightCorner, topRightCorner, 270, 90)
+        pa.AddArc(re.Right - bottomRightCorner, re.Bottom - bottomRightCorner, bottomRightCorner, bottomRightCorner, 0, 90)
+        pa.AddArc(re.X, re.Bottom - bottomLeftCorner, bottomLeftCorner, bottomLeftCorner, 90, 90)
         pa.CloseFigure()
     End Sub
 
