@@ -27,13 +27,15 @@ Public Class frmInterno
     ''' changing the frame means changing both.
     ''' </summary>
     Private Sub FormKont_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 255, 255, 255), 2), 1, 1, Me.Width - 1, 1)
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 255, 255, 255), 2), 1, Me.Height - 1, 1, 1)
-        ' Width - 1 and Height - 1 keep the 1-pixel outline inside the borderless form, and the
-        ' form's Padding of 1 keeps docked children off it.
-        e.Graphics.DrawRectangle(New System.Drawing.Pen(System.Drawing.Color.FromArgb(0, 0, 0), 1), 0, 0, Me.Width - 1, Me.Height - 1)
+        Using lightPen As New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 255, 255, 255), 2), darkPen As New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 0, 0, 0), 2), outlinePen As New System.Drawing.Pen(System.Drawing.Color.FromArgb(0, 0, 0), 1)
+            e.Graphics.DrawLine(lightPen, 1, 1, Me.Width - 1, 1)
+            e.Graphics.DrawLine(darkPen, Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
+            e.Graphics.DrawLine(darkPen, Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
+            e.Graphics.DrawLine(lightPen, 1, Me.Height - 1, 1, 1)
+            ' Width - 1 and Height - 1 keep the 1-pixel outline inside the borderless form, and the
+            ' form's Padding of 1 keeps docked children off it.
+            e.Graphics.DrawRectangle(outlinePen, 0, 0, Me.Width - 1, Me.Height - 1)
+        End Using
     End Sub
 
     'Property
@@ -51,8 +53,8 @@ Public Class frmInterno
 
     ''' <summary>
     ''' Every corner arc is 6 pixels, and the side facing a neighbour is cut to 1. Right and bottom
-    ''' arcs are placed from Width and Height, so re must start at 0,0. For example, 0,0,100,40 puts
-    ''' the top-right arc at x = 94.
+    ''' arcs are placed from Right and Bottom. For example, 0,0,100,40 puts the top-right arc at
+    ''' x = 94.
     ''' </summary>
     Public Sub DrawArc(ByVal re As Rectangle, ByVal pa As GraphicsPath)
         Dim rLT As Integer = 6
@@ -80,9 +82,9 @@ Public Class frmInterno
                 rRT = 1
         End Select
         pa.AddArc(re.X, re.Y, rLT, rLT, 180, 90)
-        pa.AddArc(re.Width - rRT, re.Y, rRT, rRT, 270, 90)
-        pa.AddArc(re.Width - rRB, re.Height - rRB, rRB, rRB, 0, 90)
-        pa.AddArc(re.X, re.Height - rLB, rLB, rLB, 90, 90)
+        pa.AddArc(re.Right - rRT, re.Y, rRT, rRT, 270, 90)
+        pa.AddArc(re.Right - rRB, re.Bottom - rRB, rRB, rRB, 0, 90)
+        pa.AddArc(re.X, re.Bottom - rLB, rLB, rLB, 90, 90)
         pa.CloseFigure()
     End Sub
 
@@ -122,10 +124,12 @@ Public Class frmInterno
     End Sub
 
     Private Sub frmInterno_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 255, 255, 255), 2), 1, 1, Me.Width - 1, 1)
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 255, 255, 255), 2), Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
-        e.Graphics.DrawLine(New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 0, 0, 0), 2), 1, Me.Height - 1, 1, 1)
-        e.Graphics.DrawRectangle(New System.Drawing.Pen(System.Drawing.Color.FromArgb(0, 0, 0), 1), 0, 0, Me.Width - 1, Me.Height - 1)
+        Using lightPen As New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 255, 255, 255), 2), darkPen As New System.Drawing.Pen(System.Drawing.Color.FromArgb(100, 0, 0, 0), 2), outlinePen As New System.Drawing.Pen(System.Drawing.Color.FromArgb(0, 0, 0), 1)
+            e.Graphics.DrawLine(lightPen, 1, 1, Me.Width - 1, 1)
+            e.Graphics.DrawLine(darkPen, Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
+            e.Graphics.DrawLine(darkPen, Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
+            e.Graphics.DrawLine(lightPen, 1, Me.Height - 1, 1, 1)
+            e.Graphics.DrawRectangle(outlinePen, 0, 0, Me.Width - 1, Me.Height - 1)
+        End Using
     End Sub
 End Class
