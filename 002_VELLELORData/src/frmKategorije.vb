@@ -141,11 +141,13 @@ Partial Public Class frmKategorije
     Private Sub FormKont_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' Light lines on the top and left and dark ones on the right and bottom, at alpha 100,
         ' give a raised edge inside a one-pixel black frame.
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, 1, Me.Width - 1, 1)               ' gornji svijetli lijevo-desno
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, 1, Me.Width - 1, Me.Height - 1) ' desni tamni gore-dole
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, Me.Height - 1, 1, Me.Height - 1) ' donji tamni desno-lijevo
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, Me.Height - 1, 1, 1)               ' lijevi svijetli gore-dole
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(0, 0, 0), 1), 0, 0, Me.Width - 1, Me.Height - 1)          ' crni
+        Using light As New Pen(Color.FromArgb(100, 255, 255, 255), 2), dark As New Pen(Color.FromArgb(100, 0, 0, 0), 2), black As New Pen(Color.FromArgb(0, 0, 0), 1)
+            e.Graphics.DrawLine(light, 1, 1, Me.Width - 1, 1)               ' gornji svijetli lijevo-desno
+            e.Graphics.DrawLine(dark, Me.Width - 1, 1, Me.Width - 1, Me.Height - 1) ' desni tamni gore-dole
+            e.Graphics.DrawLine(dark, Me.Width - 1, Me.Height - 1, 1, Me.Height - 1) ' donji tamni desno-lijevo
+            e.Graphics.DrawLine(light, 1, Me.Height - 1, 1, 1)               ' lijevi svijetli gore-dole
+            e.Graphics.DrawRectangle(black, 0, 0, Me.Width - 1, Me.Height - 1)          ' crni
+        End Using
     End Sub
 
     Enum e_groupPos
@@ -186,9 +188,9 @@ Partial Public Class frmKategorije
         End Select
 
         pa.AddArc(re.X, re.Y, TopLeft, TopLeft, 180, 90)                              ' Gornje Lijevo   : 180-270
-        pa.AddArc(re.Width - BottomRight, re.Y, BottomRight, BottomRight, 270, 90)    ' Gornje Desno    : 270-360
-        pa.AddArc(re.Width - TopRight, re.Height - TopRight, TopRight, TopRight, 0, 90)                                 ' Donji Desno     : 0-90
-        pa.AddArc(re.X, re.Height - BottomLeft, BottomLeft, BottomLeft, 90, 90)                        ' Donji Lijevi    : 90-180
+        pa.AddArc(re.Right - BottomRight, re.Y, BottomRight, BottomRight, 270, 90)    ' Gornje Desno    : 270-360
+        pa.AddArc(re.Right - TopRight, re.Bottom - TopRight, TopRight, TopRight, 0, 90)                                 ' Donji Desno     : 0-90
+        pa.AddArc(re.X, re.Bottom - BottomLeft, BottomLeft, BottomLeft, 90, 90)                        ' Donji Lijevi    : 90-180
         pa.CloseFigure()
 
 
@@ -242,8 +244,8 @@ Partial Public Class frmKategorije
         ' Validate runs txtNaziv_Validating, which sets Duplikat. On a duplicate the form stays
         ' open so the name can be corrected.
         Me.Validate()
-        bindingSource1.EndEdit()
         If Duplikat Then Exit Sub
+        bindingSource1.EndEdit()
 
         Try
             BindingSource_EndEdit()
@@ -301,7 +303,7 @@ Partial Public Class frmKategorije
         ' being edited. For example, "partner" clashes with "Partner" on another row but not with
         ' its own row.
         Dim qickSearch = From d In VELLELOR_DatabaseDataSet.Tables(strTableName(BrojTabl)).AsEnumerable _
-                         Where d.Item(1).ToLower = flt.ToLower And _
+                         Where d.RowState <> DataRowState.Deleted AndAlso d.Item(1).ToLower = flt.ToLower And _
                          d.Item(0) <> txtID.Text _
                          Select d.Item(1)
 
@@ -468,6 +470,7 @@ Partial Public Class frmKategorije
             ' RejectChanges to undo; after No, the pending edits are discarded.
             If MessageBox.Show(My.Resources.Jezik.Pohranjivanje, "Form Closing", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
                 Call Save_Click(Me, EventArgs.Empty)
+                If Duplikat Then Exit Sub
             End If
         End If
         Me.VELLELOR_DatabaseDataSet.Tables(strTableName(BrojTabl)).RejectChanges()
