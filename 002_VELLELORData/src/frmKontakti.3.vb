@@ -37,14 +37,16 @@ Partial Class frmKontakti
     Private Sub FormKont_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' Each 2-pixel pen is centred on its line, so a line at y = 1 covers roughly rows 0 and 1,
         ' just inside the outer rectangle.
-        e.Graphics.DrawLine(New System.Drawing.Pen(Color.FromArgb(100, 255, 255, 255), 2), CInt(1), CInt(1), Me.Width - 1, CInt(1))
-        e.Graphics.DrawLine(New System.Drawing.Pen(Color.FromArgb(100, 255, 255, 255), 2), CInt(Me.Width - 1), CInt(1), Me.Width - 1, Me.Height - 1)
-        e.Graphics.DrawLine(New System.Drawing.Pen(Color.FromArgb(100, 0, 0, 0), 2), CInt(Me.Width - 1), Me.Height - 1, CInt(1), Me.Height - 1)
-        e.Graphics.DrawLine(New System.Drawing.Pen(Color.FromArgb(100, 0, 0, 0), 2), CInt(1), Me.Height - 1, CInt(1), CInt(1))
-        ' Drawn last, so this 1-pixel black outline paints over the outermost pixels of the bevel
-        ' lines. Width - 1 keeps the right and bottom edges visible, because the rectangle covers
-        ' width + 1 pixels; a 400-pixel-wide form gives x from 0 to 399.
-        e.Graphics.DrawRectangle(New System.Drawing.Pen(Color.FromArgb(0, 0, 0), 1), 0, 0, Me.Width - 1, Me.Height - 1) 'Use this instead for a thin,black border
+        Using lightPen As New System.Drawing.Pen(Color.FromArgb(100, 255, 255, 255), 2), darkPen As New System.Drawing.Pen(Color.FromArgb(100, 0, 0, 0), 2), borderPen As New System.Drawing.Pen(Color.FromArgb(0, 0, 0), 1)
+            e.Graphics.DrawLine(lightPen, CInt(1), CInt(1), Me.Width - 1, CInt(1))
+            e.Graphics.DrawLine(lightPen, CInt(Me.Width - 1), CInt(1), Me.Width - 1, Me.Height - 1)
+            e.Graphics.DrawLine(darkPen, CInt(Me.Width - 1), Me.Height - 1, CInt(1), Me.Height - 1)
+            e.Graphics.DrawLine(darkPen, CInt(1), Me.Height - 1, CInt(1), CInt(1))
+            ' Drawn last, so this 1-pixel black outline paints over the outermost pixels of the bevel
+            ' lines. Width - 1 keeps the right and bottom edges visible, because the rectangle covers
+            ' width + 1 pixels; a 400-pixel-wide form gives x from 0 to 399.
+            e.Graphics.DrawRectangle(borderPen, 0, 0, Me.Width - 1, Me.Height - 1) 'Use this instead for a thin,black border
+        End Using
     End Sub
 
 End Class
