@@ -42,7 +42,7 @@ Partial Public Class frmKontakti
 
             ' These checks only set error marks and never clear them. Clearing is left to the
             ' combo Validating handlers.
-            If bsKontaktiCurrent.Item("PartnerID").ToString.Length < 1 Then ErrorProvider.SetError(cbxPartner, My.Resources.Jezik.TipProgram)
+            If bsKontaktiCurrent.Item("PartnerID").ToString.Length < 1 Then ErrorProvider.SetError(cbxPartner, My.Resources.Jezik.PoljePartner)
             If bsKontaktiCurrent.Item("PratiDjelatnikID").ToString.Length < 1 Then ErrorProvider.SetError(cbxPratiDjelatnik, My.Resources.Jezik.PoljeDjelatnik)
             If bsKontaktiCurrent.Item("KategorijaID").ToString.Length < 1 Then ErrorProvider.SetError(cbxKategorija, My.Resources.Jezik.TipKategorijaKontakti)
             If bsKontaktiCurrent.Item("ProgramID").ToString.Length < 1 Then ErrorProvider.SetError(cbxProgram, My.Resources.Jezik.TipProgram)
@@ -83,10 +83,11 @@ Partial Public Class frmKontakti
 
 
         Catch ex As Exception
-            ' After an error the message is shown and the form made visible, but execution still
-            ' continues to the Close below.
+            ' After an error the message is shown and the form made visible, and it stays open
+            ' without reaching the Close below.
             MsgBox(ex.Message, , "")
             Me.Visible = True
+            Return
 
 
         End Try
@@ -442,7 +443,7 @@ Partial Public Class frmKontakti
         If ProvjeraPopunjenostiKontakata() = False Then
 
             If bsKontaktiCurrent.Item("PartnerID").ToString.Length < 1 Then
-                ErrorProvider.SetError(cbxPartner, My.Resources.Jezik.TipProgram)
+                ErrorProvider.SetError(cbxPartner, My.Resources.Jezik.PoljePartner)
             End If
             If bsKontaktiCurrent.Item("PratiDjelatnikID").ToString.Length < 1 Then
                 ErrorProvider.SetError(cbxPratiDjelatnik, My.Resources.Jezik.PoljeDjelatnik)
@@ -478,17 +479,14 @@ Partial Public Class frmKontakti
     ''' itself, not a duplicate. With rows 0 to 2, current 2 and a match at 0, this returns True.
     ''' </summary>
     Private Function OsobaDuplikat() As Boolean
-        Dim id As Integer = bsOsobeKontakti.Find(bsOsobeKontakti.CurrencyManager.GetItemProperties().Item(2), cbxPartnerKontaktOsoba.SelectedValue)
-        If id > -1 Then
-            If id = bsOsobeKontakti.Position Then
-                Return False
-            Else
+        Dim prop As System.ComponentModel.PropertyDescriptor = bsOsobeKontakti.CurrencyManager.GetItemProperties().Item(2)
+        For id As Integer = 0 To bsOsobeKontakti.Count - 1
+            If id <> bsOsobeKontakti.Position AndAlso Object.Equals(prop.GetValue(bsOsobeKontakti(id)), cbxPartnerKontaktOsoba.SelectedValue) Then
                 Return True
             End If
-        Else
+        Next
 
-            Return False
-        End If
+        Return False
     End Function
     Private Sub navOsobeKontaktiAddNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles navOsobeKontaktiAddNew.Click
 
