@@ -48,6 +48,7 @@ Public Class frmKorisnickaPodesavanja
     Private Sub statuss_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
 
         Dim ctrl As Control = DirectCast(sender, Control)
+        If statuss Is Nothing Then Exit Sub
 
         ' The status strip given to New must hold an item keyed PorukaStripLabel, because every
         ' focus change writes to it.
@@ -161,16 +162,18 @@ Public Class frmKorisnickaPodesavanja
     ''' and the black rectangle is drawn last on top.
     ''' </summary>
     Private Sub FormKont_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
-        'gore      
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, 1, Me.Width - 1, 1)
-        'desno
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
-        'dole
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
-        'lijevo
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, Me.Height - 1, 1, 1)
-        'pravougaonik
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(0, 0, 0), 1), 0, 0, Me.Width - 1, Me.Height - 1)
+        Using penSvijetla As New Pen(Color.FromArgb(100, 255, 255, 255), 2), penTamna As New Pen(Color.FromArgb(100, 0, 0, 0), 2), penOkvir As New Pen(Color.FromArgb(0, 0, 0), 1)
+            'gore      
+            e.Graphics.DrawLine(penSvijetla, 1, 1, Me.Width - 1, 1)
+            'desno
+            e.Graphics.DrawLine(penTamna, Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
+            'dole
+            e.Graphics.DrawLine(penTamna, Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
+            'lijevo
+            e.Graphics.DrawLine(penSvijetla, 1, Me.Height - 1, 1, 1)
+            'pravougaonik
+            e.Graphics.DrawRectangle(penOkvir, 0, 0, Me.Width - 1, Me.Height - 1)
+        End Using
     End Sub
 
     Enum e_groupPos
@@ -203,10 +206,10 @@ Public Class frmKorisnickaPodesavanja
 
         ' The arcs go clockwise from top-left, so the path closes into a single outline.
         pa.AddArc(re.X, re.Y, TL, TL, 180, 90)
-        pa.AddArc(re.Width - TR, re.Y, TR, TR, 270, 90)
+        pa.AddArc(re.Right - TR, re.Y, TR, TR, 270, 90)
 
-        pa.AddArc(re.Width - BR, re.Height - BR, BR, BR, 0, 90)
-        pa.AddArc(re.X, re.Height - BL, BL, BL, 90, 90)
+        pa.AddArc(re.Right - BR, re.Bottom - BR, BR, BR, 0, 90)
+        pa.AddArc(re.X, re.Bottom - BL, BL, BL, 90, 90)
         pa.CloseFigure()
     End Sub
 
@@ -223,7 +226,7 @@ Public Class frmKorisnickaPodesavanja
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
 
         ' The field help is cleared so it does not stay in the status bar after the dialog closes.
-        statuss.Items("PorukaStripLabel").Text = ""
+        If statuss IsNot Nothing Then statuss.Items("PorukaStripLabel").Text = ""
         Me.Close()
     End Sub
 End Class
