@@ -48,6 +48,9 @@ Public NotInheritable Class frmLoader
 
     Private Sub frmLoader_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
+        If _moze OrElse e.CloseReason <> CloseReason.UserClosing Then Return
+        e.Cancel = True
+        Timer2.Enabled = False
         Label2.Text = My.Resources.Jezik.LoadingFinished
         ProgressBar1.Dispose()
         Timer1.Enabled = True
@@ -83,6 +86,7 @@ Public NotInheritable Class frmLoader
         If Me.Opacity < 0.01 Then
 
             Timer1.Enabled = False
+            _moze = True
 
             Me.Close()
 
