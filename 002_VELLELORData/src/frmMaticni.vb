@@ -45,6 +45,7 @@ Public Class frmMaticni
     ''' </summary>
     Private Sub statuss_GotFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles statuss.GotFocus
         Dim cntrl As Control = sender
+        If statuss Is Nothing Then Exit Sub
         statuss.Items("PorukaStripLabel").Image = My.Resources.Resources.Information
         If sender.GetType.Equals(GetType(Kontrole.Date1TimePickerEx)) Then
             Dim txt As Kontrole.Date1TimePickerEx = CType(sender, Kontrole.Date1TimePickerEx)
@@ -65,12 +66,14 @@ Public Class frmMaticni
     ''' </summary>
     Private Sub FormKont_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
 
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, 1, Me.Width - 1, 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, Me.Height - 1, 1, 1)
+        Using svijetla As New Pen(Color.FromArgb(100, 255, 255, 255), 2), tamna As New Pen(Color.FromArgb(100, 0, 0, 0), 2), okvir As New Pen(Color.FromArgb(0, 0, 0), 1)
+            e.Graphics.DrawLine(svijetla, 1, 1, Me.Width - 1, 1)
+            e.Graphics.DrawLine(tamna, Me.Width - 1, 1, Me.Width - 1, Me.Height - 1)
+            e.Graphics.DrawLine(tamna, Me.Width - 1, Me.Height - 1, 1, Me.Height - 1)
+            e.Graphics.DrawLine(svijetla, 1, Me.Height - 1, 1, 1)
 
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(0, 0, 0), 1), 0, 0, Me.Width - 1, Me.Height - 1)
+            e.Graphics.DrawRectangle(okvir, 0, 0, Me.Width - 1, Me.Height - 1)
+        End Using
     End Sub
     ''' <summary>
     ''' Corner diameters are 6 pixels. A corner that meets a neighbour in a group drops to 1: pom is
@@ -104,20 +107,20 @@ Public Class frmMaticni
 
 
         pa.AddArc(re.X, re.Y, pom, pom, 180, 90)
-        pa.AddArc(re.Width - pom2, re.Y, pom2, pom2, 270, 90)
-        pa.AddArc(re.Width - pom3, re.Height - pom3, pom3, pom3, 0, 90)
-        pa.AddArc(re.X, re.Height - pom1, pom1, pom1, 90, 90)
+        pa.AddArc(re.Right - pom2, re.Y, pom2, pom2, 270, 90)
+        pa.AddArc(re.Right - pom3, re.Bottom - pom3, pom3, pom3, 0, 90)
+        pa.AddArc(re.X, re.Bottom - pom1, pom1, pom1, 90, 90)
 
         pa.CloseFigure()
     End Sub
 
     ''' <summary>
     ''' The dataset belongs to the caller, so every close drops this table's uncommitted changes
-    ''' from it. statuss must not be Nothing here.
+    ''' from it. The status label is cleared only when statuss is set.
     ''' </summary>
     Private Sub Me_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
-        Me.statuss.Items("PorukaStripLabel").Text = ""
+        If Me.statuss IsNot Nothing Then Me.statuss.Items("PorukaStripLabel").Text = ""
 
         ' Set in addnewafterclick and cleared on every close.
         Data.VELLELOR_DatabaseDataSet.djeluj = False
@@ -168,8 +171,8 @@ Public Class frmMaticni
         ' and leaves the form open.
         Potvrdi(Me)
 
-        Me.BindingSource1.EndEdit()
         If Duplikat = True Then Exit Sub
+        Me.BindingSource1.EndEdit()
 
         Try
             BindingSource_EndEdit()
@@ -257,8 +260,8 @@ Public Class frmMaticni
             ' compared case-insensitively with every other row, so " sport " clashes with an
             ' existing "Sport".
             Dim temp As IEnumerable(Of Object) = From drza As DataRow In Me.VELLELOR_DatabaseDataSet.Tables(strTableName(BrojTabl)) _
-                                                  Where (CStr(drza(1)).ToLower = novi.ToLower) _
-                                                  And (drza(0) <> txtID.Text) Select(drza(1))
+                                                  Where drza.RowState <> DataRowState.Deleted AndAlso ((CStr(drza(1)).ToLower = novi.ToLower) _
+                                                  And (drza(0) <> txtID.Text)) Select(drza(1))
 
             If temp.Distinct.Count > 0 Then
 
@@ -325,13 +328,13 @@ Public Class frmMaticni
 
         Me.NavigatorDelete.ToolTipText = tooltipovi.ToolTipBrisanje(Me.BindingSource1.Count, Me.NavigatorDelete.Enabled)
 
-        If txtNaziv.Focused Then
+        If txtNaziv.Focused AndAlso Me.statuss IsNot Nothing Then
             Me.statuss.Items("PorukaStripLabel").Text = ToolTip.GetToolTip(txtNaziv)
         End If
 
     End Sub
     Private Sub DjelatnostOnOff()
-        Dim dataContext As New LinqToSqlDataContext
+        Using dataContext As New LinqToSqlDataContext
 
         dataContext.Connection.ConnectionString = My.Settings.VELLELOR_DatabaseConnectionString
 
@@ -339,6 +342,7 @@ Public Class frmMaticni
         ' or the row is one of the new IDs. The count is a database query run on every change of
         ' the current row.
         NavigatorDelete.Enabled = Not (dataContext.tblPartners.Where(Function(p) p.ID_Djelatnost = CLng(txtID.Text)).Count >= 1 OrElse Not (frmPocetna.Brisanje Or JeliNoviID))
+        End Using
 
 
         If frmPocetna.Izmjene Or JeliNoviID Then
@@ -354,12 +358,13 @@ Public Class frmMaticni
 
 
     Private Sub ProgramOnOff()
-        Dim dataContext As New LinqToSqlDataContext
+        Using dataContext As New LinqToSqlDataContext
 
         dataContext.Connection.ConnectionString = My.Settings.VELLELOR_DatabaseConnectionString
 
         ' Same rule as DjelatnostOnOff, checked against contacts by ProgramID.
         NavigatorDelete.Enabled = Not (dataContext.tblKontaktis.Where(Function(p) p.ProgramID = CLng(txtID.Text)).Count >= 1 OrElse Not (frmPocetna.Brisanje Or JeliNoviID))
+        End Using
 
 
         If frmPocetna.Izmjene Or JeliNoviID Then
@@ -379,12 +384,13 @@ Public Class frmMaticni
 
     End Sub
     Private Sub KategorijeOnOff()
-        Dim dataContext As New LinqToSqlDataContext
+        Using dataContext As New LinqToSqlDataContext
 
         dataContext.Connection.ConnectionString = My.Settings.VELLELOR_DatabaseConnectionString
 
         ' Same rule as DjelatnostOnOff, checked against contacts by KategorijaID.
         NavigatorDelete.Enabled = Not (dataContext.tblKontaktis.Where(Function(p) p.KategorijaID = CLng(txtID.Text)).Count >= 1 OrElse Not (frmPocetna.Brisanje Or JeliNoviID))
+        End Using
 
 
         If frmPocetna.Izmjene Or JeliNoviID Then
@@ -453,7 +459,7 @@ Public Class frmMaticni
         If neocekivana_greska Then
             If MessageBox.Show(My.Resources.Jezik.Pohranjivanje, "Form Closing", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = DialogResult.Yes Then
                 Save_Click(Me, EventArgs.Empty)
-
+                If Duplikat Then Exit Sub
             End If
         End If
         ' After a successful Update nothing is pending, so this only discards unsaved edits.
