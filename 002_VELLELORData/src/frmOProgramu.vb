@@ -51,7 +51,10 @@ Public NotInheritable Class frmOProgramu
         End Get
     End Property
     Private Sub SplashScreen_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Timer1.Enabled = True
+        If e.CloseReason = CloseReason.UserClosing AndAlso Me.Opacity >= 0.01 Then
+            e.Cancel = True
+            Timer1.Enabled = True
+        End If
 
 
     End Sub
