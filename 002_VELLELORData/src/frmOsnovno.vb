@@ -104,7 +104,7 @@ Public Class frmOsnovno
         End Get
     End Property
     Private Sub frmOsnovno_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        statuss.Items.Item("PorukaStripLabel").Text = ""
+        If statuss IsNot Nothing Then statuss.Items.Item("PorukaStripLabel").Text = ""
         ' Clearing the reference lets the next Instance call build a fresh form after this one is
         ' closed.
         m_instance = Nothing
@@ -232,7 +232,9 @@ Public Class frmOsnovno
 
                     ' FromFile keeps the file open for as long as the image is alive.
                     slika = Image.FromFile(LogoOpenFileDialog.FileName)
+                    Dim staraSlika As Image = LogotipFirmePictureBox.Image
                     LogotipFirmePictureBox.Image = slika
+                    If staraSlika IsNot Nothing Then staraSlika.Dispose()
 
                 Case Windows.Forms.DialogResult.Cancel
                     Return
@@ -254,6 +256,7 @@ Public Class frmOsnovno
         End Try
     End Sub
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+        Zavrsi(Me, Me.VELLELOROsnovnoBindingSource)
         If IsNothing(LogotipFirmePictureBox.Image) Then
             ' The record is always read and written as row 0. Load adds a row when the table is
             ' empty, so this form handles a single company record.
@@ -282,9 +285,9 @@ Public Class frmOsnovno
     End Sub
     Private Sub LogotipFirmePictureBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles LogotipFirmePictureBox.Paint
         Try
-            ' With no image, the Bitmap constructor throws and the empty catch leaves the box
+            ' With no image, reading its size throws and the empty catch leaves the box
             ' unpainted.
-            Dim srceBMP As New Drawing.Bitmap(LogotipFirmePictureBox.Image)
+            Dim srceBMP As Drawing.Image = LogotipFirmePictureBox.Image
             Dim diff As Integer
             Dim di As Double
             Dim width As Integer = LogotipFirmePictureBox.Image.Width
@@ -318,21 +321,25 @@ Public Class frmOsnovno
         End Try
     End Sub
     Private Sub BezLogaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BezLogaToolStripMenuItem.Click
+        Dim staraSlika As Image = LogotipFirmePictureBox.Image
         LogotipFirmePictureBox.Image = Nothing
+        If staraSlika IsNot Nothing Then staraSlika.Dispose()
     End Sub
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
-        statuss.Items.Item("PorukaStripLabel").Text = ""
+        If statuss IsNot Nothing Then statuss.Items.Item("PorukaStripLabel").Text = ""
         Me.Close()
     End Sub
 
     Private Sub FormKont_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         ' The form has no border, so these lines draw its frame: light on the top and left, dark
         ' on the right and bottom, then a 1-pixel outline.
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, 1, Width - 1, 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Width - 1, 1, Width - 1, Height - 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 0, 0, 0), 2), Width - 1, Height - 1, 1, Height - 1)
-        e.Graphics.DrawLine(New Pen(Color.FromArgb(100, 255, 255, 255), 2), 1, Height - 1, 1, 1)
-        e.Graphics.DrawRectangle(New Pen(Color.FromArgb(0, 0, 0), 1), 0, 0, Width - 1, Height - 1)
+        Using penSvijetla As New Pen(Color.FromArgb(100, 255, 255, 255), 2), penTamna As New Pen(Color.FromArgb(100, 0, 0, 0), 2), penRub As New Pen(Color.FromArgb(0, 0, 0), 1)
+            e.Graphics.DrawLine(penSvijetla, 1, 1, Width - 1, 1)
+            e.Graphics.DrawLine(penTamna, Width - 1, 1, Width - 1, Height - 1)
+            e.Graphics.DrawLine(penTamna, Width - 1, Height - 1, 1, Height - 1)
+            e.Graphics.DrawLine(penSvijetla, 1, Height - 1, 1, 1)
+            e.Graphics.DrawRectangle(penRub, 0, 0, Width - 1, Height - 1)
+        End Using
     End Sub
     ''' <summary>
     ''' Builds a rounded rectangle path with 6-pixel corner arcs. Each _grouppos case shrinks some
@@ -365,9 +372,9 @@ Public Class frmOsnovno
         End Select
 
         pa.AddArc(re.X, re.Y, right, right, 180, 90)
-        pa.AddArc(re.Width - left, re.Y, left, left, 270, 90)
-        pa.AddArc(re.Width - top, re.Height - top, top, top, 0, 90)
-        pa.AddArc(re.X, re.Height - bottom, bottom, bottom, 90, 90)
+        pa.AddArc(re.Right - left, re.Y, left, left, 270, 90)
+        pa.AddArc(re.Right - top, re.Bottom - top, top, top, 0, 90)
+        pa.AddArc(re.X, re.Bottom - bottom, bottom, bottom, 90, 90)
         pa.CloseFigure()
     End Sub
 End Class
