@@ -31,7 +31,7 @@ Partial Public Class frmPocetna
                 Case Is < 0
                     c.Style.BackColor = Color.LightPink
                     c.Style.SelectionBackColor = Color.Red
-                Case Is > 1
+                Case Is > 0
                     c.Style.BackColor = Color.LightGreen
                     c.Style.SelectionBackColor = Color.Green
             End Select
