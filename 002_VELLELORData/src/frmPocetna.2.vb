@@ -23,7 +23,6 @@ Partial Public Class frmPocetna
         End If
 
         '' Uključuje novi kursor kao kursor cijelog sustava
-        lngNewCursor = LoadCursorFromFile(AniFilePath)
         ' 32512 is the Win32 id of the standard arrow cursor, and the change affects every
         ' application. The system takes ownership of the handle passed here.
         SetSystemCursor(lngNewCursor, 32512)
