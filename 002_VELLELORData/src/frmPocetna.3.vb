@@ -198,7 +198,7 @@ Partial Public Class frmPocetna
 
         navOsobeKontakti_lblOsobeKontakti.Text = My.Resources.Jezik.KontaktOsoba
         navOsobeKontakti_btnAddNew.ToolTipText = IIf(Dodavanje = True, My.Resources.Jezik.ToolTipDodaj, My.Resources.Jezik.ToolTipDozvolaDodavanjeOFF)
-        navOsobeKontaktiEdit.ToolTipText = IIf(navKontaktiEdit.Enabled = True, My.Resources.Jezik.ToolTipEdit, IIf(Izmjene = True, My.Resources.Jezik.ToolTipEdit, My.Resources.Jezik.ToolTipDozvolaIzmjeneOFF))
+        navOsobeKontaktiEdit.ToolTipText = IIf(navOsobeKontaktiEdit.Enabled = True, My.Resources.Jezik.ToolTipEdit, IIf(Izmjene = True, My.Resources.Jezik.ToolTipEdit, My.Resources.Jezik.ToolTipDozvolaIzmjeneOFF))
         navOsobeKontakti_btnMoveFirst.ToolTipText = My.Resources.Jezik.ToolTipPrvi
         navOsobeKontakti_btnMoveLast.ToolTipText = My.Resources.Jezik.ToolTipZadnji
         navOsobeKontakti_btnMoveNext.ToolTipText = My.Resources.Jezik.ToolTipSlijedeci
