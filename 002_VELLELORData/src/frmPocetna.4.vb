@@ -98,8 +98,8 @@ Partial Public Class frmPocetna
                 Dim strQuerySlijediKontakataDjelatnik As String = "SELECT COUNT(*) FROM tblKontakti WHERE  PratiDjelatnikID = @UserID AND DatumSljedecegKontakta >= CONVERT(DATETIME,'" & Now.Year & "-" & Now.Month & "-" & Now.Day & " 00:00:00',102) AND DatumSljedecegKontakta < CONVERT(DATETIME,'" & datZaTjedan.Year & "-" & datZaTjedan.Month & "-" & datZaTjedan.Day & " 00:00:00',102)"
                 Dim strQuerySlijediKontakata As String = "SELECT COUNT(*) FROM viewKontakti WHERE  DatumSljedecegKontakta >= CONVERT(DATETIME,'" & Now.Year & "-" & Now.Month & "-" & Now.Day & " 00:00:00',102) AND DatumSljedecegKontakta < CONVERT(DATETIME,'" & datZaTjedan.Year & "-" & datZaTjedan.Month & "-" & datZaTjedan.Day & " 00:00:00',102)"
 
-                Dim Conn As New SqlConnection(My.Settings.VELLELOR_DatabaseConnectionString)
-                Dim cmd As New SqlCommand
+                Using Conn As New SqlConnection(My.Settings.VELLELOR_DatabaseConnectionString)
+                Using cmd As New SqlCommand
                 Conn.Open()
                 cmd.Connection = Conn
                 ' Added once and kept for every command below. Queries without @UserID simply
@@ -139,6 +139,8 @@ Partial Public Class frmPocetna
                 cmd.CommandText = strQuerySlijediKontakata
                 cmd.CommandType = CommandType.Text
                 Me.SlijediKontakata = cmd.ExecuteScalar
+                End Using
+                End Using
 
 
                 ' Runs only after every count has succeeded and paging starts at page 1.
@@ -150,8 +152,11 @@ Partial Public Class frmPocetna
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "")
-            ' After any fill failure, tblDjelatnost is filled again and loading goes on.
-            Me.DjelatnostTableAdapter.Fill(Me.VELLELOR_DatabaseDataSet.tblDjelatnost)
+            ' After any fill failure, tblDjelatnost is tried once more and loading goes on either way.
+            Try
+                Me.DjelatnostTableAdapter.Fill(Me.VELLELOR_DatabaseDataSet.tblDjelatnost)
+            Catch
+            End Try
         End Try
 
 
