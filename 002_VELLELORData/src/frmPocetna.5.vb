@@ -58,8 +58,8 @@ Partial Public Class frmPocetna
                 DoDatuma = Now.Date.AddDays(7)
                 Dim sqlSlijediDjelatnik As String = "SELECT COUNT(*) FROM tblKontakti WHERE  PratiDjelatnikID = @UserID AND DatumSljedecegKontakta >= @Danas AND DatumSljedecegKontakta < @DoDatuma"
                 Dim sqlSlijedi As String = "SELECT COUNT(*) FROM viewKontakti WHERE  DatumSljedecegKontakta >= @Danas AND DatumSljedecegKontakta < @DoDatuma"
-                Dim conn As New SqlConnection(My.Settings.VELLELOR_DatabaseConnectionString)
-                Dim cmd As New SqlCommand()
+                Using conn As New SqlConnection(My.Settings.VELLELOR_DatabaseConnectionString)
+                Using cmd As New SqlCommand()
                 conn.Open()
                 cmd.Connection = conn
                 ' All three parameters are attached once to the shared command, and each query
@@ -101,13 +101,18 @@ Partial Public Class frmPocetna
                 cmd.CommandText = sqlSlijedi
                 cmd.CommandType = CommandType.Text
                 SlijediKontakata = CInt(cmd.ExecuteScalar())
+                End Using
+                End Using
                 Listakontakata()
             Catch ex As Exception
                 MsgBox(vbLf & ex.Message)
             End Try
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "")
-            DjelatnostTableAdapter.Fill(VELLELOR_DatabaseDataSet.tblDjelatnost)
+            Try
+                DjelatnostTableAdapter.Fill(VELLELOR_DatabaseDataSet.tblDjelatnost)
+            Catch
+            End Try
         End Try
         ' This runs whether or not either catch fired, so the tables do not stay in load mode
         ' after a handled error.
@@ -320,7 +325,7 @@ Partial Public Class frmPocetna
     Private Sub LogoPictureBox_Paint(ByVal sender As Object, ByVal e As PaintEventArgs) Handles LogoPictureBox.Paint
         ' Any exception, such as Image being Nothing, ends painting without a message.
         Try
-            Dim slika As New Bitmap(LogoPictureBox.Image)
+            Using slika As New Bitmap(LogoPictureBox.Image)
             Dim razlikaSirine, razlikaVisine As Integer
             Dim omjer As Double
             Dim grafika As Graphics
@@ -345,6 +350,7 @@ Partial Public Class frmPocetna
             grafika.Clear(BackColor)
             pravokutnik = New RectangleF(0, 0, sirina, visina)
             grafika.DrawImage(slika, pravokutnik)
+            End Using
         Catch ex As Exception
         End Try
     End Sub
@@ -483,6 +489,7 @@ Partial Public Class frmPocetna
     ''' </summary>
     Private Sub ComboBox_ENTER(ByVal sender As Object, ByVal e As EventArgs)
         Dim combo As ComboBoxExt = CType(sender, ComboBoxExt)
+        RemoveHandler combo.SelectedValueChanged, AddressOf ComboBox_SelectedValueChanged
         AddHandler combo.SelectedValueChanged, AddressOf ComboBox_SelectedValueChanged
     End Sub
 
