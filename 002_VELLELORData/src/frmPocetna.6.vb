@@ -479,13 +479,15 @@ Partial Public Class frmPocetna
                 Dim poruka As String = $"ID:{TrenutnaPozicijaFiltriranogKontakta(),7} "
                 Dim IndexIDKontakta As Integer = m_KontaktiList.IndexOf(idkontakta)
 
-                Dim conn As New SqlConnection(My.Settings.VELLELOR_DatabaseConnectionString)
-                Dim cmd1 As New SqlCommand
+                Using conn As New SqlConnection(My.Settings.VELLELOR_DatabaseConnectionString)
+                Using cmd1 As New SqlCommand
                 conn.Open()
                 cmd1.Connection = conn
                 cmd1.CommandText = "SELECT COUNT(*) FROM viewKontakti" & FilterExpr.ToString
                 cmd1.CommandType = CommandType.Text
                 CountKontakti = cmd1.ExecuteScalar
+                End Using
+                End Using
 
                 CurrentPage = -1
                 ListakontakataFiltrirano(FilterExpr.ToString)
