@@ -106,7 +106,8 @@ Partial Public Class frmPocetna
             End If
 
             If btnFilterDjelatnost.Checked And FilterDjelatnostPComboBox.Text.Length > 0 Then
-                FilterReport.Append("{tblDjelatnost.ID_Djelatnost} = " & Me.FilterDjelatnostPComboBox.SelectedValue)
+                FilterReport.Append(IIf(FilterReport.Length < 1, "{tblDjelatnost.ID_Djelatnost} = " & Me.FilterDjelatnostPComboBox.SelectedValue, " AND {tblDjelatnost.ID_Djelatnost} = " & Me.FilterDjelatnostPComboBox.SelectedValue))
+                If FilterPartnerReportString.Length > 0 Then FilterPartnerReportString.Append(""" " & "+ chrw(13)" & " + """) : frs += 1
                 FilterPartnerReportString.Append(My.Resources.Jezik.Djelatnost & " = " & Me.FilterDjelatnostPComboBox.Text)
             End If
 
