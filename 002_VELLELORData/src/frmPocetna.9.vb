@@ -183,7 +183,7 @@ Partial Public Class frmPocetna
     Public Sub LoadPartneriFiltrirano(ByVal str As String)
         Try
             If str.Length > 1 Then str = str.Insert(0, " WHERE ")
-            Dim conn As New SqlConnection(My.MySettings.Default.VELLELOR_DatabaseConnectionString)
+            Using conn As New SqlConnection(My.MySettings.Default.VELLELOR_DatabaseConnectionString)
             Dim SQLCommand As New SqlCommand
             conn.Open()
             SQLCommand.Connection = conn
@@ -198,6 +198,7 @@ Partial Public Class frmPocetna
             Me.VELLELOR_DatabaseDataSet.viewAdresarPartnera1.Clear()
             DataAdapter.Fill(Me.VELLELOR_DatabaseDataSet.viewAdresarPartnera1)
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "")
         End Try
@@ -213,7 +214,7 @@ Partial Public Class frmPocetna
     End Sub
     Public Sub LoadKontaktiFiltrirano(ByVal str As String)
         Try
-            Dim conn As New SqlConnection(My.MySettings.Default.VELLELOR_DatabaseConnectionString)
+            Using conn As New SqlConnection(My.MySettings.Default.VELLELOR_DatabaseConnectionString)
             Dim SQLCommand As New SqlCommand
             conn.Open()
             SQLCommand.Connection = conn
@@ -232,6 +233,7 @@ Partial Public Class frmPocetna
             Me.VELLELOR_DatabaseDataSet.viewKontakti.Clear()
             DataAdapter.Fill(Me.VELLELOR_DatabaseDataSet.viewKontakti)
             conn.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.OkOnly, "")
         End Try
@@ -258,7 +260,7 @@ Partial Public Class frmPocetna
     End Sub
     Sub Listakontakata()
         Dim Offset As Integer
-        Dim conn As New SqlConnection(My.MySettings.Default.VELLELOR_DatabaseConnectionString)
+        Using conn As New SqlConnection(My.MySettings.Default.VELLELOR_DatabaseConnectionString)
         Dim SQLCommand As New SqlCommand
         conn.Open()
         SQLCommand.Connection = conn
@@ -297,6 +299,7 @@ Partial Public Class frmPocetna
         End Using
         bsKontaktiNavigator.DataSource = m_KontaktiListCopy
         m_KontaktiListaDistinct.Sort()
+        End Using
 
     End Sub
     Private ReadOnly Property bsBiljeskeCurrent() As DataRowView
