@@ -77,20 +77,20 @@ Partial Public Class frmPocetna
     'Korisnicka prava
 
     'Cursari
-    Private Declare Function LoadCursorFromFile Lib "user32" Alias "LoadCursorFromFileA" (ByVal lpFileName As String) As Long
+    Private Declare Function LoadCursorFromFile Lib "user32" Alias "LoadCursorFromFileA" (ByVal lpFileName As String) As IntPtr
     ''' <summary>
     ''' SetSystemCursor replaces the cursor for the whole Windows session, not only for this form.
     ''' It takes ownership of the handle it is given and destroys it, so whatever is passed in must
     ''' be a copy, and a cursor that is to be put back later has to be copied first.
     ''' </summary>
-    Private Declare Function SetSystemCursor Lib "user32" (ByVal hcur As Long, ByVal id As Long) As Long
-    Private Declare Function GetCursor Lib "user32" () As Long
+    Private Declare Function SetSystemCursor Lib "user32" (ByVal hcur As IntPtr, ByVal id As Integer) As Integer
+    Private Declare Function GetCursor Lib "user32" () As IntPtr
     ''' <summary>
     ''' CopyIcon makes an independent copy of a cursor handle. The handle from GetCursor stays owned
     ''' by the system, so only the copy can be handed to SetSystemCursor to restore the previous
     ''' cursor.
     ''' </summary>
-    Private Declare Function CopyIcon Lib "user32" (ByVal hcur As Long) As Long
+    Private Declare Function CopyIcon Lib "user32" (ByVal hcur As IntPtr) As IntPtr
 
     ''' <summary>
     ''' LoadCursorFromFile returns 0 when the file cannot be loaded, so 0 here is both the starting
