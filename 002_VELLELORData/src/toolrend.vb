@@ -16,8 +16,9 @@ Inherits ToolStripProfessionalRenderer
 
         ' ---------------[ gradijentno ispunjavanje pozadine gumba ]----------------
 
-        Dim o As New LinearGradientBrush(e.Item.Bounds, Color.Magenta, Color.Tomato, LinearGradientMode.Vertical)
-        e.Graphics.FillRectangle(o, e.Item.Bounds)
+        Dim o As New LinearGradientBrush(New Rectangle(Point.Empty, e.Item.Size), Color.Magenta, Color.Tomato, LinearGradientMode.Vertical)
+        e.Graphics.FillRectangle(o, New Rectangle(Point.Empty, e.Item.Size))
+        o.Dispose()
     End Sub
     Protected Overrides Sub OnRenderToolStripBackground(ByVal e As System.Windows.Forms.ToolStripRenderEventArgs)
         ' The base paints first and the gradient then covers it completely.
@@ -26,6 +27,7 @@ Inherits ToolStripProfessionalRenderer
 
         Dim o As New LinearGradientBrush(e.ToolStrip.ClientRectangle, Color.Magenta, Color.Tomato, LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(o, e.ToolStrip.ClientRectangle)
+        o.Dispose()
 
     End Sub
 
@@ -33,6 +35,7 @@ Inherits ToolStripProfessionalRenderer
 
         Dim o As New LinearGradientBrush(e.ToolStripContentPanel.ClientRectangle, Color.Magenta, Color.Tomato, LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(o, e.ToolStripContentPanel.ClientRectangle)
+        o.Dispose()
 
     End Sub
     Protected Overrides Sub OnRenderToolStripPanelBackground(ByVal e As System.Windows.Forms.ToolStripPanelRenderEventArgs)
@@ -40,6 +43,7 @@ Inherits ToolStripProfessionalRenderer
 
         Dim o As New LinearGradientBrush(e.ToolStripPanel.ClientRectangle, Color.Magenta, Color.Tomato, LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(o, e.ToolStripPanel.ClientRectangle)
+        o.Dispose()
 
     End Sub
 
