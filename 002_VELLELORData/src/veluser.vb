@@ -24,6 +24,7 @@ Public Class veluser
         params.AppendFields(ul & Date.Now.ToShortDateString & "//" & Date.Now.ToLongTimeString)
         params.AppendFields(ul & oUser.KorisnickoIme)
 
+        rprt = rptDocument
         Select Case clsConfig.RegNo.Substring(5, 1)
             Case "P"
                 Call params.AddParam(crParameter, crPara, rprt, 1, clsConfig.NazivFirme)
