@@ -23,8 +23,9 @@ Partial Public Class BorderGroup
         BorderCol = Color.Black
         ' Each flash phase lasts 500 ms, so one full on/off cycle takes one second.
         timer1.Interval = 500
-        ' This matches the designer default of 1 declared on Curvature. A radius of 0 would
-        ' give GetPath no figure, and no border would be drawn.
+        AddHandler Me.Disposed, Sub() timer1.Dispose()
+        ' This matches the designer default of 1 declared on Curvature. A radius of 0 is
+        ' drawn the same as a radius of 1.
         _Curvature = 1
     End Sub
     Private _BorderColorDisabled As Color
@@ -116,9 +117,10 @@ Partial Public Class BorderGroup
                     AddHandler timer1.Tick, AddressOf Timer1_Tick
                     timer1.Start()
                 Else
-                    ' The colours are restored only while the timer is still running.
+                    ' The colours are restored only while the timer is still running. A border
+                    ' colour set while flashing stays.
                     If timer1.Enabled Then
-                        _borderColor = _flashColor
+                        If _borderColor = Me.BackColor Then Me.BorderColor = _flashColor
                         Me.ForeColor = _flashFontColor
                     End If
                     RemoveHandler timer1.Tick, AddressOf Timer1_Tick
@@ -192,7 +194,7 @@ Partial Public Class BorderGroup
 
             rec = ClientRectangle
             org_x = 0
-            radius = adjustedCurve
+            radius = Math.Max(adjustedCurve, 1)
 
             ' The top edge runs through the middle of the caption. Assigning a Double to an
             ' Integer rounds to even, so a height of 15 gives 7.5, which becomes 8.
@@ -265,9 +267,9 @@ Partial Public Class BorderGroup
 
         Dim sizeMeasure = TextRenderer.MeasureText(Text, Font)
         If sizeMeasure.Height = 0 Then sizeMeasure.Height = 26
-        Dim rect As Rectangle = pevent.ClipRectangle
+        Dim rect As Rectangle = Me.ClientRectangle
 
-        Dim newRect As Rectangle = pevent.ClipRectangle
+        Dim newRect As Rectangle = Me.ClientRectangle
 
         ' The caption starts 6 px from the left. It is padded 6 px wider only when it has
         ' width, so the fill covers the border on both sides of the text.
@@ -304,8 +306,10 @@ Partial Public Class BorderGroup
         pevent.Graphics.DrawPath(DrawingPen, borderpath)
         DrawingPen.Dispose()
         ' This fill must come after DrawPath, so it erases the border line behind the caption.
-        pevent.Graphics.FillRectangle(New SolidBrush(Me.BackColor), newRect)
-        pevent.Graphics.DrawString(Me.Text, Me.Font, New SolidBrush(Me.ForeColor), newRect)
+        Using backBrush As New SolidBrush(Me.BackColor), textBrush As New SolidBrush(Me.ForeColor)
+            pevent.Graphics.FillRectangle(backBrush, newRect)
+            pevent.Graphics.DrawString(Me.Text, Me.Font, textBrush, newRect)
+        End Using
         borderpath.Dispose()
     End Sub
 
