@@ -468,8 +468,9 @@ Public Class LabelButtom
             Case Windows.Forms.BorderStyle.Fixed3D
         End Select
 
-        topBrush.Dispose()
+        bottomBrush.Dispose()
         drawPath.Dispose()
+        drawPath2.Dispose()
         g.Dispose()
     End Sub
     ''' <summary>
@@ -526,8 +527,9 @@ Public Class LabelButtom
             Case Windows.Forms.BorderStyle.Fixed3D
         End Select
 
-        topBrush.Dispose()
+        bottomBrush.Dispose()
         drawPath.Dispose()
+        drawPath2.Dispose()
         g.Dispose()
     End Sub
     ''' <summary>
@@ -585,8 +587,9 @@ Public Class LabelButtom
             Case Windows.Forms.BorderStyle.Fixed3D
         End Select
 
-        topBrush.Dispose()
+        bottomBrush.Dispose()
         drawPath.Dispose()
+        drawPath2.Dispose()
         g.Dispose()
     End Sub
 End Class
