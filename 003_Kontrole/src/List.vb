@@ -46,6 +46,8 @@ Public Class List
             Dim r As Rectangle = New Rectangle(2, 1, bounds.Width - 4, bounds.Height - 2)
 
             FillGradients(e.Graphics, c, bounds, _highlight)
+            br.Dispose()
+            c.Dispose()
 
         Else
             ' Odd indexes use PrviRed and even ones DrugiRed. An index of -1 gives -1 Mod 2 = -1,
@@ -53,12 +55,15 @@ Public Class List
             If (e.Index Mod 2) > 0 Then
                 Dim br As SolidBrush = New SolidBrush(PrviRed)
                 e.Graphics.FillRectangle(br, bounds)
+                br.Dispose()
             Else
                 Dim br As SolidBrush = New SolidBrush(DrugiRed)
                 e.Graphics.FillRectangle(br, bounds)
+                br.Dispose()
             End If
 
             ' Unselected rows use ForeColor; only the selected row keeps HighlightFont.
+            brush2.Dispose()
             brush2 = New SolidBrush(ForeColor)
         End If
 
@@ -66,6 +71,7 @@ Public Class List
         If Items.Count > 0 Then
             e.Graphics.DrawString(Me.GetItemText(Items(e.Index)).ToString, Font, brush2, bounds, _aligment)
         End If
+        brush2.Dispose()
     End Sub
 
     <System.ComponentModel.Category("Appearence Custom")> _
@@ -233,6 +239,7 @@ Public Class List
         re = New Rectangle(point1, size2)
 
         ' Create gradient path
+        pa.Dispose()
         pa = New GraphicsPath
         Dim rr As Integer = _radius
         ' DrawArc reads _radius, so it is lowered by one for the glow and put back afterwards;
@@ -242,7 +249,9 @@ Public Class List
 
         ' The glow is skipped for a highlight with alpha 80 or less.
         If (a0 > 80) Then
-            gr.FillPath(New SolidBrush(Color.FromArgb(60, 255, 255, 255)), pa)
+            Using glow As New SolidBrush(Color.FromArgb(60, 255, 255, 255))
+                gr.FillPath(glow, pa)
+            End Using
         End If
         _radius = rr
         '/************* Draw arc path ************************/
@@ -251,12 +260,15 @@ Public Class List
 
         size2 = New Size(bu.Width - 1, bu.Height - 1)
         re = New Rectangle(point1, size2)
+        pa.Dispose()
         pa = New GraphicsPath
 
 
         Me.DrawArc(re, pa)
 
-        gr.DrawRectangle(New Pen(Color.FromArgb(100, 0, 0, 255), 1.0!), re)
+        Using outline As New Pen(Color.FromArgb(100, 0, 0, 255), 1.0!)
+            gr.DrawRectangle(outline, re)
+        End Using
         pa.Dispose()
         l_.Dispose()
     End Sub
