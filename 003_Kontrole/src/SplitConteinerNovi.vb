@@ -23,6 +23,7 @@ Inherits SplitContainer
             BorderCol = BorderColor
             BorderCol = Color.Black
             timer1.Interval = 500
+            AddHandler Me.Disposed, Sub() timer1.Dispose()
             ' Matches the DefaultValue of 1, so the designer skips serializing it.
             _Curvature = 1
     End Sub
@@ -44,10 +45,10 @@ Inherits SplitContainer
                     AddHandler timer1.Tick, AddressOf Timer1_Tick
                     timer1.Start()
                 Else
-                    ' Restores the saved colors only while the timer runs. Otherwise the border
-                    ' could stay stuck at BackColor.
+                    ' Restores the saved colors only while the timer runs. A border color set
+                    ' while flashing stays.
                     If timer1.Enabled Then
-                        _borderColor = _flashColor
+                        If _borderColor = Me.BackColor Then BorderColor = _flashColor
                         ForeColor = _flashFontColor
                     End If
                     RemoveHandler timer1.Tick, AddressOf Timer1_Tick
@@ -187,12 +188,12 @@ Public Property BorderWidth() As Int32
             Dim _arcSize As Int32 = 0
             Dim _rect As Rectangle = Me.ClientRectangle
             _startX = 0
-            _curve = adjustedCurve
+            _curve = Math.Max(adjustedCurve, 1)
             ' Lowers the top edge by half the caption height so the line runs through the
             ' caption's middle. A 15 px caption gives 7.5, which the Int32 assignment rounds to 8.
             _startY = _rect.Y + _labelSize.Height / 2
-            ' Nothing is 0 for Int32. With CurveMode None, Curvature 0 or a tiny client area, the
-            ' path stays empty and no border is drawn.
+            ' A radius of 0 (CurveMode None, Curvature 0 or a tiny client area) is drawn the same
+            ' as a radius of 1.
             If _curve <> Nothing Then
                 _width = _rect.Width - 1 - _startX
                 ' Subtracting 1 keeps the right and bottom strokes on the last visible pixel.
@@ -256,8 +257,8 @@ Public Property BorderWidth() As Int32
             _labelSize.Height = 26
         End If
 
-        Dim rect As Rectangle = e.ClipRectangle ' maybe not good
-        Dim textrect As Rectangle = e.ClipRectangle
+        Dim rect As Rectangle = ClientRectangle
+        Dim textrect As Rectangle = ClientRectangle
         textrect.X += 6
         ' Adds 3 px of padding only when there is text. An empty caption then covers nothing. A 40
         ' px caption becomes 43 px.
@@ -292,8 +293,10 @@ Public Property BorderWidth() As Int32
         ' of the text for the control's Text property and
         ' paint it in the PaintEventArgs using DrawString
         ' ===================================================
-        e.Graphics.FillRectangle(New SolidBrush(BackColor), textrect)
-        e.Graphics.DrawString(Text, Font, New SolidBrush(ForeColor), textrect)
+        Using _backBrush As New SolidBrush(BackColor), _foreBrush As New SolidBrush(ForeColor)
+            e.Graphics.FillRectangle(_backBrush, textrect)
+            e.Graphics.DrawString(Text, Font, _foreBrush, textrect)
+        End Using
         _path.Dispose()
     End Sub
     ''' <summary>
@@ -308,8 +311,8 @@ Public Property BorderWidth() As Int32
         End If
 
         
-        Dim rect As Rectangle = pevent.ClipRectangle ' maybe not good
-        Dim textrect As Rectangle = pevent.ClipRectangle
+        Dim rect As Rectangle = ClientRectangle
+        Dim textrect As Rectangle = ClientRectangle
         textrect.X += 6
         textrect.Width = _labelSize.Width + IIf(_labelSize.Width > 0, 3, 0)
         textrect.Height = _labelSize.Height
@@ -340,8 +343,10 @@ Public Property BorderWidth() As Int32
             ' of the text for the control's Text property and
             ' paint it in the PaintEventArgs using DrawString
             ' ===================================================
-            pevent.Graphics.FillRectangle(New SolidBrush(BackColor), textrect)
-            pevent.Graphics.DrawString(Text, Font, New SolidBrush(ForeColor), textrect)
+            Using _backBrush As New SolidBrush(BackColor), _foreBrush As New SolidBrush(ForeColor)
+                pevent.Graphics.FillRectangle(_backBrush, textrect)
+                pevent.Graphics.DrawString(Text, Font, _foreBrush, textrect)
+            End Using
             _path.Dispose()
     End Sub
 
