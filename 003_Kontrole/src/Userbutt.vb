@@ -264,6 +264,7 @@ Public Class Userbutt
         Else
             Normal()
         End If
+        MyBase.OnPaint(pevent)
     End Sub
     Protected Overrides Sub OnLayout(ByVal levent As System.Windows.Forms.LayoutEventArgs)
         MyBase.OnLayout(levent)
@@ -383,9 +384,6 @@ Public Class Userbutt
             Dim penSize As Integer
 
             penSize = 0
-            paintBrush = New System.Drawing.Drawing2D.PathGradientBrush(Path)
-            mySurroundColors = New Color(2) {Color.Blue, Color.Black, Color.Red}
-            paintBrush.SurroundColors = mySurroundColors
             If shift = 0 Then
                 'Gradient
 
@@ -404,6 +402,10 @@ Public Class Userbutt
                 Path.AddArc(penSize, penSize, radius, radius, 180.0F, 90.0F)
                 Path.CloseFigure()
             End If
+            paintBrush = New System.Drawing.Drawing2D.PathGradientBrush(Path)
+            mySurroundColors = New Color(2) {Color.Blue, Color.Black, Color.Red}
+            paintBrush.SurroundColors = mySurroundColors
+            paintBrush.Dispose()
         Catch ex As Exception
             Path.AddRectangle(Me.ClientRectangle)
 
@@ -512,9 +514,11 @@ Public Class Userbutt
         End Select
 
 
-        myLinearGradientBrush1.Dispose()
+        myLinearGradientBrush2.Dispose()
+        brush.Dispose()
 
         myPath.Dispose()
+        myPath2.Dispose()
         g.Dispose()
     End Sub
 
@@ -596,9 +600,10 @@ Public Class Userbutt
         End Select
 
 
-        myLinearGradientBrush1.Dispose()
+        myLinearGradientBrush2.Dispose()
 
         myPath.Dispose()
+        myPath2.Dispose()
         g.Dispose()
     End Sub
 
@@ -671,9 +676,10 @@ Public Class Userbutt
         End Select
 
 
-        myLinearGradientBrush1.Dispose()
+        myLinearGradientBrush2.Dispose()
 
         myPath.Dispose()
+        myPath2.Dispose()
         g.Dispose()
     End Sub
 #End Region
