@@ -33,7 +33,7 @@ Public Class PlayerJobs
         Using d As New Drive(Sub(f)
                                  Dim p = CType(f, frmAddEditPlayer)
                                  p.txt_PlayerName.Text = "New Man"
-                                 p.cbo_Country.SelectedIndex = 3
+                                 p.cbo_Country.SelectedIndex = p.cbo_Country.FindStringExact("Korea")
                                  Click(p.Pic_CalendarIcon)
                                  p.but_attach.PerformClick()
                                  p.but_Save.PerformClick()
