@@ -91,6 +91,34 @@ Public Class EntryJobs
     End Sub
 
     <Fact>
+    Public Sub DoublesFindWithNoNameAndTheBlankCountryAsksForOne()
+        For Each node In {"NodeMD", "NodeWD", "NodeXD"}
+            Dim list = OpenList(node)
+            CType(list.Controls.Find("cbo_Country", True)(0), ComboBox).SelectedIndex = 0
+            Using d As New Drive(Drive.Answer("OK"))
+                Click(list.Controls.Find("but_Find", True)(0))
+                Assert.Equal({"Please enter Player Name or Country"}, d.Messages)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DoublesNextStaysOffWhileTheOtherListShowsItsNoMatchLine()
+        Scalar("INSERT INTO Countries (CountryName, CountryCode, Region) VALUES ('Nowhere', 'NOW', 'Asia')")
+        Using d As New Drive(Sub(f)
+                                 Dim e = CType(f, frmAddEditMD)
+                                 e.cbo_Country2.SelectedIndex = e.cbo_Country2.FindStringExact("Nowhere")
+                                 e.lst_Player2.SelectedIndex = 0
+                                 e.cbo_Country1.SelectedIndex = e.cbo_Country1.FindStringExact("China")
+                                 e.lst_Player1.SelectedIndex = 0
+                                 Assert.False(e.but_next.Enabled)
+                                 e.Close()
+                             End Sub)
+            Menu("mnu_AddMD")
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SinglesEntrySaveRefusesAThirdUserEntryAndSkillsAbove440()
         Scalar("UPDATE MS SET Control = 'User' WHERE MSID IN (1, 2)")
         Using d As New Drive(Sub(f)

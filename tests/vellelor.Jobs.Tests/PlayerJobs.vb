@@ -16,8 +16,9 @@ Public Class PlayerJobs
         Assert.Equal(168, list.lst_Players.Rows.Count)
         list.txt_PlayerName.Text = "Men 1"
         list.cbo_Country.SelectedIndex = list.cbo_Country.FindStringExact("China")
+        Scalar("UPDATE Players SET Injure = -1 WHERE PlayerName = 'CHN Men 1'")
         Click(list.but_Find)
-        Assert.Equal("CHN Men 1", Assert.Single(list.lst_Players.Rows.Cast(Of DataGridViewRow)).Cells(0).Value)
+        Assert.Equal({"CHN Men 1", "I"}, {Assert.Single(list.lst_Players.Rows.Cast(Of DataGridViewRow)).Cells(0).Value, list.lst_Players.Rows(0).Cells(3).Value})
         Raise(list.lst_Players, "OnCellClick", New DataGridViewCellEventArgs(0, 0))
         Assert.Equal({"CHN Men 1", "China", "15-Jul-1994", "Events Entered", "Men Single", "Men Double", "Mix Double"},
                      {list.lbl_PlayerName.Text, list.lbl_Country.Text, list.lbl_Birthday.Text, list.lbl_EventsEntered.Text, list.lbl_Event1.Text, list.lbl_Event2.Text, list.lbl_Event3.Text})

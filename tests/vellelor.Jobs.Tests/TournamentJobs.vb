@@ -99,6 +99,15 @@ Public Class TournamentJobs
     End Sub
 
     <Fact>
+    Public Sub ACompletedEditionOpensForEditingWhenNoEditionIsCurrent()
+        Scalar("INSERT INTO Tournaments (TournamentID, OrgID, StartDate, MSEvents, MDEvents, WSEvents, WDEvents, XDEvents, HostCountry, HostCity, Status) VALUES (1, 5, '20090105', -1, 0, 0, 0, 0, 'China', 'Beijing', 'Completed')")
+        vellelor.modLib.LoadCurrentTournament()
+        Using d As New Drive(Sub(f) CType(f, frmAddEditTournament).but_Close.PerformClick())
+            AddEditTournament("Edit", 1)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EditionSaveRefusesADateNearAnotherOrBeforeTheLastCompletedOrASecondInAYear()
         Played()
         Using d As New Drive(Sub(f)
