@@ -50,6 +50,7 @@ Public Class TournamentJobs
 
         ClickNode(Panel.TreeViewTournaments, "5")
         list = CType(Main.ActiveMdiChild, frmTournamentList)
+        Assert.Equal("Level: Super Series   Host: China", list.lbl_Grade.Text)
         Assert.Equal({"2009", "CHN Men 1", "CHN Men 1", "CHN Men 2"},
                      {list.grd_Tournament.Rows(0).Cells(0).Value, list.grd_Tournament.Rows(0).Cells(2).Value, list.grd_Tournament.Rows(0).Cells(4).Value, list.grd_Tournament.Rows(1).Cells(4).Value})
         Assert.False(list.but_Delete.Visible)
