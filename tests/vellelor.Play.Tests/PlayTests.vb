@@ -182,6 +182,19 @@ INSERT INTO Statistics (TournamentID, MatchID, Events, ID1, Smash1, Net1, Clear1
         End Using
     End Sub
 
+    ' The defending champion is the winner of the latest completed edition before this one.
+    <Fact>
+    Public Sub TheDefendingChampionWonTheLatestEarlierEdition()
+        Scalar("INSERT INTO Tournaments (TournamentID, OrgID, StartDate, HostCountry, HostCity, MSWin, Status) VALUES
+ (1, 1, '20040301', 'China', 'Beijing', 2, 'Completed'), (2, 1, '20060301', 'China', 'Beijing', 3, 'Completed'), (3, 1, '20080301', 'China', 'Beijing', NULL, 'Schedule')")
+        LoadCurrentTournament()
+        Using teams As New frmSelectTeams
+            Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+            GetType(frmSelectTeams).GetMethod("GetDefendingChampion", flags).Invoke(teams, Nothing)
+            Assert.Equal(3, CType(GetType(frmSelectTeams).GetField("DefendingChampion", flags).GetValue(teams), TeamInfo).CountryID)
+        End Using
+    End Sub
+
     ' Seeds 1 and 2 head the two halves; seed 3 shares seed 1's country and so goes to the other half.
     ' Each of the eight seeds faces a bye, and every other entrant fills one of the other slots.
     <Fact>
