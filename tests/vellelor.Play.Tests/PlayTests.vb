@@ -109,6 +109,8 @@ Public Class PlayTests
             Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM TeamMatchDetails WHERE Score1 IS NOT NULL AND (LineUpID1 = 0 OR LineUpID2 = 0)"))
             Assert.NotEqual(0L, Scalar("SELECT COUNT(*) FROM PointsWon WHERE Events = 'MS'"))
             Assert.NotEqual(0L, Scalar("SELECT COUNT(*) FROM Ranking WHERE Events = 'MD'"))
+            ' A double click on the header of the statistics column (as .NET raises it) opens nothing.
+            t.GetType().GetMethod("lst_Match_CellDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(t, {t.lst_Match, New DataGridViewCellEventArgs(9, -1)})
             ' The statistics icon of a game asks for that game's statistics; an auto game keeps none.
             Raise(t.lst_Match, "OnCellDoubleClick", New DataGridViewCellEventArgs(9, 1))
             Assert.Equal("Statistics not avialable", Messages.Last())
@@ -193,6 +195,26 @@ INSERT INTO Statistics (TournamentID, MatchID, Events, ID1, Smash1, Net1, Clear1
             GetType(frmSelectTeams).GetMethod("GetDefendingChampion", flags).Invoke(teams, Nothing)
             Assert.Equal(3, CType(GetType(frmSelectTeams).GetField("DefendingChampion", flags).GetValue(teams), TeamInfo).CountryID)
         End Using
+    End Sub
+
+    ' After a tournament, a doubles pair and a singles player of the same ID are ranked apart.
+    <Theory>
+    <InlineData(GetType(frmTournament))>
+    <InlineData(GetType(frmTournamentTeam))>
+    Public Sub RankingKeepsTheSameIDInTwoEventsApart(form As Type)
+        Scalar("INSERT INTO Tournaments (TournamentID, OrgID, StartDate, Status) VALUES (1, 1, '20080303', 'Completed');
+INSERT INTO PointsWon (TournamentID, CompletedDate, Events, ID, Points) VALUES (1, '20080309', 'MD', 7, 300), (1, '20080309', 'MS', 7, 500), (1, '20080309', 'MS', 8, 100)")
+        Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Using t As Form = CType(Activator.CreateInstance(form), Form), progress As New frmInProgress
+            With CType(form.GetField("Tournament", flags).GetValue(t), V_Tournaments)
+                .ConnectionString = dbConn
+                .LoadAll()
+            End With
+            form.GetField("frm", flags).SetValue(t, progress)
+            CType(form.GetProperty("Worker", flags).GetValue(t), ComponentModel.BackgroundWorker).WorkerReportsProgress = True
+            form.GetMethod("UpdateRankingTable", flags).Invoke(t, Nothing)
+        End Using
+        Assert.Equal(New Object() {300L, 500L, 100L}, {Scalar("SELECT Point FROM Ranking WHERE Events = 'MD' AND ID = 7"), Scalar("SELECT Point FROM Ranking WHERE Events = 'MS' AND ID = 7"), Scalar("SELECT Point FROM Ranking WHERE Events = 'MS' AND ID = 8")})
     End Sub
 
     ' Seeds 1 and 2 head the two halves; seed 3 shares seed 1's country and so goes to the other half.
