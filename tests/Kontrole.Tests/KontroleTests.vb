@@ -67,4 +67,29 @@ Public Class KontroleTests
         Assert.Equal(New Date(2010, 7, 15), d.Datum)
     End Sub
 
+    <Fact>
+    Public Sub BorderGroupShowsItsBorderAgainWhenFlashingStops()
+        Dim tick = GetType(BorderGroup).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim boja = GetType(BorderGroup).GetField("BorderCol", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Using b As New BorderGroup With {.BorderColor = Color.Red, .Flash = True}
+            tick.Invoke(b, {Nothing, EventArgs.Empty})
+            b.Flash = False
+            Assert.Equal(Color.Red, boja.GetValue(b))
+            ' As frmPocetna does: a new colour first, then the flashing stops.
+            b.Flash = True
+            tick.Invoke(b, {Nothing, EventArgs.Empty})
+            b.BorderColor = Color.Navy
+            b.Flash = False
+            Assert.Equal(Color.Navy, boja.GetValue(b))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub BorderGroupWithRectangularCornersHasABorder()
+        Using b As New BorderGroup With {.CurveMode = CornerCurveMode.Rectangular, .Size = New Size(100, 40)}
+            Dim put = CType(GetType(BorderGroup).GetMethod("GetPath", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(b, Nothing), Drawing2D.GraphicsPath)
+            Assert.True(put.PointCount > 0)
+        End Using
+    End Sub
+
 End Class
