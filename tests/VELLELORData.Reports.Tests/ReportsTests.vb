@@ -116,7 +116,7 @@ Public Class ReportsTests
         Dim lines As String() = Izvjestaj(pocetna.PopisKontakataToolStripMenuItem)
         Assert.Equal({"Prvi", "Treci"}, Redovi(lines, "Prvi", "Drugi", "Treci"))
         Assert.Contains("Partner = Alfa d.o.o.", lines)
-        Assert.Contains(lines, Function(l) l.StartsWith("Ivić" & vbTab))
+        Assert.Contains(lines, Function(l) l.StartsWith("Iva Ivić" & vbTab))
         Assert.Contains(lines, Function(l) l.EndsWith(vbTab & "Poslana ponuda"))
 
         pocetna.PageSizeKontakti = 1

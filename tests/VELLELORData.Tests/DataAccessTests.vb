@@ -118,6 +118,14 @@ Public Class DataAccessTests
         Next
     End Sub
 
+    ' A contact's person is shown as title, first name, surname and position; here without a title.
+    <Fact>
+    Public Sub AContactsPersonIsNamedWithTheFirstName()
+        Dim ds As New VELLELOR_DatabaseDataSet() With {.EnforceConstraints = False}
+        Dim osoba As DataRow = Rad(ds.vievOsobeKontaktiKontakti, "IDkontakta", 1L, "ID_PartnerKontaktOsoba", 1L, "ID_Partner", 1L, "Ime", "Iva", "Prezime", "Ivić", "Aktivna", True)
+        Assert.Equal("Iva Ivić", osoba("ImePrezime"))
+    End Sub
+
     <Fact>
     Public Sub UpdatingARowChangedMeanwhileRaisesConcurrencyException()
         Dim prvi As New VELLELOR_DatabaseDataSet(), drugi As New VELLELOR_DatabaseDataSet()
