@@ -106,6 +106,19 @@ Public Class ReportsTests
         Assert.Contains("Overdue contacts = Yes", lines)
     End Sub
 
+    ' The page box emptied and left keeps the report on its page.
+    <Fact>
+    Public Sub AnEmptiedPageBoxKeepsThePage()
+        pocetna.fltNeobavljeniKButton.Checked = True
+        pocetna.FiltrirajButtonn.PerformClick()
+        Dim lines As String() = Izvjestaj(pocetna.NeobavljeniKontaktiToolStripMenuItem,
+            Sub(r)
+                r.txtPosition.Text = ""
+                GetType(ToolStripControlHost).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(r.txtPosition, {EventArgs.Empty})
+            End Sub)
+        Assert.Equal({"Prvi"}, Redovi(lines, "Prvi", "Drugi", "Treci"))
+    End Sub
+
     ' A block of PageSizeKontakti contacts at a time, one contact a page, each with its persons and notes.
     <Fact>
     Public Sub ContactListPagesThePartnersContactsInBlocks()
