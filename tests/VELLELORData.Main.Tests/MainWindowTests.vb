@@ -168,6 +168,10 @@ Public Class MainWindowTests
         Assert.Equal(Drawing.Color.LightPink, pocetna.dgvKontakti.Item("dvgDanaDo", 1).Style.BackColor)
         Assert.Equal(-3, CInt(pocetna.dgvKontakti.Item("dvgDanaDo", 1).Value))
         Assert.Equal("Beta", pocetna.dgvKontakti.Item("dgvPartner", 2).FormattedValue)
+        ' Due tomorrow: green like any later day.
+        pocetna.dgvKontakti.Item("dgvDSK", 1).Value = Date.Today.AddDays(1)
+        pocetna.dgvKontakti.Refresh()
+        Assert.Equal(Drawing.Color.LightGreen, pocetna.dgvKontakti.Item("dvgDanaDo", 1).Style.BackColor)
         pocetna.PageSizeKontakti = 2
         pocetna.FiltrirajButtonn.PerformClick()
         Assert.Equal({"Treci", "Prvi"}, Projekti())
