@@ -451,6 +451,22 @@ Public Class MainWindowTests
         End Using
     End Sub
 
+    ' A name is checked against the entries left after one was deleted.
+    <Fact>
+    Public Sub ListEditorRenamesBesideADeletedEntry()
+        Dim ds As New VELLELOR_DatabaseDataSet()
+        ds.tblProgrami.Rows.Add(1001L, "CRM")
+        ds.tblProgrami.Rows.Add(1002L, "ERP")
+        ds.AcceptChanges()
+        Using f As New frmMaticni(frmMaticni.Kako.All, 0, ds, frmMaticni.Tabl.Programi, New ArrayList, pocetna.StatusStrip1)
+            f.Show()
+            Da(AddressOf f.NavigatorDelete.PerformClick)
+            Polje(f.txtNaziv, "SAP")
+            f.SelectNextControl(f.txtNaziv, True, True, True, True)
+            Assert.Equal({"SAP"}, ds.tblProgrami.Select("", "", DataViewRowState.CurrentRows).Select(Function(r) r("ProgramNaziv")).ToArray())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ListEditorsAddACategoryAndACountryWithACity()
         Dijalog(Of frmMaticni)(pocetna.KategorijeMenuItem,
