@@ -168,6 +168,10 @@ Public Class MainWindowTests
         Assert.Equal(Drawing.Color.LightPink, pocetna.dgvKontakti.Item("dvgDanaDo", 1).Style.BackColor)
         Assert.Equal(-3, CInt(pocetna.dgvKontakti.Item("dvgDanaDo", 1).Value))
         Assert.Equal("Beta", pocetna.dgvKontakti.Item("dgvPartner", 2).FormattedValue)
+        ' Due tomorrow: green like any later day.
+        pocetna.dgvKontakti.Item("dgvDSK", 1).Value = Date.Today.AddDays(1)
+        pocetna.dgvKontakti.Refresh()
+        Assert.Equal(Drawing.Color.LightGreen, pocetna.dgvKontakti.Item("dvgDanaDo", 1).Style.BackColor)
         pocetna.PageSizeKontakti = 2
         pocetna.FiltrirajButtonn.PerformClick()
         Assert.Equal({"Treci", "Prvi"}, Projekti())
@@ -444,6 +448,22 @@ Public Class MainWindowTests
             Polje(f.txtNaziv, "ERP")
             f.SelectNextControl(f.txtNaziv, True, True, True, True)
             Assert.Equal({"ERP"}, ds.tblProgrami.Select(Function(r) r.ProgramNaziv).ToArray())
+        End Using
+    End Sub
+
+    ' A name is checked against the entries left after one was deleted.
+    <Fact>
+    Public Sub ListEditorRenamesBesideADeletedEntry()
+        Dim ds As New VELLELOR_DatabaseDataSet()
+        ds.tblProgrami.Rows.Add(1001L, "CRM")
+        ds.tblProgrami.Rows.Add(1002L, "ERP")
+        ds.AcceptChanges()
+        Using f As New frmMaticni(frmMaticni.Kako.All, 0, ds, frmMaticni.Tabl.Programi, New ArrayList, pocetna.StatusStrip1)
+            f.Show()
+            Da(AddressOf f.NavigatorDelete.PerformClick)
+            Polje(f.txtNaziv, "SAP")
+            f.SelectNextControl(f.txtNaziv, True, True, True, True)
+            Assert.Equal({"SAP"}, ds.tblProgrami.Select("", "", DataViewRowState.CurrentRows).Select(Function(r) r("ProgramNaziv")).ToArray())
         End Using
     End Sub
 

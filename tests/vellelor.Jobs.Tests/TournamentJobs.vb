@@ -50,6 +50,7 @@ Public Class TournamentJobs
 
         ClickNode(Panel.TreeViewTournaments, "5")
         list = CType(Main.ActiveMdiChild, frmTournamentList)
+        Assert.Equal("Level: Super Series   Host: China", list.lbl_Grade.Text)
         Assert.Equal({"2009", "CHN Men 1", "CHN Men 1", "CHN Men 2"},
                      {list.grd_Tournament.Rows(0).Cells(0).Value, list.grd_Tournament.Rows(0).Cells(2).Value, list.grd_Tournament.Rows(0).Cells(4).Value, list.grd_Tournament.Rows(1).Cells(4).Value})
         Assert.False(list.but_Delete.Visible)
@@ -96,6 +97,15 @@ Public Class TournamentJobs
         End Using
         Assert.Equal(0, CurrentTournament.RowCount)
         Assert.Empty(Panel.TreeViewCalendars.Nodes.Find(id, True))
+    End Sub
+
+    <Fact>
+    Public Sub ACompletedEditionOpensForEditingWhenNoEditionIsCurrent()
+        Scalar("INSERT INTO Tournaments (TournamentID, OrgID, StartDate, MSEvents, MDEvents, WSEvents, WDEvents, XDEvents, HostCountry, HostCity, Status) VALUES (1, 5, '20090105', -1, 0, 0, 0, 0, 'China', 'Beijing', 'Completed')")
+        vellelor.modLib.LoadCurrentTournament()
+        Using d As New Drive(Sub(f) CType(f, frmAddEditTournament).but_Close.PerformClick())
+            AddEditTournament("Edit", 1)
+        End Using
     End Sub
 
     <Fact>
