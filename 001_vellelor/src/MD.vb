@@ -1,8 +1,9 @@
+Imports System.Data.SqlTypes
+Imports MyGeneration.dOOdads
+
 ''' <summary>
-''' The MD table's entity; every member is inherited from MatchData.
+''' Declares no members of its own; every member and behaviour comes from _MD.
 ''' </summary>
 Public Class MD
-	Inherits MatchData
-
-
+    Inherits _MD
 End Class

@@ -1,8 +1,9 @@
+Imports System.Data.SqlTypes
+Imports MyGeneration.dOOdads
+
 ''' <summary>
-''' The MS table's entity; every member is inherited from PlayerStatsEntity.
+''' Declares no members of its own; every member and behaviour comes from _MS.
 ''' </summary>
 Public Class MS
-	Inherits PlayerStatsEntity
-
-
+    Inherits _MS
 End Class

@@ -8,7 +8,7 @@ Imports Finisar.SQLite
 ''' maps empty text to NULL, and an entry in both the Where and the Aggregate clause. Being
 ''' MustInherit, it is used through a derived class.
 ''' </summary>
-Public MustInherit Class MatchData
+Public MustInherit Class _MD
 	Inherits SQLiteEntity
 
     Public Sub New() 
@@ -983,20 +983,20 @@ Public MustInherit Class MatchData
 			
 				ht = new Hashtable
 				
-				ht(MDID) = MatchData.PropertyNames.MDID
-				ht(PlayerID1) = MatchData.PropertyNames.PlayerID1
-				ht(PlayerID2) = MatchData.PropertyNames.PlayerID2
-				ht(Control) = MatchData.PropertyNames.Control
-				ht(MixCountry) = MatchData.PropertyNames.MixCountry
-				ht(Speed) = MatchData.PropertyNames.Speed
-				ht(Stamina) = MatchData.PropertyNames.Stamina
-				ht(Serve) = MatchData.PropertyNames.Serve
-				ht(Warmup) = MatchData.PropertyNames.Warmup
-				ht(Consistence) = MatchData.PropertyNames.Consistence
-				ht(Netshot) = MatchData.PropertyNames.Netshot
-				ht(Defensive) = MatchData.PropertyNames.Defensive
-				ht(Performance) = MatchData.PropertyNames.Performance
-				ht(EndParthner) = MatchData.PropertyNames.EndParthner
+				ht(MDID) = _MD.PropertyNames.MDID
+				ht(PlayerID1) = _MD.PropertyNames.PlayerID1
+				ht(PlayerID2) = _MD.PropertyNames.PlayerID2
+				ht(Control) = _MD.PropertyNames.Control
+				ht(MixCountry) = _MD.PropertyNames.MixCountry
+				ht(Speed) = _MD.PropertyNames.Speed
+				ht(Stamina) = _MD.PropertyNames.Stamina
+				ht(Serve) = _MD.PropertyNames.Serve
+				ht(Warmup) = _MD.PropertyNames.Warmup
+				ht(Consistence) = _MD.PropertyNames.Consistence
+				ht(Netshot) = _MD.PropertyNames.Netshot
+				ht(Defensive) = _MD.PropertyNames.Defensive
+				ht(Performance) = _MD.PropertyNames.Performance
+				ht(EndParthner) = _MD.PropertyNames.EndParthner
 
 			End If
 			
@@ -1036,20 +1036,20 @@ Public MustInherit Class MatchData
 			
 				ht = new Hashtable
 				
-				ht(MDID) = MatchData.ColumnNames.MDID
-				ht(PlayerID1) = MatchData.ColumnNames.PlayerID1
-				ht(PlayerID2) = MatchData.ColumnNames.PlayerID2
-				ht(Control) = MatchData.ColumnNames.Control
-				ht(MixCountry) = MatchData.ColumnNames.MixCountry
-				ht(Speed) = MatchData.ColumnNames.Speed
-				ht(Stamina) = MatchData.ColumnNames.Stamina
-				ht(Serve) = MatchData.ColumnNames.Serve
-				ht(Warmup) = MatchData.ColumnNames.Warmup
-				ht(Consistence) = MatchData.ColumnNames.Consistence
-				ht(Netshot) = MatchData.ColumnNames.Netshot
-				ht(Defensive) = MatchData.ColumnNames.Defensive
-				ht(Performance) = MatchData.ColumnNames.Performance
-				ht(EndParthner) = MatchData.ColumnNames.EndParthner
+				ht(MDID) = _MD.ColumnNames.MDID
+				ht(PlayerID1) = _MD.ColumnNames.PlayerID1
+				ht(PlayerID2) = _MD.ColumnNames.PlayerID2
+				ht(Control) = _MD.ColumnNames.Control
+				ht(MixCountry) = _MD.ColumnNames.MixCountry
+				ht(Speed) = _MD.ColumnNames.Speed
+				ht(Stamina) = _MD.ColumnNames.Stamina
+				ht(Serve) = _MD.ColumnNames.Serve
+				ht(Warmup) = _MD.ColumnNames.Warmup
+				ht(Consistence) = _MD.ColumnNames.Consistence
+				ht(Netshot) = _MD.ColumnNames.Netshot
+				ht(Defensive) = _MD.ColumnNames.Defensive
+				ht(Performance) = _MD.ColumnNames.Performance
+				ht(EndParthner) = _MD.ColumnNames.EndParthner
 
 			End If
 			

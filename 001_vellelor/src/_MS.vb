@@ -2,7 +2,7 @@ Imports Finisar.SQLite
 
 Imports MyGeneration.dOOdads
 
-Public MustInherit Class PlayerStatsEntity
+Public MustInherit Class _MS
     Inherits SQLiteEntity
 
     ''' <summary>
@@ -705,17 +705,17 @@ Public MustInherit Class PlayerStatsEntity
 
                 ht = New Hashtable
 
-                ht(MSID) = MatchSchedule.PropertyNames.MSID
-                ht(PlayerID) = MatchSchedule.PropertyNames.PlayerID
-                ht(Control) = MatchSchedule.PropertyNames.Control
-                ht(Speed) = MatchSchedule.PropertyNames.Speed
-                ht(Stamina) = MatchSchedule.PropertyNames.Stamina
-                ht(Serve) = MatchSchedule.PropertyNames.Serve
-                ht(Warmup) = MatchSchedule.PropertyNames.Warmup
-                ht(Consistence) = MatchSchedule.PropertyNames.Consistence
-                ht(Netshot) = MatchSchedule.PropertyNames.Netshot
-                ht(Defensive) = MatchSchedule.PropertyNames.Defensive
-                ht(Performance) = MatchSchedule.PropertyNames.Performance
+                ht(MSID) = _MS.PropertyNames.MSID
+                ht(PlayerID) = _MS.PropertyNames.PlayerID
+                ht(Control) = _MS.PropertyNames.Control
+                ht(Speed) = _MS.PropertyNames.Speed
+                ht(Stamina) = _MS.PropertyNames.Stamina
+                ht(Serve) = _MS.PropertyNames.Serve
+                ht(Warmup) = _MS.PropertyNames.Warmup
+                ht(Consistence) = _MS.PropertyNames.Consistence
+                ht(Netshot) = _MS.PropertyNames.Netshot
+                ht(Defensive) = _MS.PropertyNames.Defensive
+                ht(Performance) = _MS.PropertyNames.Performance
 
             End If
 
@@ -755,17 +755,17 @@ Public MustInherit Class PlayerStatsEntity
 
                 ht = New Hashtable
 
-                ht(MSID) = MatchSchedule.ColumnNames.MSID
-                ht(PlayerID) = MatchSchedule.ColumnNames.PlayerID
-                ht(Control) = MatchSchedule.ColumnNames.Control
-                ht(Speed) = MatchSchedule.ColumnNames.Speed
-                ht(Stamina) = MatchSchedule.ColumnNames.Stamina
-                ht(Serve) = MatchSchedule.ColumnNames.Serve
-                ht(Warmup) = MatchSchedule.ColumnNames.Warmup
-                ht(Consistence) = MatchSchedule.ColumnNames.Consistence
-                ht(Netshot) = MatchSchedule.ColumnNames.Netshot
-                ht(Defensive) = MatchSchedule.ColumnNames.Defensive
-                ht(Performance) = MatchSchedule.ColumnNames.Performance
+                ht(MSID) = _MS.ColumnNames.MSID
+                ht(PlayerID) = _MS.ColumnNames.PlayerID
+                ht(Control) = _MS.ColumnNames.Control
+                ht(Speed) = _MS.ColumnNames.Speed
+                ht(Stamina) = _MS.ColumnNames.Stamina
+                ht(Serve) = _MS.ColumnNames.Serve
+                ht(Warmup) = _MS.ColumnNames.Warmup
+                ht(Consistence) = _MS.ColumnNames.Consistence
+                ht(Netshot) = _MS.ColumnNames.Netshot
+                ht(Defensive) = _MS.ColumnNames.Defensive
+                ht(Performance) = _MS.ColumnNames.Performance
 
             End If
 
