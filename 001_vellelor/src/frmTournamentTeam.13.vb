@@ -489,7 +489,7 @@ Partial Public Class frmTournamentTeam
     End Sub
 
     'Worker
-    Private Sub Worler_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Worker.DoWork
+    Private Sub Worker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Worker.DoWork
         ' Runs on a background thread, so no controls are touched here. Progress goes through
         ' ReportProgress, which needs this flag set first.
         Worker.WorkerReportsProgress = True
@@ -512,7 +512,7 @@ Partial Public Class frmTournamentTeam
     ''' Runs once the ranking work ends, on the starting thread. It re-enables the main form, closes
     ''' the progress form, reports an error the work ended with, then records the result.
     ''' </summary>
-    Private Sub Worler_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted
+    Private Sub Worker_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted
 
         'Completed
         frmMain.Enabled = True
