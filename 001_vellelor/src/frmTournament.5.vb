@@ -100,19 +100,13 @@ Partial Public Class frmTournament
                         lst_Winner.Rows(i).Cells(1).Value = GetSamllFlagIcon(Country(y))
                         lst_Winner.Rows(i).Cells(2).Value = Name(y)
                     Next
-
-                    ' Moves i past the last podium row so the next event's header gets a fresh
-                    ' index.
-                    i += 1
-
-                Else
-                    i += 1
                 End If
             End With
 
         Catch ex As Exception
-            i += 1
         End Try
+        ' Moves i past the event's last row, so the next event's header gets a fresh index.
+        i += 1
 WSTEvents:
 
         If Tournament.MDEvents = False Then GoTo WDTEvents
@@ -206,18 +200,12 @@ WSTEvents:
                         lst_Winner.Rows(i).Cells(1).Value = GetSamllFlagIcon(Country2(y))
                         lst_Winner.Rows(i).Cells(2).Value = name2(y)
                     Next
-
-                    ' Moves i past the last partner row so the next event's header gets a fresh
-                    ' index.
-                    i += 1
-                Else
-                    i += 1
                 End If
             End With
 
         Catch ex As Exception
-            i += 1
         End Try
+        i += 1
 WDTEvents:
         ' Women's singles use the same match order and four-row layout as men's singles.
         If Tournament.WSEvents = False Then GoTo XDTEvents
@@ -283,16 +271,12 @@ WDTEvents:
                         lst_Winner.Rows(i).Cells(1).Value = GetSamllFlagIcon(Countrya(y))
                         lst_Winner.Rows(i).Cells(2).Value = Namea(y)
                     Next
-
-                    i += 1
-                Else
-                    i += 1
                 End If
             End With
 
         Catch ex As Exception
-            i += 1
         End Try
+        i += 1
 XDTEvents:
 
         ' Women's doubles use the same match order and two-rows-per-slot layout as men's doubles.
@@ -378,16 +362,12 @@ XDTEvents:
                         lst_Winner.Rows(i).Cells(1).Value = GetSamllFlagIcon(Country4(y))
                         lst_Winner.Rows(i).Cells(2).Value = name4(y)
                     Next
-
-                    i += 1
-                Else
-                    i += 1
                 End If
             End With
 
         Catch ex As Exception
-            i += 1
         End Try
+        i += 1
 WT_End:
         ' Mixed doubles use the same match order and two-rows-per-slot layout as the other doubles
         ' events.
@@ -473,16 +453,12 @@ WT_End:
                         lst_Winner.Rows(i).Cells(1).Value = GetSamllFlagIcon(Country6(y))
                         lst_Winner.Rows(i).Cells(2).Value = name6(y)
                     Next
-
-                    i += 1
-                Else
-                    i += 1
                 End If
             End With
 
         Catch ex As Exception
-            i += 1
         End Try
+        i += 1
 WXT_End:
 
 
