@@ -266,7 +266,7 @@ GetNextPlayer:
 
         lbl_PlayerName1.Text = vItem.Name
 
-        ' Next needs a selection in both lists.
+        ' Next needs a real player selected in both lists.
         If lst_Player2.SelectedIndex >= 0 AndAlso lst_Player2.Items(lst_Player2.SelectedIndex).ID <> 0 Then but_next.Enabled = True
 
         Pic_Player1.Image = GetPlayerPhoto(vItem.Name)

@@ -267,7 +267,7 @@ Public Class frmAddEditXD
 
         lbl_PlayerName1.Text = lItem.Name
 
-        ' Next is enabled only when the other list also has a selection.
+        ' Next is enabled only when the other list also has a real player selected.
         If lst_Player2.SelectedIndex >= 0 AndAlso lst_Player2.Items(lst_Player2.SelectedIndex).ID <> 0 Then
             but_next.Enabled = True
         End If

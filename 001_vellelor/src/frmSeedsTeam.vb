@@ -3231,13 +3231,8 @@ Public Class frmSeedsTeam
     ''' </summary>
     Private Sub Worker_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted
         frm.Close()
-        If e.Error IsNot Nothing Then
-            MsgBox(e.Error.Message)
-            Me.lCoutinueWizard = False
-            Me.Close()
-            Exit Sub
-        End If
-        Me.lCoutinueWizard = True
+        If e.Error IsNot Nothing Then MsgBox(e.Error.Message)
+        Me.lCoutinueWizard = (e.Error Is Nothing)
         Me.Close()
     End Sub
 
