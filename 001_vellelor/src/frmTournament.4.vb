@@ -37,12 +37,12 @@ Partial Public Class frmTournament
                 ' Loads only this tournament's seeds. "AND" joins the Where parameters, and only
                 ' TournamentID is set here.
                 .Query.Load("AND")
+                ' Moves r past the header row, also when the event has no seeds yet, so the next
+                ' header gets a row of its own.
+                r += 1
                 If .RowCount > 0 Then
                     ' Puts the cursor on the first record before the EOF and MoveNext loop.
                     .Rewind()
-                    ' Moves r past the header row to the first seed row; this only happens when
-                    ' the event has seeds.
-                    r += 1
                     While Not .EOF
                         lst_Seeds.Rows.Add()
                         lst_Seeds.Rows(r).Height = 21
@@ -80,9 +80,9 @@ Partial Public Class frmTournament
                 .Where.TournamentID.Operator = WhereParameter.Operand.Equal
                 .Query.AddOrderBy("SeedNo", WhereParameter.Dir.ASC)
                 .Query.Load("AND")
+                r += 1
                 If .RowCount > 0 Then
                     .Rewind()
-                    r += 1
                     While Not .EOF
                         lst_Seeds.Rows.Add()
                         lst_Seeds.Rows(r).Height = 21
@@ -128,9 +128,9 @@ Partial Public Class frmTournament
                 .Where.TournamentID.Operator = WhereParameter.Operand.Equal
                 .Query.AddOrderBy("SeedNo", WhereParameter.Dir.ASC)
                 .Query.Load("AND")
+                r += 1
                 If .RowCount > 0 Then
                     .Rewind()
-                    r += 1
                     While Not .EOF
                         lst_Seeds.Rows.Add()
                         lst_Seeds.Rows(r).Height = 21
@@ -163,9 +163,9 @@ Partial Public Class frmTournament
                 .Where.TournamentID.Operator = WhereParameter.Operand.Equal
                 .Query.AddOrderBy("SeedNo", WhereParameter.Dir.ASC)
                 .Query.Load("AND")
+                r += 1
                 If .RowCount > 0 Then
                     .Rewind()
-                    r += 1
                     While Not .EOF
                         lst_Seeds.Rows.Add()
                         lst_Seeds.Rows(r).Height = 21
@@ -206,9 +206,9 @@ Partial Public Class frmTournament
                 .Where.TournamentID.Operator = WhereParameter.Operand.Equal
                 .Query.AddOrderBy("SeedNo", WhereParameter.Dir.ASC)
                 .Query.Load("AND")
+                r += 1
                 If .RowCount > 0 Then
                     .Rewind()
-                    r += 1
                     While Not .EOF
                         lst_Seeds.Rows.Add()
                         lst_Seeds.Rows(r).Height = 21

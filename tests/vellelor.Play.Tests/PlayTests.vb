@@ -217,6 +217,22 @@ INSERT INTO PointsWon (TournamentID, CompletedDate, Events, ID, Points) VALUES (
         Assert.Equal(New Object() {300L, 500L, 100L}, {Scalar("SELECT Point FROM Ranking WHERE Events = 'MD' AND ID = 7"), Scalar("SELECT Point FROM Ranking WHERE Events = 'MS' AND ID = 7"), Scalar("SELECT Point FROM Ranking WHERE Events = 'MS' AND ID = 8")})
     End Sub
 
+    ' An event without seeds keeps its header row: the next event's header and seeds follow it.
+    <Fact>
+    Public Sub SeedsTabHeadsAnEventWithoutSeeds()
+        Scalar("INSERT INTO Tournaments (TournamentID, OrgID, StartDate, MSEvents, MDEvents, WSEvents, WDEvents, XDEvents, Status) VALUES (1, 1, '20080303', 1, 0, 1, 0, 0, 'InProgress');
+INSERT INTO Seeds (TournamentID, Events, ID, SeedNo) SELECT 1, 'WS', MIN(WSID), 1 FROM WS")
+        Using t As New frmTournament
+            Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+            With CType(GetType(frmTournament).GetField("Tournament", flags).GetValue(t), V_Tournaments)
+                .ConnectionString = dbConn
+                .LoadAll()
+            End With
+            GetType(frmTournament).GetMethod("Load_SeedTab", flags).Invoke(t, Nothing)
+            Assert.Equal({"MS", "WS", "1"}, t.lst_Seeds.Rows.Cast(Of DataGridViewRow)().Select(Function(row) CStr(row.Cells(0).Value)))
+        End Using
+    End Sub
+
     ' Seeds 1 and 2 head the two halves; seed 3 shares seed 1's country and so goes to the other half.
     ' Each of the eight seeds faces a bye, and every other entrant fills one of the other slots.
     <Fact>
