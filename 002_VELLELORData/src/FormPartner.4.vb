@@ -502,6 +502,8 @@ Partial Public Class FormPartner
 #End Region
     Public Function OsobeConstraint() As Boolean
         'obrada_osoba_relation
+        ' Mono fills the box from a newly current person only after CurrentChanged, which calls this.
+        txtID_PartnerKontaktOsoba.DataBindings("Text").ReadValue()
         If txtID_PartnerKontaktOsoba.Text = "" Then Return False
 
         Dim l2sdc2 As New LinqToSqlDataContext
@@ -536,7 +538,7 @@ Partial Public Class FormPartner
             navPartnerKontaktOsobaAddNew.ToolTipText = tooltipovi.ToolTipDodaj(navPartnerKontaktOsobaAddNew.Enabled, "c")
 
             'ako je fasle
-            navPartnerKontaktOsobaDelete.Enabled = navPartnerKontaktOsobaDelete.Enabled = OsobeConstraint() And (frmPocetna.Brisanje Or JeliNoviIDOsoba)
+            navPartnerKontaktOsobaDelete.Enabled = OsobeConstraint() And (frmPocetna.Brisanje Or JeliNoviIDOsoba)
 
             navPartnerKontaktOsobaDelete.ToolTipText = tooltipovi(bsPartnerKontaktOsoba.Count, navPartnerKontaktOsobaDelete.Enabled)
 
