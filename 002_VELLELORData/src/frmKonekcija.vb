@@ -295,10 +295,10 @@ Public Class frmKonekcija
             connekc.ConnectionString = sb.ConnectionString
         End Try
         Dim strLocal As String = cbxLocalName.Text
-        If chkServer.Checked AndAlso Not strLocal.Contains("\SQLEXPRESS") Then
+        If chkLocal.Checked AndAlso Not strLocal.Contains("\SQLEXPRESS") Then
             strLocal += "\SQLEXPRESS"
         End If
-        connekc.ConnectionString = connekc.ConnectionString.Replace(connekc.DataSource, strLocal)
+        connekc.ConnectionString = New SqlConnectionStringBuilder(connekc.ConnectionString) With {.DataSource = strLocal}.ConnectionString
         Cursor = anycursor.Cursor
         Try
             connekc.Open()
@@ -329,7 +329,7 @@ Public Class frmKonekcija
             If chkServer.Checked AndAlso Not strServer.Contains("\SQLEXPRESS") Then
                 strServer += "\SQLEXPRESS"
             End If
-            connekc.ConnectionString = connekc.ConnectionString.Replace(connekc.DataSource, strServer)
+            connekc.ConnectionString = New SqlConnectionStringBuilder(connekc.ConnectionString) With {.DataSource = strServer}.ConnectionString
             Cursor = anycursor.Cursor
             Try
                 connekc.Open()
@@ -366,10 +366,10 @@ Public Class frmKonekcija
             connekc.ConnectionString = sb.ConnectionString
         End Try
         Dim strLocal As String = cbxLocalName.Text
-        If chkServer.Checked AndAlso Not strLocal.Contains("\SQLEXPRESS") Then
+        If chkLocal.Checked AndAlso Not strLocal.Contains("\SQLEXPRESS") Then
             strLocal += "\SQLEXPRESS"
         End If
-        connekc.ConnectionString = connekc.ConnectionString.Replace(connekc.DataSource, strLocal)
+        connekc.ConnectionString = New SqlConnectionStringBuilder(connekc.ConnectionString) With {.DataSource = strLocal}.ConnectionString
         Cursor = anycursor.Cursor
         Try
             connekc.Open()
@@ -403,7 +403,7 @@ Public Class frmKonekcija
         If chkServer.Checked AndAlso Not strServer.Contains("\SQLEXPRESS") Then
             strServer += "\SQLEXPRESS"
         End If
-        connekc.ConnectionString = connekc.ConnectionString.Replace(connekc.DataSource, strServer)
+        connekc.ConnectionString = New SqlConnectionStringBuilder(connekc.ConnectionString) With {.DataSource = strServer}.ConnectionString
         Cursor = anycursor.Cursor
         Try
             connekc.Open()

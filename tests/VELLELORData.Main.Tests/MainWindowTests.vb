@@ -393,16 +393,24 @@ Public Class MainWindowTests
         Da(AddressOf pocetna.navPartnerDelete.PerformClick)
         Assert.Equal({"Alfa", "Beta"}, Partneri())
         Assert.Equal(0, Broj("SELECT COUNT(*) FROM tblPartnerKontaktOsoba WHERE Prezime = N'Anić'"))
-        ' An older partner's name alone is changed: its own country and city show and stay.
+        ' An older partner's name alone is changed: its own country and city show and stay. Its
+        ' person in a contact can't be deleted, a person in none can.
+        Dim veza As Long = Exec("INSERT INTO tblOsobeKontakti (IDkontakta, ID_PartnerKontaktOsoba) VALUES (@p0, @p1)", id("Drugi"), id("Jan"))
+        Dim slobodna As Long = Exec("INSERT INTO tblPartnerKontaktOsoba (ID_Partner, Ime, Prezime, Aktivna) VALUES (@p0, N'Zoran', N'Zorić', 1)", id("Beta"))
         pocetna.bsPartner.Position = pocetna.bsPartner.Find("NazivFirme", "Beta")
         Dijalog(Of FormPartner)(pocetna.navPartnerEdit,
             Sub(f)
                 Assert.Equal({"SI", "Ljubljana"}, {f.cbxDrzava.Text, f.cbxGrad.Text})
+                For Each osoba In {id("Jan"), slobodna}
+                    f.bsPartnerKontaktOsoba.Position = f.bsPartnerKontaktOsoba.Find("ID_PartnerKontaktOsoba", osoba)
+                    Assert.Equal(osoba = slobodna, f.navPartnerKontaktOsobaDelete.Enabled)
+                Next
                 Polje(f.txtNazivFirme, "Beta 2")
                 f.btnSave.PerformClick()
             End Sub)
         Assert.Equal(1, Broj("SELECT COUNT(*) FROM tblPartner WHERE NazivFirme = N'Beta 2' AND ID_Drzava = @p0 AND ID_Grad = @p1", id("SI"), id("Ljubljana")))
         Exec("UPDATE tblPartner SET NazivFirme = N'Beta' WHERE ID_Partner = @p0", id("Beta"))
+        Exec("DELETE FROM tblOsobeKontakti WHERE IDpodatka = @p0; DELETE FROM tblPartnerKontaktOsoba WHERE ID_PartnerKontaktOsoba = @p1", veza, slobodna)
     End Sub
 
     <Fact>
@@ -671,6 +679,9 @@ Public Class MainWindowTests
                 f.TextBox3.Text = "sa"
                 f.TextBox4.Text = "test"
                 Assert.Equal("OK", Poruka(AddressOf f.btnTestServer.PerformClick))
+                ' A save without a server name is refused with the message.
+                f.cbxServerName.Text = ""
+                Assert.Equal(Global.VELLELOR.Data.My.Resources.Jezik.NemaServera, Poruka(AddressOf f.btnSaveServer.PerformClick))
                 f.Close()
             End Sub)
     End Sub
