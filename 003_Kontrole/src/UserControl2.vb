@@ -1003,14 +1003,16 @@ Public Class UserControl2
                     If SelectDatum < DDD3 Then
                         SelectDatum = DDD3
                     End If
-                    Datum = SelectDatum
+                    If SelectDatum <> Nothing Then Datum = SelectDatum
                 Else
-                    Datum = SelectDatum
+                    ' With SelectDatum never set, the calendars start from Datum, which is now.
+                    If SelectDatum <> Nothing Then Datum = SelectDatum
 
                 End If
 
                 Dim ctrl As UserControl1
                 For Each ctrl In Me.KalendarPanel.Controls
+                    ctrl.Datum = Datum
                     ctrl.BojaSlovaMjeseca = BojaSlovaMjeseca
                     ctrl.BojaSlovaKalendara = BojaSlovaKalendara
                     ctrl.BojaSlova2Kalendara = BojaSlova2Kalendara
