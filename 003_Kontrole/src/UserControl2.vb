@@ -54,6 +54,9 @@ Public Class UserControl2
             ' Add any initialization after the InitializeComponent() call.
             m_BrojMjeseci = 1
             m_Horizontalno = True
+            ' In-month and outside days need different fore colours, as Label_Click tells them apart by it.
+            m_BojaSlovaKalendara = Color.Black
+            m_BojaSlova2Kalendara = Color.Gray
 
             Me.UserControl11.PozadinaMjeseca = PozadinaMjeseca
             Me.UserControl11.PozadinaDana = PozadinaDana
@@ -377,8 +380,8 @@ Public Class UserControl2
 
             For Each lbl In ctrl.TableLayoutPanel1.Controls
 
-                ' A cell is selected only when its fore colour is exactly Color.Black.
-                If sender.Equals(lbl) AndAlso lbl.ForeColor = Color.Black Then
+                ' A cell is selected only when its fore colour is BojaSlovaKalendara, an in-month day.
+                If sender.Equals(lbl) AndAlso lbl.ForeColor = BojaSlovaKalendara Then
 
                     ctrl.Gdje = ctrl.TableLayoutPanel1.Controls.GetChildIndex(lbl)
                     TrenutnaBoja = lbl.BackColor
