@@ -1000,7 +1000,8 @@ Public Class UserControl2
 
                     LLLL = DataSourcee.List
                     Pom = CType(_bs.Current, System.Data.DataRowView)
-                    DDD3 = CType(Pom.Item(DataMember), Date)
+                    ' An empty list or a current row with no date leaves DDD3 unset, so SelectDatum stays as it is.
+                    If Not IsNothing(Pom) AndAlso Not IsDBNull(Pom.Item(DataMember)) Then DDD3 = CType(Pom.Item(DataMember), Date)
                     ' SelectDatum is only ever moved forward to the current record's date, never
                     ' back.
                     If SelectDatum < DDD3 Then
