@@ -632,7 +632,7 @@ Public Class UserControl2
                 ' calendar's date as it is.
                 If LLLL.Count = 0 Then
 
-                    Select Case CType(Me.BrojMjeseci, Short)
+                    Select Case ct.BrojMjeseci
                         Case 0
                             ct.Datum = Now
                         Case 1
@@ -652,7 +652,7 @@ Public Class UserControl2
                 End If
             Else
                 MsgBox("Nema source     " & CType(Me.BrojMjeseci, Integer))
-                Select Case CType(Me.BrojMjeseci, Short)
+                Select Case ct.BrojMjeseci
                     Case 0
                         ct.Datum = Now
                     Case 1

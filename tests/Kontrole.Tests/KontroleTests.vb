@@ -68,6 +68,28 @@ Public Class KontroleTests
     End Sub
 
     <Fact>
+    Public Sub CalendarStartsAtTodayWithoutADateAndSelectsTheDayClicked()
+        Dim f = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim t As New DataTable()
+        t.Columns.Add("Datum", GetType(Date))
+        Dim bezDatuma = t.Clone()
+        bezDatuma.Rows.Add(DBNull.Value)
+        ' No source, an empty list and a row with no date; default day colour, then another one.
+        For Each izvor As Object In {Nothing, New BindingSource(t, Nothing), New BindingSource(bezDatuma, Nothing)}
+            Dim k As New UserControl2 With {.BrojMjeseci = 2, .DataMember = "Datum", .DataSourcee = izvor}
+            If izvor IsNot Nothing Then k.BojaSlovaKalendara = Color.Navy
+            GetType(UserControl2).GetMethod("UserControl2_Paint", f).Invoke(k, {k, Nothing})
+            If izvor IsNot Nothing Then k.UbaciDatum()
+            Dim kal = k.Controls.Cast(Of Control).SelectMany(Function(c) c.Controls.OfType(Of UserControl1)()).ToArray()
+            Assert.Equal(Today, k.Datum.Date)
+            Assert.Equal({Today.ToString("MM.yyyy"), Today.AddMonths(1).ToString("MM.yyyy")}, kal.Select(Function(c) c.Datum.ToString("MM.yyyy")))
+            Dim dan = kal(0).Controls.OfType(Of TableLayoutPanel).SelectMany(Function(p) p.Controls.Cast(Of Control)).First(Function(l) l.Text = "15")
+            GetType(Control).GetMethod("OnClick", f).Invoke(dan, {EventArgs.Empty})
+            Assert.Equal(New Date(Today.Year, Today.Month, 15), k.SelectDatum)
+        Next
+    End Sub
+
+    <Fact>
     Public Sub BorderGroupShowsItsBorderAgainWhenFlashingStops()
         Dim tick = GetType(BorderGroup).GetMethod("Timer1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Dim boja = GetType(BorderGroup).GetField("BorderCol", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
